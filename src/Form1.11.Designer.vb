@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GridColumn01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn022 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn032 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn04 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn05 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn06 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn07 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn082 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn09 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn112 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn142 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn222 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn242 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn262 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn382 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn402 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn422 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn432 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn452 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn462 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn492 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn502 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn512 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridColumn52 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

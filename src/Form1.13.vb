@@ -1,0 +1,251 @@
+Imports System.Text
+Imports System.Runtime.InteropServices
+Imports System.IO
+Imports System.Media
+Imports System.Data.OleDb
+Imports System.Drawing.Printing
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Handles a click on one of the canned-message menus. It picks the message and either copies
+    ''' it to the clipboard or opens the listing in PageViewer, checks the page, fills in the
+    ''' message and, depending on the settings row, submits it.
+    ''' </summary>
+    Private Sub HandleMenuItemClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+
+        ' With no rows there is no listing to act on, and the later grid lookups would fail.
+        If Me.ItemsGrid.RowCount = 0 Then
+            Exit Sub
+        End If
+        RefreshSummary()
+        Dim GenreName As String = String.Empty
+        ' Cancelling the first dialog aborts. Cancelling the second only sets ResultCount to 1 and
+        ' carries on.
+        If Me.TsslOrderAuctionName.Text <> StringTable.GetString(1992219768) Then
+            GenreName = StringTable.GetString(1992048616)
+            GenreName += StringTable.GetString(1992048569)
+            Dim dr = MessageBox.Show( _
+                       GenreName, _
+                        StringTable.GetString(1992040737), _
+                        MessageBoxButtons.OKCancel, _
+                        MessageBoxIcon.Warning, _
+                        MessageBoxDefaultButton.Button2)
+            If dr = DialogResult.OK Then
+                GenreName = StringTable.GetString(1992044630)
+                GenreName += StringTable.GetString(1992044561)
+                Dim result = MessageBox.Show(GenreName, _
+                StringTable.GetString(1992044758), _
+                MessageBoxButtons.OKCancel, _
+                MessageBoxIcon.Warning, _
+                MessageBoxDefaultButton.Button2)
+                If result = DialogResult.OK Then
+                Else
+                    ResultCount = 1
+                End If
+            Else
+                Exit Sub
+            End If
+        End If
+
+        ' The clicked item's position is reused as SelectedIndex on the matching combo box, so
+        ' each dropdown must list its items in the same order as that combo.
+        Dim index = DirectCast(sender, System.Windows.Forms.ToolStripMenuItem). _
+                        DropDownItems.IndexOf(e.ClickedItem)
+        Dim MailKey = CallByName(sender, StringTable.GetString(1992072426), CallType.Get)
+        ' If MailKey matches no case, n stays 0 and the first combo box is used.
+        Dim n As Integer = 0
+        Select Case MailKey
+
+            Case StringTable.GetString(1992091410)
+                n = 0
+            Case StringTable.GetString(1992091640)
+                n = 1
+            Case StringTable.GetString(1992095820)
+                n = 2
+            Case StringTable.GetString(1992095748)
+                n = 3
+        End Select
+        If n = 0 Then
+            Me.GetComboBox01.SelectedIndex = index
+            _selectedValue = GetComboBox01.SelectedValue
+        ElseIf n = 1 Then
+            Me.GetComboBox05.SelectedIndex = index
+            _selectedValue = GetComboBox05.SelectedValue
+        ElseIf n = 2 Then
+            Me.GetComboBox04.SelectedIndex = index
+            _selectedValue = GetComboBox04.SelectedValue
+        ElseIf n = 3 Then
+            Me.ToolstripCombobox4.SelectedIndex = index
+            _selectedValue = ToolstripCombobox4.SelectedValue
+        End If
+        Tbcflg()
+        ' When this setting matches, the message only goes to the clipboard and no page is opened.
+        If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226849)) = StringTable.GetString(1992044318) Then
+            Clipboard.SetText(_selectedValue)
+            System.Media.SystemSounds.Asterisk.Play()
+            Exit Sub
+        End If
+        Me.MainTabs.SelectedTab = Me.Now_Navigation
+        Dim k1 = String.Empty
+        If itaNavi = StringTable.GetString(1992043723) Then
+            Dim AamMoktericd = Me.ItemsGrid(StringTable.GetString(1992066969), CInt(Dgv1RowSelecetIndex)).Value
+            Dim dn As Integer = 0
+            Dim hs As Integer = 0
+            dn = CallByName(AamMoktericd, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044771), 0)
+            hs = CallByName(AamMoktericd, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044792), 0)
+            ' The value is cut out between the two markers, skipping four characters after the
+            ' first. For example, dn = 10 and hs = 30 give the 16 characters starting at 14.
+            AamMoktericd = CallByName(AamMoktericd, StringTable.GetString(1992044784), CallType.Get, dn + 4, hs - dn - 4)
+            k1 = StringTable.GetString(1992044672) + AamMoktericd + StringTable.GetString(1992044714) + Me.TbxWebControlClose.Text + StringTable.GetString(1992044894)
+        Else
+            Dim sreader As StreamReader
+            sreader = New StreamReader(StringTable.GetString(1992044911), Encoding.GetEncoding(StringTable.GetString(1992085648)))
+            Dim htmlSource As String
+            htmlSource = sreader.ReadToEnd()
+
+            Dim i As Integer
+            Dim fnum As Integer
+            i = htmlSource.IndexOf(StringTable.GetString(1992044919))
+            fnum = htmlSource.IndexOf(StringTable.GetString(1992044064), i)
+            k1 = htmlSource.Substring(i + 3, fnum - i - 3)
+            sreader.Close()
+            Dim a1 = Me.TbxWebControlClose.Text
+            Dim c1 = YahooUserId
+            Dim b1 = Me.Textbox2.Text
+            Dim d1 = Me.ItemsGrid.Rows(dgvid).Cells(0).Value
+            ' The template's placeholders are replaced with the form's values and the user id.
+            k1 = k1.Replace(StringTable.GetString(1992044802), a1).Replace(StringTable.GetString(1992044825), c1).Replace(StringTable.GetString(1992044816), b1)
+        End If
+        Me.PageViewer.Navigate(k1)
+
+        ' Navigate returns before loading finishes. Messages are pumped until the new page is
+        ' complete and idle, so Document is not read from the previous page.
+        Do
+            Application.DoEvents()
+        Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
+
+        Dim doccv As String = String.Empty
+        doccv = Me.PageViewer.Document.Body.InnerText
+        ' The user id must appear in the page text. Otherwise nothing is filled in or sent.
+        Dim iii = CallByName(doccv, StringTable.GetString(1992040629), CallType.Get, YahooUserId)
+        If iii = -1 Then
+            MessageBox.Show(StringTable.GetString(1992044847))
+            Exit Sub
+        End If
+        iii = doccv.IndexOf(StringTable.GetString(1992044952))
+        If iii > -1 Then
+            MessageBox.Show(StringTable.GetString(1992044985))
+            Exit Sub
+        End If
+        Dim Dox = Me.PageViewer.Document.All
+        Dim ge As HtmlElementCollection
+        Dim textname As Object
+        If itaNavi = StringTable.GetString(1992043723) Then
+            textname = StringTable.GetString(1992045162)
+        Else
+            textname = StringTable.GetString(1992045156)
+        End If
+        ge = Dox.GetElementsByName(textname)
+        If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+            Clipboard.SetText(_selectedValue)
+        Else
+            ' If no element has that name, ge(0) throws. The text is then copied so it can be
+            ' pasted by hand.
+            Try
+                ge(0).InnerText = _selectedValue
+            Catch ex As Exception
+                System.Media.SystemSounds.Hand.Play()
+                MessageBox.Show(StringTable.GetString(1992045169))
+                Clipboard.SetText(_selectedValue)
+                Exit Sub
+            End Try
+        End If
+        If itaNavi = StringTable.GetString(1992043723) Then
+            Dim gel As HtmlElementCollection = Me.PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045208))
+            Dim ge1 As HtmlElement = gel(StringTable.GetString(1992045227))
+            Dim buy2 As HtmlElementCollection = ge1.GetElementsByTagName(StringTable.GetString(1992047392))
+            Dim ge2 As HtmlElement = buy2(0)
+            ge2.SetAttribute(StringTable.GetString(1992047572), StringTable.GetString(1992047373))
+            If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+
+                System.Media.SystemSounds.Asterisk.Play()
+                Exit Sub
+            End If
+            ' When this setting matches, the first button click and its wait are skipped.
+            If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
+            Else
+                For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
+                    If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045377) Then
+                        elm.InvokeMember(StringTable.GetString(1992040885))
+                    End If
+                Next
+                Do
+                    Application.DoEvents()
+                Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
+            End If
+            Dim AutoMaker = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222616))
+            ' A second click is made only when this setting matches. After each matching click,
+            ' the results tab is shown once the page settles.
+            If AutoMaker = StringTable.GetString(1992044318) Then
+                For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
+                    If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045394) Then
+                        elm.InvokeMember(StringTable.GetString(1992040885))
+                        Do
+                            Application.DoEvents()
+                        Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
+                        Me.MainTabs.SelectedTab = Me.ResultsTab
+                    End If
+                Next
+            End If
+        Else
+            ' n selects which of the same-named elements is invoked. The page must list them in
+            ' the same order as the four menus.
+            If n = 0 Then
+                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
+                ge2(0).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf n = 1 Then
+                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
+                ge2(1).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf n = 2 Then
+                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
+                ge2(2).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf n = 3 Then
+                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
+                ge2(3).InvokeMember(StringTable.GetString(1992045433))
+            End If
+
+            If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+                System.Media.SystemSounds.Asterisk.Play()
+                Exit Sub
+            End If
+            If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
+            Else
+                For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
+
+                    If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045429) Then
+                        elm.InvokeMember(StringTable.GetString(1992040885))
+                    End If
+                Next
+                Do
+                    Application.DoEvents()
+                Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
+            End If
+            Dim AutoMaker1 = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222616))
+            If AutoMaker1 = StringTable.GetString(1992044318) Then
+                For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
+                    If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045377) Then
+                        elm.InvokeMember(StringTable.GetString(1992040885))
+                        Do
+                            Application.DoEvents()
+                        Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
+                        Me.MainTabs.SelectedTab = Me.ResultsTab
+                    End If
+                Next
+            End If
+        End If
+        ' The sound signals that the whole sequence finished.
+        System.Media.SystemSounds.Asterisk.Play()
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label01 As System.Windows.Forms.Label
+    Friend WithEvents Label02 As System.Windows.Forms.Label
+    Friend WithEvents Label03 As System.Windows.Forms.Label
+    Friend WithEvents Label04 As System.Windows.Forms.Label
+    Friend WithEvents Label05 As System.Windows.Forms.Label
+    Friend WithEvents Label06 As System.Windows.Forms.Label
+    Friend WithEvents Label07 As System.Windows.Forms.Label
+    Friend WithEvents Label08 As System.Windows.Forms.Label
+    Friend WithEvents Label09 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Button01 As System.Windows.Forms.Button
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
+    Friend WithEvents Button02 As System.Windows.Forms.Button
+    Friend WithEvents Button03 As System.Windows.Forms.Button
+    Friend WithEvents Button04 As System.Windows.Forms.Button
+    Friend WithEvents TextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents Button05 As System.Windows.Forms.Button
+    Friend WithEvents Button06 As System.Windows.Forms.Button
+    Friend WithEvents Button07 As System.Windows.Forms.Button
+    Friend WithEvents Button08 As System.Windows.Forms.Button
+    Friend WithEvents Button09 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents TextBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Panel02 As System.Windows.Forms.Panel
+    Friend WithEvents Panel03 As System.Windows.Forms.Panel
+    Friend WithEvents Panel04 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox07 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox01 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents MaskedTextBox01 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+End Class

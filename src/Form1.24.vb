@@ -1,0 +1,124 @@
+Imports Microsoft.Office.Interop
+
+#Disable Warning BC42105 ' Function doesn't return a value on all code paths
+#Disable Warning BC42105 ' Function doesn't return a value on all code paths
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub DeleteSelectedItem(sender As Object, e As EventArgs)
+        Dim ProductID = TextBox06.Text.ToString
+        Dim foundRows As DataRow()
+        Dim indexl As Object
+        Dim i As Integer = 0
+
+        ' Quotes are doubled so an apostrophe in the ID cannot break the filter. LIKE with %
+        ' removes the first row whose ProductID starts with the text. An empty box matches every
+        ' row.
+        foundRows = GarvetecDatas.tblCurrant.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+        Try
+            ' foundRows(0) throws when nothing matches. The catch then plays the error sound and
+            ' sets i, which stops the success sound.
+            indexl = GarvetecDatas.tblCurrant.Rows.IndexOf(foundRows(0))
+
+            GarvetecDatas.tblCurrant.Rows(indexl).Delete()
+        Catch ex As Exception
+            System.Media.SystemSounds.Hand.Play()
+            i = 1
+        End Try
+        Try
+            ' An item missing from this list, or the next, is skipped silently and does not affect
+            ' i.
+            foundRows = GarvetecDatas.tblMyList.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+
+            indexl = GarvetecDatas.tblMyList.Rows.IndexOf(foundRows(0))
+            GarvetecDatas.tblMyList.Rows(indexl).Delete()
+        Catch ex As Exception
+
+        End Try
+        Try
+            foundRows = GarvetecDatas.tblBestD.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+
+            indexl = GarvetecDatas.tblBestD.Rows.IndexOf(foundRows(0))
+            GarvetecDatas.tblBestD.Rows(indexl).Delete()
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            ' Pending edits are committed before each Update. Fill reloads only after all three
+            ' tables are saved.
+            Me.Validate()
+            Me.GetDataSource06.EndEdit()
+            Me.GetRecordSet06.Update(GarvetecDatas.tblCurrant)
+
+            Me.GetDataSource07.EndEdit()
+            Me.GetRecordSet07.Update(GarvetecDatas.tblMyList)
+
+            Me.GetDataSource08.EndEdit()
+            Me.GetRecordSet08.Update(GarvetecDatas.tblBestD)
+            Me.GetRecordSet06.Fill(GarvetecDatas.tblCurrant)
+            Me.GetRecordSet07.Fill(GarvetecDatas.tblMyList)
+            Me.GetRecordSet08.Fill(GarvetecDatas.tblBestD)
+        Catch ex As Exception
+
+        End Try
+        Browser.Navigate("http://www.sdnet.ir/bourse.aspx")
+        ItemList.Items.Clear()
+        If i = 0 Then
+            My.Computer.Audio.Play(CurrantDIR & "0.wav", AudioPlayMode.Background)
+        End If
+    End Sub
+
+    Private Sub PaintRightAlignedCell(sender As Object, e As DataGridViewCellPaintingEventArgs)
+        ' Only columns after index 6 are right-aligned. Others paint normally.
+        If e.ColumnIndex > 6 Then
+
+            Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+
+            e.PaintBackground(e.ClipBounds, selected)
+
+            Dim v = e.Value
+            Dim value = If(v Is Nothing, "", v.ToString())
+
+            Dim fore As Color = If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor)
+
+
+            Dim flags As TextFormatFlags = TextFormatFlags.Right Or _
+                                           TextFormatFlags.VerticalCenter
+
+            TextRenderer.DrawText(e.Graphics, value, e.CellStyle.Font, e.CellBounds, fore, flags)
+
+            ' Stops the default painting, which would draw over this text.
+            e.Handled = True
+
+        End If
+    End Sub
+
+    Private Sub OnRowSelected(sender As Object, e As EventArgs)
+
+        ' With no rows, CurrentCell would be Nothing.
+        If DataGridView1.RowCount = 0 Then
+
+            Exit Sub
+        End If
+
+        Dim raw As Integer = DataGridView1.CurrentCell.RowIndex
+        Dim value As Object = DataGridView1.Item("ProductID", DataGridView1.CurrentCell.RowIndex).Value
+
+        If IsDBNull(value) Then
+            value = String.Empty
+        End If
+
+        Try
+
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString, "Reials IDX")
+            Exit Sub
+        End Try
+        My.Computer.Audio.Play(CurrantDIR & "0.wav", AudioPlayMode.Background)
+
+    End Sub
+
+End Class
+#Enable Warning BC42105 ' Function doesn't return a value on all code paths
+#Enable Warning BC42105 ' Function doesn't return a value on all code paths

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrimaryButton As System.Windows.Forms.Button
+    Friend WithEvents ItemsGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents GarvetecDatas As ZalvaZo.GarvetecDatasDataSet
+    Friend WithEvents GridBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Lookup As ZalvaZo.InProgressTableAdapter
+    Friend WithEvents SearchFilter As ZalvaZo.TableAdapterManager
+    Friend WithEvents DateMask As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents DetailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Profile As ZalvaZo.Dgv1TableAdapter
+    Friend WithEvents ResultsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents HistoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Config As AppConfig
+    Friend WithEvents RecordsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Options As ZalvaZo.UserInfoTableAdapter
+    Friend WithEvents ListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Cache As ZalvaZo.UserSetC3TableAdapter
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents SearchBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents NameBox As System.Windows.Forms.TextBox
+    Friend WithEvents EmailBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddressBox As System.Windows.Forms.TextBox
+    Friend WithEvents NotesBox As System.Windows.Forms.TextBox
+    Friend WithEvents ContactsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Reports As ZalvaZo.UserSetC1TableAdapter
+    Friend WithEvents ReportsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UserSetC2TableAdapter As ZalvaZo.UserSetC2TableAdapter
+    Friend WithEvents RulesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Preferences As RecordTableAdapter2
+    Friend WithEvents PreferencesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Statistics As ZalvaZo.UserItemSetTableAdapter
+    Friend WithEvents RefreshButton2 As System.Windows.Forms.Button
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents SummaryGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents FilterPanel As System.Windows.Forms.Panel
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents PhoneMask As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents ZipMask As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents ActiveOption As System.Windows.Forms.RadioButton
+    Friend WithEvents InactiveOption As System.Windows.Forms.RadioButton
+    Friend WithEvents ExportButton As System.Windows.Forms.Button
+    Friend WithEvents QueryBox As System.Windows.Forms.TextBox
+    Friend WithEvents CloseButton2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPanel2 As System.Windows.Forms.Panel
+    Friend WithEvents HelpButton As System.Windows.Forms.Button
+End Class

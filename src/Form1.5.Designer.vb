@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SelectionCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents SourceBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents PrimaryModel As ZalvaZo.TimeSpecTableAdapter
+    Friend WithEvents EnableCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ConfirmCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ShowCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents OptionCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents SaveButton2 As System.Windows.Forms.Button
+    Friend WithEvents AutoCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DragButton As System.Windows.Forms.Button
+    Friend WithEvents ResultBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents SecondaryModel As ZalvaZo.ReviewTextTableAdapter
+    Friend WithEvents RowMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents FilterBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents ThirdModel As ZalvaZo.OtherSettingsTableAdapter
+    Friend WithEvents ExportBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents FourthModel As ZalvaZo.PrintListTableAdapter
+    Friend WithEvents GridMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents ResultGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolPanel As System.Windows.Forms.Panel
+    Friend WithEvents OpenButton As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents ResetButton As System.Windows.Forms.Button
+    Friend WithEvents ApplyButton2 As System.Windows.Forms.Button
+    Friend WithEvents ModeRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents RunButton As System.Windows.Forms.Button
+    Friend WithEvents AltModeRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents StopButton2 As System.Windows.Forms.Button
+    Friend WithEvents SearchBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents LookupBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents FifthModel As FifthRecord
+    Friend WithEvents ListBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents SixthModel As ZalvaZo.ShippingOption2TableAdapter
+    Private WithEvents ItemList As System.Windows.Forms.ListView
+    Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents SizeColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DateColumn As System.Windows.Forms.ColumnHeader
+    Friend WithEvents IconList As System.Windows.Forms.ImageList
+    Friend WithEvents RefreshButton As System.Windows.Forms.Button
+    Friend WithEvents TrayMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ActionItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HistoryBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents SeventhModel As ZalvaZo.AccountRegistrationTableAdapter
+    Friend WithEvents StatusBinding As System.Windows.Forms.BindingSource
+    Friend WithEvents LogBinding As System.Windows.Forms.BindingSource
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrintLabelTableAdapter As PrintLabelTableAdapter
+    Friend WithEvents SaveSettingsButton As System.Windows.Forms.Button
+    Friend WithEvents MainMenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainMenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainMenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainMenuItem04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainMenuItem05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Browser As System.Windows.Forms.WebBrowser
+    Friend WithEvents OptionCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GridTextColumn01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn03 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn04 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn05 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn06 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn07 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn08 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn09 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents SearchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SecondaryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GridTextColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridImageColumn As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents GridTextColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridTextColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents TextColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextColumn35 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

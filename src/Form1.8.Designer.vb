@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GetColumnSlot02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot03 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot04 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot05 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot06 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot07 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot08 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot09 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot50 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetColumnSlot52 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColumnSlot01 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot02 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot03 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot04 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot05 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot06 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot07 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot08 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot09 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot50 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnSlot52 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

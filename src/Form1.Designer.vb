@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HideImagesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReloadMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents RunButton2 As System.Windows.Forms.Button
+    Friend WithEvents StopButton As System.Windows.Forms.Button
+    Friend WithEvents ClearButton3 As System.Windows.Forms.Button
+    Friend WithEvents BrowseButton As System.Windows.Forms.Button
+    Friend WithEvents SettingsTab As System.Windows.Forms.TabPage
+    Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
+    Friend WithEvents LogTab As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ServerCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ModeCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents AutoRefreshCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ApplyButton As System.Windows.Forms.Button
+    Friend WithEvents TimerLabel As System.Windows.Forms.Label
+    Friend WithEvents PriceBox As System.Windows.Forms.TextBox
+    Friend WithEvents MinPriceBox As System.Windows.Forms.TextBox
+    Friend WithEvents MinPriceLabel As System.Windows.Forms.Label
+    Friend WithEvents MaxPriceLabel As System.Windows.Forms.Label
+    Friend WithEvents MaxPriceBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemCountLabel As System.Windows.Forms.Label
+    Friend WithEvents ItemIdBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchButton As System.Windows.Forms.Button
+    Friend WithEvents ResultLabel As System.Windows.Forms.Label
+    Friend WithEvents InfoBox As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,33 @@
+Imports System.ComponentModel
+
+Partial Public Class Form15
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Dim attemptCount As Integer = 0
+    Dim passwordAccepted As Object = 0
+
+    Private Sub Form15_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.UserInfoAdapter.Fill(Me.GarvetecDatas.GetBuyerTable())
+
+    End Sub
+
+    Private Sub SubmitButton_Click(sender As Object, e As EventArgs) Handles SubmitButton.Click
+        If Me.GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992037599)) = Me.PasswordTextBox.Text Then
+            passwordAccepted = 1 : Me.Close()
+        Else
+            AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().MainForm.CurrantDIR & StringTable.GetString(1992042490), AudioPlayMode.Background)
+            MessageBox.Show(StringTable.GetString(1992037612))
+            attemptCount += 1
+            If attemptCount = 3 Then Me.Close()
+        End If
+    End Sub
+
+    Private Sub Form15_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+        If passwordAccepted = 0 Then
+            AppObjectProvider.GetForms().MainForm.Timer2.Visible = False
+            AppObjectProvider.GetForms().MainForm.Timer1.Visible = False
+        End If
+    End Sub
+End Class

@@ -1,0 +1,151 @@
+Imports System.Text
+
+Partial Public Class Form5
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Does nothing while _lastIndex is 1. Otherwise the focused item's index plus one is the
+    ''' column name in each table, so item 0 reads column "1". Any failure in the steps below ends
+    ''' in the one message box in the Catch.
+    ''' </summary>
+    Private Sub HandleItemSelected(ByVal e As Object, ByVal ee As EventArgs)
+        If _lastIndex = 1 Then
+
+        Else
+            Try
+                Dim lista = DirectCast(e, ListView)
+                Dim indexas = lista.FocusedItem.Index
+                Dim image = GetListView1().SelectedItems(0).ImageIndex
+
+
+                Dim ket = StringTable.GetString(1992040629)
+                Dim puslapis = GetGarvetecDatasDataSet().GetTradeNavM().Rows(CInt(_itemRowIndex))((indexas + 1).ToString())
+                Dim detale = GetGarvetecDatasDataSet().GetTradeNavD().Rows(CInt(_detailRowIndex))((indexas + 1).ToString())
+                Dim naudo = CallByName(detale, ket, CallType.Method, StringTable.GetString(1992033494), 0)
+                detale = CallByName(detale, StringTable.GetString(1992044784), CallType.Method, 0, naudo)
+
+                puslapis = CallByName(puslapis, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992044173), StringTable.GetString(1992085681))
+
+                ' An item still showing image 2 is switched to image 1 and a Cornsilk background,
+                ' and a marker is written to its column in the TradeNavC row so the change is
+                ' kept.
+                If GetListView1().SelectedItems(0).ImageIndex = 2 Then
+                    Dim item = New ListViewItem
+                    GetListView1().Items(indexas).ImageIndex = 1
+                    GetListView1().Items(indexas).BackColor = Color.Cornsilk
+                    GetGarvetecDatasDataSet().GetTradeNavC().Rows(CInt(_fourthValue))((indexas + 1).ToString()) = StringTable.GetString(1992047164)
+
+                End If
+
+
+                ' Navigating first gives the browser a document before OpenNew and the write below
+                ' use it.
+                If GetWebBrowser2().Document = Nothing Then
+                    GetWebBrowser2().Navigate(StringTable.GetString(1992041916))
+                End If
+
+                GetWebBrowser2().Document.OpenNew(True) 'wbcleaning,nes kitaip neversdavo record daugiau
+                ' The page text is changed again and placed between a fixed prefix and suffix
+                ' before it is written into the emptied document.
+                puslapis = StringTable.GetString(1992033460) + CallByName(puslapis, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992085681), StringTable.GetString(1992033597)) + StringTable.GetString(1992033738)
+
+                CallByName(GetWebBrowser2().Document.DomDocument, StringTable.GetString(1992033757), CallType.Method, puslapis)
+                GetTextBoxRas1().Text = CStr(detale)
+            Catch
+                MessageBox.Show(StringTable.GetString(1992055058))
+
+
+            End Try
+        End If
+    End Sub
+
+
+    Private Sub HandleFormClosing(ByVal e As Object, ByVal ee As FormClosingEventArgs) Handles Me.FormClosing
+
+        ' The close is cancelled here, but the save and refresh below still run.
+        If (_lastIndex = 1) Then
+            System.Media.SystemSounds.Hand.Play() 'jei neivyko siunciam pranesima ir uzdrausiam uzdaryma
+            ee.Cancel = True
+        End If
+
+        Dim jokiot As Integer = 0
+        Try
+            ' Columns "1" to "30" are checked. Any error, such as a missing row, ends the loop and
+            ' keeps whatever was found so far.
+            For i = 1 To 30
+                If GetGarvetecDatasDataSet().GetTradeNavC().Rows(CInt(_fourthValue))(i.ToString()) = StringTable.GetString(1992219768) Then
+                    jokiot = 1
+                End If
+            Next i
+        Catch ex As Exception
+
+        End Try
+
+        If jokiot = 1 Then
+            AppObjectProvider.GetForms().GetForm1().GetStatusMenuItem().Visible = True
+        Else
+            AppObjectProvider.GetForms().GetForm1().GetStatusMenuItem().Visible = False
+        End If
+        AppObjectProvider.GetForms().GetForm1().GetMainWebBrowser().Enabled = True
+
+        Try
+            ' Validate commits a pending cell edit before EndEdit, so the Update calls see it.
+            Me.Validate()
+            GetTradeNavCBindingSource().EndEdit() 'Daroma tam kad istrynimas isoreje patvirtintu i duombaze
+            ' The tables save in the order C, D, M. The first failure skips the rest and shows a
+            ' single message.
+            GetTradeNavCTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavC())
+            GetTradeNavDBindingSource().EndEdit()
+            GetTradeNavDTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavD())
+            GetTradeNavMBindingSource().EndEdit()
+            GetTradeNavMTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavM())
+
+
+        Catch ex As Exception
+            MessageBox.Show(StringTable.GetString(1992055233))
+        End Try
+        ' The main window reloads even when the save failed.
+        AppObjectProvider.GetForms().GetForm1().GetTradeNavMTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavM())
+        AppObjectProvider.GetForms().GetForm1().GetTradeNavDTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavD())
+        AppObjectProvider.GetForms().GetForm1().GetTradeNavCTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavC())
+
+
+    End Sub
+
+    Private Sub HandleDocumentCompleted(ByVal e As Object, ByVal ee As WebBrowserDocumentCompletedEventArgs)
+        ' A VB array bound is the last index, so a length of 10 gives buffer(9), which holds 10
+        ' bytes.
+        Dim buffer(CInt(GetWebBrowser1().DocumentStream.Length - 1)) As Byte
+        GetWebBrowser1().DocumentStream.Read(buffer, 0, CInt(GetWebBrowser1().DocumentStream.Length))
+        _pageContent = Encoding.GetEncoding(GetWebBrowser1().Document.Encoding).GetString(buffer) 'Dekodavimas naudojamas, kad lietuviskos raides pasiektu lentele
+    End Sub
+
+    Private Sub SubmitLoginForm()
+        Dim tekstas = StringTable.GetString(1992057736)
+        Dim info As HtmlElementCollection
+        ' Answering No leaves the page untouched.
+        If MessageBox.Show(tekstas, StringTable.GetString(1992057925), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+            Exit Sub
+        End If
+
+        GetWebBrowser1().Navigate(StringTable.GetString(1992057940))
+        ' DoEvents keeps the window responsive until the page is complete and the browser is no
+        ' longer busy.
+        Do
+            Application.DoEvents()
+        Loop Until (GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete) And (Not GetWebBrowser1().IsBusy)
+        Dim els = GetWebBrowser1().Document.All
+        info = els.GetElementsByName(StringTable.GetString(1992186507))
+        info(0).InnerText = CStr(_inputValue)
+        GetWebBrowser1().Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
+        Do
+            Application.DoEvents()
+        Loop Until (GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete) And (Not GetWebBrowser1().IsBusy)
+        ' The first form is submitted again on the page that loaded after the first submit.
+        GetWebBrowser1().Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents label1 As System.Windows.Forms.Label
+    Friend WithEvents groupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents radioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents radioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents tabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents textBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents comboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents radioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents comboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents radioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents comboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents button8 As System.Windows.Forms.Button
+    Friend WithEvents radioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents button7 As System.Windows.Forms.Button
+    Friend WithEvents radioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents button6 As System.Windows.Forms.Button
+    Friend WithEvents comboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents tabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents label124 As System.Windows.Forms.Label
+    Friend WithEvents dataSet As GarvetecDatasDataSet
+    Friend WithEvents fixedPhrase1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents fixedPhrase1Adapter As FixedPhrase1TableAdapter
+    Friend WithEvents tableAdapterManager As TableAdapterManager
+    Friend WithEvents fixedPhrase2Adapter As FixedPhrase2TableAdapter
+    Friend WithEvents fixedPhrase2BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents fixedPhrase3Adapter As FixedPhrase3TableAdapter
+    Friend WithEvents fixedPhrase3BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents fixedPhrase4Adapter As FixedPhrase4TableAdapter
+    Friend WithEvents fixedPhrase4BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents label7 As System.Windows.Forms.Label
+    Friend WithEvents comboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents button3 As System.Windows.Forms.Button
+    Friend WithEvents radioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents button2 As System.Windows.Forms.Button
+    Friend WithEvents radioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents button1 As System.Windows.Forms.Button
+    Friend WithEvents comboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents radioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents comboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents radioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents comboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents textBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents groupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents radioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents radioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents groupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents button4 As System.Windows.Forms.Button
+    Friend WithEvents button5 As System.Windows.Forms.Button
+    Friend WithEvents button9 As System.Windows.Forms.Button
+    Friend WithEvents comboBox12 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,103 @@
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.ComponentModel.DataObjectAttribute(true),  _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+Partial Public NotInheritable Class RecordTableAdapter2
+    Inherits Global.System.ComponentModel.Component
+    
+    Private WithEvents _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+    
+    Private _connection As Global.System.Data.OleDb.OleDbConnection
+    
+    Private _transaction As Global.System.Data.OleDb.OleDbTransaction
+    
+    Private _commands() As Global.System.Data.OleDb.OleDbCommand
+    
+    Private _clearBeforeFill As Boolean
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.SetClearBeforeFill(true)
+    End Sub
+    
+    Protected Friend Function GetAdapter() As Global.System.Data.OleDb.OleDbDataAdapter
+        If (Me._adapter Is Nothing) Then
+            Me.InitializeAdapter
+        End If
+        Return Me._adapter
+    End Function
+    
+    Friend Function GetConnection() As Global.System.Data.OleDb.OleDbConnection
+        If (Me._connection Is Nothing) Then
+            Me.InitConnection
+        End If
+        Return Me._connection
+    End Function
+    
+    Friend Sub SetConnection(ByVal value As Global.System.Data.OleDb.OleDbConnection)
+        Me._connection = value
+        If (Not (Me.GetAdapter().InsertCommand) Is Nothing) Then
+            Me.GetAdapter().InsertCommand.Connection = value
+        End If
+        If (Not (Me.GetAdapter().DeleteCommand) Is Nothing) Then
+            Me.GetAdapter().DeleteCommand.Connection = value
+        End If
+        If (Not (Me.GetAdapter().UpdateCommand) Is Nothing) Then
+            Me.GetAdapter().UpdateCommand.Connection = value
+        End If
+        Dim i As Integer = 0
+        Do While (i < Me.GetCommands().Length)
+            If (Not (Me.GetCommands()(i)) Is Nothing) Then
+                CType(Me.GetCommands()(i),Global.System.Data.OleDb.OleDbCommand).Connection = value
+            End If
+            i = (i + 1)
+        Loop
+    End Sub
+    
+    Friend Function GetTransaction() As Global.System.Data.OleDb.OleDbTransaction
+        Return Me._transaction
+    End Function
+    
+    Friend Sub SetTransaction(ByVal value As Global.System.Data.OleDb.OleDbTransaction)
+        Me._transaction = value
+        Dim i As Integer = 0
+        Do While (i < Me.GetCommands().Length)
+            Me.GetCommands()(i).Transaction = Me._transaction
+            i = (i + 1)
+        Loop
+        If ((Not (Me.GetAdapter()) Is Nothing)  _
+                    AndAlso (Not (Me.GetAdapter().DeleteCommand) Is Nothing)) Then
+            Me.GetAdapter().DeleteCommand.Transaction = Me._transaction
+        End If
+        If ((Not (Me.GetAdapter()) Is Nothing)  _
+                    AndAlso (Not (Me.GetAdapter().InsertCommand) Is Nothing)) Then
+            Me.GetAdapter().InsertCommand.Transaction = Me._transaction
+        End If
+        If ((Not (Me.GetAdapter()) Is Nothing)  _
+                    AndAlso (Not (Me.GetAdapter().UpdateCommand) Is Nothing)) Then
+            Me.GetAdapter().UpdateCommand.Transaction = Me._transaction
+        End If
+    End Sub
+    
+    Protected Function GetCommands() As Global.System.Data.OleDb.OleDbCommand()
+        If (Me._commands Is Nothing) Then
+            Me.InitCommands
+        End If
+        Return Me._commands
+    End Function
+    
+    Public Function GetClearBeforeFill() As Boolean
+        Return Me._clearBeforeFill
+    End Function
+    
+    Public Sub SetClearBeforeFill(ByVal value As Boolean)
+        Me._clearBeforeFill = value
+    End Sub
+    
+End Class

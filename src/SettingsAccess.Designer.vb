@@ -1,0 +1,9 @@
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+Friend Module SettingsAccess
+
+    Friend Function GetSettings() As My.MySettings
+        Return My.MySettings.Default
+    End Function
+
+End Module
