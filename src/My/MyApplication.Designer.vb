@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Form1
+            Me.MainForm = Global.ZalvaZo.Form1
         End Sub
     End Class
 End Namespace
