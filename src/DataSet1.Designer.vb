@@ -23,7 +23,11 @@ Partial Public NotInheritable Class OleDbTableAdapter2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Sub New()
         MyBase.New
-        Me.ClearBeforeFill = true
+        Me.SetClearBeforeFill(true)
+    End Sub
+    
+    Public Sub SetClearBeforeFill(ByVal value As Boolean)
+        Me._clearBeforeFill = value
     End Sub
     
 End Class
@@ -53,7 +57,11 @@ Partial Public NotInheritable Class OleDbAuxTableAdapter
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Sub New()
         MyBase.New
-        Me.ClearBeforeFill = true
+        Me.SetClearBeforeFill(true)
+    End Sub
+    
+    Public Sub SetClearBeforeFill(ByVal value As Boolean)
+        Me._clearBeforeFill = value
     End Sub
     
 End Class

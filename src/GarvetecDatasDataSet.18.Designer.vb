@@ -23,8 +23,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.評価文RowChangedEvent) Is Nothing) Then
-                RaiseEvent 評価文RowChanged(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
+            If (Not (Me._rowChanged) Is Nothing) Then
+                Me._rowChanged.Invoke(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
             End If
         End Sub
         
@@ -32,8 +32,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.評価文RowChangingEvent) Is Nothing) Then
-                RaiseEvent 評価文RowChanging(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
+            If (Not (Me._rowChanging) Is Nothing) Then
+                Me._rowChanging.Invoke(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
             End If
         End Sub
         
@@ -41,8 +41,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.評価文RowDeletedEvent) Is Nothing) Then
-                RaiseEvent 評価文RowDeleted(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
+            If (Not (Me._rowDeleted) Is Nothing) Then
+                Me._rowDeleted.Invoke(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
             End If
         End Sub
         
@@ -50,8 +50,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.評価文RowDeletingEvent) Is Nothing) Then
-                RaiseEvent 評価文RowDeleting(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
+            If (Not (Me._rowDeleting) Is Nothing) Then
+                Me._rowDeleting.Invoke(Me, New ReviewRowChangeEvent(CType(e.Row,評価文Row), e.Action))
             End If
         End Sub
         

@@ -284,6 +284,206 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
             End If
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv1Column17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me._dgv1Column1 = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._dgv1Column2 = MyBase.Columns(StringTable.GetString(1992044331) & "1")
+            Me._dgv1Column3 = MyBase.Columns(StringTable.GetString(1992044331) & "2")
+            Me._dgv1Column4 = MyBase.Columns(StringTable.GetString(1992044331) & "3")
+            Me._dgv1Column5 = MyBase.Columns(StringTable.GetString(1992044331) & "4")
+            Me._dgv1Column6 = MyBase.Columns(StringTable.GetString(1992044331) & "5")
+            Me._dgv1Column7 = MyBase.Columns(StringTable.GetString(1992044331) & "6")
+            Me._dgv1Column8 = MyBase.Columns(StringTable.GetString(1992044331) & "7")
+            Me._dgv1Column9 = MyBase.Columns(StringTable.GetString(1992044331) & "8")
+            Me._dgv1Column10 = MyBase.Columns(StringTable.GetString(1992044331) & "9")
+            Me._dgv1Column11 = MyBase.Columns(StringTable.GetString(1992044331) & "10")
+            Me._dgv1Column12 = MyBase.Columns(StringTable.GetString(1992044331) & "11")
+            Me._dgv1Column13 = MyBase.Columns(StringTable.GetString(1992044331) & "12")
+            Me._dgv1Column14 = MyBase.Columns(StringTable.GetString(1992044331) & "13")
+            Me._dgv1Column15 = MyBase.Columns(StringTable.GetString(1992044331) & "14")
+            Me._dgv1Column16 = MyBase.Columns(StringTable.GetString(1992044331) & "15")
+            Me._dgv1Column17 = MyBase.Columns(StringTable.GetString(1992044331) & "16")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me._dgv1Column1 = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column1)
+            Me._dgv1Column2 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column2)
+            Me._dgv1Column3 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column3)
+            Me._dgv1Column4 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column4)
+            Me._dgv1Column5 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column5)
+            Me._dgv1Column6 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column6)
+            Me._dgv1Column7 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column7)
+            Me._dgv1Column8 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column8)
+            Me._dgv1Column9 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column9)
+            Me._dgv1Column10 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column10)
+            Me._dgv1Column11 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column11)
+            Me._dgv1Column12 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column12)
+            Me._dgv1Column13 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column13)
+            Me._dgv1Column14 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column14)
+            Me._dgv1Column15 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "14", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column15)
+            Me._dgv1Column16 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "15", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column16)
+            Me._dgv1Column17 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "16", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv1Column17)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(StringTable.GetString(1992206621), New Global.System.Data.DataColumn() {Me._dgv1Column1}, true))
+            Me._dgv1Column1.AllowDBNull = false
+            Me._dgv1Column1.Unique = true
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -551,6 +751,635 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
             End If
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column21
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド21Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column22
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド22Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column23
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド23Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column24
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド24Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column25
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド25Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column26
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド26Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column27
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド27Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column28
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド28Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column29
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド29Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column30
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド30Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column31
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド31Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column32
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド32Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column33
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド33Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column34
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド34Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column35
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド35Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column36
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド36Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column37
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド37Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column38
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド38Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column39
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド39Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column40
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド40Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column41
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド41Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column42
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド42Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column43
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド43Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column44
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド44Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column45
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド45Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column46
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド46Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column47
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド47Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column48
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド48Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column49
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド49Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column50
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド50Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column51
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド51Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column52
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド52Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column53
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド53Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column54
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド54Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column55
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property フィールド55Column() As Global.System.Data.DataColumn
+            Get
+                Return Me._dgv2Column56
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me._dgv2Column1 = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._dgv2Column2 = MyBase.Columns(StringTable.GetString(1992044331) & "1")
+            Me._dgv2Column3 = MyBase.Columns(StringTable.GetString(1992044331) & "2")
+            Me._dgv2Column4 = MyBase.Columns(StringTable.GetString(1992044331) & "3")
+            Me._dgv2Column5 = MyBase.Columns(StringTable.GetString(1992044331) & "4")
+            Me._dgv2Column6 = MyBase.Columns(StringTable.GetString(1992044331) & "5")
+            Me._dgv2Column7 = MyBase.Columns(StringTable.GetString(1992044331) & "6")
+            Me._dgv2Column8 = MyBase.Columns(StringTable.GetString(1992044331) & "7")
+            Me._dgv2Column9 = MyBase.Columns(StringTable.GetString(1992044331) & "8")
+            Me._dgv2Column10 = MyBase.Columns(StringTable.GetString(1992044331) & "9")
+            Me._dgv2Column11 = MyBase.Columns(StringTable.GetString(1992044331) & "10")
+            Me._dgv2Column12 = MyBase.Columns(StringTable.GetString(1992044331) & "11")
+            Me._dgv2Column13 = MyBase.Columns(StringTable.GetString(1992044331) & "12")
+            Me._dgv2Column14 = MyBase.Columns(StringTable.GetString(1992044331) & "13")
+            Me._dgv2Column15 = MyBase.Columns(StringTable.GetString(1992044331) & "14")
+            Me._dgv2Column16 = MyBase.Columns(StringTable.GetString(1992044331) & "15")
+            Me._dgv2Column17 = MyBase.Columns(StringTable.GetString(1992044331) & "16")
+            Me._dgv2Column18 = MyBase.Columns(StringTable.GetString(1992044331) & "17")
+            Me._dgv2Column19 = MyBase.Columns(StringTable.GetString(1992044331) & "18")
+            Me._dgv2Column20 = MyBase.Columns(StringTable.GetString(1992044331) & "19")
+            Me._dgv2Column21 = MyBase.Columns(StringTable.GetString(1992044331) & "20")
+            Me._dgv2Column22 = MyBase.Columns(StringTable.GetString(1992044331) & "21")
+            Me._dgv2Column23 = MyBase.Columns(StringTable.GetString(1992044331) & "22")
+            Me._dgv2Column24 = MyBase.Columns(StringTable.GetString(1992044331) & "23")
+            Me._dgv2Column25 = MyBase.Columns(StringTable.GetString(1992044331) & "24")
+            Me._dgv2Column26 = MyBase.Columns(StringTable.GetString(1992044331) & "25")
+            Me._dgv2Column27 = MyBase.Columns(StringTable.GetString(1992044331) & "26")
+            Me._dgv2Column28 = MyBase.Columns(StringTable.GetString(1992044331) & "27")
+            Me._dgv2Column29 = MyBase.Columns(StringTable.GetString(1992044331) & "28")
+            Me._dgv2Column30 = MyBase.Columns(StringTable.GetString(1992044331) & "29")
+            Me._dgv2Column31 = MyBase.Columns(StringTable.GetString(1992044331) & "30")
+            Me._dgv2Column32 = MyBase.Columns(StringTable.GetString(1992044331) & "31")
+            Me._dgv2Column33 = MyBase.Columns(StringTable.GetString(1992044331) & "32")
+            Me._dgv2Column34 = MyBase.Columns(StringTable.GetString(1992044331) & "33")
+            Me._dgv2Column35 = MyBase.Columns(StringTable.GetString(1992044331) & "34")
+            Me._dgv2Column36 = MyBase.Columns(StringTable.GetString(1992044331) & "35")
+            Me._dgv2Column37 = MyBase.Columns(StringTable.GetString(1992044331) & "36")
+            Me._dgv2Column38 = MyBase.Columns(StringTable.GetString(1992044331) & "37")
+            Me._dgv2Column39 = MyBase.Columns(StringTable.GetString(1992044331) & "38")
+            Me._dgv2Column40 = MyBase.Columns(StringTable.GetString(1992044331) & "39")
+            Me._dgv2Column41 = MyBase.Columns(StringTable.GetString(1992044331) & "40")
+            Me._dgv2Column42 = MyBase.Columns(StringTable.GetString(1992044331) & "41")
+            Me._dgv2Column43 = MyBase.Columns(StringTable.GetString(1992044331) & "42")
+            Me._dgv2Column44 = MyBase.Columns(StringTable.GetString(1992044331) & "43")
+            Me._dgv2Column45 = MyBase.Columns(StringTable.GetString(1992044331) & "44")
+            Me._dgv2Column46 = MyBase.Columns(StringTable.GetString(1992044331) & "45")
+            Me._dgv2Column47 = MyBase.Columns(StringTable.GetString(1992044331) & "46")
+            Me._dgv2Column48 = MyBase.Columns(StringTable.GetString(1992044331) & "47")
+            Me._dgv2Column49 = MyBase.Columns(StringTable.GetString(1992044331) & "48")
+            Me._dgv2Column50 = MyBase.Columns(StringTable.GetString(1992044331) & "49")
+            Me._dgv2Column51 = MyBase.Columns(StringTable.GetString(1992044331) & "50")
+            Me._dgv2Column52 = MyBase.Columns(StringTable.GetString(1992044331) & "51")
+            Me._dgv2Column53 = MyBase.Columns(StringTable.GetString(1992044331) & "52")
+            Me._dgv2Column54 = MyBase.Columns(StringTable.GetString(1992044331) & "53")
+            Me._dgv2Column55 = MyBase.Columns(StringTable.GetString(1992044331) & "54")
+            Me._dgv2Column56 = MyBase.Columns(StringTable.GetString(1992044331) & "55")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me._dgv2Column1 = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column1)
+            Me._dgv2Column2 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column2)
+            Me._dgv2Column3 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column3)
+            Me._dgv2Column4 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column4)
+            Me._dgv2Column5 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column5)
+            Me._dgv2Column6 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column6)
+            Me._dgv2Column7 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column7)
+            Me._dgv2Column8 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column8)
+            Me._dgv2Column9 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column9)
+            Me._dgv2Column10 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column10)
+            Me._dgv2Column11 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column11)
+            Me._dgv2Column12 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column12)
+            Me._dgv2Column13 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column13)
+            Me._dgv2Column14 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column14)
+            Me._dgv2Column15 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "14", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column15)
+            Me._dgv2Column16 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "15", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column16)
+            Me._dgv2Column17 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "16", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column17)
+            Me._dgv2Column18 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "17", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column18)
+            Me._dgv2Column19 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "18", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column19)
+            Me._dgv2Column20 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "19", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column20)
+            Me._dgv2Column21 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "20", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column21)
+            Me._dgv2Column22 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "21", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column22)
+            Me._dgv2Column23 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "22", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column23)
+            Me._dgv2Column24 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "23", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column24)
+            Me._dgv2Column25 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "24", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column25)
+            Me._dgv2Column26 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "25", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column26)
+            Me._dgv2Column27 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "26", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column27)
+            Me._dgv2Column28 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "27", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column28)
+            Me._dgv2Column29 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "28", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column29)
+            Me._dgv2Column30 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "29", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column30)
+            Me._dgv2Column31 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "30", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column31)
+            Me._dgv2Column32 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "31", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column32)
+            Me._dgv2Column33 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "32", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column33)
+            Me._dgv2Column34 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "33", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column34)
+            Me._dgv2Column35 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "34", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column35)
+            Me._dgv2Column36 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "35", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column36)
+            Me._dgv2Column37 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "36", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column37)
+            Me._dgv2Column38 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "37", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column38)
+            Me._dgv2Column39 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "38", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column39)
+            Me._dgv2Column40 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "39", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column40)
+            Me._dgv2Column41 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "40", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column41)
+            Me._dgv2Column42 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "41", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column42)
+            Me._dgv2Column43 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "42", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column43)
+            Me._dgv2Column44 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "43", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column44)
+            Me._dgv2Column45 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "44", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column45)
+            Me._dgv2Column46 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "45", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column46)
+            Me._dgv2Column47 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "46", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column47)
+            Me._dgv2Column48 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "47", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column48)
+            Me._dgv2Column49 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "48", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column49)
+            Me._dgv2Column50 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "49", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column50)
+            Me._dgv2Column51 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "50", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column51)
+            Me._dgv2Column52 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "51", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column52)
+            Me._dgv2Column53 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "52", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column53)
+            Me._dgv2Column54 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "53", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column54)
+            Me._dgv2Column55 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "54", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column55)
+            Me._dgv2Column56 = New Global.System.Data.DataColumn(StringTable.GetString(1992044331) & "55", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgv2Column56)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(StringTable.GetString(1992206621), New Global.System.Data.DataColumn() {Me._dgv2Column1}, true))
+            Me._dgv2Column1.AllowDBNull = false
+            Me._dgv2Column1.Unique = true
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -672,6 +1501,28 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
             If (Not (Me._dgvsortRowDeletingHandler) Is Nothing) Then
                 Me._dgvsortRowDeletingHandler.Invoke(Me, New DGVsortRowChangeEvent(CType(e.Row,DGVsortRow), e.Action))
             End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me._dgvsortColumn1 = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._dgvsortColumn2 = MyBase.Columns(StringTable.GetString(1992209824))
+            Me._dgvsortColumn3 = MyBase.Columns(StringTable.GetString(1992209833))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me._dgvsortColumn1 = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgvsortColumn1)
+            Me._dgvsortColumn2 = New Global.System.Data.DataColumn(StringTable.GetString(1992209824), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgvsortColumn2)
+            Me._dgvsortColumn3 = New Global.System.Data.DataColumn(StringTable.GetString(1992209833), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._dgvsortColumn3)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(StringTable.GetString(1992206621), New Global.System.Data.DataColumn() {Me._dgvsortColumn1}, true))
+            Me._dgvsortColumn1.AllowDBNull = false
+            Me._dgvsortColumn1.Unique = true
         End Sub
         
     End Class

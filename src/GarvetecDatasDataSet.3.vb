@@ -13,6 +13,13 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         ''' </summary>
         Private _dTable As CompletionNaviDTable
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me._dTable = CType(Me.Table,CompletionNaviDTable)
+        End Sub
+        
         ''' <summary>
         ''' Is_30Null tests Column31 of its table. The suffix number and the table's column number
         ''' differ by one here too, as they do for the M row's fields below.

@@ -187,28 +187,36 @@ Partial Public Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent 完了ナビDRowChanged(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            If (Not (Me._rowChanged) Is Nothing) Then
+                Me._rowChanged.Invoke(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent 完了ナビDRowChanging(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            If (Not (Me._rowChangedHandler) Is Nothing) Then
+                Me._rowChangedHandler.Invoke(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent 完了ナビDRowDeleted(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            If (Not (Me._rowDeleted) Is Nothing) Then
+                Me._rowDeleted.Invoke(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent 完了ナビDRowDeleting(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            If (Not (Me._rowDeletedHandler) Is Nothing) Then
+                Me._rowDeletedHandler.Invoke(Me, New CompletionNaviDRowChangeEvent(CType(e.Row,完了ナビDRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -390,127 +398,127 @@ Partial Public Class GarvetecDatasDataSet
         End Sub
         
         Public Function GetColumn01() As Global.System.Data.DataColumn
-            Return Me._column01
+            Return Me.columnID
         End Function
         
         Public Function GetColumn02() As Global.System.Data.DataColumn
-            Return Me._column02
+            Return Me.column01
         End Function
         
         Public Function GetColumn03() As Global.System.Data.DataColumn
-            Return Me._column03
+            Return Me.column02
         End Function
         
         Public Function GetColumn04() As Global.System.Data.DataColumn
-            Return Me._column04
+            Return Me.column03
         End Function
         
         Public Function GetColumn05() As Global.System.Data.DataColumn
-            Return Me._column05
+            Return Me.column04
         End Function
         
         Public Function GetColumn06() As Global.System.Data.DataColumn
-            Return Me._column06
+            Return Me.column05
         End Function
         
         Public Function GetColumn07() As Global.System.Data.DataColumn
-            Return Me._column07
+            Return Me.column06
         End Function
         
         Public Function GetColumn08() As Global.System.Data.DataColumn
-            Return Me._column08
+            Return Me.column07
         End Function
         
         Public Function GetColumn09() As Global.System.Data.DataColumn
-            Return Me._column09
+            Return Me.column08
         End Function
         
         Public Function GetColumn10() As Global.System.Data.DataColumn
-            Return Me._column10
+            Return Me.column09
         End Function
         
         Public Function GetColumn11() As Global.System.Data.DataColumn
-            Return Me._column11
+            Return Me.column10
         End Function
         
         Public Function GetColumn12() As Global.System.Data.DataColumn
-            Return Me._column12
+            Return Me.column11
         End Function
         
         Public Function GetColumn13() As Global.System.Data.DataColumn
-            Return Me._column13
+            Return Me.column12
         End Function
         
         Public Function GetColumn14() As Global.System.Data.DataColumn
-            Return Me._column14
+            Return Me.column13
         End Function
         
         Public Function GetColumn15() As Global.System.Data.DataColumn
-            Return Me._column15
+            Return Me.column14
         End Function
         
         Public Function GetColumn16() As Global.System.Data.DataColumn
-            Return Me._column16
+            Return Me.column15
         End Function
         
         Public Function GetColumn17() As Global.System.Data.DataColumn
-            Return Me._column17
+            Return Me.column16
         End Function
         
         Public Function GetColumn18() As Global.System.Data.DataColumn
-            Return Me._column18
+            Return Me.column17
         End Function
         
         Public Function GetColumn19() As Global.System.Data.DataColumn
-            Return Me._column19
+            Return Me.column18
         End Function
         
         Public Function GetColumn20() As Global.System.Data.DataColumn
-            Return Me._column20
+            Return Me.column19
         End Function
         
         Public Function GetColumn21() As Global.System.Data.DataColumn
-            Return Me._column21
+            Return Me.column20
         End Function
         
         Public Function GetColumn22() As Global.System.Data.DataColumn
-            Return Me._column22
+            Return Me.column21
         End Function
         
         Public Function GetColumn23() As Global.System.Data.DataColumn
-            Return Me._column23
+            Return Me.column22
         End Function
         
         Public Function GetColumn24() As Global.System.Data.DataColumn
-            Return Me._column24
+            Return Me.column23
         End Function
         
         Public Function GetColumn25() As Global.System.Data.DataColumn
-            Return Me._column25
+            Return Me.column24
         End Function
         
         Public Function GetColumn26() As Global.System.Data.DataColumn
-            Return Me._column26
+            Return Me.column25
         End Function
         
         Public Function GetColumn27() As Global.System.Data.DataColumn
-            Return Me._column27
+            Return Me.column26
         End Function
         
         Public Function GetColumn28() As Global.System.Data.DataColumn
-            Return Me._column28
+            Return Me.column27
         End Function
         
         Public Function GetColumn29() As Global.System.Data.DataColumn
-            Return Me._column29
+            Return Me.column28
         End Function
         
         Public Function GetColumn30() As Global.System.Data.DataColumn
-            Return Me._column30
+            Return Me.column29
         End Function
         
         Public Function GetColumn31() As Global.System.Data.DataColumn
-            Return Me._column31
+            Return Me.column30
         End Function
         
         Public Function RowCount() As Integer

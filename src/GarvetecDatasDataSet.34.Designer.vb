@@ -433,16 +433,17 @@ Partial Public Class GarvetecDatasDataSet
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDGV1 = CType(Me.Table,DGV1DataTable)
+            Me._dataTable = CType(Me.Table,DGV1DataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ID As Integer
             Get
-                Return CType(Me(Me.tableDGV1.amb),Integer)
+                Return CType(Me(Me.tableDGV1.IDColumn),Integer)
             End Get
             Set
-                Me(Me.tableDGV1.amb) = value
+                Me(Me.tableDGV1.IDColumn) = value
             End Set
         End Property
         
@@ -451,13 +452,13 @@ Partial Public Class GarvetecDatasDataSet
         Public Property フィールド1 As String
             Get
                 Try 
-                    Return CType(Me(Me.tableDGV1.amc),String)
+                    Return CType(Me(Me.tableDGV1.フィールド1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.GetString(1992206780), e)
                 End Try
             End Get
             Set
-                Me(Me.tableDGV1.amc) = value
+                Me(Me.tableDGV1.フィールド1Column) = value
             End Set
         End Property
         
@@ -466,13 +467,13 @@ Partial Public Class GarvetecDatasDataSet
         Public Property フィールド2 As String
             Get
                 Try 
-                    Return CType(Me(Me.tableDGV1.amd),String)
+                    Return CType(Me(Me.tableDGV1.フィールド2Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.GetString(1992206853), e)
                 End Try
             End Get
             Set
-                Me(Me.tableDGV1.amd) = value
+                Me(Me.tableDGV1.フィールド2Column) = value
             End Set
         End Property
         
@@ -481,13 +482,13 @@ Partial Public Class GarvetecDatasDataSet
         Public Property フィールド3 As String
             Get
                 Try 
-                    Return CType(Me(Me.tableDGV1.ame),String)
+                    Return CType(Me(Me.tableDGV1.フィールド3Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.GetString(1992207086), e)
                 End Try
             End Get
             Set
-                Me(Me.tableDGV1.ame) = value
+                Me(Me.tableDGV1.フィールド3Column) = value
             End Set
         End Property
         
@@ -496,13 +497,13 @@ Partial Public Class GarvetecDatasDataSet
         Public Property フィールド4 As String
             Get
                 Try 
-                    Return CType(Me(Me.tableDGV1.amf),String)
+                    Return CType(Me(Me.tableDGV1.フィールド4Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.GetString(1992207031), e)
                 End Try
             End Get
             Set
-                Me(Me.tableDGV1.amf) = value
+                Me(Me.tableDGV1.フィールド4Column) = value
             End Set
         End Property
         

@@ -14,8 +14,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.RowChanging) Is Nothing) Then
-                Me.RowChanging.Invoke(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
+            If (Not (Me.RowChangingEvent) Is Nothing) Then
+                RaiseEvent RowChanging(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
             End If
         End Sub
         
@@ -23,8 +23,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.RowDeleted) Is Nothing) Then
-                Me.RowDeleted.Invoke(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
+            If (Not (Me.RowDeletedEvent) Is Nothing) Then
+                RaiseEvent RowDeleted(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
             End If
         End Sub
         
@@ -32,8 +32,8 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.RowDeleting) Is Nothing) Then
-                Me.RowDeleting.Invoke(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
+            If (Not (Me.RowDeletingEvent) Is Nothing) Then
+                RaiseEvent RowDeleting(Me, New Form2CHKRowChangeEvent(CType(e.Row,Form2CHKRow), e.Action))
             End If
         End Sub
         
