@@ -109,10 +109,10 @@ Public NotInheritable Class GarvetecDatasTableAdapter3
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "ff"
-        tableMapping.ColumnMappings.Add("fxFkFacIndex", "fxFkFacIndex")
-        tableMapping.ColumnMappings.Add("fxFacId", "fxFacId")
-        tableMapping.ColumnMappings.Add("fxFacName", "fxFacName")
+        tableMapping.DataSetTable = "印刷リスト"
+        tableMapping.ColumnMappings.Add("fxFkFacIndex", StringTable.GetString(1992206404))
+        tableMapping.ColumnMappings.Add("fxFacId", StringTable.GetString(1992219517))
+        tableMapping.ColumnMappings.Add("fxFacName", StringTable.GetString(1992219401))
         Me._adapter.TableMappings.Add(tableMapping)
         Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
         Me._adapter.DeleteCommand.Connection = Me.GetConnection

@@ -102,11 +102,11 @@ Public NotInheritable Class GarvetecDatasTableAdapter9
     Private Sub InitAdapter()
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-        tableMapping.SourceTable = "Auxiliaries"
-        tableMapping.DataSetTable = "Auxiliaries"
-        tableMapping.ColumnMappings.Add("ID", "ID")
-        tableMapping.ColumnMappings.Add("Auxiliary", "Auxiliary")
-        tableMapping.ColumnMappings.Add("Illustrate", "Illustrate")
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = StringTable.GetString(1992187489)
+        tableMapping.ColumnMappings.Add("ID", "ID_掲示板")
+        tableMapping.ColumnMappings.Add("Auxiliary", "名称")
+        tableMapping.ColumnMappings.Add("Illustrate", "本文")
         Me._adapter.TableMappings.Add(tableMapping)
         Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
         Me._adapter.DeleteCommand.Connection = Me.GetConnection

@@ -1,10 +1,6 @@
-<Global.System.ComponentModel.ToolboxItem(True), _
- Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerDesigner, Microsoft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"), _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapterManager")> _
 Partial Public NotInheritable Class TableAdapterManager
 	Inherits Global.System.ComponentModel.Component
 
-	<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
 	Partial Private NotInheritable Class RelationRowComparer
 		Implements Global.System.Collections.Generic.IComparer(Of Global.System.Data.DataRow)
 

@@ -1,0 +1,188 @@
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.ToolboxItem(True), _
+ Global.System.ComponentModel.DataObjectAttribute(True), _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"), _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")> _
+Public NotInheritable Class RecordTableAdapter
+    Inherits Global.System.ComponentModel.Component
+
+    Private WithEvents _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+
+    Private _connection As Global.System.Data.OleDb.OleDbConnection
+
+    Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+
+    Private _clearBeforeFill As Boolean
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Sub New()
+        MyBase.New()
+        Me.SetClearBeforeFill(True)
+    End Sub
+
+    Protected Friend Function GetAdapter() As Global.System.Data.OleDb.OleDbDataAdapter
+        If (Me._adapter Is Nothing) Then
+            Me.InitAdapter()
+        End If
+        Return Me._adapter
+    End Function
+
+    Friend Function GetConnection() As Global.System.Data.OleDb.OleDbConnection
+        If (Me._connection Is Nothing) Then
+            Me.InitConnection()
+        End If
+        Return Me._connection
+    End Function
+
+    Protected Function GetCommands() As Global.System.Data.OleDb.OleDbCommand()
+        If (Me._commandCollection Is Nothing) Then
+            Me.InitCommandCollection()
+        End If
+        Return Me._commandCollection
+    End Function
+
+    Public Function GetClearBeforeFill() As Boolean
+        Return Me._clearBeforeFill
+    End Function
+
+    Public Sub SetClearBeforeFill(ByVal value As Boolean)
+        Me._clearBeforeFill = value
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitAdapter()
+        Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = StringTable.GetString(1992215609)
+        tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
+        tableMapping.ColumnMappings.Add("Excel", StringTable.GetString(1992215744))
+        tableMapping.ColumnMappings.Add("CSV", StringTable.GetString(1992215772))
+        tableMapping.ColumnMappings.Add("テキスト", StringTable.GetString(1992215786))
+        tableMapping.ColumnMappings.Add("フィールド1", StringTable.GetString(1992206419))
+        tableMapping.ColumnMappings.Add("フィールド2", StringTable.GetString(1992206432))
+        tableMapping.ColumnMappings.Add("フィールド3", StringTable.GetString(1992206453))
+        tableMapping.ColumnMappings.Add("フィールド4", StringTable.GetString(1992206362))
+        tableMapping.ColumnMappings.Add("フィールド5", StringTable.GetString(1992206383))
+        tableMapping.ColumnMappings.Add("フィールド6", StringTable.GetString(1992206396))
+        tableMapping.ColumnMappings.Add("フィールド7", StringTable.GetString(1992206529))
+        tableMapping.ColumnMappings.Add("フィールド8", StringTable.GetString(1992206550))
+        tableMapping.ColumnMappings.Add("フィールド9", StringTable.GetString(1992206587))
+        tableMapping.ColumnMappings.Add("フィールド10", StringTable.GetString(1992206472))
+        tableMapping.ColumnMappings.Add("ゆうぷり", StringTable.GetString(1992215803))
+        tableMapping.ColumnMappings.Add("ゆうぷりR", StringTable.GetString(1992215796))
+        tableMapping.ColumnMappings.Add("ヤマト", StringTable.GetString(1992215707))
+        tableMapping.ColumnMappings.Add("佐川", StringTable.GetString(1992215702))
+        tableMapping.ColumnMappings.Add("S日時", StringTable.GetString(1992215715))
+        tableMapping.ColumnMappings.Add("E日時", StringTable.GetString(1992215742))
+        tableMapping.ColumnMappings.Add("ワード", StringTable.GetString(1992215881))
+        tableMapping.ColumnMappings.Add("出力アイテム", StringTable.GetString(1992215876))
+        tableMapping.ColumnMappings.Add("DIR", StringTable.GetString(1992215913))
+        Me._adapter.TableMappings.Add(tableMapping)
+        Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
+        Me._adapter.DeleteCommand.Connection = Me.GetConnection
+        Me._adapter.DeleteCommand.CommandText = "DELETE FROM [出品中データー出力] WHERE ([ID] = ?)"
+        Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", Global.System.Data.DataRowVersion.Original, False, Nothing))
+        Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
+        Me._adapter.InsertCommand.Connection = Me.GetConnection
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO [出品中データー出力] ([ID], [Excel], [CSV], [テキスト], [フィールド1], [フィールド2], [フィールド3], [フィールド4], " & _
+            "[フィールド5], [フィールド6], [フィールド7], [フィールド8], [フィールド9], [フィールド10], [ゆうぷり], [ゆうぷりR], [ヤマト], [佐川], [S日時], " & _
+            "[E日時], [ワード], [出力アイテム], [DIR]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
+            "?, ?, ?)"
+        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Excel", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Excel", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CSV", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "CSV", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("テキスト", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "テキスト", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド1", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド1", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド2", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド2", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド3", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド3", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド4", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド4", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド5", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド5", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド6", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド6", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド7", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド7", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド8", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド8", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド9", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド9", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド10", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド10", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ゆうぷり", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ゆうぷり", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ゆうぷりR", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ゆうぷりR", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ヤマト", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ヤマト", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("佐川", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "佐川", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S日時", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "S日時", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("E日時", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "E日時", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ワード", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ワード", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("出力アイテム", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "出力アイテム", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("DIR", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DIR", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
+        Me._adapter.UpdateCommand.Connection = Me.GetConnection
+        Me._adapter.UpdateCommand.CommandText = "UPDATE [出品中データー出力] SET [Excel] = ?, [CSV] = ?, [テキスト] = ?, [フィールド1] = ?, [フィールド2] = ?, " & _
+            "[フィールド3] = ?, [フィールド4] = ?, [フィールド5] = ?, [フィールド6] = ?, [フィールド7] = ?, [フィールド8] = ?, [フィールド9] = ?, " & _
+            "[フィールド10] = ?, [ゆうぷり] = ?, [ゆうぷりR] = ?, [ヤマト] = ?, [佐川] = ?, [S日時] = ?, [E日時] = ?, [ワード] = ?, " & _
+            "[出力アイテム] = ?, [DIR] = ? WHERE ([ID] = ?)"
+        Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Excel", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Excel", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CSV", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "CSV", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("テキスト", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "テキスト", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド1", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド1", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド2", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド2", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド3", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド3", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド4", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド4", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド5", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド5", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド6", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド6", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド7", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド7", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド8", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド8", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド9", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド9", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("フィールド10", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "フィールド10", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ゆうぷり", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ゆうぷり", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ゆうぷりR", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ゆうぷりR", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ヤマト", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ヤマト", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("佐川", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "佐川", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("S日時", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "S日時", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("E日時", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "E日時", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ワード", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ワード", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("出力アイテム", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "出力アイテム", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("DIR", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "DIR", Global.System.Data.DataRowVersion.Current, False, Nothing))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ID", Global.System.Data.DataRowVersion.Original, False, Nothing))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitConnection()
+        Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.GarvetecDatasConnectionString
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
+        Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+        Me._commandCollection(0).Connection = Me.GetConnection
+        Me._commandCollection(0).CommandText = "SELECT [ID], [Excel], [CSV], [テキスト], [フィールド1], [フィールド2], [フィールド3], [フィールド4], [フィールド5], [フィールド6], " & _
+            "[フィールド7], [フィールド8], [フィールド9], [フィールド10], [ゆうぷり], [ゆうぷりR], [ヤマト], [佐川], [S日時], [E日時], [ワード], " & _
+            "[出力アイテム], [DIR] FROM [出品中データー出力]"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Function Fill3(ByVal dataTable As Global.ZalvaZo.GarvetecDatasDataSet.CurrencyTable) As Integer
+        Me.GetAdapter.SelectCommand = Me.GetCommands(0)
+        If (Me.GetClearBeforeFill = True) Then
+            dataTable.Clear()
+        End If
+        Dim returnValue As Integer = Me.GetAdapter.Fill(dataTable)
+        Return returnValue
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Function UpdateRecords(ByVal dataTable As Global.ZalvaZo.GarvetecDatasDataSet.CurrencyTable) As Integer
+        Return Me.GetAdapter.Update(dataTable)
+    End Function
+End Class
