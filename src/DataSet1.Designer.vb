@@ -61,7 +61,7 @@ Partial Public NotInheritable Class OleDbTableAdapter2
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "From8states"
+        tableMapping.DataSetTable = StringTable.GetString(1992198222)
         tableMapping.ColumnMappings.Add("ID", "id")
         tableMapping.ColumnMappings.Add("フィールド1", "gwCode")
         tableMapping.ColumnMappings.Add("フィールド2", "HashCode")

@@ -58,7 +58,7 @@ Public NotInheritable Class FifthRecord
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "出品中"
+        tableMapping.DataSetTable = StringTable.GetString(1992226641)
         tableMapping.ColumnMappings.Add("ID", "ID")
         tableMapping.ColumnMappings.Add("商品ID", "名前")
         tableMapping.ColumnMappings.Add("商品名", "備考")

@@ -58,7 +58,7 @@ Public NotInheritable Class FixedPhrase1TableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "定型文1"
+        tableMapping.DataSetTable = StringTable.GetString(1992186618)
         tableMapping.ColumnMappings.Add("ID", "ID_定型文1")
         tableMapping.ColumnMappings.Add("Title", "名称")
         tableMapping.ColumnMappings.Add("本文", "本文")

@@ -58,7 +58,7 @@ Public NotInheritable Class FixedPhrase3TableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "定型文3"
+        tableMapping.DataSetTable = StringTable.GetString(1992186941)
         tableMapping.ColumnMappings.Add("ID", "ID")
         tableMapping.ColumnMappings.Add("Title", "タイトル")
         tableMapping.ColumnMappings.Add("本文", "本文")

@@ -294,7 +294,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "発送Option2"
+            Me.TableName = StringTable.GetString(1992185761)
             Me.BeginInit
             Me.BuildColumns
             Me.EndInit

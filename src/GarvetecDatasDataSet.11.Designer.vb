@@ -178,7 +178,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "UserInfo"
+            Me.TableName = StringTable.GetString(1992196199)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -108,7 +108,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "User項目Set"
+            Me.TableName = StringTable.GetString(1992224692)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -478,7 +478,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "User項目SetC1"
+            Me.TableName = StringTable.GetString(1992203036)
             Me.BeginInit
             Me.CreateColumns
             Me.EndInit

@@ -186,7 +186,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "定型文3"
+            Me.TableName = StringTable.GetString(1992186941)
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -526,7 +526,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "発送Option"
+            Me.TableName = StringTable.GetString(1992272081)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

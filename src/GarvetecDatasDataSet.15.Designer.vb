@@ -126,7 +126,7 @@ Partial Public Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "発送種類"
+            Me.TableName = StringTable.GetString(1992273110)
             Me.BeginInit
             Me.InitializeColumns
             Me.EndInit
@@ -560,7 +560,7 @@ Partial Public Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "オプション"
+            Me.TableName = StringTable.GetString(1992222454)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -206,7 +206,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "出品中"
+            Me.TableName = StringTable.GetString(1992226641)
             Me.BeginInit
             Me.InitClasses
             Me.EndInit

@@ -124,7 +124,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "印刷ラベル"
+            Me.TableName = StringTable.GetString(1992213820)
             Me.BeginInit
             Me.BuildColumns
             Me.EndInit
@@ -593,7 +593,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "印刷リスト"
+            Me.TableName = StringTable.GetString(1992219502)
             Me.BeginInit
             Me.CreateColumns
             Me.EndInit

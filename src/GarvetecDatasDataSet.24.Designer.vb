@@ -280,7 +280,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "取引中"
+            Me.TableName = StringTable.GetString(1992178571)
             Me.BeginInit
             Me.InitializeColumns
             Me.EndInit

@@ -136,7 +136,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "From8states"
+            Me.TableName = StringTable.GetString(1992198222)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -258,7 +258,7 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "定型文1"
+            Me.TableName = StringTable.GetString(1992186618)
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -109,7 +109,7 @@ Public NotInheritable Class GarvetecDatasTableAdapter3
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "印刷リスト"
+        tableMapping.DataSetTable = StringTable.GetString(1992219502)
         tableMapping.ColumnMappings.Add("fxFkFacIndex", StringTable.GetString(1992206404))
         tableMapping.ColumnMappings.Add("fxFacId", StringTable.GetString(1992219517))
         tableMapping.ColumnMappings.Add("fxFacName", StringTable.GetString(1992219401))

@@ -102,7 +102,7 @@ Partial Public NotInheritable Class OleDbTableAdapter3
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "取引中"
+        tableMapping.DataSetTable = StringTable.GetString(1992178571)
         tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
         tableMapping.ColumnMappings.Add("日付", StringTable.GetString(1992178566))
         tableMapping.ColumnMappings.Add("時間", StringTable.GetString(1992178579))

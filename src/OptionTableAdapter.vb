@@ -58,7 +58,7 @@ Public NotInheritable Class OptionTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "オプション"
+        tableMapping.DataSetTable = StringTable.GetString(1992222454)
         tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
         tableMapping.ColumnMappings.Add("HtmlFolder", StringTable.GetString(1992222341))
         tableMapping.ColumnMappings.Add("PicFolder", StringTable.GetString(1992222356))

@@ -58,7 +58,7 @@ Public NotInheritable Class PrintLabelTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "印刷ラベル"
+        tableMapping.DataSetTable = StringTable.GetString(1992213820)
         tableMapping.ColumnMappings.Add("ID", "_bl2ID")
         tableMapping.ColumnMappings.Add("SX", "入金側_名前1")
         tableMapping.ColumnMappings.Add("SY", "入金側_名前2")

@@ -58,7 +58,7 @@ Public NotInheritable Class ShipmentTypeTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "発送種類"
+        tableMapping.DataSetTable = StringTable.GetString(1992273110)
         tableMapping.ColumnMappings.Add("ID", "ID")
         tableMapping.ColumnMappings.Add("発送T", "発送種類")
         tableMapping.ColumnMappings.Add("送料", "発送名")

@@ -58,7 +58,7 @@ Public NotInheritable Class ShippingOptionTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "発送Option"
+        tableMapping.DataSetTable = StringTable.GetString(1992272081)
         tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
         tableMapping.ColumnMappings.Add("送料連動", StringTable.GetString(1992272122))
         tableMapping.ColumnMappings.Add("_3辺", StringTable.GetString(1992272011))

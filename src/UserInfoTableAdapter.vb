@@ -58,7 +58,7 @@ Public NotInheritable Class UserInfoTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "UserInfo"
+        tableMapping.DataSetTable = StringTable.GetString(1992196199)
         tableMapping.ColumnMappings.Add("ID", "整理番号")
         tableMapping.ColumnMappings.Add("meYahooID", "更新日")
         tableMapping.ColumnMappings.Add("郵便番号", "連番")

@@ -58,7 +58,7 @@ Public NotInheritable Class UserItemSetTableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "User項目Set"
+        tableMapping.DataSetTable = StringTable.GetString(1992224692)
         tableMapping.ColumnMappings.Add("ID", "request")
         tableMapping.ColumnMappings.Add("フィールド1", "Item")
         tableMapping.ColumnMappings.Add("フィールド2", "Lot")

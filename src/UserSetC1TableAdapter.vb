@@ -58,7 +58,7 @@ Public NotInheritable Class UserSetC1TableAdapter
         Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
-        tableMapping.DataSetTable = "User項目SetC1"
+        tableMapping.DataSetTable = StringTable.GetString(1992203036)
         tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
         tableMapping.ColumnMappings.Add("フィールド1", StringTable.GetString(1992206419))
         tableMapping.ColumnMappings.Add("フィールド2", StringTable.GetString(1992206432))
