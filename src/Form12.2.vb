@@ -8,7 +8,7 @@ Partial Public Class Form12
     ''' mode. One value writes a fixed print file and opens it, with no dialog. Two other values
     ''' choose different column layouts.
     ''' </summary>
-    Private Sub ExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click
         Dim fd As SaveFileDialog
         Dim i_begin_date As Integer
         Dim i_end_date As Integer
@@ -29,11 +29,11 @@ Partial Public Class Form12
         ' This needs the grid to have a sorted column, since SortedColumn is Nothing otherwise.
         ' The header text goes into the suggested file name, with a suffix only for ascending or
         ' descending order.
-        Dim s_sort_col As String = Form1.CurrantListView.SortedColumn.HeaderText
+        Dim s_sort_col As String = Form1.ItemsGrid.SortedColumn.HeaderText
 
 
-        Dim r_sometext As DataGridViewColumn = Form1.CurrantListView.SortedColumn
-        Dim s_sort As SortOrder = Form1.CurrantListView.Columns(r_sometext.Index).HeaderCell.SortGlyphDirection
+        Dim r_sometext As DataGridViewColumn = Form1.ItemsGrid.SortedColumn
+        Dim s_sort As SortOrder = Form1.ItemsGrid.Columns(r_sometext.Index).HeaderCell.SortGlyphDirection
 
         If s_sort = SortOrder.Ascending Then
             s_sort_col = s_sort_col + StringTable.GetString(1992039945)
@@ -87,10 +87,10 @@ Partial Public Class Form12
 
             ' setup_table must have a row 0. An empty stored folder falls back to a default
             ' directory.
-            If DatasDataSet.setup_table.Rows(0).Item(StringTable.GetString(1992215913)) = String.Empty Then
+            If GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item(StringTable.GetString(1992215913)) = String.Empty Then
                 fd.InitialDirectory = StringTable.GetString(1992032446)
             Else
-                fd.InitialDirectory = DatasDataSet.setup_table.Rows(0).Item(StringTable.GetString(1992215913))
+                fd.InitialDirectory = GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item(StringTable.GetString(1992215913))
             End If
 
 
@@ -103,7 +103,7 @@ Partial Public Class Form12
                 FileName = fd.FileName
                 ' The chosen folder is written back to setup_table row 0, so the next export opens
                 ' there. This method only updates the dataset row.
-                DatasDataSet.setup_table.Rows(0).Item(StringTable.GetString(1992215913)) = System.IO.Path.GetDirectoryName(FileName)
+                GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item(StringTable.GetString(1992215913)) = System.IO.Path.GetDirectoryName(FileName)
             Else
                 ' When the dialog is cancelled, the jump to endsub skips Close(), so the form
                 ' stays open for another try.
@@ -168,7 +168,7 @@ Partial Public Class Form12
         ' Six header captions come from grp_sex_male row 0, from columns suffixed 1 to 6. The loop
         ' that writes rows also writes six matching columns, so both counts must change together.
         For i_pgb1 = 1 To 6 Step 1
-            chk = chk + (DatasDataSet.grp_sex_male.Rows(0).Item(StringTable.GetString(1992044331) & i_pgb1.ToString) + StringTable.GetString(1992086016))
+            chk = chk + (GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item(StringTable.GetString(1992044331) & i_pgb1.ToString) + StringTable.GetString(1992086016))
         Next
 
 
@@ -179,7 +179,7 @@ Partial Public Class Form12
         ' It starts at skip and must be reset to skip after every row, so no decision leaks into
         ' the next row.
         Dim s_conj As String = StringTable.GetString(1992036694)
-        For irow As Integer = 0 To Form1.CurrantListView.Rows.Count - 1 Step 1
+        For irow As Integer = 0 To Form1.ItemsGrid.Rows.Count - 1 Step 1
 
             Dim iMemberAmount As Object
             Dim iRowData As Int32
@@ -190,14 +190,14 @@ Partial Public Class Form12
             ' blank value becomes 0, which is below any accepted begin date, so that row is
             ' silently excluded. With no choice, the default date column is used.
             If i_elec_name > 0 Then
-                oRowData = CallByName(Form1.CurrantListView.Item(StringTable.GetString(1992035024) & i_elec_name.ToString & StringTable.GetString(1992041819), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
+                oRowData = CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992035024) & i_elec_name.ToString & StringTable.GetString(1992041819), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
                 If oRowData = String.Empty Then
                     iRowData = 0
                 Else
                     iRowData = CInt(oRowData)
                 End If
             Else
-                iRowData = CInt(CallByName(Form1.CurrantListView.Item(StringTable.GetString(1992068165), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
+                iRowData = CInt(CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992068165), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
             End If
 
 
@@ -212,10 +212,10 @@ Partial Public Class Form12
                 ' first, so the call has a string to act on.
                 If TextBox1.Text <> String.Empty Then
 
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992066130), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992066130), irow).Value) Then
                         tempdate = String.Empty
                     Else
-                        tempdate = Form1.CurrantListView.Item(StringTable.GetString(1992066130), irow).Value
+                        tempdate = Form1.ItemsGrid.Item(StringTable.GetString(1992066130), irow).Value
                     End If
                     iMemberAmount = CallByName(tempdate, StringTable.GetString(1992040629), CallType.Method, TextBox1.Text)
                     If iMemberAmount > -1 Then
@@ -235,65 +235,65 @@ Partial Public Class Form12
             If s_conj = StringTable.GetString(1992036716) Then
                 s_conj = StringTable.GetString(1992036694)
                 If CheckBox1.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068399), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068399), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068399), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068399), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox2.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068546), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068546), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068546), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068546), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox3.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068581), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068581), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068581), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068581), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox4.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068504), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068504), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068504), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068504), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox5.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068531), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068531), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068531), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068531), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox6.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068694), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068694), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068694), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068694), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox7.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068617), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068617), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068617), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068617), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox8.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068652), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068652), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068652), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068652), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
                 If CheckBox9.Checked = True Then
-                    If IsDBNull(Form1.CurrantListView.Item(StringTable.GetString(1992068807), irow).Value) Then
+                    If IsDBNull(Form1.ItemsGrid.Item(StringTable.GetString(1992068807), irow).Value) Then
 
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992068807), irow).Value.ToString <> String.Empty Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992068807), irow).Value.ToString <> String.Empty Then
                         s_conj = StringTable.GetString(1992036716)
                     End If
                 End If
@@ -304,44 +304,44 @@ Partial Public Class Form12
 
             If s_conj = StringTable.GetString(1992036716) Then
 
-                chk = chk + Form1.CurrantListView.Item(StringTable.GetString(1992068007), irow).Value.ToString
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068858), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + Form1.ItemsGrid.Item(StringTable.GetString(1992068007), irow).Value.ToString
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068858), irow).Value.ToString + StringTable.GetString(1992042030)
                 ' Two grid columns are joined with 1992044262 into a single output field.
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068165), irow).Value.ToString + StringTable.GetString(1992044262) + Form1.CurrantListView.Item(StringTable.GetString(1992068096), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068334), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992069118), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068271), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068984), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068927), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065815), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068165), irow).Value.ToString + StringTable.GetString(1992044262) + Form1.ItemsGrid.Item(StringTable.GetString(1992068096), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068334), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992069118), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068271), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068984), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068927), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065815), irow).Value.ToString + StringTable.GetString(1992042030)
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066006), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066006), irow).Value.ToString + StringTable.GetString(1992042030)
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992067032), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065943), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992067032), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065943), irow).Value.ToString + StringTable.GetString(1992042030)
                 ' Free-text fields have the record terminator string (1992085681, appended after
                 ' the header and each row) replaced, and CR and LF turned into spaces. Without
                 ' this, one cell's text could start a new record in the file.
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992068460), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065526), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992068460), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065526), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065461), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065652), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065461), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065652), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065591), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065591), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992036731), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065705), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066130), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066065), irow).Value.ToString + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066256), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992036731), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065705), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066130), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066065), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066256), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
 
                 ' _cachedText has to be assigned before the formatter runs, because the two
                 ' mode-specific formatters work on this field and change it in place. Other modes
                 ' write the value unchanged.
-                _cachedText = Form1.CurrantListView.Item(StringTable.GetString(1992066199), irow).Value.ToString
+                _cachedText = Form1.ItemsGrid.Item(StringTable.GetString(1992066199), irow).Value.ToString
                 If CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039854) Then
-                    FormatCachedTextPrimary()
+                    ParseResponse()
                 ElseIf CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039835) Then
                     FormatCachedTextSecondary()
                 End If
@@ -350,19 +350,19 @@ Partial Public Class Form12
                 ' Flag columns are compared against 1992043723 and emit one of the fixed strings.
                 ' Those strings carry their own separators, so they are not wrapped like the other
                 ' fields.
-                If Form1.CurrantListView.Item(StringTable.GetString(1992071253), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                If Form1.ItemsGrid.Item(StringTable.GetString(1992071253), irow).Value.ToString = StringTable.GetString(1992043723) Then
                     chk = chk + StringTable.GetString(1992036638)
                 Else
                     chk = chk + StringTable.GetString(1992036651)
                 End If
 
                 If CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039854) Then
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
@@ -370,9 +370,9 @@ Partial Public Class Form12
                     ' The first mode folds two flag columns into one output field. The first
                     ' column wins when both match, so the result is 1992036638, then 1992036640,
                     ' otherwise 1992036651.
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036640)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
@@ -382,7 +382,7 @@ Partial Public Class Form12
                     ' For example, 30 characters give a 25-character head and a 5-character tail,
                     ' and 25 or fewer give an empty tail. Both fields are always written, so the
                     ' column count stays fixed.
-                    s_split_source = Form1.CurrantListView.Item(StringTable.GetString(1992065652), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c)
+                    s_split_source = Form1.ItemsGrid.Item(StringTable.GetString(1992065652), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c)
                     s_split_head = String.Empty
                     s_split_tail = String.Empty
                     s_split_rest = String.Empty
@@ -397,7 +397,7 @@ Partial Public Class Form12
                     chk = chk + StringTable.GetString(1992032663) + s_split_head + StringTable.GetString(1992042030)
                     chk = chk + StringTable.GetString(1992032663) + s_split_tail + StringTable.GetString(1992042030)
 
-                    s_split_source = Form1.CurrantListView.Item(StringTable.GetString(1992068334), irow).Value.ToString
+                    s_split_source = Form1.ItemsGrid.Item(StringTable.GetString(1992068334), irow).Value.ToString
                     s_split_head = String.Empty
                     s_split_tail = String.Empty
                     s_split_rest = String.Empty
@@ -412,53 +412,53 @@ Partial Public Class Form12
                     chk = chk + StringTable.GetString(1992032663) + s_split_head + StringTable.GetString(1992042030)
                     chk = chk + StringTable.GetString(1992032663) + s_split_tail + StringTable.GetString(1992042030)
 
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036640)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
-                    ElseIf Form1.CurrantListView.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    ElseIf Form1.ItemsGrid.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036640)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
                 Else
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071210), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071403), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071316), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
-                    If Form1.CurrantListView.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
+                    If Form1.ItemsGrid.Item(StringTable.GetString(1992071511), irow).Value.ToString = StringTable.GetString(1992043723) Then
                         chk = chk + StringTable.GetString(1992036638)
                     Else
                         chk = chk + StringTable.GetString(1992036651)
                     End If
                 End If
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066390), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992066325), irow).Value.ToString + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066390), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066325), irow).Value.ToString + StringTable.GetString(1992042030)
 
                 ' These six fields line up with the six header captions added after the
                 ' mode-specific header.
                 For i_col = 1 To 6 Step 1
-                    chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992041800) & i_col.ToString & StringTable.GetString(1992041819), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                    chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992041800) & i_col.ToString & StringTable.GetString(1992041819), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
                 Next
 
-                chk = chk + StringTable.GetString(1992032663) + Form1.CurrantListView.Item(StringTable.GetString(1992065876), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
+                chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992065876), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
                 chk = chk + StringTable.GetString(1992085681)
 
 

@@ -11,9 +11,9 @@ Partial Public Class Form12
     ''' Shows the progress panel, checks the date range, asks where to save, builds the whole CSV in
     ''' memory, writes it, then closes this form. Every exit path hides the panel again.
     ''' </summary>
-    Private Sub ExportGridToCsv(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGridToCsv(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        GetPanel1().Visible = True
+        Panel1.Visible = True
 
 
         Dim DateSt As Integer
@@ -24,9 +24,9 @@ Partial Public Class Form12
         Dim Dialog As SaveFileDialog
         ' The file name comes from the main grid's sorted column, so the grid must be sorted by a
         ' column before this runs.
-        Dim NameGui As String = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1().SortedColumn.HeaderText
-        Dim SelectID As DataGridViewColumn = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1().SortedColumn
-        Dim SortOrderc As SortOrder = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1().Columns(SelectID.Index).HeaderCell.SortGlyphDirection  '顯示查詢
+        Dim NameGui As String = My.Forms.Form1.DataGridView1.SortedColumn.HeaderText
+        Dim SelectID As DataGridViewColumn = My.Forms.Form1.DataGridView1.SortedColumn
+        Dim SortOrderc As SortOrder = My.Forms.Form1.DataGridView1.Columns(SelectID.Index).HeaderCell.SortGlyphDirection  '顯示查詢
         Dim FilePath As String
         Dim ObjectA As Object
         Dim ObjectB As Object
@@ -43,20 +43,20 @@ Partial Public Class Form12
         Try
             ' Slashes are removed so a yyyy/MM/dd date becomes the integer yyyyMMdd. Integer order
             ' then matches date order, so plain comparisons test the range.
-            DateSt = Integer.Parse(GetMaskedTextBox1().Text.Replace("/", String.Empty))
-            DateEd = Integer.Parse(GetMaskedTextBox2().Text.Replace("/", String.Empty))
+            DateSt = Integer.Parse(MaskedTextBox1.Text.Replace("/", String.Empty))
+            DateEd = Integer.Parse(MaskedTextBox2.Text.Replace("/", String.Empty))
 
             ' Rejects an end before the start, or either bound below 19900101. A parse failure
             ' below is handled the same way: hide the panel, reset _cachedCount to 0, show a
             ' message and stop.
             If DateEd < DateSt Or DateSt < 19900101 Or DateEd < 19900101 Then
-                GetPanel1().Visible = False
+                Panel1.Visible = False
                 _cachedCount = 0
                 MessageBox.Show("資料長度錯誤", "長度錯誤")
                 Exit Sub
             End If
         Catch ex As Exception
-            GetPanel1().Visible = False
+            Panel1.Visible = False
             _cachedCount = 0
             MessageBox.Show("資料長度錯誤", "長度錯誤")
             Exit Sub
@@ -67,7 +67,7 @@ Partial Public Class Form12
         ' entries.
         plindex = 0
         For ii As Integer = 0 To 8
-            If GetComboBox1().Text = _optionButtons(ii) Then
+            If ComboBox1.Text = _optionButtons(ii) Then
                 plindex = ii + 1
             End If
         Next
@@ -76,15 +76,15 @@ Partial Public Class Form12
 
 
         Dialog = New SaveFileDialog
-        Idname = GetRadioButton4().Text
+        Idname = RadioButton4.Text
         Dialog.FileName = "統計檔案_" & NameGui & ".csv"
         Dialog.Filter = Idname & " (*.csv)|"
         ' An empty CSVP option falls back to a default folder; otherwise the dialog opens in the
         ' last folder used.
-        If GetDatasDataSet().GetOptionsTable().Rows(0).Item("CSVP") = String.Empty Then
+        If GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP") = String.Empty Then
             Dialog.InitialDirectory = StringTable.GetString(1992032446)
         Else
-            Dialog.InitialDirectory = GetDatasDataSet().GetOptionsTable().Rows(0).Item("CSVP")
+            Dialog.InitialDirectory = GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP")
         End If
         Dialog.Title = "請指定CSV檔存檔位置"
         Dialog.RestoreDirectory = False   '記憶目錄
@@ -93,10 +93,10 @@ Partial Public Class Form12
         If Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             s3 = Dialog.FileName
             ' Saves the chosen folder back to the options row so the next export starts there.
-            GetDatasDataSet().GetOptionsTable().Rows(0).Item("CSVP") = Path.GetDirectoryName(s3)
+            GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP") = Path.GetDirectoryName(s3)
         Else
             ' Cancelling writes nothing and resets state the same way as a bad date.
-            GetPanel1().Visible = False
+            Panel1.Visible = False
             _cachedCount = 0
             Exit Sub
         End If
@@ -134,7 +134,7 @@ Partial Public Class Form12
         For ai As Integer = 1 To 6
             ' Six header labels are read from row 0 of the header table, keyed by prefix plus 1 to
             ' 6. They pair with the six per-row columns appended near the end.
-            s1 += GetDatasDataSet().GetHeaderTable().Rows(0).Item(StringTable.GetString(1992044331) & ai.ToString) + ","
+            s1 += GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item(StringTable.GetString(1992044331) & ai.ToString) + ","
         Next
         s1 += "核發時間_意核時間,"
         ' Lines end with CR only, not CRLF.
@@ -142,12 +142,12 @@ Partial Public Class Form12
         ' "A51" marks the current row as not exported and "A5" as exported. The marker is reset to
         ' "A51" after every row.
         PLSearchName = "A51"
-        For I As Integer = 0 To AppObjectProvider.GetForms().GetMainForm().GetDataGridView1().Rows.Count - 1   '產生檔案內容
+        For I As Integer = 0 To My.Forms.Form1.DataGridView1.Rows.Count - 1   '產生檔案內容
             ' ****************  '由於是以所選欄位作為產生檔名的代號  所以選塞選條件
             If plindex > 0 Then
                 ' plindex picks which ColumnsN column supplies the row date. An empty cell gives
                 ' 0, which is always outside the range because the start is at least 19900101.
-                ObjectA = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns" & plindex.ToString & ".Value", I).Value.Replace("/", String.Empty)
+                ObjectA = My.Forms.Form1.DataGridView1("Columns" & plindex.ToString & ".Value", I).Value.Replace("/", String.Empty)
                 If ObjectA = String.Empty Then
                     RowDate = 0
                 Else
@@ -155,17 +155,17 @@ Partial Public Class Form12
                 End If
             Else
                 ' With no option chosen, the date comes from AP端匯入時間.
-                RowDate = CInt(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("AP端匯入時間", I).Value.Replace("/", String.Empty))
+                RowDate = CInt(My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.Replace("/", String.Empty))
             End If
 
             If DateSt <= RowDate And RowDate <= DateEd Then
-                If IsDBNull(GetTextBox1().Text) Then
-                    GetTextBox1().Text = String.Empty
+                If IsDBNull(TextBox1.Text) Then
+                    TextBox1.Text = String.Empty
                 End If
                 ' An empty search text accepts every in-range row; otherwise the text must occur
                 ' in the searched column.
-                If Not GetTextBox1().Text = String.Empty Then
-                    ObjectB = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992066130), I).Value.IndexOf(GetTextBox1().Text)
+                If Not TextBox1.Text = String.Empty Then
+                    ObjectB = My.Forms.Form1.DataGridView1(StringTable.GetString(1992066130), I).Value.IndexOf(TextBox1.Text)
                     If ObjectB > -1 Then PLSearchName = "A5"
                 Else
                     PLSearchName = "A5"
@@ -177,80 +177,80 @@ Partial Public Class Form12
             ' accepts the row regardless of content.
             If PLSearchName = "A5" Then
                 PLSearchName = "A51"
-                If GetCheckBox1().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("M集件檔案名稱", I).Value) Then
+                If CheckBox1.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("M集件檔案名稱", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("M集件檔案名稱", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("M集件檔案名稱", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox2().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("專繳書件檔案名稱", I).Value) Then
+                If CheckBox2.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("專繳書件檔案名稱", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("專繳書件檔案名稱", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("專繳書件檔案名稱", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox3().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web開辦業務檔案名稱", I).Value) Then
+                If CheckBox3.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("壽險Web開辦業務檔案名稱", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web開辦業務檔案名稱", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("壽險Web開辦業務檔案名稱", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox4().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web續保檔案名稱", I).Value) Then
+                If CheckBox4.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("壽險Web續保檔案名稱", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web續保檔案名稱", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("壽險Web續保檔案名稱", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox5().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web傳統招攬檔案名稱", I).Value) Then
+                If CheckBox5.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("壽險Web傳統招攬檔案名稱", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("壽險Web傳統招攬檔案名稱", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("壽險Web傳統招攬檔案名稱", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
 
-                If GetCheckBox6().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("當日公告送件檔編號", I).Value) Then
+                If CheckBox6.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("當日公告送件檔編號", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("當日公告送件檔編號", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("當日公告送件檔編號", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox7().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992068617), I).Value) Then
+                If CheckBox7.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1(StringTable.GetString(1992068617), I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992068617), I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1(StringTable.GetString(1992068617), I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox8().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("豁免保費入帳檔案編號", I).Value) Then
+                If CheckBox8.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1("豁免保費入帳檔案編號", I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("豁免保費入帳檔案編號", I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1("豁免保費入帳檔案編號", I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox9().Checked = True Then
-                    If IsDBNull(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992068807), I).Value) Then
+                If CheckBox9.Checked = True Then
+                    If IsDBNull(My.Forms.Form1.DataGridView1(StringTable.GetString(1992068807), I).Value) Then
                     Else
-                        If Not AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992068807), I).Value.ToString = String.Empty Then
+                        If Not My.Forms.Form1.DataGridView1(StringTable.GetString(1992068807), I).Value.ToString = String.Empty Then
                             PLSearchName = "A5"
                         End If
                     End If
                 End If
-                If GetCheckBox10().Checked = True Then
+                If CheckBox10.Checked = True Then
                     PLSearchName = "A5"
                 End If
             End If
@@ -258,27 +258,27 @@ Partial Public Class Form12
             If PLSearchName = "A5" Then
 
                 ' Values are appended in header order, separated by commas.
-                s1 += AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("是否正常", I).Value.ToString '資料行
+                s1 += My.Forms.Form1.DataGridView1("是否正常", I).Value.ToString '資料行
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("IBM匯入時間", I).Value.ToString & "" 'AP端匯入時間
+                s1 += "," & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & "" 'AP端匯入時間
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("AP端匯入時間", I).Value.ToString & " " & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992068096), I).Value.ToString & "" 'IBM端匯出時間
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("IBM匯出時間", I).Value.ToString & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns5.Value", I).Value.ToString & "" 'CM 區別代號
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns6.Value", I).Value.ToString & "" 'YYYY年度別
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns7.Value", I).Value.ToString & "" 'MM月份別
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns8.Value", I).Value.ToString & "" 'XXXXXX總件數
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992065815), I).Value.ToString & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992066006), I).Value.ToString & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992067032), I).Value.ToString & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992065943), I).Value.ToString & ""
+                s1 += "," & My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.ToString & " " & My.Forms.Form1.DataGridView1(StringTable.GetString(1992068096), I).Value.ToString & "" 'IBM端匯出時間
+                s1 += "," & My.Forms.Form1.DataGridView1("IBM匯出時間", I).Value.ToString & ""
+                s1 += "," & My.Forms.Form1.DataGridView1("Columns5.Value", I).Value.ToString & "" 'CM 區別代號
+                s1 += "," & My.Forms.Form1.DataGridView1("Columns6.Value", I).Value.ToString & "" 'YYYY年度別
+                s1 += "," & My.Forms.Form1.DataGridView1("Columns7.Value", I).Value.ToString & "" 'MM月份別
+                s1 += "," & My.Forms.Form1.DataGridView1("Columns8.Value", I).Value.ToString & "" 'XXXXXX總件數
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065815), I).Value.ToString & ""
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992066006), I).Value.ToString & ""
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992067032), I).Value.ToString & ""
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065943), I).Value.ToString & ""
                 ' CR and LF inside a cell are turned into spaces so a value cannot split a CSV
                 ' line.
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("主檔讀檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992065526), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992065461), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                s1 += "," & My.Forms.Form1.DataGridView1("主檔讀檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065526), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065461), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
 
-                Dim PM As String = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("匯出檔名", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
+                Dim PM As String = My.Forms.Form1.DataGridView1("匯出檔名", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
                 Dim PM_S1 As String = String.Empty
                 Dim PM_S2 As String = String.Empty
                 ' The export file name is also split at 32 characters. For example, a 40-character
@@ -299,36 +299,36 @@ Partial Public Class Form12
                 s1 += "," & PM_S2 & ""   '匯出檔名
 
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("清單產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX清單時間
+                s1 += "," & My.Forms.Form1.DataGridView1("清單產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX清單時間
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("段檔產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX補時間
+                s1 += "," & My.Forms.Form1.DataGridView1("段檔產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX補時間
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("上傳檔案時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" '%%%%+%%% 上傳檔案時間
+                s1 += "," & My.Forms.Form1.DataGridView1("上傳檔案時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" '%%%%+%%% 上傳檔案時間
                 ' Only the exact text "OK" counts as uploaded.
-                If AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("遠報檔案上傳", I).Value.ToString = "OK" Then
+                If My.Forms.Form1.DataGridView1("遠報檔案上傳", I).Value.ToString = "OK" Then
                     s1 += ",已上傳"
                 Else
                     s1 += ",未上傳"
                 End If
-                s1 += ",'" & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("IBM匯入時間", I).Value.ToString & ""
+                s1 += ",'" & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & ""
                 ' The first of the two columns holding "OK" decides the label; if neither does,
                 ' the fallback label is used.
-                If AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992071210), I).Value.ToString = "OK" Then
+                If My.Forms.Form1.DataGridView1(StringTable.GetString(1992071210), I).Value.ToString = "OK" Then
                     s1 += StringTable.GetString(1992037004)
-                ElseIf AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992071403), I).Value.ToString = "OK" Then
+                ElseIf My.Forms.Form1.DataGridView1(StringTable.GetString(1992071403), I).Value.ToString = "OK" Then
                     s1 += StringTable.GetString(1992036640)
                 Else
                     s1 += StringTable.GetString(1992036651)
                 End If
-                If AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992071316), I).Value.ToString = "OK" Then
+                If My.Forms.Form1.DataGridView1(StringTable.GetString(1992071316), I).Value.ToString = "OK" Then
                     s1 += StringTable.GetString(1992036640)
-                ElseIf AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992071511), I).Value.ToString = "OK" Then
+                ElseIf My.Forms.Form1.DataGridView1(StringTable.GetString(1992071511), I).Value.ToString = "OK" Then
                     s1 += StringTable.GetString(1992036638)
                 Else
                     s1 += StringTable.GetString(1992036651)
                 End If
 
-                Dim PMX As String = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns24.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '核到件時間
+                Dim PMX As String = My.Forms.Form1.DataGridView1("Columns24.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '核到件時間
                 Try
                     ' Only values containing ':', '/' or '-' are reparsed; anything else is
                     ' exported as it stands.
@@ -345,13 +345,13 @@ Partial Public Class Form12
                         End If
                     End If
                 Catch ex As Exception
-                    MessageBox.Show(AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("主檔讀檔時間", I).Value + " : " + vbCr + StringTable.GetString(1992037008))
+                    MessageBox.Show(My.Forms.Form1.DataGridView1("主檔讀檔時間", I).Value + " : " + vbCr + StringTable.GetString(1992037008))
                 End Try
                 s1 += "," & PMX & "" '核到件時間
 
                 ' _cachedText must hold this row's value before ParseResponse runs; the
                 ' replacements below work on whatever it holds after that call.
-                _cachedText = AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns40.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '結論書上都因告知
+                _cachedText = My.Forms.Form1.DataGridView1("Columns40.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '結論書上都因告知
 
                 ParseResponse()
                 _cachedText = _cachedText.Replace(StringTable.GetString(1992044448), StringTable.GetString(1992036817))
@@ -360,14 +360,14 @@ Partial Public Class Form12
                 _cachedText = StrConv(_cachedText, VbStrConv.Narrow, 1041)
                 s1 += "," + _cachedText + "" '結論書上都因告知
 
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("Columns30.Value", I).Value.ToString & "" '逾核文字說明 Columns30.Value
+                s1 += "," & My.Forms.Form1.DataGridView1("Columns30.Value", I).Value.ToString & "" '逾核文字說明 Columns30.Value
 
                 ' Writes the six columns whose names are a prefix plus 1 to 6 plus ".Value",
                 ' matching the six header labels.
                 For is1 As Integer = 1 To 6
-                    s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()(StringTable.GetString(1992041800) & is1.ToString & ".Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                    s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992041800) & is1.ToString & ".Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
                 Next
-                s1 += "," & AppObjectProvider.GetForms().GetMainForm().GetDataGridView1()("核發文字說明", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                s1 += "," & My.Forms.Form1.DataGridView1("核發文字說明", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
 
 
                 s1 += vbCr
@@ -384,7 +384,7 @@ Partial Public Class Form12
             objW.Write(s1)
             objW.Close()
             ' The sound plays in the background so it does not hold up the message.
-            AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().GetMainForm().CurrantDIR & "\Finish.wav", AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & "\Finish.wav", AudioPlayMode.Background)
             MessageBox.Show(Idname & "已經輸出完成", "PM視為")
 
         Catch ex As Exception
@@ -393,7 +393,7 @@ Partial Public Class Form12
         End Try
 
         ' Reached after both success and write failure.
-        GetPanel1().Visible = False
+        Panel1.Visible = False
         Me.Close()
 
     End Sub

@@ -9,7 +9,7 @@ Partial Public Class Form12
     ''' kept by date range, search text and custom-column flags. The form closes at the end whether
     ''' or not the write succeeded.
     ''' </summary>
-    Private Sub ExportGridToFile(ByVal e As System.Object, ByVal [as] As System.EventArgs) 'CSV出力
+    Private Sub ExportGridToFile(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Button6.Click 'CSV出力
         Me.Panel1.Visible = True
 
         Dim YMO1 As Integer
@@ -66,12 +66,12 @@ Partial Public Class Form12
         sfd.FileName = "ミニチュアフェア（ブランド表）顧客リスト" & GMO & ".csv"
         sfd.Filter = KONM & "(*.csv)|*.csv"
         ' NA104 holds the last chosen folder. When it is empty the dialog starts at H:\.
-        If Me.DatasDataSet.UserSetC3.Rows(0)("NA104") = String.Empty Then
+        If Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104") = String.Empty Then
 
             sfd.InitialDirectory = "H:\"
 
         Else
-            sfd.InitialDirectory = CStr(Me.DatasDataSet.UserSetC3.Rows(0)("NA104"))
+            sfd.InitialDirectory = CStr(Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104"))
         End If
 
         sfd.Title = "CSV出力先フォルダを選択してください"
@@ -84,7 +84,7 @@ Partial Public Class Form12
             '新しいファイルのパス
             YENO = sfd.FileName
             'フォルダのパス
-            Me.DatasDataSet.UserSetC3.Rows(0)("NA104") = IO.Path.GetDirectoryName(YENO)
+            Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104") = IO.Path.GetDirectoryName(YENO)
         Else
             Me.Panel1.Visible = False
             _cachedCount = 0
@@ -131,7 +131,7 @@ Partial Public Class Form12
         ' Headers 1 to 6 come from columns A1061..A1066 of AcquireToolC row 0, each followed by
         ' "回目,". The fixed "7回目" closes the header line.
         For CZA15 As Integer = 1 To 6
-            csvl += Me.DatasDataSet.AcquireToolC.Rows(0)("A106" & CZA15.ToString()) + "回目,"
+            csvl += Me.GarvetecDatasDataSet.GetAuctionTable().Rows(0)("A106" & CZA15.ToString()) + "回目,"
         Next
         csvl &= "7回目"
         csvl &= Microsoft.VisualBasic.vbCrLf
@@ -143,14 +143,14 @@ Partial Public Class Form12
             If DE17 > 0 Then
                 ' An empty date becomes 0. That is below the 19900101 minimum, so the row is
                 ' always excluded.
-                Dim V As Object = My.Forms.Form2.DataGridView1("A" + DE17.ToString() + StringTable.GetString(1992041819), GO6).Value.parse("/", String.Empty)
+                Dim V As Object = My.Forms.Form2.DataGridView1("A" + DE17.ToString() + StringTable.GetString(1992041819), GO6).Value.Replace("/", String.Empty)
                 If V = String.Empty Then
                     cou = 0
                 Else
                     cou = V
                 End If
             Else
-                cou = My.Forms.Form2.DataGridView1("A9", GO6).Value.parse("/", String.Empty)
+                cou = My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty)
             End If
             ' Both ends of the range are inclusive.
             If YMO1 <= cou And cou <= YMO Then
@@ -392,15 +392,15 @@ Partial Public Class Form12
 
                 ' The replacements run in sequence, so each one sees the result of the ones before
                 ' it. Reordering them can change the output.
-                _cachedText = _cachedText.parse(StringTable.GetString(1992044448), "99")
-                _cachedText = _cachedText.parse(StringTable.GetString(1992041949), "99")
-                _cachedText = _cachedText.parse(StringTable.GetString(1992036817), "99")
-                _cachedText = _cachedText.parse(StringTable.GetString(1992047289), "00")
-                _cachedText = _cachedText.parse(StringTable.GetString(1992047286), StringTable.GetString(1992219860))
-                _cachedText = _cachedText.parse(StringTable.GetString(1992047427), StringTable.GetString(1992219898))
-                _cachedText = _cachedText.parse(StringTable.GetString(1992047448), StringTable.GetString(1992219784))
-                _cachedText = _cachedText.parse(StringTable.GetString(1992037361), StringTable.GetString(1992219783))
-                _cachedText = _cachedText.parse(StringTable.GetString(1992037262), StringTable.GetString(1992037275))
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992044448), "99")
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992041949), "99")
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992036817), "99")
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992047289), "00")
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992047286), StringTable.GetString(1992219860))
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992047427), StringTable.GetString(1992219898))
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992047448), StringTable.GetString(1992219784))
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992037361), StringTable.GetString(1992219783))
+                _cachedText = _cachedText.Replace(StringTable.GetString(1992037262), StringTable.GetString(1992037275))
                 csvl += "," + _cachedText + """"
 
                 csvl = csvl & "," & My.Forms.Form2.DataGridView1("W47", GO6).Value.ToString() & """"
@@ -430,7 +430,7 @@ Partial Public Class Form12
             Sw.Close()
             ' This call sits inside the Try, so an error while playing the sound shows the failure
             ' message even though the file has already been written.
-            My.Computer.Audio.Play(My.Forms.Form2.CurrantDIR + "SE\seikomi.wav", AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR + "SE\seikomi.wav", AudioPlayMode.Background)
             MessageBox.Show(KONM + "の出力が正常に終了しました。", "完了")
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "顧客リスト出力失敗")

@@ -48,7 +48,7 @@ Partial Class Form12
         Me.Button6 = New System.Windows.Forms.Button()
         Me.GarvetecDatasDataSet = New ZalvaZo.GarvetecDatasDataSet()
         Me.出品中データー出力BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.出品中データー出力TableAdapter = New Global.RecordTableAdapter()
+        Me.出品中データー出力TableAdapter = New ZalvaZo.RecordTableAdapter()
         Me.User項目SetTableAdapter = New ZalvaZo.UserItemSetTableAdapter()
         Me.DGV1TableAdapter = New ZalvaZo.Dgv1TableAdapter()
         Me.GroupBox2.SuspendLayout()
@@ -213,7 +213,7 @@ Partial Class Form12
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(353, 12)
-        Me.Button1.Name = "Button1"
+        Me.Button1.Name = StringTable.GetString(1992079059)
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 17
         Me.Button1.Text = "Button1"
@@ -222,7 +222,7 @@ Partial Class Form12
         'Button2
         '
         Me.Button2.Location = New System.Drawing.Point(353, 41)
-        Me.Button2.Name = "Button2"
+        Me.Button2.Name = StringTable.GetString(1992039854)
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 18
         Me.Button2.Text = "Button2"
@@ -231,7 +231,7 @@ Partial Class Form12
         'Button3
         '
         Me.Button3.Location = New System.Drawing.Point(353, 70)
-        Me.Button3.Name = "Button3"
+        Me.Button3.Name = StringTable.GetString(1992039835)
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 19
         Me.Button3.Text = "Button3"

@@ -32,7 +32,7 @@ Partial Public Class Form12
     Friend WithEvents DGV1TableAdapter As ZalvaZo.Dgv1TableAdapter
     Friend WithEvents TableAdapterManager As ZalvaZo.TableAdapterManager
     Friend WithEvents 出品中データー出力BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents 出品中データー出力TableAdapter As Global.RecordTableAdapter
+    Friend WithEvents 出品中データー出力TableAdapter As ZalvaZo.RecordTableAdapter
     Friend WithEvents User項目SetBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents User項目SetTableAdapter As ZalvaZo.UserItemSetTableAdapter
     Friend WithEvents Button3 As System.Windows.Forms.Button
@@ -42,7 +42,7 @@ Partial Public Class Form12
 
 #Region "変数宣言"
     Private _cachedCount As Object
-    Private _optionButtons() As Object
+    Private _optionButtons(8) As Object
 #End Region
 
 #Region "フォームロード"
@@ -51,9 +51,9 @@ Partial Public Class Form12
     ''' from the second row (index 1) of the auction table, so that table needs at least two rows.
     ''' </summary>
     Private Sub FillListingData(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.User項目SetTableAdapter.FillUser項目設定1(Me.GarvetecDatasDataSet.GetSellerTable())
+        Me.User項目SetTableAdapter.Fill(Me.GarvetecDatasDataSet.GetSellerTable())
         Me.出品中データー出力TableAdapter.Fill3(Me.GarvetecDatasDataSet.GetCurrencyTable())
-        Me.DGV1TableAdapter.FillAuctionTable(Me.GarvetecDatasDataSet.GetAuctionTable())
+        Me.DGV1TableAdapter.Fill(Me.GarvetecDatasDataSet.GetAuctionTable())
 
         ' ビューの項目その１にコンボボックスの選択リストを追加
         Dim dr As DataRow = CType(Me.GarvetecDatasDataSet.GetAuctionTable().Rows(1), DataRow)

@@ -9,7 +9,7 @@ Partial Public Class Form13
     ''' The sender's property, read late-bound by CallByName, picks one of three column layouts. One
     ''' value of it also skips the save dialog and opens the file instead.
     ''' </summary>
-    Private Sub ExportGridToFile(sender As Object, e As EventArgs)
+    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click
 
         ' _counter and Panel1 mark an export in progress. Every early exit below resets both
         ' before returning, as the normal end of the method does.
@@ -83,10 +83,10 @@ Partial Public Class Form13
 
             ' SettingsTable must have a row 0. An empty saved folder falls back to a fixed initial
             ' directory.
-            If (DataSet.SettingsTable.Rows(0).Item(StringTable.GetString(1992215913)) = String.Empty) Then
+            If (GarvetecDatasDataSet.GetCountryTable().Rows(0).Item(StringTable.GetString(1992215913)) = String.Empty) Then
                 sf.InitialDirectory = StringTable.GetString(1992032446)
             Else
-                sf.InitialDirectory = CStr(DataSet.SettingsTable.Rows(0).Item(StringTable.GetString(1992215913)))
+                sf.InitialDirectory = CStr(GarvetecDatasDataSet.GetCountryTable().Rows(0).Item(StringTable.GetString(1992215913)))
             End If
 
             sf.Title = StringTable.GetString(1992032437)
@@ -99,7 +99,7 @@ Partial Public Class Form13
                 fname = sf.FileName
                 ' The chosen folder is stored in the in-memory settings row, so the next export's
                 ' dialog opens there.
-                DataSet.SettingsTable.Rows(0).Item(StringTable.GetString(1992215913)) = Path.GetDirectoryName(fname)
+                GarvetecDatasDataSet.GetCountryTable().Rows(0).Item(StringTable.GetString(1992215913)) = Path.GetDirectoryName(fname)
             Else
                 ' Cancelling leaves no file written and the form open.
                 Panel1.Visible = False
@@ -171,7 +171,7 @@ Partial Public Class Form13
         ' CaptionTable row 0 supplies six captions named by a prefix plus 1 to 6. They line up
         ' with the six numbered values written per row near the end of the record.
         For i = 1 To 6
-            chk = chk + (DataSet.CaptionTable.Rows(0).Item(StringTable.GetString(1992044331) & i.ToString) + StringTable.GetString(1992086016))
+            chk = chk + (GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item(StringTable.GetString(1992044331) & i.ToString) + StringTable.GetString(1992086016))
         Next
         chk = chk & StringTable.GetString(1992179045)
         ' This string ends the header. The same string ends each record and is replaced inside
@@ -344,7 +344,7 @@ Partial Public Class Form13
                 _cellText = My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992093607), i).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
 
                 If (CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039854)) Then
-                    ProcessCellText()
+                    ParseResult()
                 ElseIf (CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039835)) Then
                     ProcessCellText2()
                 End If

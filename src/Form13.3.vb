@@ -11,7 +11,7 @@ Partial Public Class Form13
     ''' Panel1 stays visible for the whole export. Every exit path hides it again, and the early
     ''' exits also reset _counter to 0.
     ''' </summary>
-    Private Sub ExportToFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportToFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         Panel1.Visible = True
         Dim dBg As Integer
@@ -26,9 +26,9 @@ Partial Public Class Form13
         ' The suggested file name comes from the main grid's current sort. The header text gets "
         ' : m_f" for ascending or " : f_m" for descending, and no suffix when the column is
         ' unsorted.
-        colv = Form1.SalSheetBode.SortedColumn.HeaderText
-        Dim SC As DataGridViewColumn = Form1.SalSheetBode.SortedColumn
-        Dim sord As SortOrder = Form1.SalSheetBode.Columns(SC.Index).HeaderCell.SortGlyphDirection
+        colv = Form1.DataGridView1.SortedColumn.HeaderText
+        Dim SC As DataGridViewColumn = Form1.DataGridView1.SortedColumn
+        Dim sord As SortOrder = Form1.DataGridView1.Columns(SC.Index).HeaderCell.SortGlyphDirection
 
         If sord = Windows.Forms.SortOrder.Ascending Then
             colv = colv + " : m_f"
@@ -78,10 +78,10 @@ Partial Public Class Form13
         exp.Filter = Msg + "htmファイル(*.htm)|*.htm|すべてのファイル(*.*)|*.*"
         ' The folder picked last time is stored in EXPL. When EXPL is empty, the dialog starts at
         ' c:\.
-        If DataSet.gtt.Rows(0).Item("EXPL") = String.Empty Then
+        If GarvetecDatasDataSet.GetCountryTable().Rows(0).Item("EXPL") = String.Empty Then
             exp.InitialDirectory = "c:\"
         Else
-            exp.InitialDirectory = DataSet.gtt.Rows(0).Item("EXPL")
+            exp.InitialDirectory = GarvetecDatasDataSet.GetCountryTable().Rows(0).Item("EXPL")
         End If
 
         exp.Title = "保存先htmファイル選択"
@@ -93,7 +93,7 @@ Partial Public Class Form13
             SaveFileName = exp.FileName
             ' The folder is remembered as soon as the dialog is confirmed. It stays remembered
             ' even if writing the file fails later.
-            DataSet.gtt.Rows(0).Item("EXPL") = System.IO.Path.GetDirectoryName(SaveFileName)
+            GarvetecDatasDataSet.GetCountryTable().Rows(0).Item("EXPL") = System.IO.Path.GetDirectoryName(SaveFileName)
         Else
             ' Cancel leaves without writing anything and without changing EXPL.
             Panel1.Visible = False
@@ -137,7 +137,7 @@ Partial Public Class Form13
         ' Six heading cells are taken from gsm row 0 (WDTE1 to WDTE6). Each one is followed by the
         ' same closing fragment.
         For I As Integer = 1 To 6
-            DirtStr = DirtStr + (DataSet.gsm.Rows(0).Item("WDTE" & I.ToString) + StringTable.GetString(1992086016))
+            DirtStr = DirtStr + (GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item("WDTE" & I.ToString) + StringTable.GetString(1992086016))
         Next
         DirtStr = DirtStr & "<col width=""100"">"
         ' This same fragment closes the heading row and every data row. Cell texts have it
@@ -145,11 +145,11 @@ Partial Public Class Form13
         DirtStr = DirtStr & StringTable.GetString(1992085681)
 
         Dim group3 As String = "0"
-        For rowIndex As Integer = 0 To Form1.SalSheetBode.Rows.Count - 1
+        For rowIndex As Integer = 0 To Form1.DataGridView1.Rows.Count - 1
             Dim no As Object
             Dim check_Bid As Integer
             If ColvIndex > 0 Then
-                no = Form1.SalSheetBode(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.Replace("/", String.Empty)
+                no = Form1.DataGridView1(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.Replace("/", String.Empty)
                 ' An empty value maps to 0. Because the lower bound is at least 19900101, such a
                 ' row always falls outside the range.
                 If no = String.Empty Then
@@ -158,7 +158,7 @@ Partial Public Class Form13
                     check_Bid = no
                 End If
             Else
-                check_Bid = Form1.SalSheetBode("買主番号", rowIndex).Value.Replace("/", String.Empty)
+                check_Bid = Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty)
             End If
 
             ' A row passes this stage when it is in range and its 種類コード contains the TextBox1
@@ -169,7 +169,7 @@ Partial Public Class Form13
                     TextBox1.Text = String.Empty
                 End If
                 If TextBox1.Text <> String.Empty Then
-                    Dim pos As Object = Form1.SalSheetBode("種類コード", rowIndex).Value.IndexOf(TextBox1.Text)
+                    Dim pos As Object = Form1.DataGridView1("種類コード", rowIndex).Value.IndexOf(TextBox1.Text)
                     If pos > -1 Then
                         group3 = "1"
                     End If
@@ -185,64 +185,64 @@ Partial Public Class Form13
                 group3 = "0"
 
                 If CheckBox1.Checked Then
-                    If IsDBNull(Form1.SalSheetBode(StringTable.GetString(1992091761), rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode(StringTable.GetString(1992091761), rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1(StringTable.GetString(1992091761), rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1(StringTable.GetString(1992091761), rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox2.Checked Then
-                    If IsDBNull(Form1.SalSheetBode("買主ｻｲｽﾞ", rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode("買主ｻｲｽﾞ", rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1("買主ｻｲｽﾞ", rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1("買主ｻｲｽﾞ", rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox3.Checked Then
-                    If IsDBNull(Form1.SalSheetBode(StringTable.GetString(1992091853), rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode(StringTable.GetString(1992091853), rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1(StringTable.GetString(1992091853), rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1(StringTable.GetString(1992091853), rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox4.Checked Then
-                    If IsDBNull(Form1.SalSheetBode(StringTable.GetString(1992091879), rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode(StringTable.GetString(1992091879), rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1(StringTable.GetString(1992091879), rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1(StringTable.GetString(1992091879), rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox5.Checked Then
-                    If IsDBNull(Form1.SalSheetBode("廃止日", rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode("廃止日", rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1("廃止日", rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1("廃止日", rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox6.Checked Then
-                    If IsDBNull(Form1.SalSheetBode(StringTable.GetString(1992091827), rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode(StringTable.GetString(1992091827), rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1(StringTable.GetString(1992091827), rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1(StringTable.GetString(1992091827), rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox7.Checked Then
-                    If IsDBNull(Form1.SalSheetBode("捨印欄", rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode("捨印欄", rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1("捨印欄", rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1("捨印欄", rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox8.Checked Then
-                    If IsDBNull(Form1.SalSheetBode("電算№", rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode("電算№", rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1("電算№", rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1("電算№", rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
 
                 If CheckBox9.Checked Then
-                    If IsDBNull(Form1.SalSheetBode(StringTable.GetString(1992091937), rowIndex).Value) = True Then
-                    ElseIf Form1.SalSheetBode(StringTable.GetString(1992091937), rowIndex).Value.ToString <> String.Empty Then
+                    If IsDBNull(Form1.DataGridView1(StringTable.GetString(1992091937), rowIndex).Value) = True Then
+                    ElseIf Form1.DataGridView1(StringTable.GetString(1992091937), rowIndex).Value.ToString <> String.Empty Then
                         group3 = "1"
                     End If
                 End If
@@ -255,21 +255,21 @@ Partial Public Class Form13
 
             If group3 = "1" Then
 
-                DirtStr = DirtStr & Form1.SalSheetBode("分類", rowIndex).Value.ToString
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992092123), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("買主番号", rowIndex).Value.ToString() + " " + Form1.SalSheetBode(StringTable.GetString(1992070811), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992070917), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992092375), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992071108), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992092253), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992092178), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992093227), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992093416), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992090255), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992093359), rowIndex).Value.ToString() + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992071088), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("奥行", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("地坪", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr & Form1.DataGridView1("分類", rowIndex).Value.ToString
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992092123), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("買主番号", rowIndex).Value.ToString() + " " + Form1.DataGridView1(StringTable.GetString(1992070811), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992070917), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992092375), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992071108), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992092253), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992092178), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992093227), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992093416), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992090255), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992093359), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992071088), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("奥行", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("地坪", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
 
                 Dim strs As String
                 Dim str1 As String
@@ -279,7 +279,7 @@ Partial Public Class Form13
                 ' Parking text is written three times: in full, as its first 32 characters, and as
                 ' the remainder. For example, 40 characters give cells of 32 and 8, and 20
                 ' characters give 20 and an empty cell.
-                strs = Form1.SalSheetBode("駐車", rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                strs = Form1.DataGridView1("駐車", rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
                 str1 = String.Empty
                 str2 = String.Empty
                 neLen = strs.Length
@@ -295,39 +295,39 @@ Partial Public Class Form13
                 DirtStr = DirtStr + "<td>" + str1 + "</td>"
                 DirtStr = DirtStr + "<td>" + str2 + "</td>"
 
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("住所", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992039500), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("買主詳細", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("住所", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992039500), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("買主詳細", rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
 
                 ' Exactly one of two fragments is appended, so the cell count per row stays fixed
                 ' whatever the flag value.
-                If Form1.SalSheetBode("可", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
+                If Form1.DataGridView1("可", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
                     DirtStr = DirtStr + StringTable.GetString(1992037064)
                 Else
                     DirtStr = DirtStr + StringTable.GetString(1992037099)
                 End If
 
-                DirtStr = DirtStr + StringTable.GetString(1992037089) + Form1.SalSheetBode(StringTable.GetString(1992092123), rowIndex).Value.ToString() + "</td>"
+                DirtStr = DirtStr + StringTable.GetString(1992037089) + Form1.DataGridView1(StringTable.GetString(1992092123), rowIndex).Value.ToString() + "</td>"
 
                 ' 付 is checked before 不可. When both match, the 付 fragment is used.
-                If Form1.SalSheetBode("付", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
+                If Form1.DataGridView1("付", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
                     DirtStr = DirtStr + StringTable.GetString(1992037004)
-                ElseIf Form1.SalSheetBode("不可", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
+                ElseIf Form1.DataGridView1("不可", rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
                     DirtStr = DirtStr + StringTable.GetString(1992036640)
                 Else
                     DirtStr = DirtStr + StringTable.GetString(1992036651)
                 End If
 
-                If Form1.SalSheetBode(StringTable.GetString(1992090860), rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
+                If Form1.DataGridView1(StringTable.GetString(1992090860), rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
                     DirtStr = DirtStr + StringTable.GetString(1992036640)
-                ElseIf Form1.SalSheetBode(StringTable.GetString(1992090797), rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
+                ElseIf Form1.DataGridView1(StringTable.GetString(1992090797), rowIndex).Value.ToString = StringTable.GetString(1992043723) Then
                     DirtStr = DirtStr + StringTable.GetString(1992036638)
                 Else
                     DirtStr = DirtStr + StringTable.GetString(1992036651)
                 End If
 
                 Dim hitudStr As String
-                hitudStr = Form1.SalSheetBode(StringTable.GetString(1992093666), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                hitudStr = Form1.DataGridView1(StringTable.GetString(1992093666), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
 
                 Try
                     ' Only text that contains a date separator and lacks 年 or 月 is reparsed and
@@ -348,7 +348,7 @@ Partial Public Class Form13
                         End If
                     End If
                 Catch ex As Exception
-                    MessageBox.Show(Form1.SalSheetBode(StringTable.GetString(1992071088), rowIndex).Value + StringTable.GetString(1992037017) + StringTable.GetString(1992085681) + StringTable.GetString(1992037008))
+                    MessageBox.Show(Form1.DataGridView1(StringTable.GetString(1992071088), rowIndex).Value + StringTable.GetString(1992037017) + StringTable.GetString(1992085681) + StringTable.GetString(1992037008))
                 End Try
 
 
@@ -356,7 +356,7 @@ Partial Public Class Form13
 
                 ' Note text is flattened to a single line before ParseResult runs on _cellText.
                 ' The two replacements are done afterwards.
-                _cellText = Form1.SalSheetBode("備考1", rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                _cellText = Form1.DataGridView1("備考1", rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
                 ParseResult()
                 _cellText = _cellText.Replace(StringTable.GetString(1992044448), StringTable.GetString(1992036817))
                 _cellText = _cellText.Replace(StringTable.GetString(1992041949), StringTable.GetString(1992036817))
@@ -366,14 +366,14 @@ Partial Public Class Form13
                 _cellText = StrConv(CStr(_cellText), vbNarrow, 1041)
 
                 DirtStr = DirtStr + ("<td>" + _cellText + "</td>")
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("印刷日", rowIndex).Value.ToString + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1("印刷日", rowIndex).Value.ToString + "</td>"
 
                 ' The six 抵当 columns are written in order 1 to 6. This must match the heading
                 ' order.
                 For chRow As Integer = 1 To 6
-                    DirtStr = DirtStr + "<td>" + Form1.SalSheetBode("抵当" + chRow.ToString + StringTable.GetString(1992090612), rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                    DirtStr = DirtStr + "<td>" + Form1.DataGridView1("抵当" + chRow.ToString + StringTable.GetString(1992090612), rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
                 Next
-                DirtStr = DirtStr + "<td>" + Form1.SalSheetBode(StringTable.GetString(1992093290), rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
+                DirtStr = DirtStr + "<td>" + Form1.DataGridView1(StringTable.GetString(1992093290), rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ") + "</td>"
 
                 DirtStr = DirtStr + StringTable.GetString(1992085681)
 

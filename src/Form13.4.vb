@@ -12,7 +12,7 @@ Partial Public Class Form13
     ''' Exports the rows of Form1's grid that fall in the chosen update-date range and pass the
     ''' search and check-box filters, then writes them as one CSV text to a user-chosen file.
     ''' </summary>
-    Private Sub ExportGridToFile2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGridToFile2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         Panel1.Visible = True
 
@@ -83,10 +83,10 @@ Partial Public Class Form13
         saveFileDialog1.FileName = "SenDEXL_EC_KANRI_" + sd4 + ".csv"
         saveFileDialog1.Filter = SendTo + "CSV(*.csv)|*.csv"
         ' UserSet row 0 must exist. An empty CurrantDIR falls back to the root of drive C.
-        If DataSet.UserSet.Rows(0)("CurrantDIR") = String.Empty Then
+        If GarvetecDatasDataSet.GetCountryTable().Rows(0)("CurrantDIR") = String.Empty Then
             saveFileDialog1.InitialDirectory = "C:\"
         Else
-            saveFileDialog1.InitialDirectory = DataSet.UserSet.Rows(0)("CurrantDIR")
+            saveFileDialog1.InitialDirectory = GarvetecDatasDataSet.GetCountryTable().Rows(0)("CurrantDIR")
         End If
 
         saveFileDialog1.Title = "新しいファイルを開く"
@@ -98,7 +98,7 @@ Partial Public Class Form13
             Filename = saveFileDialog1.FileName
             ' The chosen folder is stored so the next export opens there. Cancelling writes
             ' nothing, hides Panel1 and resets _counter.
-            DataSet.UserSet.Rows(0)("CurrantDIR") = Path.GetDirectoryName(Filename)
+            GarvetecDatasDataSet.GetCountryTable().Rows(0)("CurrantDIR") = Path.GetDirectoryName(Filename)
         Else
             Panel1.Visible = False
             _counter = 0
@@ -144,7 +144,7 @@ Partial Public Class Form13
         ' Six user-defined column titles come from ColumnTitle row 0. They pair with the six
         ' numbered data columns written near the end of each row.
         For myColumn = 1 To 6
-            SendStr += DataSet.ColumnTitle.Rows(0)("Column" + myColumn.ToString) + StringTable.GetString(1992086016)
+            SendStr += GarvetecDatasDataSet.GetAuctionTable().Rows(0)("Column" + myColumn.ToString) + StringTable.GetString(1992086016)
         Next
         SendStr += StringTable.GetString(1992179045)
         SendStr += vbCrLf

@@ -49,8 +49,8 @@ Partial Class Form13
         Me.GarvetecDatasDataSet = New GarvetecDatasDataSet()
         Me.CompletedDataOutputBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CompletedDataOutputTableAdapter = New GiTableAdapter()
-        Me.UserSetTableAdapter = New GarvetecDatasTableAdapter18()
-        Me.DGV1TableAdapter = New Global.Dgv1TableAdapter()
+        Me.UserSetTableAdapter = New UserItemSetTableAdapter()
+        Me.DGV1TableAdapter = New Dgv1TableAdapter()
         Me.GroupBox2.SuspendLayout()
         CType(Me.CompletedDataOutputBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GarvetecDatasDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -86,7 +86,7 @@ Partial Class Form13
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Location = New System.Drawing.Point(6, 18)
-        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Name = StringTable.GetString(1992040056) & "1"
         Me.CheckBox1.TabIndex = 2
         Me.CheckBox1.Text = "CheckBox1"
         Me.CheckBox1.UseVisualStyleBackColor = True
@@ -95,7 +95,7 @@ Partial Class Form13
         '
         Me.CheckBox2.AutoSize = True
         Me.CheckBox2.Location = New System.Drawing.Point(6, 40)
-        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Name = StringTable.GetString(1992040056) & "2"
         Me.CheckBox2.TabIndex = 3
         Me.CheckBox2.Text = "CheckBox2"
         Me.CheckBox2.UseVisualStyleBackColor = True
@@ -104,7 +104,7 @@ Partial Class Form13
         '
         Me.CheckBox3.AutoSize = True
         Me.CheckBox3.Location = New System.Drawing.Point(6, 62)
-        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Name = StringTable.GetString(1992040056) & "3"
         Me.CheckBox3.TabIndex = 4
         Me.CheckBox3.Text = "CheckBox3"
         Me.CheckBox3.UseVisualStyleBackColor = True
@@ -113,7 +113,7 @@ Partial Class Form13
         '
         Me.CheckBox4.AutoSize = True
         Me.CheckBox4.Location = New System.Drawing.Point(6, 84)
-        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Name = StringTable.GetString(1992040056) & "4"
         Me.CheckBox4.TabIndex = 5
         Me.CheckBox4.Text = "CheckBox4"
         Me.CheckBox4.UseVisualStyleBackColor = True
@@ -122,7 +122,7 @@ Partial Class Form13
         '
         Me.CheckBox5.AutoSize = True
         Me.CheckBox5.Location = New System.Drawing.Point(6, 106)
-        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Name = StringTable.GetString(1992040056) & "5"
         Me.CheckBox5.TabIndex = 6
         Me.CheckBox5.Text = "CheckBox5"
         Me.CheckBox5.UseVisualStyleBackColor = True
@@ -131,7 +131,7 @@ Partial Class Form13
         '
         Me.CheckBox6.AutoSize = True
         Me.CheckBox6.Location = New System.Drawing.Point(166, 18)
-        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Name = StringTable.GetString(1992040056) & "6"
         Me.CheckBox6.TabIndex = 7
         Me.CheckBox6.Text = "CheckBox6"
         Me.CheckBox6.UseVisualStyleBackColor = True
@@ -140,7 +140,7 @@ Partial Class Form13
         '
         Me.CheckBox7.AutoSize = True
         Me.CheckBox7.Location = New System.Drawing.Point(166, 40)
-        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Name = StringTable.GetString(1992040056) & "7"
         Me.CheckBox7.TabIndex = 8
         Me.CheckBox7.Text = "CheckBox7"
         Me.CheckBox7.UseVisualStyleBackColor = True
@@ -149,7 +149,7 @@ Partial Class Form13
         '
         Me.CheckBox8.AutoSize = True
         Me.CheckBox8.Location = New System.Drawing.Point(166, 62)
-        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Name = StringTable.GetString(1992040056) & "8"
         Me.CheckBox8.TabIndex = 9
         Me.CheckBox8.Text = "CheckBox8"
         Me.CheckBox8.UseVisualStyleBackColor = True
@@ -158,7 +158,7 @@ Partial Class Form13
         '
         Me.CheckBox9.AutoSize = True
         Me.CheckBox9.Location = New System.Drawing.Point(166, 84)
-        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Name = StringTable.GetString(1992040056) & "9"
         Me.CheckBox9.TabIndex = 10
         Me.CheckBox9.Text = "CheckBox9"
         Me.CheckBox9.UseVisualStyleBackColor = True
@@ -167,7 +167,7 @@ Partial Class Form13
         '
         Me.CheckBox10.AutoSize = True
         Me.CheckBox10.Location = New System.Drawing.Point(166, 106)
-        Me.CheckBox10.Name = "CheckBox10"
+        Me.CheckBox10.Name = StringTable.GetString(1992040056) & "10"
         Me.CheckBox10.TabIndex = 11
         Me.CheckBox10.Text = "CheckBox10"
         Me.CheckBox10.UseVisualStyleBackColor = True
@@ -213,7 +213,7 @@ Partial Class Form13
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(353, 12)
-        Me.Button1.Name = "Button1"
+        Me.Button1.Name = StringTable.GetString(1992079059)
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 17
         Me.Button1.Text = "Button1"
@@ -222,7 +222,7 @@ Partial Class Form13
         'Button2
         '
         Me.Button2.Location = New System.Drawing.Point(353, 41)
-        Me.Button2.Name = "Button2"
+        Me.Button2.Name = StringTable.GetString(1992039854)
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 18
         Me.Button2.Text = "Button2"
@@ -231,7 +231,7 @@ Partial Class Form13
         'Button3
         '
         Me.Button3.Location = New System.Drawing.Point(353, 70)
-        Me.Button3.Name = "Button3"
+        Me.Button3.Name = StringTable.GetString(1992039835)
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 19
         Me.Button3.Text = "Button3"

@@ -12,10 +12,10 @@ Partial Public Class Form13
     Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents DGV1TableAdapter As Global.Dgv1TableAdapter
-    Friend WithEvents UserSetTableAdapter As GarvetecDatasTableAdapter18
+    Friend WithEvents DGV1TableAdapter As Dgv1TableAdapter
+    Friend WithEvents UserSetTableAdapter As UserItemSetTableAdapter
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents TableAdapterManager As Global.TableAdapterManager
+    Friend WithEvents TableAdapterManager As TableAdapterManager
     Friend WithEvents UserSetBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -58,7 +58,7 @@ Partial Public Class Form13
 
         Me.CompletedDataOutputTableAdapter.UpdateTable(Me.GarvetecDatasDataSet.GetCountryTable())
     End Sub
-    Dim _cachedValues As Object()
+    Dim _cachedValues(8) As Object
     Private Sub LoadRecordData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CompletedDataOutputTableAdapter.Fill23(Me.GarvetecDatasDataSet.GetCountryTable())
 

@@ -71,58 +71,18 @@ Partial Class Form15
         '
         'UserInfoBindingSource
         '
-        Me.UserInfoBindingSource.DataMember = "UserInfo"
+        Me.UserInfoBindingSource.DataMember = Global.StringTable.GetString(1992196199)
         Me.UserInfoBindingSource.DataSource = Me.GarvetecDatas
         '
         'UserInfoAdapter
         '
-        Me.UserInfoAdapter.ClearBeforeFill = True
+        Me.UserInfoAdapter.SetClearBeforeFill(True)
         '
         'AdapterManager
         '
         Me.AdapterManager.BackupDataSetBeforeUpdate = False
-        Me.AdapterManager.AdditionaInfoTableAdapter = Nothing
-        Me.AdapterManager.AddressTableAdapter = Nothing
-        Me.AdapterManager.BackUpLoadTableAdapter = Nothing
-        Me.AdapterManager.BackUpTableAdapter = Nothing
-        Me.AdapterManager.BranchTableAdapter = Nothing
-        Me.AdapterManager.CalendarScheduleTableAdapter = Nothing
-        Me.AdapterManager.CalendarTableAdapter = Nothing
-        Me.AdapterManager.ClientCreditTableAdapter = Nothing
-        Me.AdapterManager.ClientTableAdapter = Nothing
-        Me.AdapterManager.CollectiveGraphTableAdapter = Nothing
-        Me.AdapterManager.ComplLoadTableAdapter = Nothing
-        Me.AdapterManager.CreditTypeTableAdapter = Nothing
-        Me.AdapterManager.CreditTypeTmpTableAdapter = Nothing
-        Me.AdapterManager.DataTableAdapter = Nothing
-        Me.AdapterManager.EducationTableAdapter = Nothing
-        Me.AdapterManager.EventsTableAdapter = Nothing
-        Me.AdapterManager.FamilyStatusTableAdapter = Nothing
-        Me.AdapterManager.GenderTableAdapter = Nothing
-        Me.AdapterManager.GraphTableAdapter = Nothing
-        Me.AdapterManager.IncomeTableAdapter = Nothing
-        Me.AdapterManager.JobDataTableAdapter = Nothing
-        Me.AdapterManager.OrganisationTableAdapter = Nothing
-        Me.AdapterManager.PersonalDataTableAdapter = Nothing
-        Me.AdapterManager.PlannIncomeTableAdapter = Nothing
-        Me.AdapterManager.PlannIncomeTmpTableAdapter = Nothing
-        Me.AdapterManager.PlannSchedDateTable1 = Nothing
-        Me.AdapterManager.PlannSchedDateTableAdapter = Nothing
-        Me.AdapterManager.PlannSchedGraphTableAdapter = Nothing
-        Me.AdapterManager.PlannSchedOrderTableAdapter = Nothing
-        Me.AdapterManager.PlannSchedTableAdapter = Nothing
-        Me.AdapterManager.PostTableAdapter = Nothing
-        Me.AdapterManager.ProlongTableAdapter = Nothing
-        Me.AdapterManager.RegionTableAdapter = Nothing
-        Me.AdapterManager.SelectedGraphTableAdapter = Nothing
-        Me.AdapterManager.StreetTableAdapter = Nothing
-        Me.AdapterManager.SystemInfoTableAdapter = Nothing
-        Me.AdapterManager.TownTableAdapter = Nothing
-        Me.AdapterManager.UniversalDataTableAdapter = Nothing
         Me.AdapterManager.UpdateOrder = Global.ZalvaZo.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         Me.AdapterManager.UserInfoTableAdapter = Me.UserInfoAdapter
-        Me.AdapterManager.VisitDataTableAdapter = Nothing
-        Me.AdapterManager.WarningTableAdapter = Nothing
         '
         'Form15
         '

@@ -17,7 +17,7 @@ Partial Public Class Form15
         If Me.GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992037599)) = Me.PasswordTextBox.Text Then
             passwordAccepted = 1 : Me.Close()
         Else
-            AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().MainForm.CurrantDIR & StringTable.GetString(1992042490), AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992042490), AudioPlayMode.Background)
             MessageBox.Show(StringTable.GetString(1992037612))
             attemptCount += 1
             If attemptCount = 3 Then Me.Close()
@@ -26,8 +26,8 @@ Partial Public Class Form15
 
     Private Sub Form15_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         If passwordAccepted = 0 Then
-            AppObjectProvider.GetForms().MainForm.Timer2.Visible = False
-            AppObjectProvider.GetForms().MainForm.Timer1.Visible = False
+            My.Forms.Form1.MainTabs.Visible = False
+            My.Forms.Form1.MainMenu.Visible = False
         End If
     End Sub
 End Class

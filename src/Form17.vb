@@ -1,7 +1,7 @@
 Imports System.Text
 Imports System.IO
 ''' <summary>
-''' Reads titles and prices from the page currently loaded in Form1.WebBrowser1 and rewrites
+''' Reads titles and prices from the page currently loaded in Form1.ResultViewer and rewrites
 ''' kanzen.txt with its old content followed by the new records. The Navigate buttons load a form
 ''' page, and the Process/Export buttons parse whatever page is loaded at the time.
 ''' </summary>
@@ -10,13 +10,13 @@ Public Class Form17
 
     End Sub
     Private Sub NavigateItemsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigateItemsButton.Click
-        Form1.TabControl1.SelectedTab = Form1.TabPage45
-        Form1.WebBrowser1.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1214?KR=mc")
+        Form1.MainTabs.SelectedTab = Form1.SettingsTab
+        Form1.ResultViewer.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1214?KR=mc")
         ' Keeps the UI pumping until the page is complete and not busy. Other events, including
         ' these buttons, can run during the wait.
         Do
             Application.DoEvents()
-        Loop While Not (Form1.WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not Form1.WebBrowser1.IsBusy)
+        Loop While Not (Form1.ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not Form1.ResultViewer.IsBusy)
         MessageBox.Show("ヤフオク用タイトルが表示されました" & vbCrLf & "Replyボタンを使用してください")
     End Sub
     Private Sub ProcessItemsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProcessItemsButton.Click
@@ -28,10 +28,10 @@ Public Class Form17
         Dim adress As Integer
         Dim sw As IO.StreamWriter
         Dim e1 As Exception
-        Dim html_stream(Form1.WebBrowser1.DocumentStream.Length - 1) As Byte
-        Form1.WebBrowser1.DocumentStream.Read(html_stream, 0, Form1.WebBrowser1.DocumentStream.Length)
+        Dim html_stream(Form1.ResultViewer.DocumentStream.Length - 1) As Byte
+        Form1.ResultViewer.DocumentStream.Read(html_stream, 0, Form1.ResultViewer.DocumentStream.Length)
         ' Decoding with the document's own encoding is what lets the Japanese markers below match.
-        Dim html As String = System.Text.Encoding.GetEncoding(Form1.WebBrowser1.Document.Encoding).GetString(html_stream)
+        Dim html As String = System.Text.Encoding.GetEncoding(Form1.ResultViewer.Document.Encoding).GetString(html_stream)
         Dim cn As Integer = 0
         Dim ax As Integer = 0
         listText = String.Empty
@@ -159,11 +159,11 @@ Public Class Form17
         End Try
     End Sub
     Private Sub NavigatePageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigatePageButton.Click
-        Form1.TabControl1.SelectedTab = Form1.TabPage46
-        Form1.WebBrowser1.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1184?KR=mc")
+        Form1.MainTabs.SelectedTab = Form1.SettingsTab
+        Form1.ResultViewer.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1184?KR=mc")
         Do
             Application.DoEvents()
-        Loop While Not (Form1.WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not Form1.WebBrowser1.IsBusy)
+        Loop While Not (Form1.ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not Form1.ResultViewer.IsBusy)
         MessageBox.Show("ヤフオク用タイトルが表示されました" & vbCrLf & "Replyボタンを使用してください")
     End Sub
     Private Sub ProcessDescriptionButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProcessDescriptionButton.Click
@@ -172,12 +172,12 @@ Public Class Form17
         Dim show As Boolean = False
         Dim i As Integer, listText As String, sw As IO.StreamWriter, e1 As Exception
 
-        Dim html_stream(Form1.WebBrowser1.DocumentStream.Length - 1) As Byte
+        Dim html_stream(Form1.ResultViewer.DocumentStream.Length - 1) As Byte
         Dim cn As Integer
         Dim ax As Integer
 
-        Form1.WebBrowser1.DocumentStream.Read(html_stream, 0, Form1.WebBrowser1.DocumentStream.Length)
-        Dim html As String = System.Text.Encoding.GetEncoding(Form1.WebBrowser1.Document.Encoding).GetString(html_stream)
+        Form1.ResultViewer.DocumentStream.Read(html_stream, 0, Form1.ResultViewer.DocumentStream.Length)
+        Dim html As String = System.Text.Encoding.GetEncoding(Form1.ResultViewer.Document.Encoding).GetString(html_stream)
         cn = 0
         ax = 0
         listText = String.Empty
@@ -286,11 +286,11 @@ Public Class Form17
         End Try
     End Sub
     Private Sub NavigateTitlesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigateTitlesButton.Click
-        Form1.TabControl1.SelectedTab = Form1.TabPage46
-        Form1.WebBrowser1.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1224?KR=mc")
+        Form1.MainTabs.SelectedTab = Form1.SettingsTab
+        Form1.ResultViewer.Navigate("https://contents.em-net.ne.jp/Form/FormDetail.aspx?FormId=1224?KR=mc")
         Do
             Application.DoEvents()
-        Loop While Not (Form1.WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not Form1.WebBrowser1.IsBusy)
+        Loop While Not (Form1.ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not Form1.ResultViewer.IsBusy)
         MessageBox.Show("ヤフオク用タイトルが表示されました" & vbCrLf & "Replyボタンを使用してください")
 
     End Sub
@@ -303,9 +303,9 @@ Public Class Form17
         Dim sw As IO.StreamWriter
         Dim e1 As Exception
 
-        Dim html_stream(Form1.WebBrowser1.DocumentStream.Length - 1) As Byte
-        Form1.WebBrowser1.DocumentStream.Read(html_stream, 0, Form1.WebBrowser1.DocumentStream.Length)
-        Dim html As String = System.Text.Encoding.GetEncoding(Form1.WebBrowser1.Document.Encoding).GetString(html_stream)
+        Dim html_stream(Form1.ResultViewer.DocumentStream.Length - 1) As Byte
+        Form1.ResultViewer.DocumentStream.Read(html_stream, 0, Form1.ResultViewer.DocumentStream.Length)
+        Dim html As String = System.Text.Encoding.GetEncoding(Form1.ResultViewer.Document.Encoding).GetString(html_stream)
         Dim cn As Integer = 0
         Dim ax As Integer = 0
         listText = String.Empty

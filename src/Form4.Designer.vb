@@ -44,7 +44,7 @@ Partial Class Form4
         Me.ToolRAdapter = New ZalvaZo.AcquireToolRTableAdapter
         Me.UserItemSetAdapter = New ZalvaZo.UserItemSetTableAdapter
         Me.TradingBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TradingAdapter = New ZalvaZo.InProgressTableAdapter
+        Me.TradingAdapter = New ZalvaZo.OleDbTableAdapter3
         Me.UserInfoAdapter = New ZalvaZo.UserInfoTableAdapter
         Me.オプションBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.OptionAdapter = New ZalvaZo.OptionTableAdapter
@@ -152,7 +152,7 @@ Partial Class Form4
         '
         'ToolCAdapter
         '
-        Me.ToolCAdapter.ClearBeforeFill = True
+        Me.ToolCAdapter.SetClearBeforeFill(True)
         '
         'AdapterManager
         '
@@ -162,7 +162,7 @@ Partial Class Form4
         '
         'WebOrgSetAdapter
         '
-        Me.WebOrgSetAdapter.ClearBeforeFill = True
+        Me.WebOrgSetAdapter.SetClearBeforeFill(True)
         '
         'ToolFBindingSource
         '
@@ -171,15 +171,15 @@ Partial Class Form4
         '
         'ToolFAdapter
         '
-        Me.ToolFAdapter.ClearBeforeFill = True
+        Me.ToolFAdapter.SetClearBeforeFill(True)
         '
         'ToolRAdapter
         '
-        Me.ToolRAdapter.ClearBeforeFill = True
+        Me.ToolRAdapter.SetClearBeforeFill(True)
         '
         'UserItemSetAdapter
         '
-        Me.UserItemSetAdapter.ClearBeforeFill = True
+        Me.UserItemSetAdapter.SetClearBeforeFill(True)
         '
         'TradingBindingSource
         '
@@ -188,11 +188,11 @@ Partial Class Form4
         '
         'TradingAdapter
         '
-        Me.TradingAdapter.Enabled = True
+        Me.TradingAdapter.SetEnabled(True)
         '
         'UserInfoAdapter
         '
-        Me.UserInfoAdapter.ClearBeforeFill = True
+        Me.UserInfoAdapter.SetClearBeforeFill(True)
         '
         'オプションBindingSource
         '
@@ -201,7 +201,7 @@ Partial Class Form4
         '
         'OptionAdapter
         '
-        Me.OptionAdapter.ClearBeforeFill = True
+        Me.OptionAdapter.SetClearBeforeFill(True)
         '
         'Form4
         '
@@ -250,7 +250,7 @@ Partial Class Form4
     Friend WithEvents UserItemSetBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents UserItemSetAdapter As ZalvaZo.UserItemSetTableAdapter
     Friend WithEvents TradingBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TradingAdapter As ZalvaZo.InProgressTableAdapter
+    Friend WithEvents TradingAdapter As ZalvaZo.OleDbTableAdapter3
     Friend WithEvents UserInfoBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents UserInfoAdapter As ZalvaZo.UserInfoTableAdapter
     Friend WithEvents オプションBindingSource As System.Windows.Forms.BindingSource

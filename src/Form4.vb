@@ -24,7 +24,7 @@ Public Class Form4
 
     Public Sub New()
         ' Refresh events from the binder run FormBinder_Refresh.
-        binder.SetRefreshHandler(New FormRefreshHandler(AddressOf FormBinder_Refresh))
+        binder.SetRefreshHandler(New GarvetecEventHandler(AddressOf FormBinder_Refresh))
         InitializeComponent()
     End Sub
 
@@ -59,6 +59,7 @@ Public Class Form4
             System.Media.SystemSounds.Hand.Play()
             e.Cancel = True
         End If
+        Form1.Panel3.Enabled = True
     End Sub
 
 #Region "アイテムのドラッグ・アンド・ドロップ"

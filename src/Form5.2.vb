@@ -10,11 +10,11 @@ Partial Public Class Form5
         _lastIndex = 1
 
         '小画面なら
-        If AppObjectProvider.GetForms().agv().NavimationSize = 1 Then
+        If My.Forms.Form1.NavimationSize = 1 Then
             ' Compact mode: the form shrinks to 272x94 and closes itself when the scan ends.
             Me.MinimumSize = New Size(272, 94)
             Me.Size = New Size(272, 94)
-            GetPanel4().Location = New Point(3, 3)
+            Panel4.Location = New Point(3, 3)
         End If
 
 
@@ -31,16 +31,16 @@ Partial Public Class Form5
         Dim chk As Integer
 
 
-        taitoru = GetTextBox7().Text
-        Meyahoo = AppObjectProvider.GetForms().agv().MeYahooID
-        MakerID = GetTextBox6().Text
+        taitoru = My.Forms.Form1.TextBox7.Text
+        Meyahoo = My.Forms.Form1.YahooUserId
+        MakerID = My.Forms.Form1.TextBox6.Text
         ' This branch builds the listing URL from the selected grid row. The other branch builds
         ' it from a template file.
-        If AppObjectProvider.GetForms().agv().itaNavi = StringTable.GetString(1992043723) And AppObjectProvider.GetForms().agv().Store <> 0 Then
+        If My.Forms.Form1.itaNavi = StringTable.GetString(1992043723) And My.Forms.Form1.Store <> 0 Then
             quaestio1 = String.Empty
             Try
                 ' Any failure here, such as no selected row, shows a message and stops the scan.
-                quaestio1 = AppObjectProvider.GetForms().agv().GetDgv2().Item(StringTable.GetString(1992066969), AppObjectProvider.GetForms().agv().Dgv1RowSelecetIndex).Value
+                quaestio1 = My.Forms.Form1.ItemsGrid.Item(StringTable.GetString(1992066969), My.Forms.Form1.Dgv1RowSelecetIndex).Value
             Catch r0 As Exception
                 MessageBox.Show(StringTable.GetString(1992050344))
                 _lastIndex = 0
@@ -57,7 +57,7 @@ Partial Public Class Form5
             quaestio1 = quaestio1.Substring(aito + 4, (chk - aito - 4))
             inetti = _
                 StringTable.GetString(1992044672) & quaestio1 & StringTable.GetString(1992044714) & _
-                AppObjectProvider.GetForms().agv().GetTextBox7().Text & StringTable.GetString(1992044894)
+                My.Forms.Form1.TextBox7.Text & StringTable.GetString(1992044894)
         Else
             Dim pair3 As New System.IO.StreamReader(StringTable.GetString(1992044911), _
                 System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
@@ -72,23 +72,23 @@ Partial Public Class Form5
 
             inetti = inetti.Replace(StringTable.GetString(1992044802), taitoru).Replace(StringTable.GetString(1992044825), Meyahoo).Replace(StringTable.GetString(1992044816), MakerID)
         End If
-        _lastSelectedItem = AppObjectProvider.GetForms().agv().GetTextBox8().Text
+        _lastSelectedItem = My.Forms.Form1.TextBox8.Text
         _searchText = inetti
-        GetWebBrowser1().Navigate(_searchText)
+        WebBrowser1.Navigate(_searchText)
 
         ' This pumps messages until the page is complete and its HTML holds the marker past index
         ' 0. There is no timeout, so a page without the marker keeps the loop running.
         Do
             Application.DoEvents()
-            If GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete And Not GetWebBrowser1().IsBusy Then
+            If WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not WebBrowser1.IsBusy Then
                 Application.DoEvents()
-                kks = GetWebBrowser1().Document.Body.InnerHtml
+                kks = WebBrowser1.Document.Body.InnerHtml
                 quaestio = kks.IndexOf(StringTable.GetString(1992050026))
                 If quaestio > 0 Then Exit Do
             End If
         Loop
 
-        happyou3 = GetWebBrowser1().Document.Body.InnerText
+        happyou3 = WebBrowser1.Document.Body.InnerText
         razor221 = happyou3.IndexOf(Meyahoo)
         ' If the page text lacks the user's own ID, a Hand sound plays and the scan stops.
         If razor221 = -1 Then
@@ -114,7 +114,7 @@ Partial Public Class Form5
             Dim fdsas As Integer = 0
             Dim b As Integer = 0
 
-            If AppObjectProvider.GetForms().agv().itaNavi = StringTable.GetString(1992043723) And AppObjectProvider.GetForms().agv().Store <> 0 Then
+            If My.Forms.Form1.itaNavi = StringTable.GetString(1992043723) And My.Forms.Form1.Store <> 0 Then
                 ' Counts entry markers. Each search resumes 10 characters past the last hit (9 in
                 ' the other branch), and a hit at index 0 is not counted. Example: hits at 100 and
                 ' 250 give jkl = 2.
@@ -145,14 +145,14 @@ Partial Public Class Form5
                 ' Each of the three tables must hold a row keyed by _lastSelectedItem. If any
                 ' lookup finds nothing, r1(0) throws, the item is treated as new and asdf flags a
                 ' first sighting for the alert below.
-                r1 = GetGarvetecDatasDataSet().GetStatusTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                _fourthValue = GetGarvetecDatasDataSet().GetStatusTable().Rows.IndexOf(r1(0))
+                r1 = GarvetecDatasDataSet.GetReturnTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                _fourthValue = GarvetecDatasDataSet.GetReturnTable().Rows.IndexOf(r1(0))
 
-                r1 = GetGarvetecDatasDataSet().GetDetailTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                _detailRowIndex = GetGarvetecDatasDataSet().GetDetailTable().Rows.IndexOf(r1(0))
+                r1 = GarvetecDatasDataSet.GetRefundTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                _detailRowIndex = GarvetecDatasDataSet.GetRefundTable().Rows.IndexOf(r1(0))
 
-                r1 = GetGarvetecDatasDataSet().GetItemTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                _itemRowIndex = GetGarvetecDatasDataSet().GetItemTable().Rows.IndexOf(r1(0))
+                r1 = GarvetecDatasDataSet.GetInvoiceTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                _itemRowIndex = GarvetecDatasDataSet.GetInvoiceTable().Rows.IndexOf(r1(0))
 
             Catch r3 As Exception
                 _fourthValue = -1
@@ -167,29 +167,29 @@ Partial Public Class Form5
                     ' New rows are keyed by Integer.Parse, so a non-numeric item key shows a
                     ' message and stops the scan.
                     Dim a As System.Data.DataRow
-                    a = GetGarvetecDatasDataSet().GetStatusTable().NewRow
+                    a = GarvetecDatasDataSet.GetReturnTable().NewRow
                     a.Item(StringTable.GetString(1992206404)) = Integer.Parse(_lastSelectedItem)
-                    GetGarvetecDatasDataSet().GetStatusTable().Rows.Add(a)
+                    GarvetecDatasDataSet.GetReturnTable().Rows.Add(a)
 
-                    a = GetGarvetecDatasDataSet().GetDetailTable().NewRow
+                    a = GarvetecDatasDataSet.GetRefundTable().NewRow
                     a.Item(StringTable.GetString(1992206404)) = Integer.Parse(_lastSelectedItem)
-                    GetGarvetecDatasDataSet().GetDetailTable().Rows.Add(a)
+                    GarvetecDatasDataSet.GetRefundTable().Rows.Add(a)
 
-                    a = GetGarvetecDatasDataSet().GetItemTable().NewRow
+                    a = GarvetecDatasDataSet.GetInvoiceTable().NewRow
                     a.Item(StringTable.GetString(1992206404)) = Integer.Parse(_lastSelectedItem)
-                    GetGarvetecDatasDataSet().GetItemTable().Rows.Add(a)
+                    GarvetecDatasDataSet.GetInvoiceTable().Rows.Add(a)
 
                     ' The rows are looked up again because the indices are taken from the tables
                     ' after the adds.
                     Dim r1() As System.Data.DataRow
-                    r1 = GetGarvetecDatasDataSet().GetStatusTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                    _fourthValue = GetGarvetecDatasDataSet().GetStatusTable().Rows.IndexOf(r1(0))
+                    r1 = GarvetecDatasDataSet.GetReturnTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                    _fourthValue = GarvetecDatasDataSet.GetReturnTable().Rows.IndexOf(r1(0))
 
-                    r1 = GetGarvetecDatasDataSet().GetDetailTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                    _detailRowIndex = GetGarvetecDatasDataSet().GetDetailTable().Rows.IndexOf(r1(0))
+                    r1 = GarvetecDatasDataSet.GetRefundTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                    _detailRowIndex = GarvetecDatasDataSet.GetRefundTable().Rows.IndexOf(r1(0))
 
-                    r1 = GetGarvetecDatasDataSet().GetItemTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
-                    _itemRowIndex = GetGarvetecDatasDataSet().GetItemTable().Rows.IndexOf(r1(0))
+                    r1 = GarvetecDatasDataSet.GetInvoiceTable().Select(StringTable.GetString(1992041660) & _lastSelectedItem.ToString & "")
+                    _itemRowIndex = GarvetecDatasDataSet.GetInvoiceTable().Rows.IndexOf(r1(0))
 
                 Catch r4 As Exception
                     MessageBox.Show(StringTable.GetString(1992050446))
@@ -204,7 +204,7 @@ Partial Public Class Form5
                     Dim inc As Integer = 1
                     Dim cpgzp As String
                     Do
-                        cpgzp = GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(inc.ToString)
+                        cpgzp = GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(inc.ToString)
                         If cpgzp = String.Empty Then
                             Exit Do
                         End If
@@ -238,7 +238,7 @@ Partial Public Class Form5
                 Try
 
 
-                    If AppObjectProvider.GetForms().agv().itaNavi = StringTable.GetString(1992043723) And AppObjectProvider.GetForms().agv().Store <> 0 Then
+                    If My.Forms.Form1.itaNavi = StringTable.GetString(1992043723) And My.Forms.Form1.Store <> 0 Then
 
                         ' igabe numbers the columns 1, 2, ... in page order. asddj moves the
                         ' search start past each parsed entry.
@@ -288,13 +288,13 @@ Partial Public Class Form5
                         b = taisyou.IndexOf(StringTable.GetString(1992054791), fdsas) + 3
                         Dim kass As String = taisyou.Substring(fdsas, b - fdsas)
                         _searchText = StringTable.GetString(1992054812) + kass
-                        GetWebBrowser1().Navigate(_searchText)
+                        WebBrowser1.Navigate(_searchText)
 
                         Do
                             Application.DoEvents()
-                            If GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete And Not GetWebBrowser1().IsBusy Then
+                            If WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not WebBrowser1.IsBusy Then
                                 Application.DoEvents()
-                                kks = GetWebBrowser1().Document.Body.InnerHtml
+                                kks = WebBrowser1.Document.Body.InnerHtml
                                 quaestio = kks.IndexOf(StringTable.GetString(1992054985))
                                 If quaestio > 0 Then Exit Do
                             End If
@@ -333,31 +333,31 @@ Partial Public Class Form5
                 End Try
 
                 Try
-                    If AppObjectProvider.GetForms().agv().itaNavi = StringTable.GetString(1992043723) And AppObjectProvider.GetForms().agv().Store <> 0 Then
+                    If My.Forms.Form1.itaNavi = StringTable.GetString(1992043723) And My.Forms.Form1.Store <> 0 Then
 
                         ' The status column marks whether the entry's name equals the user's own
                         ' ID.
                         If obie = Meyahoo Then
-                            GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(igabe.ToString) = StringTable.GetString(1992047164)
+                            GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(igabe.ToString) = StringTable.GetString(1992047164)
 
                         Else
-                            GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(igabe.ToString) = StringTable.GetString(1992219768)
+                            GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(igabe.ToString) = StringTable.GetString(1992219768)
                         End If
 
-                        GetGarvetecDatasDataSet().GetDetailTable().Rows(_detailRowIndex).Item(igabe.ToString) = spitake
-                        GetGarvetecDatasDataSet().GetItemTable().Rows(_itemRowIndex).Item(igabe.ToString) = _firstValue
+                        GarvetecDatasDataSet.GetRefundTable().Rows(_detailRowIndex).Item(igabe.ToString) = spitake
+                        GarvetecDatasDataSet.GetInvoiceTable().Rows(_itemRowIndex).Item(igabe.ToString) = _firstValue
                     Else
 
                         If obie = Meyahoo Then
                             ' In this branch the column is jkl before its decrement. Example: 5 on
                             ' the page and 3 stored writes columns 5 and then 4.
-                            GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(jkl.ToString) = StringTable.GetString(1992047164)
+                            GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(jkl.ToString) = StringTable.GetString(1992047164)
                         Else
-                            GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(jkl.ToString) = StringTable.GetString(1992219768)
+                            GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(jkl.ToString) = StringTable.GetString(1992219768)
                         End If
 
-                        GetGarvetecDatasDataSet().GetDetailTable().Rows(_detailRowIndex).Item(jkl.ToString) = spitake
-                        GetGarvetecDatasDataSet().GetItemTable().Rows(_itemRowIndex).Item(jkl.ToString) = _firstValue
+                        GarvetecDatasDataSet.GetRefundTable().Rows(_detailRowIndex).Item(jkl.ToString) = spitake
+                        GarvetecDatasDataSet.GetInvoiceTable().Rows(_itemRowIndex).Item(jkl.ToString) = _firstValue
                     End If
 
 
@@ -382,11 +382,11 @@ Partial Public Class Form5
             ' returns at once in Background mode, and the 500 ms sleeps space the sounds, blocking
             ' the form meanwhile.
             If kjhg <> _rowCount And _rowCount <> 0 Then
-                AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().agv().CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
                 System.Threading.Thread.Sleep(500)
             End If
 
-            AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().agv().CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
             System.Threading.Thread.Sleep(500)
 
             ' The list is rebuilt from detail columns 1 to kjhg. A value without three separators
@@ -394,7 +394,7 @@ Partial Public Class Form5
             If Not kjhg = 0 Then
                 Try
                     For i As Integer = 1 To kjhg
-                        _pageContent = GetGarvetecDatasDataSet().GetDetailTable().Rows(_detailRowIndex).Item(i.ToString)
+                        _pageContent = GarvetecDatasDataSet.GetRefundTable().Rows(_detailRowIndex).Item(i.ToString)
                         fdsas = _pageContent.IndexOf(StringTable.GetString(1992033494), 0)
                         bamba = _pageContent.Substring(0, fdsas)
                         b = _pageContent.IndexOf(StringTable.GetString(1992033494), (fdsas + 1))
@@ -413,14 +413,14 @@ Partial Public Class Form5
                             ' Another bidder's entry gets icon 2 and a yellow row when its status
                             ' column holds the other-bidder value. Otherwise it gets icon 1, and
                             ' own entries get icon 0.
-                            Dim runble As Object = GetGarvetecDatasDataSet().GetStatusTable().Rows(_fourthValue).Item(i.ToString)
+                            Dim runble As Object = GarvetecDatasDataSet.GetReturnTable().Rows(_fourthValue).Item(i.ToString)
                             If runble = StringTable.GetString(1992219768) Then
                                 ado.ImageIndex = 2
                             End If
                             ' asdf is set only when the rows were just created, so this sound
                             ' plays at most once per scan.
                             If asdf <> 0 Then
-                                AppObjectProvider.GetPrimary().Audio.Play(AppObjectProvider.GetForms().agv().CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
+                                My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992041203), AudioPlayMode.Background)
                                 asdf = 0
                             End If
                         End If
@@ -442,9 +442,9 @@ Partial Public Class Form5
                         ado.SubItems.Add(lyo1)
 
                         If ado.ImageIndex = 2 Then
-                            GetListView1().Items.Add(ado).BackColor = Color.Yellow
+                            ListView1.Items.Add(ado).BackColor = Color.Yellow
                         Else
-                            GetListView1().Items.Add(ado)
+                            ListView1.Items.Add(ado)
                         End If
                     Next
                 Catch r8 As Exception
@@ -454,13 +454,13 @@ Partial Public Class Form5
                 End Try
             End If
 
-            GetPanel4().Visible = False
+            Panel4.Visible = False
 
         End If
         _lastIndex = 0
 
         ' In compact mode the window closes as soon as the scan finishes.
-        If AppObjectProvider.GetForms().agv().NavimationSize = 1 Then Me.Close()
+        If My.Forms.Form1.NavimationSize = 1 Then Me.Close()
 
 
     End Sub

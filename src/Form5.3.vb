@@ -9,19 +9,19 @@ Partial Public Class Form5
     ''' column name in each table, so item 0 reads column "1". Any failure in the steps below ends
     ''' in the one message box in the Catch.
     ''' </summary>
-    Private Sub HandleItemSelected(ByVal e As Object, ByVal ee As EventArgs)
+    Private Sub HandleItemSelected(ByVal e As Object, ByVal ee As EventArgs) Handles ListView1.Click
         If _lastIndex = 1 Then
 
         Else
             Try
                 Dim lista = DirectCast(e, ListView)
                 Dim indexas = lista.FocusedItem.Index
-                Dim image = GetListView1().SelectedItems(0).ImageIndex
+                Dim image = ListView1.SelectedItems(0).ImageIndex
 
 
                 Dim ket = StringTable.GetString(1992040629)
-                Dim puslapis = GetGarvetecDatasDataSet().GetTradeNavM().Rows(CInt(_itemRowIndex))((indexas + 1).ToString())
-                Dim detale = GetGarvetecDatasDataSet().GetTradeNavD().Rows(CInt(_detailRowIndex))((indexas + 1).ToString())
+                Dim puslapis = GarvetecDatasDataSet.GetInvoiceTable().Rows(CInt(_itemRowIndex))((indexas + 1).ToString())
+                Dim detale = GarvetecDatasDataSet.GetRefundTable().Rows(CInt(_detailRowIndex))((indexas + 1).ToString())
                 Dim naudo = CallByName(detale, ket, CallType.Method, StringTable.GetString(1992033494), 0)
                 detale = CallByName(detale, StringTable.GetString(1992044784), CallType.Method, 0, naudo)
 
@@ -30,28 +30,28 @@ Partial Public Class Form5
                 ' An item still showing image 2 is switched to image 1 and a Cornsilk background,
                 ' and a marker is written to its column in the TradeNavC row so the change is
                 ' kept.
-                If GetListView1().SelectedItems(0).ImageIndex = 2 Then
+                If ListView1.SelectedItems(0).ImageIndex = 2 Then
                     Dim item = New ListViewItem
-                    GetListView1().Items(indexas).ImageIndex = 1
-                    GetListView1().Items(indexas).BackColor = Color.Cornsilk
-                    GetGarvetecDatasDataSet().GetTradeNavC().Rows(CInt(_fourthValue))((indexas + 1).ToString()) = StringTable.GetString(1992047164)
+                    ListView1.Items(indexas).ImageIndex = 1
+                    ListView1.Items(indexas).BackColor = Color.Cornsilk
+                    GarvetecDatasDataSet.GetReturnTable().Rows(CInt(_fourthValue))((indexas + 1).ToString()) = StringTable.GetString(1992047164)
 
                 End If
 
 
                 ' Navigating first gives the browser a document before OpenNew and the write below
                 ' use it.
-                If GetWebBrowser2().Document = Nothing Then
-                    GetWebBrowser2().Navigate(StringTable.GetString(1992041916))
+                If WebBrowser2.Document = Nothing Then
+                    WebBrowser2.Navigate(StringTable.GetString(1992041916))
                 End If
 
-                GetWebBrowser2().Document.OpenNew(True) 'wbcleaning,nes kitaip neversdavo record daugiau
+                WebBrowser2.Document.OpenNew(True) 'wbcleaning,nes kitaip neversdavo record daugiau
                 ' The page text is changed again and placed between a fixed prefix and suffix
                 ' before it is written into the emptied document.
                 puslapis = StringTable.GetString(1992033460) + CallByName(puslapis, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992085681), StringTable.GetString(1992033597)) + StringTable.GetString(1992033738)
 
-                CallByName(GetWebBrowser2().Document.DomDocument, StringTable.GetString(1992033757), CallType.Method, puslapis)
-                GetTextBoxRas1().Text = CStr(detale)
+                CallByName(WebBrowser2.Document.DomDocument, StringTable.GetString(1992033757), CallType.Method, puslapis)
+                TextBox3.Text = CStr(detale)
             Catch
                 MessageBox.Show(StringTable.GetString(1992055058))
 
@@ -74,7 +74,7 @@ Partial Public Class Form5
             ' Columns "1" to "30" are checked. Any error, such as a missing row, ends the loop and
             ' keeps whatever was found so far.
             For i = 1 To 30
-                If GetGarvetecDatasDataSet().GetTradeNavC().Rows(CInt(_fourthValue))(i.ToString()) = StringTable.GetString(1992219768) Then
+                If GarvetecDatasDataSet.GetReturnTable().Rows(CInt(_fourthValue))(i.ToString()) = StringTable.GetString(1992219768) Then
                     jokiot = 1
                 End If
             Next i
@@ -83,42 +83,42 @@ Partial Public Class Form5
         End Try
 
         If jokiot = 1 Then
-            AppObjectProvider.GetForms().GetForm1().GetStatusMenuItem().Visible = True
+            My.Forms.Form1.Button15.Visible = True
         Else
-            AppObjectProvider.GetForms().GetForm1().GetStatusMenuItem().Visible = False
+            My.Forms.Form1.Button15.Visible = False
         End If
-        AppObjectProvider.GetForms().GetForm1().GetMainWebBrowser().Enabled = True
+        My.Forms.Form1.Button09.Enabled = True
 
         Try
             ' Validate commits a pending cell edit before EndEdit, so the Update calls see it.
             Me.Validate()
-            GetTradeNavCBindingSource().EndEdit() 'Daroma tam kad istrynimas isoreje patvirtintu i duombaze
+            TradeNavCBindingSource.EndEdit() 'Daroma tam kad istrynimas isoreje patvirtintu i duombaze
             ' The tables save in the order C, D, M. The first failure skips the rest and shows a
             ' single message.
-            GetTradeNavCTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavC())
-            GetTradeNavDBindingSource().EndEdit()
-            GetTradeNavDTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavD())
-            GetTradeNavMBindingSource().EndEdit()
-            GetTradeNavMTableAdapter().Update(GetGarvetecDatasDataSet().GetTradeNavM())
+            TradeNavCTableAdapter.Update(GarvetecDatasDataSet.GetReturnTable())
+            TradeNavDBindingSource.EndEdit()
+            TradeNavDTableAdapter.Update(GarvetecDatasDataSet.GetRefundTable())
+            TradeNavMBindingSource.EndEdit()
+            TradeNavMTableAdapter.UpdateTable(GarvetecDatasDataSet.GetInvoiceTable())
 
 
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992055233))
         End Try
         ' The main window reloads even when the save failed.
-        AppObjectProvider.GetForms().GetForm1().GetTradeNavMTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavM())
-        AppObjectProvider.GetForms().GetForm1().GetTradeNavDTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavD())
-        AppObjectProvider.GetForms().GetForm1().GetTradeNavCTableAdapter().Fill(AppObjectProvider.GetForms().GetForm1().GetGarvetecDatasDataSet().GetTradeNavC())
+        My.Forms.Form1.GetRecordSet08.Fill13(My.Forms.Form1.GarvetecDatas.GetInvoiceTable())
+        My.Forms.Form1.GetRecordSet07.Fill(My.Forms.Form1.GarvetecDatas.GetRefundTable())
+        My.Forms.Form1.GetRecordSet06.Fill(My.Forms.Form1.GarvetecDatas.GetReturnTable())
 
 
     End Sub
 
-    Private Sub HandleDocumentCompleted(ByVal e As Object, ByVal ee As WebBrowserDocumentCompletedEventArgs)
+    Private Sub HandleDocumentCompleted(ByVal e As Object, ByVal ee As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         ' A VB array bound is the last index, so a length of 10 gives buffer(9), which holds 10
         ' bytes.
-        Dim buffer(CInt(GetWebBrowser1().DocumentStream.Length - 1)) As Byte
-        GetWebBrowser1().DocumentStream.Read(buffer, 0, CInt(GetWebBrowser1().DocumentStream.Length))
-        _pageContent = Encoding.GetEncoding(GetWebBrowser1().Document.Encoding).GetString(buffer) 'Dekodavimas naudojamas, kad lietuviskos raides pasiektu lentele
+        Dim buffer(CInt(WebBrowser1.DocumentStream.Length - 1)) As Byte
+        WebBrowser1.DocumentStream.Read(buffer, 0, CInt(WebBrowser1.DocumentStream.Length))
+        _pageContent = Encoding.GetEncoding(WebBrowser1.Document.Encoding).GetString(buffer) 'Dekodavimas naudojamas, kad lietuviskos raides pasiektu lentele
     End Sub
 
     Private Sub SubmitLoginForm()
@@ -129,21 +129,21 @@ Partial Public Class Form5
             Exit Sub
         End If
 
-        GetWebBrowser1().Navigate(StringTable.GetString(1992057940))
+        WebBrowser1.Navigate(StringTable.GetString(1992057940))
         ' DoEvents keeps the window responsive until the page is complete and the browser is no
         ' longer busy.
         Do
             Application.DoEvents()
-        Loop Until (GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete) And (Not GetWebBrowser1().IsBusy)
-        Dim els = GetWebBrowser1().Document.All
+        Loop Until (WebBrowser1.ReadyState = WebBrowserReadyState.Complete) And (Not WebBrowser1.IsBusy)
+        Dim els = WebBrowser1.Document.All
         info = els.GetElementsByName(StringTable.GetString(1992186507))
         info(0).InnerText = CStr(_inputValue)
-        GetWebBrowser1().Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
+        WebBrowser1.Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
         Do
             Application.DoEvents()
-        Loop Until (GetWebBrowser1().ReadyState = WebBrowserReadyState.Complete) And (Not GetWebBrowser1().IsBusy)
+        Loop Until (WebBrowser1.ReadyState = WebBrowserReadyState.Complete) And (Not WebBrowser1.IsBusy)
         ' The first form is submitted again on the page that loaded after the first submit.
-        GetWebBrowser1().Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
+        WebBrowser1.Document.Forms(0).InvokeMember(StringTable.GetString(1992047209))
 
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub ApplyListingChanges()
 
-        If My.Forms.MainForm.StopCheckBox.Checked = True Then
+        If My.Forms.Form1.StopCheckBox.Checked = True Then
             Exit Sub
 
         Else
@@ -22,12 +22,12 @@ Partial Public Class Form5
                 ' and only resolved at run time. A changed signature shows up as an exception
                 ' caught at the bottom, not as a build error.
                 Dim mode As Object = _firstValue
-                Dim col12 As Object = Me.GetGarvetecDatasDataSet.SettingFlags.Rows(0).Item("Column1")
+                Dim col12 As Object = Me.GarvetecDatasDataSet.GetPaymentTable().Rows(0).Item("Column1")
                 If col12 = "TRUE" Then
-                    If IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column9")) = True Then
+                    If IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column9")) = True Then
                         col12 = ""
                     Else
-                        col12 = Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column9")
+                        col12 = Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column9")
                     End If
                     ' This Column9 check gates the whole run. If it gives zero or less, no
                     ' field is written, nothing is saved and the grid is not touched.
@@ -46,7 +46,7 @@ Partial Public Class Form5
                         Dim endLen As Integer = 0
                         Dim rowIndex As Object
 
-                        law = Me.GetGarvetecDatasDataSet.SettingFlags.Rows(0).Item("Column2")
+                        law = Me.GarvetecDatasDataSet.GetPaymentTable().Rows(0).Item("Column2")
 
                         ' law is only used to decide whether end markers are read. When it is
                         ' not "表側.名称", addr is never reassigned and stays "No Data" for every
@@ -60,15 +60,15 @@ Partial Public Class Form5
                         ' The name only decides whether anything is written. The row that gets
                         ' written is found from _lastSelectedItem, not from the grid row
                         ' matched here.
-                        Dim target_coll As String = TargetNameTextBox.Text
+                        Dim target_coll As String = Txb_User.Text
 
                         Dim robsr As Boolean = False
 
                         ' The loop does not stop at the first match. A Nothing cell compares
                         ' equal to an empty text box under VB string comparison, so an empty
                         ' name can match.
-                        For i As Integer = 0 To My.Forms.MainForm.InProgressDataGridView.RowCount - 1
-                            Dim cellText As String = My.Forms.MainForm.InProgressDataGridView.Rows(i).Cells.Item(5).Value
+                        For i As Integer = 0 To My.Forms.Form1.ItemsGrid.RowCount - 1
+                            Dim cellText As String = My.Forms.Form1.ItemsGrid.Rows(i).Cells.Item(5).Value
                             If target_coll = cellText Then
                                 robsr = True
                                 size = i
@@ -85,26 +85,26 @@ Partial Public Class Form5
                                 ' DataTable.Select filter string. When no row matches,
                                 ' dr_arraySheet(0) throws, the message is shown, and
                                 ' processing continues against row 0.
-                                dr_arraySheet = Me.GetGarvetecDatasDataSet.InProgress.Select("ID = '" & Convert.ToString(_lastSelectedItem).Replace("'", "''") & "'")
-                                rowIndex = Me.GetGarvetecDatasDataSet.InProgress.Rows.IndexOf(dr_arraySheet(0))
+                                dr_arraySheet = Me.GarvetecDatasDataSet.GetMessageTable().Select("ID = '" & Convert.ToString(_lastSelectedItem).Replace("'", "''") & "'")
+                                rowIndex = Me.GarvetecDatasDataSet.GetMessageTable().Rows.IndexOf(dr_arraySheet(0))
 
                             Catch ex As Exception
                                 rowIndex = 0
                                 MessageBox.Show("ヒット無し")
                             End Try
 
-                            If IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column9")) = True Then
+                            If IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column9")) = True Then
                                 col12 = ""
                             Else
-                                col12 = Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column9")
+                                col12 = Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column9")
                             End If
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column9")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column9")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column9")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column9")
                                 End If
 
                                 endLen = addr.Length
@@ -133,22 +133,22 @@ Partial Public Class Form5
                                         ' cut text before it is stored.
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf)).Invoke("No Data", "").Invoke("", "")
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column9") = outt
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column9") = outt
 
                                     End If
 
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column10")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column10"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column10")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column10"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column10")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column10")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column10")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column10")
                                 End If
 
                                 endLen = addr.Length
@@ -173,22 +173,22 @@ Partial Public Class Form5
 
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf)).Invoke("No Data", "").Invoke("", "")
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column10") = outt
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column10") = outt
 
                                     End If
 
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column11")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column11"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column11")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column11"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column11")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column11")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column11")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column11")
                                 End If
 
                                 endLen = addr.Length
@@ -213,21 +213,21 @@ Partial Public Class Form5
                                         ' cleanup; columns 13 and 19 are stored as cut.
                                         outt = StrConv(outt, VbStrConv.Narrow, 0).Replace("ヒット無し", String.Empty).Replace("No Data", String.Empty).Replace("", String.Empty)
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column11") = outt
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column11") = outt
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column13")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column13"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column13")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column13"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column13")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column13")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column13")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column13")
                                 End If
 
                                 endLen = addr.Length
@@ -245,87 +245,21 @@ Partial Public Class Form5
 
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column13") = outt
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column13") = outt
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column14")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column14"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column14")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column14"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column14")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column14")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column14")
-                                End If
-
-                                endLen = addr.Length
-                                If endLen = 0 Then
-                                    addr = "No Data"
-                                End If
-                            End If
-
-                            If paf <> 0 Then
-                                Me._thirdValue = mode.Invoke(col12, 0)
-                                If _thirdValue > 0 Then
-
-                                    _secondValue = (mode.Invoke(addr, (_thirdValue + 1))) - _thirdValue
-                                    If _secondValue > 0 Then
-
-                                        Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
-
-                                        outt = StrConv(outt, VbStrConv.Narrow, 0).Replace("ヒット無し", String.Empty).Replace("No Data", String.Empty).Replace("", String.Empty)
-
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column14") = outt
-
-                                    End If
-                                End If
-                            End If
-
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column19")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column19"))
-
-                            paf = col12.Length
-
-                            If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column19")) = True Then
-                                    addr = ""
-                                Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column19")
-                                End If
-
-                                endLen = addr.Length
-                                If endLen = 0 Then
-                                    addr = "No Data"
-                                End If
-                            End If
-
-                            If paf <> 0 Then
-                                Me._thirdValue = mode.Invoke(col12, 0)
-                                If _thirdValue > 0 Then
-
-                                    _secondValue = (mode.Invoke(addr, (_thirdValue + 1))) - _thirdValue
-                                    If _secondValue > 0 Then
-
-                                        Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
-
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column19") = outt
-
-                                    End If
-                                End If
-                            End If
-
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column20")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column20"))
-
-                            paf = col12.Length
-
-                            If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column20")) = True Then
-                                    addr = ""
-                                Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column20")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column14")
                                 End If
 
                                 endLen = addr.Length
@@ -345,21 +279,87 @@ Partial Public Class Form5
 
                                         outt = StrConv(outt, VbStrConv.Narrow, 0).Replace("ヒット無し", String.Empty).Replace("No Data", String.Empty).Replace("", String.Empty)
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column20") = outt
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column14") = outt
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column15")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column15"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column19")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column19"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column15")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column19")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column15")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column19")
+                                End If
+
+                                endLen = addr.Length
+                                If endLen = 0 Then
+                                    addr = "No Data"
+                                End If
+                            End If
+
+                            If paf <> 0 Then
+                                Me._thirdValue = mode.Invoke(col12, 0)
+                                If _thirdValue > 0 Then
+
+                                    _secondValue = (mode.Invoke(addr, (_thirdValue + 1))) - _thirdValue
+                                    If _secondValue > 0 Then
+
+                                        Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
+
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column19") = outt
+
+                                    End If
+                                End If
+                            End If
+
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column20")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column20"))
+
+                            paf = col12.Length
+
+                            If law = "表側.名称" Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column20")) = True Then
+                                    addr = ""
+                                Else
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column20")
+                                End If
+
+                                endLen = addr.Length
+                                If endLen = 0 Then
+                                    addr = "No Data"
+                                End If
+                            End If
+
+                            If paf <> 0 Then
+                                Me._thirdValue = mode.Invoke(col12, 0)
+                                If _thirdValue > 0 Then
+
+                                    _secondValue = (mode.Invoke(addr, (_thirdValue + 1))) - _thirdValue
+                                    If _secondValue > 0 Then
+
+                                        Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
+
+                                        outt = StrConv(outt, VbStrConv.Narrow, 0).Replace("ヒット無し", String.Empty).Replace("No Data", String.Empty).Replace("", String.Empty)
+
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column20") = outt
+
+                                    End If
+                                End If
+                            End If
+
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column15")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column15"))
+
+                            paf = col12.Length
+
+                            If law = "表側.名称" Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column15")) = True Then
+                                    addr = ""
+                                Else
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column15")
                                 End If
 
                                 endLen = addr.Length
@@ -380,21 +380,21 @@ Partial Public Class Form5
                                         ' CR and LF are each replaced with a space, so a CRLF
                                         ' pair becomes two spaces. Columns 15 to 18 and the
                                         ' six extra columns are flattened this way.
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column15") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column15") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column16")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column16"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column16")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column16"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column16")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column16")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column16")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column16")
                                 End If
 
                                 endLen = addr.Length
@@ -412,21 +412,21 @@ Partial Public Class Form5
 
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column16") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column16") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column17")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column17"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column17")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column17"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column17")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column17")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column17")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column17")
                                 End If
 
                                 endLen = addr.Length
@@ -444,21 +444,21 @@ Partial Public Class Form5
 
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column17") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column17") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
 
                                     End If
                                 End If
                             End If
 
-                            col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column18")) = True, String.Empty, Me.GetGarvetecDatasDataSet.StartMarkers.Rows(0).Item("Column18"))
+                            col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column18")) = True, String.Empty, Me.GarvetecDatasDataSet.GetShippingTable().Rows(0).Item("Column18"))
 
                             paf = col12.Length
 
                             If law = "表側.名称" Then
-                                If IsDBNull(Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column18")) = True Then
+                                If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column18")) = True Then
                                     addr = ""
                                 Else
-                                    addr = Me.GetGarvetecDatasDataSet.EndMarkers.Rows(0).Item("Column18")
+                                    addr = Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column18")
                                 End If
 
                                 endLen = addr.Length
@@ -476,7 +476,7 @@ Partial Public Class Form5
 
                                         Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
 
-                                        Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column18") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
+                                        Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column18") = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
 
                                     End If
                                 End If
@@ -490,15 +490,15 @@ Partial Public Class Form5
                             Dim ref_id As Integer = 1
                             Do
 
-                                col12 = If(IsDBNull(Me.GetGarvetecDatasDataSet.ExtraMarkers.Rows(1).Item("Column" & ref_id.ToString() & "")) = True, String.Empty, Me.GetGarvetecDatasDataSet.ExtraMarkers.Rows(1).Item("Column" & ref_id.ToString() & ""))
+                                col12 = If(IsDBNull(Me.GarvetecDatasDataSet.GetSellerTable().Rows(1).Item("Column" & ref_id.ToString() & "")) = True, String.Empty, Me.GarvetecDatasDataSet.GetSellerTable().Rows(1).Item("Column" & ref_id.ToString() & ""))
 
                                 paf = col12.Length
 
                                 If law = "表側.名称" Then
-                                    If IsDBNull(Me.GetGarvetecDatasDataSet.ExtraMarkers.Rows(2).Item("Column" & ref_id.ToString() & "")) = True Then
+                                    If IsDBNull(Me.GarvetecDatasDataSet.GetSellerTable().Rows(2).Item("Column" & ref_id.ToString() & "")) = True Then
                                         addr = ""
                                     Else
-                                        addr = Me.GetGarvetecDatasDataSet.ExtraMarkers.Rows(2).Item("Column" & ref_id.ToString() & "")
+                                        addr = Me.GarvetecDatasDataSet.GetSellerTable().Rows(2).Item("Column" & ref_id.ToString() & "")
                                     End If
 
                                     endLen = addr.Length
@@ -517,7 +517,7 @@ Partial Public Class Form5
 
                                             Dim outt As String = mode.Invoke((_thirdValue + paf), (_secondValue - paf))
 
-                                            Me.GetGarvetecDatasDataSet.InProgress.Rows(rowIndex).Item("Column" & ref_id.ToString()) = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
+                                            Me.GarvetecDatasDataSet.GetMessageTable().Rows(rowIndex).Item("Column" & ref_id.ToString()) = outt.Replace(Chr(13), " "c).Replace(Chr(10), " "c)
 
                                         End If
                                     End If
@@ -531,30 +531,30 @@ Partial Public Class Form5
                             ' last edit is not sent to the database.
                             Me.Validate()
 
-                            Me.GetInProgressBindingSource.EndEdit()
-                            Me.GetInProgressTableAdapter.Update(Me.GetGarvetecDatasDataSet.InProgress)
+                            Me.InProgressBindingSource.EndEdit()
+                            Me.InProgressTableAdapter.UpdateTable(Me.GarvetecDatasDataSet.GetMessageTable())
 
                             ' The main form has its own dataset, so it is refilled from the
                             ' database to show the saved values. The refill rebinds its grid,
                             ' which is why the row is reselected afterwards.
-                            My.Forms.MainForm.InProgressTableAdapter.Fill(My.Forms.MainForm.GarvetecDatasDataSet.InProgress)
+                            My.Forms.Form1.Lookup.Fill(My.Forms.Form1.GarvetecDatas.GetMessageTable())
 
                             ' Background playback returns at once. The sound file is read from
                             ' CurrantDIR at call time, and a missing file raises an exception
                             ' that is caught at the bottom, after the save has already
                             ' happened.
-                            My.Computer.Audio.Play(My.Forms.MainForm.CurrantDIR & "\p3.wav", AudioPlayMode.Background)
+                            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & "\p3.wav", AudioPlayMode.Background)
 
                             ' This sleep blocks the UI thread for 500 ms.
                             Threading.Thread.Sleep(500)
 
                             ' Goes through the refilled grid, makes the first row whose column
                             ' 0 matches the pattern the current cell, and stops there.
-                            For xo As Integer = 0 To My.Forms.MainForm.InProgressDataGridView.Rows.Count - 1
+                            For xo As Integer = 0 To My.Forms.Form1.ItemsGrid.Rows.Count - 1
 
-                                If Regex.IsMatch(My.Forms.MainForm.InProgressDataGridView.Rows(xo).Cells.Item(0).Value.ToString(), "^[0-9]*$" & _lastSelectedItem.ToString()) Then
+                                If Regex.IsMatch(My.Forms.Form1.ItemsGrid.Rows(xo).Cells.Item(0).Value.ToString(), "^[0-9]*$" & _lastSelectedItem.ToString()) Then
 
-                                    My.Forms.MainForm.InProgressDataGridView.CurrentCell = My.Forms.MainForm.InProgressDataGridView.Rows(xo).Cells.Item(0)
+                                    My.Forms.Form1.ItemsGrid.CurrentCell = My.Forms.Form1.ItemsGrid.Rows(xo).Cells.Item(0)
                                     Exit For
 
                                 End If

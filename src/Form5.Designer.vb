@@ -36,7 +36,7 @@ Partial Class Form5
         Me.GarvetecDatasDataSet = New Global.ZalvaZo.GarvetecDatasDataSet
         Me.TableAdapterManager = New Global.ZalvaZo.TableAdapterManager
         Me.InProgressBindingSource = New System.Windows.Forms.BindingSource(Me._components)
-        Me.InProgressTableAdapter = New Global.ZalvaZo.InProgressTableAdapter
+        Me.InProgressTableAdapter = New Global.ZalvaZo.OleDbTableAdapter3
         Me.ToolCBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.ToolCTableAdapter = New Global.ZalvaZo.AcquireToolCTableAdapter
         Me.ToolFBindingSource = New System.Windows.Forms.BindingSource(Me._components)
@@ -52,7 +52,7 @@ Partial Class Form5
         Me.TradeNavDBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.TradeNavDTableAdapter = New Global.ZalvaZo.TradeNavDTableAdapter
         Me.TradeNavMBindingSource = New System.Windows.Forms.BindingSource(Me._components)
-        Me.TradeNavMTableAdapter = New Global.ZalvaZo.TradeNavMTableAdapter
+        Me.TradeNavMTableAdapter = New Global.ZalvaZo.GarvetecDatasTableAdapter15
         Me.OptionBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.OptionTableAdapter = New Global.ZalvaZo.OptionTableAdapter
         Me.WebBrowser2 = New System.Windows.Forms.WebBrowser
@@ -253,73 +253,73 @@ Partial Class Form5
         'TableAdapterManager
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.Connection = Nothing
-        Me.TableAdapterManager.TableAdapter01 = Nothing
-        Me.TableAdapterManager.TableAdapter02 = Nothing
-        Me.TableAdapterManager.TableAdapter03 = Nothing
-        Me.TableAdapterManager.TableAdapter04 = Nothing
-        Me.TableAdapterManager.TableAdapter05 = Nothing
+        Me.TableAdapterManager.DGV1TableAdapter = Nothing
+        Me.TableAdapterManager.DGV2TableAdapter = Nothing
+        Me.TableAdapterManager.DGVsortTableAdapter = Nothing
+        Me.TableAdapterManager.Form2CHKTableAdapter = Nothing
+        Me.TableAdapterManager.From8statesTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = Global.ZalvaZo.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        Me.TableAdapterManager.TableAdapter06 = Nothing
-        Me.TableAdapterManager.TableAdapter07 = Nothing
-        Me.TableAdapterManager.TableAdapter08 = Nothing
-        Me.TableAdapterManager.TableAdapter09 = Nothing
-        Me.TableAdapterManager.TableAdapter10 = Nothing
-        Me.TableAdapterManager.TableAdapter11 = Nothing
-        Me.TableAdapterManager.TableAdapter12 = Nothing
-        Me.TableAdapterManager.TableAdapter13 = Nothing
-        Me.TableAdapterManager.TableAdapter14 = Nothing
-        Me.TableAdapterManager.TableAdapter15 = Nothing
-        Me.TableAdapterManager.TableAdapter16 = Nothing
-        Me.TableAdapterManager.TableAdapter17 = Nothing
-        Me.TableAdapterManager.TableAdapter18 = Nothing
-        Me.TableAdapterManager.TableAdapter19 = Nothing
-        Me.TableAdapterManager.TableAdapter20 = Nothing
-        Me.TableAdapterManager.TableAdapter21 = Nothing
-        Me.TableAdapterManager.TableAdapter22 = Nothing
-        Me.TableAdapterManager.TableAdapter23 = Nothing
-        Me.TableAdapterManager.TableAdapter24 = Nothing
-        Me.TableAdapterManager.TableAdapter25 = Nothing
-        Me.TableAdapterManager.TableAdapter26 = Nothing
-        Me.TableAdapterManager.TableAdapter27 = Nothing
-        Me.TableAdapterManager.TableAdapter28 = Nothing
-        Me.TableAdapterManager.TableAdapter29 = Nothing
-        Me.TableAdapterManager.TableAdapter30 = Nothing
-        Me.TableAdapterManager.TableAdapter31 = Nothing
-        Me.TableAdapterManager.TableAdapter32 = Nothing
-        Me.TableAdapterManager.TableAdapter33 = Nothing
-        Me.TableAdapterManager.TableAdapter34 = Nothing
-        Me.TableAdapterManager.TableAdapter35 = Nothing
-        Me.TableAdapterManager.TableAdapter36 = Nothing
-        Me.TableAdapterManager.TableAdapter37 = Nothing
-        Me.TableAdapterManager.TableAdapter38 = Nothing
-        Me.TableAdapterManager.TableAdapter39 = Nothing
-        Me.TableAdapterManager.TableAdapter40 = Nothing
-        Me.TableAdapterManager.TableAdapter41 = Nothing
+        Me.TableAdapterManager.UserInfoTableAdapter = Nothing
+        Me.TableAdapterManager.User項目SetC1TableAdapter = Nothing
+        Me.TableAdapterManager.User項目SetC2TableAdapter = Nothing
+        Me.TableAdapterManager.User項目SetC3TableAdapter = Nothing
+        Me.TableAdapterManager.User項目SetC4TableAdapter = Nothing
+        Me.TableAdapterManager.User項目SetTableAdapter = Nothing
+        Me.TableAdapterManager.webORGsetTableAdapter = Nothing
+        Me.TableAdapterManager.その他設定TableAdapter = Nothing
+        Me.TableAdapterManager.オプションTableAdapter = Nothing
+        Me.TableAdapterManager.出品中TableAdapter = Nothing
+        Me.TableAdapterManager.出品中データー出力TableAdapter = Nothing
+        Me.TableAdapterManager.印刷ラベルTableAdapter = Nothing
+        Me.TableAdapterManager.印刷リストTableAdapter = Nothing
+        Me.TableAdapterManager.取引ナビCTableAdapter = Nothing
+        Me.TableAdapterManager.取引ナビDTableAdapter = Nothing
+        Me.TableAdapterManager.取引ナビMTableAdapter = Nothing
+        Me.TableAdapterManager.取引中TableAdapter = Nothing
+        Me.TableAdapterManager.取引完了TableAdapter = Nothing
+        Me.TableAdapterManager.取得ツールCTableAdapter = Nothing
+        Me.TableAdapterManager.取得ツールFTableAdapter = Nothing
+        Me.TableAdapterManager.取得ツールRTableAdapter = Nothing
+        Me.TableAdapterManager.口座登録TableAdapter = Nothing
+        Me.TableAdapterManager.完了データー出力TableAdapter = Nothing
+        Me.TableAdapterManager.完了ナビCTableAdapter = Nothing
+        Me.TableAdapterManager.完了ナビDTableAdapter = Nothing
+        Me.TableAdapterManager.完了ナビMTableAdapter = Nothing
+        Me.TableAdapterManager.定型文1TableAdapter = Nothing
+        Me.TableAdapterManager.定型文2TableAdapter = Nothing
+        Me.TableAdapterManager.定型文3TableAdapter = Nothing
+        Me.TableAdapterManager.定型文4TableAdapter = Nothing
+        Me.TableAdapterManager.掲示板TableAdapter = Nothing
+        Me.TableAdapterManager.時間指定TableAdapter = Nothing
+        Me.TableAdapterManager.発送Option2TableAdapter = Nothing
+        Me.TableAdapterManager.発送OptionTableAdapter = Nothing
+        Me.TableAdapterManager.発送種類TableAdapter = Nothing
+        Me.TableAdapterManager.評価文TableAdapter = Nothing
         'InProgressBindingSource
         Me.InProgressBindingSource.DataMember = ErrorMessages.GetString(1992178571)
         Me.InProgressBindingSource.DataSource = Me.GarvetecDatasDataSet
         'InProgressTableAdapter
-        Me.InProgressTableAdapter.ClearBeforeFill = True
+        Me.InProgressTableAdapter.SetEnabled(True)
         'ToolCBindingSource
         Me.ToolCBindingSource.DataMember = ErrorMessages.GetString(1992190108)
         Me.ToolCBindingSource.DataSource = Me.GarvetecDatasDataSet
         'ToolCTableAdapter
-        Me.ToolCTableAdapter.ClearBeforeFill = True
+        Me.ToolCTableAdapter.SetClearBeforeFill(True)
         'ToolFBindingSource
         Me.ToolFBindingSource.DataMember = ErrorMessages.GetString(1992190781)
         Me.ToolFBindingSource.DataSource = Me.GarvetecDatasDataSet
         'ToolFTableAdapter
-        Me.ToolFTableAdapter.ClearBeforeFill = True
+        Me.ToolFTableAdapter.SetClearBeforeFill(True)
         'ToolRBindingSource
         Me.ToolRBindingSource.DataMember = ErrorMessages.GetString(1992191991)
         Me.ToolRBindingSource.DataSource = Me.GarvetecDatasDataSet
         'ToolRTableAdapter
-        Me.ToolRTableAdapter.ClearBeforeFill = True
+        Me.ToolRTableAdapter.SetClearBeforeFill(True)
         'UserItemSetBindingSource
         Me.UserItemSetBindingSource.DataMember = ErrorMessages.GetString(1992224692)
         Me.UserItemSetBindingSource.DataSource = Me.GarvetecDatasDataSet
         'UserItemSetTableAdapter
-        Me.UserItemSetTableAdapter.ClearBeforeFill = True
+        Me.UserItemSetTableAdapter.SetClearBeforeFill(True)
         'Panel4
         Me.Panel4.BackColor = System.Drawing.Color.PapayaWhip
         Me.Panel4.Controls.Add(Me.Label3)
@@ -339,22 +339,22 @@ Partial Class Form5
         Me.TradeNavCBindingSource.DataMember = ErrorMessages.GetString(1992219753)
         Me.TradeNavCBindingSource.DataSource = Me.GarvetecDatasDataSet
         'TradeNavCTableAdapter
-        Me.TradeNavCTableAdapter.ClearBeforeFill = True
+        Me.TradeNavCTableAdapter.SetClearBeforeFill(True)
         'TradeNavDBindingSource
         Me.TradeNavDBindingSource.DataMember = ErrorMessages.GetString(1992173771)
         Me.TradeNavDBindingSource.DataSource = Me.GarvetecDatasDataSet
         'TradeNavDTableAdapter
-        Me.TradeNavDTableAdapter.ClearBeforeFill = True
+        Me.TradeNavDTableAdapter.SetClearBeforeFill(True)
         'TradeNavMBindingSource
         Me.TradeNavMBindingSource.DataMember = ErrorMessages.GetString(1992172139)
         Me.TradeNavMBindingSource.DataSource = Me.GarvetecDatasDataSet
         'TradeNavMTableAdapter
-        Me.TradeNavMTableAdapter.ClearBeforeFill = True
+        Me.TradeNavMTableAdapter.SetClearBeforeFill(True)
         'OptionBindingSource
         Me.OptionBindingSource.DataMember = ErrorMessages.GetString(1992222454)
         Me.OptionBindingSource.DataSource = Me.GarvetecDatasDataSet
         'OptionTableAdapter
-        Me.OptionTableAdapter.ClearBeforeFill = True
+        Me.OptionTableAdapter.SetClearBeforeFill(True)
         'WebBrowser2
         Me.WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.WebBrowser2.Location = New System.Drawing.Point(273, 93)
@@ -423,7 +423,7 @@ Partial Class Form5
     Friend WithEvents GarvetecDatasDataSet As Global.ZalvaZo.GarvetecDatasDataSet
     Friend WithEvents TableAdapterManager As Global.ZalvaZo.TableAdapterManager
     Friend WithEvents InProgressBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents InProgressTableAdapter As Global.ZalvaZo.InProgressTableAdapter
+    Friend WithEvents InProgressTableAdapter As Global.ZalvaZo.OleDbTableAdapter3
     Friend WithEvents ToolCBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ToolCTableAdapter As Global.ZalvaZo.AcquireToolCTableAdapter
     Friend WithEvents ToolFBindingSource As System.Windows.Forms.BindingSource
@@ -439,7 +439,7 @@ Partial Class Form5
     Friend WithEvents TradeNavDBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TradeNavDTableAdapter As Global.ZalvaZo.TradeNavDTableAdapter
     Friend WithEvents TradeNavMBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TradeNavMTableAdapter As Global.ZalvaZo.TradeNavMTableAdapter
+    Friend WithEvents TradeNavMTableAdapter As Global.ZalvaZo.GarvetecDatasTableAdapter15
     Friend WithEvents OptionBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OptionTableAdapter As Global.ZalvaZo.OptionTableAdapter
     Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser

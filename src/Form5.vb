@@ -9,7 +9,7 @@ Partial Public Class Form5
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents ActiveTradeBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ActiveTradeTableAdapter As InProgressTableAdapter
+    Friend WithEvents ActiveTradeTableAdapter As OleDbTableAdapter3
     Friend WithEvents ToolAcquisitionCBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ToolAcquisitionCTableAdapter As AcquireToolCTableAdapter
     Friend WithEvents ToolAcquisitionFBindingSource As System.Windows.Forms.BindingSource
@@ -47,6 +47,19 @@ Partial Public Class Form5
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
 
+    End Sub
+
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' RunScan finds the trade's stored messages, and ApplyListingChanges its markers and row,
+        ' in these tables; HandleFormClosing writes the navi tables back.
+        Me.TradeNavCTableAdapter.Fill(Me.GarvetecDatasDataSet.GetReturnTable())
+        Me.TradeNavDTableAdapter.Fill(Me.GarvetecDatasDataSet.GetRefundTable())
+        Me.TradeNavMTableAdapter.Fill13(Me.GarvetecDatasDataSet.GetInvoiceTable())
+        Me.InProgressTableAdapter.Fill(Me.GarvetecDatasDataSet.GetMessageTable())
+        Me.ToolCTableAdapter.Fill18(Me.GarvetecDatasDataSet.GetPaymentTable())
+        Me.ToolFTableAdapter.Fill16(Me.GarvetecDatasDataSet.GetShippingTable())
+        Me.ToolRTableAdapter.Fill19(Me.GarvetecDatasDataSet.GetReviewTable())
+        Me.UserItemSetTableAdapter.Fill(Me.GarvetecDatasDataSet.GetSellerTable())
     End Sub
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
