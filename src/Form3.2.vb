@@ -17,7 +17,7 @@ Partial Public Class Form3
 #Region "BrowserEvent"
 
 #Region "DataBase"
-    Private Sub BrowseFolderAndExport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFolderAndExport(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button1.Click
         Dim DlgDir As New FolderBrowserDialog
 
         DlgDir.Description = "選擇資料庫所在的資料夾"
@@ -37,20 +37,20 @@ Partial Public Class Form3
 
         If DlgDir.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             SeventhTextBox.Text = DlgDir.SelectedPath
-            RemFolderName = "DBLocation:" + SeventhTextBox.Text + StringTable.GetString(1992085681)
-            ' False overwrites Settings.txt each time, written in Big5. The path follows the
+            RemFolderName = StringTable.GetString(1992085664) + SeventhTextBox.Text + StringTable.GetString(1992085681)
+            ' False overwrites the settings file each time, in Form1's encoding. The path follows the
             ' current directory, which a save dialog elsewhere in this form may change.
-            Dim sw = New StreamWriter(IO.Directory.GetCurrentDirectory() + "\Settings.txt", False, System.Text.Encoding.GetEncoding("Big5"))
+            Dim sw = New StreamWriter(IO.Directory.GetCurrentDirectory() + StringTable.GetString(1992085704), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
             sw.Write(RemFolderName)
             sw.Close()
-            ' True replaces any SalesDB.mdf already in the chosen folder.
-            IO.File.Copy(FolderName + "\SalesDB.mdf", SeventhTextBox.Text + "\SalesDB.mdf", True)
+            ' True replaces any database file already in the chosen folder.
+            IO.File.Copy(FolderName + StringTable.GetString(1992085832), SeventhTextBox.Text + StringTable.GetString(1992085832), True)
             System.Media.SystemSounds.Asterisk.Play()
             MessageBox.Show("設定完成")
         End If
     End Sub
 
-    Private Sub BrowseFolderIntoFirstBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFolderIntoFirstBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button18.Click
         Dim DlgDir As New FolderBrowserDialog
 
         DlgDir.Description = "選擇資料庫所在的資料夾"
@@ -69,7 +69,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub BrowseFolderIntoSecondBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFolderIntoSecondBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button14.Click
         Dim DlgDir As New FolderBrowserDialog
 
         DlgDir.Description = "選擇資料庫所在的資料夾"
@@ -86,7 +86,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub BrowseFolderIntoThirdBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFolderIntoThirdBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button30.Click
         Dim DlgDir As New FolderBrowserDialog
 
         DlgDir.Description = "選擇資料庫所在的資料夾"
@@ -103,20 +103,20 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub ExportAndCopyFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportAndCopyFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button19.Click
 
         ' The folder is kept before the box is cleared, because it is the copy source below.
         Dim ProvideFolder As String = SeventhTextBox.Text
         SeventhTextBox.Text = String.Empty
 
         Dim RemFolderName As String = StringTable.GetString(1992049763)
-        Dim sw = New StreamWriter(IO.Directory.GetCurrentDirectory() + "\Settings.txt", False, System.Text.Encoding.GetEncoding("Big5"))
+        Dim sw = New StreamWriter(IO.Directory.GetCurrentDirectory() + StringTable.GetString(1992085704), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
         sw.Write(RemFolderName)
         sw.Close()
 
         ' A failed copy is ignored, and the completion message still shows.
         Try
-            IO.File.Copy(ProvideFolder + "\SalesDB.mdf", IO.Directory.GetCurrentDirectory() + "\SalesDB.mdf", True)
+            IO.File.Copy(ProvideFolder + StringTable.GetString(1992085832), IO.Directory.GetCurrentDirectory() + StringTable.GetString(1992085832), True)
         Catch ex As Exception
 
         End Try
@@ -126,21 +126,21 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ClearFirstBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearFirstBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button16.Click
         EighthTextBox.Text = String.Empty
         EighthTextBox.DataBindings(StringTable.GetString(1992072426)).WriteValue()
         System.Media.SystemSounds.Asterisk.Play()
         MessageBox.Show(StringTable.GetString(1992049742))
     End Sub
 
-    Private Sub ClearSecondBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearSecondBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _button29.Click
         SixthTextBox.Text = String.Empty
         SixthTextBox.DataBindings(StringTable.GetString(1992072426)).WriteValue()
         System.Media.SystemSounds.Asterisk.Play()
         MessageBox.Show(StringTable.GetString(1992049742))
     End Sub
 
-    Private Sub ClearThirdBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearThirdBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         FifthTextBox.Text = String.Empty
         FifthTextBox.DataBindings(StringTable.GetString(1992072426)).WriteValue()
         System.Media.SystemSounds.Asterisk.Play()
@@ -152,7 +152,7 @@ Partial Public Class Form3
 
 #Region "人員設定"
 
-    Private Sub AddRow(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddRow(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
 
         ' With an empty name nothing is added.
         If ComboBox1.Text = String.Empty Then
@@ -162,23 +162,23 @@ Partial Public Class Form3
             Try
                 ' One above the largest ID, e.g. IDs 3 and 7 give 8. On an empty table Max returns
                 ' DBNull, the parse fails and the first ID is 1.
-                intID = Integer.Parse(SalesDBDataSet.Personnel.Compute("Max(ID)", String.Empty)) + 1
+                intID = Integer.Parse(_garvetecDatasDataSet.GetPromotionTable().Compute("Max(ID)", String.Empty)) + 1
             Catch ex As Exception
                 intID = 1
             End Try
 
-            Dim NewRow As System.Data.DataRow = SalesDBDataSet.Personnel.NewRow
+            Dim NewRow As System.Data.DataRow = _garvetecDatasDataSet.GetPromotionTable().NewRow
             NewRow("ID") = intID
             NewRow("txtSaleName") = ComboBox1.Text
             NewRow("txtSaleAss") = TextBox13.Text
-            NewRow("txtPhoneNumber") = TextBox12.Text
+            NewRow("txtPhoneNumber") = _textBox12.Text
             NewRow("txtPhoneNumberII") = SecondPhoneTextBox.Text
             ' No Update runs here, so the row is only added to the DataSet.
-            SalesDBDataSet.Personnel.Rows.Add(NewRow)
+            _garvetecDatasDataSet.GetPromotionTable().Rows.Add(NewRow)
 
             ComboBox1.Text = String.Empty
             TextBox13.Text = String.Empty
-            TextBox12.Text = String.Empty
+            _textBox12.Text = String.Empty
             SecondPhoneTextBox.Text = String.Empty
 
             System.Media.SystemSounds.Asterisk.Play()
@@ -187,7 +187,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub DeleteSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles button4.Click
 
         If ComboBox1.Text = String.Empty Then
         Else
@@ -196,14 +196,14 @@ Partial Public Class Form3
             ' Any failure, including no row having been loaded, ends in the not-found message.
             Try
 
-                SalesDBDataSet.Personnel.Rows(_state).Delete()
+                _garvetecDatasDataSet.GetPromotionTable().Rows(_state).Delete()
 
                 ' Pending edits are committed before Update writes the deletion. Fill runs after
                 ' it, so the reload already reflects the saved delete.
                 Me.Validate()
-                GetDataSource42.EndEdit()
-                GetRecordView43.Update(SalesDBDataSet.Personnel)
-                GetRecordView43.Fill(SalesDBDataSet.Personnel)
+                accountRegistrationBindingSource.EndEdit()
+                accountRegistrationTableAdapter.Update(_garvetecDatasDataSet.GetPromotionTable())
+                accountRegistrationTableAdapter.Fill(_garvetecDatasDataSet.GetPromotionTable())
 
                 System.Media.SystemSounds.Asterisk.Play()
 
@@ -213,13 +213,13 @@ Partial Public Class Form3
 
             ComboBox1.Text = String.Empty
             TextBox13.Text = String.Empty
-            TextBox12.Text = String.Empty
+            _textBox12.Text = String.Empty
             SecondPhoneTextBox.Text = String.Empty
 
         End If
     End Sub
 
-    Private Sub LoadSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         Try
 
@@ -231,13 +231,13 @@ Partial Public Class Form3
             ' 2.可傳入多個查詢條件，只要語法正確就可以了
             ' 3.條件以 and/or 等邏輯語法或相等/不相等的比較語法連接
             ' 4.傳回符合條件的DataRow[]
-            Dim SelRows1 As DataRow() = SalesDBDataSet.Personnel.Select(StringTable.GetString(1992041660) & _state & "")
+            Dim SelRows1 As DataRow() = _garvetecDatasDataSet.GetPromotionTable().Select(StringTable.GetString(1992041660) & _state & "")
             ' 將DataRow[]轉成序數
-            _state = SalesDBDataSet.Personnel.Rows.IndexOf(SelRows1(0))
+            _state = _garvetecDatasDataSet.GetPromotionTable().Rows.IndexOf(SelRows1(0))
             ' A DBNull in any of these columns throws here and stops the load part way.
-            TextBox13.Text = SalesDBDataSet.Personnel.Rows(_state)("txtSaleAss")
-            TextBox12.Text = SalesDBDataSet.Personnel.Rows(_state)("txtPhoneNumber")
-            SecondPhoneTextBox.Text = SalesDBDataSet.Personnel.Rows(_state)("txtPhoneNumberII")
+            TextBox13.Text = _garvetecDatasDataSet.GetPromotionTable().Rows(_state)("txtSaleAss")
+            _textBox12.Text = _garvetecDatasDataSet.GetPromotionTable().Rows(_state)("txtPhoneNumber")
+            SecondPhoneTextBox.Text = _garvetecDatasDataSet.GetPromotionTable().Rows(_state)("txtPhoneNumberII")
 
         Catch ex As Exception
         End Try
@@ -248,7 +248,7 @@ Partial Public Class Form3
 
 #Region "ComeOutEvent"
 
-    Private Sub BrowseFolderIntoFourthBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFolderIntoFourthBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim DlgDir As New FolderBrowserDialog
 
         DlgDir.Description = "選擇資料庫所在的資料夾"
@@ -265,7 +265,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ChooseSaveFileForFirstPath(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ChooseSaveFileForFirstPath(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim DlgSave As New SaveFileDialog
 
         DlgSave.FileName = String.Empty
@@ -282,15 +282,15 @@ Partial Public Class Form3
         DlgSave.CheckPathExists = False
 
         If DlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            GetTextBox53.Text = DlgSave.FileName
-            GetTextBox53.DataBindings(StringTable.GetString(1992072426)).WriteValue()
+            TextBox53.Text = DlgSave.FileName
+            TextBox53.DataBindings(StringTable.GetString(1992072426)).WriteValue()
         Else
 
         End If
 
     End Sub
 
-    Private Sub ChooseSaveFileForSecondPath(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ChooseSaveFileForSecondPath(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim DlgSave As New SaveFileDialog
 
         DlgSave.FileName = String.Empty

@@ -6,26 +6,18 @@ Partial Class Form3
     Friend WithEvents _checkBox4 As System.Windows.Forms.CheckBox
     Friend WithEvents _checkBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents _groupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents _textBox25 As System.Windows.Forms.TextBox
     Friend WithEvents _label25 As System.Windows.Forms.Label
     Friend WithEvents _textBox26 As System.Windows.Forms.TextBox
     Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _textBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents _label23 As System.Windows.Forms.Label
-    Friend WithEvents _textBox24 As System.Windows.Forms.TextBox
     Friend WithEvents _label24 As System.Windows.Forms.Label
     Friend WithEvents _textBox21 As System.Windows.Forms.TextBox
     Friend WithEvents _label21 As System.Windows.Forms.Label
     Friend WithEvents _textBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _textBox20 As System.Windows.Forms.TextBox
     Friend WithEvents _label20 As System.Windows.Forms.Label
-    Friend WithEvents _textBox19 As System.Windows.Forms.TextBox
     Friend WithEvents _label19 As System.Windows.Forms.Label
     Friend WithEvents _textBox18 As System.Windows.Forms.TextBox
-    Friend WithEvents _label18 As System.Windows.Forms.Label
     Friend WithEvents _textBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents _label17 As System.Windows.Forms.Label
     Friend WithEvents _textBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _label16 As System.Windows.Forms.Label
     Friend WithEvents _textBox15 As System.Windows.Forms.TextBox
@@ -52,7 +44,6 @@ Partial Class Form3
     Friend WithEvents _checkBox55 As System.Windows.Forms.CheckBox
     Friend WithEvents _textBox103 As System.Windows.Forms.TextBox
     Friend WithEvents _checkBox47 As System.Windows.Forms.CheckBox
-    Friend WithEvents _label10 As System.Windows.Forms.Label
     Friend WithEvents _checkBox54 As System.Windows.Forms.CheckBox
     Friend WithEvents _textBox102 As System.Windows.Forms.TextBox
     Friend WithEvents _checkBox46 As System.Windows.Forms.CheckBox

@@ -17,7 +17,7 @@ Partial Class Form3
     Friend WithEvents _otherSettingsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _otherSettingsTableAdapter As ZalvaZo.OtherSettingsTableAdapter
     Friend WithEvents _printListBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _printListTableAdapter As ZalvaZo.PrintListTableAdapter
+    Friend WithEvents _printListTableAdapter As ZalvaZo.GarvetecDatasTableAdapter3
     Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _idDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _titleDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -56,5 +56,4 @@ Partial Class Form3
     Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _comboBox5 As System.Windows.Forms.ComboBox
     Friend WithEvents _label45 As System.Windows.Forms.Label
-    Friend WithEvents _label46 As System.Windows.Forms.Label
 End Class

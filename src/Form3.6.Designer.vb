@@ -37,7 +37,7 @@ Partial Class Form3
     Friend WithEvents label42 As System.Windows.Forms.Label
     Friend WithEvents radioButton27 As System.Windows.Forms.RadioButton
     Friend WithEvents shippingOption2BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents shippingOption2TableAdapter As ZalvaZo.ShippingOption2TableAdapter
+    Friend WithEvents shippingOption2TableAdapter As ZalvaZo.GarvetecDatasTableAdapter12
     Friend WithEvents button5 As System.Windows.Forms.Button
     Friend WithEvents button3 As System.Windows.Forms.Button
     Friend WithEvents button2 As System.Windows.Forms.Button

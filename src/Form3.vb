@@ -5,32 +5,32 @@ Partial Public Class Form3
     Friend WithEvents Label71 As System.Windows.Forms.Label
     Friend WithEvents Label86 As System.Windows.Forms.Label
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub LoadFormData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        GetControl06.Fill(FormDataSet.ControlTable)
-        GetRecordView43.Fill(FormDataSet.DetailTable)
-        GetRecordSet37.Fill(FormDataSet.ComboItemTable)
-        ExtraRecords.Fill(FormDataSet.ExtraTable)
-        GetItemSource.Fill(FormDataSet.ItemTable)
-        PrinterRecords.Fill(FormDataSet.PrinterTable)
-        RecordStore.Fill(FormDataSet.StoreTable)
-        RecordView.Fill(FormDataSet.ViewTable)
-        RecordList.Fill(FormDataSet.ListTable)
-        RecordSource.Fill(FormDataSet.SourceTable)
-        NoteRecords.Fill(FormDataSet.NoteTable)
-        ReportRecords.Fill(FormDataSet.ReportTable)
-        InvoiceRecords.Fill(FormDataSet.InvoiceTable)
-        ReviewRecords.Fill(FormDataSet.ReviewTable)
-        ImageRecords.Fill(FormDataSet.ImageTable)
-        CategoryRecords.Fill(FormDataSet.CategoryTable)
-        AddressRecords.Fill(FormDataSet.AddressTable)
-        PaymentRecords.Fill(FormDataSet.PaymentTable)
-        ShippingRecords.Fill(FormDataSet.ShippingTable)
-        BuyerRecords.Fill(FormDataSet.BuyerTable)
-        SellerRecords.Fill(FormDataSet.SellerTable)
-        LotRecords.Fill(FormDataSet.LotTable)
+        _userSetTableAdapter.Fill(_garvetecDatasDataSet.GetSellerTable())
+        accountRegistrationTableAdapter.Fill(_garvetecDatasDataSet.GetPromotionTable())
+        shippingOption2TableAdapter.Fill(_garvetecDatasDataSet.GetBannerTable())
+        _timeSpecTableAdapter.Fill(_garvetecDatasDataSet.GetRegionTable())
+        _printListTableAdapter.Fill5(_garvetecDatasDataSet.GetSettingTable())
+        _otherSettingsTableAdapter.Fill(_garvetecDatasDataSet.GetTransferTable())
+        RecordStore.Fill21(_garvetecDatasDataSet.GetVoteTable())
+        RecordView.Fill(_garvetecDatasDataSet.GetExportTable())
+        RecordList.Fill(_garvetecDatasDataSet.GetAnswerTable())
+        RecordSource.Fill(_garvetecDatasDataSet.GetQuestionTable())
+        _userSetC4TableAdapter.Fill(_garvetecDatasDataSet.GetFeedbackTable())
+        _acquireToolCTableAdapter.Fill18(_garvetecDatasDataSet.GetPaymentTable())
+        _acquireToolFTableAdapter.Fill16(_garvetecDatasDataSet.GetShippingTable())
+        _acquireToolRTableAdapter.Fill19(_garvetecDatasDataSet.GetReviewTable())
+        _reviewTextTableAdapter.Fill(_garvetecDatasDataSet.GetAlertTable())
+        _webOrgSetTableAdapter.Fill20(_garvetecDatasDataSet.GetItemTable())
+        _dgv1TableAdapter.Fill(_garvetecDatasDataSet.GetAuctionTable())
+        _userSetC3TableAdapter.Fill(_garvetecDatasDataSet.GetOrderTable())
+        _userSetC2TableAdapter.Fill(_garvetecDatasDataSet.GetImageTable())
+        _userSetC1TableAdapter.Fill(_garvetecDatasDataSet.GetCategoryTable())
+        _userSetTableAdapter.Fill(_garvetecDatasDataSet.GetSellerTable())
+        _userInfoTableAdapter.Fill(_garvetecDatasDataSet.GetBuyerTable())
 
         Dim FileText As String
         Dim AddressRow As DataRow
@@ -38,9 +38,9 @@ Partial Public Class Form3
         Dim StartIndex, EndIndex As Integer
         ' SellerTable must hold at least three rows. These lookups sit outside any Try, so a
         ' shorter table stops the load here.
-        Dim SellerRow1 As DataRow = FormDataSet.SellerTable.Rows(0)
-        Dim SellerRow2 As DataRow = FormDataSet.SellerTable.Rows(1)
-        Dim SellerRow3 As DataRow = FormDataSet.SellerTable.Rows(2)
+        Dim SellerRow1 As DataRow = _garvetecDatasDataSet.GetSellerTable().Rows(0)
+        Dim SellerRow2 As DataRow = _garvetecDatasDataSet.GetSellerTable().Rows(1)
+        Dim SellerRow3 As DataRow = _garvetecDatasDataSet.GetSellerTable().Rows(2)
 
         ' Row 0 columns D1 to D6 fill TextBox98 to 103, row 1 fills TextBox127 to 132, and row 2
         ' fills TextBox110 to 115. Each Try stands alone, so a missing box or a bad value skips
@@ -49,7 +49,7 @@ Partial Public Class Form3
             Try
                 ' CStr throws on a DBNull column, which leaves this box unchanged. The ToString
                 ' calls below turn DBNull into an empty string instead.
-                GetGroupBox46.Controls("TextBox" & (I + 98).ToString).Text = CStr(SellerRow1("D" & (I + 1).ToString))
+                GroupBox46.Controls("TextBox" & (I + 98).ToString).Text = CStr(SellerRow1("D" & (I + 1).ToString))
             Catch ex As Exception
             End Try
 
@@ -66,7 +66,7 @@ Partial Public Class Form3
 
         ' Only the second AddressTable row is shown here. Its columns D8 to D16 map to TextBox85
         ' to 93.
-        AddressRow = FormDataSet.AddressTable.Rows(1)
+        AddressRow = _garvetecDatasDataSet.GetAuctionTable().Rows(1)
         For I = 0 To 8
             Try
                 GetGroupBox4.Controls("TextBox" & (I + 85).ToString).Text = AddressRow("D" & (I + 8).ToString).ToString
@@ -76,7 +76,7 @@ Partial Public Class Form3
 
         ' This only ever sets the option on and never clears it, so a matching value leaves the
         ' designer default in place.
-        If FormDataSet.LotTable.Rows(0)(StringTable.GetString(1992196333)) <> StringTable.GetString(1992044318) Then
+        If _garvetecDatasDataSet.GetBuyerTable().Rows(0)(StringTable.GetString(1992196333)) <> StringTable.GetString(1992044318) Then
             PrimaryOption.Checked = True
         End If
 
@@ -87,7 +87,7 @@ Partial Public Class Form3
         Next
 
         Try
-            SelectionComboBox.Text = FormDataSet.PrinterTable.Rows(0)(StringTable.GetString(1992226102)).ToString
+            SelectionComboBox.Text = _garvetecDatasDataSet.GetTransferTable().Rows(0)(StringTable.GetString(1992226102)).ToString
         Catch ex As Exception
         End Try
 
@@ -98,7 +98,7 @@ Partial Public Class Form3
         EndIndex = -1
         ' This uses the same encoding as the byte limits in the Limit*FieldBytes handlers, so the
         ' file and those limits count text the same way.
-        SettingsReader = New StreamReader(MainForm.CurrantDIR & StringTable.GetString(1992085704), System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
+        SettingsReader = New StreamReader(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992085704), System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
         FileText = SettingsReader.ReadToEnd()
         SettingsReader.Close()
         StartIndex = FileText.IndexOf(StringTable.GetString(1992085664), 0)
@@ -110,16 +110,16 @@ Partial Public Class Form3
         ' starts at 18 and is 12 characters long. If nothing lies between them, the program
         ' directory is shown instead.
         If EndIndex - StartIndex - 8 = 0 Then
-            SeventhTextBox.Text = MainForm.CurrantDIR
+            SeventhTextBox.Text = My.Forms.Form1.CurrantDIR
         Else
             SeventhTextBox.Text = FileText.Substring(StartIndex + 8, EndIndex - StartIndex - 8)
         End If
 
-        If FormDataSet.StoreTable.Rows(0)(StringTable.GetString(1992227003)) <> StringTable.GetString(1992044318) Then
-            GetRadioButton27.Checked = True
+        If _garvetecDatasDataSet.GetVoteTable().Rows(0)(StringTable.GetString(1992227003)) <> StringTable.GetString(1992044318) Then
+            radioButton27.Checked = True
         End If
-        If FormDataSet.StoreTable.Rows(0)(StringTable.GetString(1992226992)) <> StringTable.GetString(1992044318) Then
-            GetRadioButton24.Checked = True
+        If _garvetecDatasDataSet.GetVoteTable().Rows(0)(StringTable.GetString(1992226992)) <> StringTable.GetString(1992044318) Then
+            _radioButton24.Checked = True
         End If
     End Sub
 
@@ -129,26 +129,26 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub SaveFormData(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.Validate()
-        MainBindingSource.EndEdit()
-        LotRecords.Update(FormDataSet.LotTable)
+        _userInfoBindingSource.EndEdit()
+        _userInfoTableAdapter.Update(_garvetecDatasDataSet.GetBuyerTable())
 
         ' This mirrors the load mapping. The same row, column and box numbers must stay in step
         ' with LoadFormData.
         For I = 0 To 5
             Try
-                Dim CurrRow1 = FormDataSet.SellerTable.Rows(0)
-                CurrRow1("D" & (I + 1).ToString) = GetGroupBox46.Controls("TextBox" & (I + 98).ToString).Text
+                Dim CurrRow1 = _garvetecDatasDataSet.GetSellerTable().Rows(0)
+                CurrRow1("D" & (I + 1).ToString) = GroupBox46.Controls("TextBox" & (I + 98).ToString).Text
             Catch ex As Exception
             End Try
 
             Try
-                Dim CurrRow2 = FormDataSet.SellerTable.Rows(1)
+                Dim CurrRow2 = _garvetecDatasDataSet.GetSellerTable().Rows(1)
                 CurrRow2("D" & (I + 1).ToString) = GroupBox38.Controls("TextBox" & (I + 127).ToString).Text
             Catch ex As Exception
             End Try
 
             Try
-                Dim CurrRow3 = FormDataSet.SellerTable.Rows(2)
+                Dim CurrRow3 = _garvetecDatasDataSet.GetSellerTable().Rows(2)
                 CurrRow3("D" & (I + 1).ToString) = GroupBox31.Controls("TextBox" & (I + 110).ToString).Text
             Catch ex As Exception
             End Try
@@ -157,79 +157,79 @@ Partial Public Class Form3
 
         For I = 0 To 8
             Try
-                Dim CurrRow1 = FormDataSet.AddressTable.Rows(1)
+                Dim CurrRow1 = _garvetecDatasDataSet.GetAuctionTable().Rows(1)
                 CurrRow1("D" & (I + 8).ToString) = GetGroupBox4.Controls("TextBox" & (I + 85).ToString).Text
             Catch ex As Exception
             End Try
         Next
 
-        PaymentBindingSource.EndEdit()
-        AddressRecords.Update(FormDataSet.AddressTable)
+        _dgv1BindingSource.EndEdit()
+        _dgv1TableAdapter.Update(_garvetecDatasDataSet.GetAuctionTable())
 
-        BidBindingSource.EndEdit()
-        SellerRecords.Update(FormDataSet.SellerTable)
+        _userSetBindingSource.EndEdit()
+        _userSetTableAdapter.Update(_garvetecDatasDataSet.GetSellerTable())
 
-        SellerBindingSource.EndEdit()
-        BuyerRecords.Update(FormDataSet.BuyerTable)
+        _userSetC1BindingSource.EndEdit()
+        _userSetC1TableAdapter.Update(_garvetecDatasDataSet.GetCategoryTable())
 
-        BuyerBindingSource.EndEdit()
-        ShippingRecords.Update(FormDataSet.ShippingTable)
+        _userSetC2BindingSource.EndEdit()
+        _userSetC2TableAdapter.Update(_garvetecDatasDataSet.GetImageTable())
 
-        ShippingBindingSource.EndEdit()
-        PaymentRecords.Update(FormDataSet.PaymentTable)
+        _userSetC3BindingSource.EndEdit()
+        _userSetC3TableAdapter.Update(_garvetecDatasDataSet.GetOrderTable())
 
-        ReportBindingSource.EndEdit()
-        NoteRecords.Update(FormDataSet.NoteTable)
+        _userSetC4BindingSource.EndEdit()
+        _userSetC4TableAdapter.Update(_garvetecDatasDataSet.GetFeedbackTable())
 
-        AddressBindingSource.EndEdit()
-        CategoryRecords.Update(FormDataSet.CategoryTable)
+        _webOrgSetBindingSource.EndEdit()
+        _webOrgSetTableAdapter.Update(_garvetecDatasDataSet.GetItemTable())
 
-        InvoiceBindingSource.EndEdit()
-        ReportRecords.Update(FormDataSet.ReportTable)
+        _acquireToolCBindingSource.EndEdit()
+        _acquireToolCTableAdapter.Update(_garvetecDatasDataSet.GetPaymentTable())
 
-        ReviewBindingSource.EndEdit()
-        InvoiceRecords.Update(FormDataSet.InvoiceTable)
+        _acquireToolFBindingSource.EndEdit()
+        _acquireToolFTableAdapter.Update(_garvetecDatasDataSet.GetShippingTable())
 
-        ImageBindingSource.EndEdit()
-        ReviewRecords.Update(FormDataSet.ReviewTable)
+        _acquireToolRBindingSource.EndEdit()
+        _acquireToolRTableAdapter.Update(_garvetecDatasDataSet.GetReviewTable())
 
-        CategoryBindingSource.EndEdit()
-        ImageRecords.Update(FormDataSet.ImageTable)
+        _reviewTextBindingSource.EndEdit()
+        _reviewTextTableAdapter.Update(_garvetecDatasDataSet.GetAlertTable())
 
         StoreBindingSource.EndEdit()
-        RecordStore.Update(FormDataSet.StoreTable)
+        RecordStore.UpdateData(_garvetecDatasDataSet.GetVoteTable())
 
         BindingSource3.EndEdit()
-        RecordView.Update(FormDataSet.ViewTable)
+        RecordView.Update(_garvetecDatasDataSet.GetExportTable())
 
         BindingSource1.EndEdit()
-        RecordSource.Update(FormDataSet.SourceTable)
+        RecordSource.Update(_garvetecDatasDataSet.GetQuestionTable())
 
         ' An empty phone box forces the email box empty before the remaining bindings are
         ' committed.
         If PhoneBox.Text = String.Empty Then EmailBox.Text = String.Empty
 
-        GetBindingSource1.EndEdit()
-        PrinterRecords.Update(FormDataSet.PrinterTable)
+        _otherSettingsBindingSource.EndEdit()
+        _otherSettingsTableAdapter.Update(_garvetecDatasDataSet.GetTransferTable())
 
-        GetBindingSource2.EndEdit()
-        GetItemSource.Update(FormDataSet.ItemTable)
+        _printListBindingSource.EndEdit()
+        _printListTableAdapter.UpdateTable(_garvetecDatasDataSet.GetSettingTable())
 
-        ExtraBindingSource.EndEdit()
-        ExtraRecords.Update(FormDataSet.ExtraTable)
+        _timeSpecBindingSource.EndEdit()
+        _timeSpecTableAdapter.Update(_garvetecDatasDataSet.GetRegionTable())
 
-        GetDataSource42.EndEdit()
-        GetRecordView43.Update(FormDataSet.DetailTable)
+        accountRegistrationBindingSource.EndEdit()
+        accountRegistrationTableAdapter.Update(_garvetecDatasDataSet.GetPromotionTable())
 
-        GetBindingSource05.EndEdit()
-        GetControl06.Update(FormDataSet.ControlTable)
+        _userSetBindingSource.EndEdit()
+        _userSetTableAdapter.Update(_garvetecDatasDataSet.GetSellerTable())
     End Sub
 
     ''' <summary>
     ''' Only digits, backspace, the period and keys typed with Ctrl held get through. Ctrl is let
     ''' through so clipboard shortcuts keep working.
     ''' </summary>
-    Private Sub AllowDigitsOnly(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub AllowDigitsOnly(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles _textBox12.KeyPress, SecondPhoneTextBox.KeyPress
         If (e.KeyChar < ChrW(48) OrElse e.KeyChar > ChrW(57)) _
          AndAlso e.KeyChar <> ChrW(8) _
          AndAlso e.KeyChar <> CChar(".") _
@@ -244,14 +244,14 @@ Partial Public Class Form3
     ''' This clears the partner only when the box is checked, so the pair can be both off but never
     ''' both on.
     ''' </summary>
-    Private Sub UncheckPartnerWhenChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckPartnerWhenChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetOptionBox03.CheckedChanged
         Select Case GetOptionBox03.Checked
             Case True
                 GetOptionBox02.Checked = False
 
         End Select
     End Sub
-    Private Sub UncheckFirstWhenPartnerChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckFirstWhenPartnerChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetOptionBox02.CheckedChanged
         Select Case GetOptionBox02.Checked
             Case True
                 GetOptionBox03.Checked = False
@@ -262,22 +262,22 @@ Partial Public Class Form3
     ''' This is a one-way link. Checking PrimaryOption forces CheckBox3 on, but unchecking it leaves
     ''' CheckBox3 as it is.
     ''' </summary>
-    Private Sub CheckPartnerOnFirstChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckPartnerOnFirstChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryOption.CheckedChanged
         Select Case PrimaryOption.Checked
             Case True
-                CheckBox3.Checked = True
+                _checkBox3.Checked = True
 
         End Select
     End Sub
-    Private Sub UncheckSecondWhenChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckSecondWhenChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PartnerCheckBox.CheckedChanged
         Select Case PartnerCheckBox.Checked
             Case True
-                GetCheckBox41.Checked = False
+                _checkBox41.Checked = False
 
         End Select
     End Sub
-    Private Sub UncheckFirstWhenSecondChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Select Case GetCheckBox41.Checked
+    Private Sub UncheckFirstWhenSecondChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox41.CheckedChanged
+        Select Case _checkBox41.Checked
             Case True
                 PartnerCheckBox.Checked = False
 
@@ -288,7 +288,7 @@ Partial Public Class Form3
     ''' The dialog is used only to pick a name, and nothing is written. With the overwrite prompt
     ''' and path check off, both existing and new paths are accepted.
     ''' </summary>
-    Private Sub ChooseSavePathForDirectory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChooseSavePathForDirectory(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim newCompName As String = String.Empty
         Dim ofd As New SaveFileDialog
         ofd.FileName = String.Empty
@@ -308,7 +308,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub ChooseSavePathForText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChooseSavePathForText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim newCompName As String = String.Empty
         Dim ofd As New SaveFileDialog
         ofd.FileName = String.Empty
@@ -331,43 +331,43 @@ Partial Public Class Form3
     ''' Compute return DBNull, the addition throws, and the catch starts at 1. The row is saved only
     ''' when the form closes.
     ''' </summary>
-    Private Sub AddNewRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddNewRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Dim LeadCols3 As Object
         Try
-            LeadCols3 = FormDataSet.ItemTable.Compute("Max(IDE)", String.Empty)
+            LeadCols3 = _garvetecDatasDataSet.GetSettingTable().Compute("Max(IDE)", String.Empty)
             LeadCols3 = LeadCols3 + 1
         Catch ex As Exception
             LeadCols3 = 1
         End Try
 
 
-        Dim NewDataRow2 As DataRow = FormDataSet.ItemTable.NewRow
+        Dim NewDataRow2 As DataRow = _garvetecDatasDataSet.GetSettingTable().NewRow
         NewDataRow2.Item("IDE") = LeadCols3.ToString
 
         NewDataRow2.Item("EMDAD") = NameBox.Text
         NewDataRow2.Item("IMG") = AddressBox.Text
 
 
-        FormDataSet.ItemTable.Rows.Add(NewDataRow2)
-        My.Computer.Audio.Play(MainForm.CurrantDIR & "\Beep.wav", AudioPlayMode.Background)
+        _garvetecDatasDataSet.GetSettingTable().Rows.Add(NewDataRow2)
+        My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & "\Beep.wav", AudioPlayMode.Background)
         NameBox.Text = String.Empty
         AddressBox.Text = String.Empty
     End Sub
 
-    Private Sub UncheckOptionOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetCheckBox5.Checked = False
+    Private Sub UncheckOptionOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox3.CheckedChanged
+        _checkBox5.Checked = False
     End Sub
 
-    Private Sub UncheckOptionTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetCheckBox6.Checked = False
+    Private Sub UncheckOptionTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkBox7.CheckedChanged
+        checkBox6.Checked = False
     End Sub
 
-    Private Sub UncheckOptionThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetCheckBox8.Checked = False
+    Private Sub UncheckOptionThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox09.CheckedChanged
+        CheckBox08.Checked = False
     End Sub
 
-    Private Sub UncheckOptionFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetCheckBox4.Checked = False
+    Private Sub UncheckOptionFour(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _checkBox2.CheckedChanged
+        _checkBox4.Checked = False
     End Sub
 
     ''' <summary>
@@ -375,7 +375,7 @@ Partial Public Class Form3
     ''' count is taken before the key is applied, so a field at 253 bytes still takes one more
     ''' character.
     ''' </summary>
-    Private Sub LimitFirstFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LimitFirstFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles EighthTextBox.KeyPress
         Dim mCount As Integer
         Dim mValue As String
         mValue = sender.Text
@@ -391,24 +391,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub LimitSecondFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim mCount As Integer
-        Dim mValue As String
-
-        mValue = sender.Text
-        mCount = System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)).GetByteCount(mValue)
-
-        If mCount >= 254 Then
-            If e.KeyChar = ChrW(8) Then
-                e.Handled = False
-            Else
-                e.Handled = True
-
-            End If
-        End If
-    End Sub
-
-    Private Sub LimitThirdFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LimitSecondFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthTextBox.KeyPress
         Dim mCount As Integer
         Dim mValue As String
 
@@ -425,7 +408,24 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub LimitFourthFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub LimitThirdFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthTextBox.KeyPress
+        Dim mCount As Integer
+        Dim mValue As String
+
+        mValue = sender.Text
+        mCount = System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)).GetByteCount(mValue)
+
+        If mCount >= 254 Then
+            If e.KeyChar = ChrW(8) Then
+                e.Handled = False
+            Else
+                e.Handled = True
+
+            End If
+        End If
+    End Sub
+
+    Private Sub LimitFourthFieldBytes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetTextBox10.KeyPress
         Dim mCount As Integer
         Dim mValue As String
 
@@ -446,30 +446,30 @@ Partial Public Class Form3
     ''' Unlike AddNewRecord, an empty table starts at 0 here. The row is written to the database at
     ''' once and the table is then refilled.
     ''' </summary>
-    Private Sub AddItemRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddItemRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button5.Click
         If Not GetComboBox1.Text = String.Empty Then
 
             Dim LeadCols5 As Object
             Try
-                LeadCols5 = FormDataSet.ComboItemTable.Compute("Max(IDE)", String.Empty)
+                LeadCols5 = _garvetecDatasDataSet.GetBannerTable().Compute("Max(IDE)", String.Empty)
                 LeadCols5 = LeadCols5 + 1
 
             Catch ex As Exception
                 LeadCols5 = 0
 
             End Try
-            Dim NewS37 As DataRow = (FormDataSet.ComboItemTable.NewRow)
+            Dim NewS37 As DataRow = (_garvetecDatasDataSet.GetBannerTable().NewRow)
 
             NewS37.Item("IDE") = LeadCols5.ToString
             NewS37.Item("NiamDN") = GetComboBox1.Text
-            FormDataSet.ComboItemTable.Rows.Add(NewS37)
-            My.Computer.Audio.Play(MainForm.CurrantDIR & "\Beep.wav", AudioPlayMode.Background)
+            _garvetecDatasDataSet.GetBannerTable().Rows.Add(NewS37)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & "\Beep.wav", AudioPlayMode.Background)
 
             Me.Validate()
-            GetDataSource36.EndEdit()
-            GetRecordSet37.Update(FormDataSet.ComboItemTable)
+            shippingOption2BindingSource.EndEdit()
+            shippingOption2TableAdapter.UpdateTable(_garvetecDatasDataSet.GetBannerTable())
 
-            GetRecordSet37.Fill(FormDataSet.ComboItemTable)
+            shippingOption2TableAdapter.Fill(_garvetecDatasDataSet.GetBannerTable())
             GetComboBox1.Text = String.Empty
         End If
     End Sub
@@ -478,18 +478,18 @@ Partial Public Class Form3
     ''' The combo's SelectedIndex is used directly as the row index. This relies on the combo list
     ''' being in the same order as ComboItemTable.Rows.
     ''' </summary>
-    Private Sub DeleteSelectedItemRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedItemRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button3.Click
         Dim SelectedRow As Integer
         If Not GetComboBox1.Text = String.Empty Then
             SelectedRow = GetComboBox1.SelectedIndex
             ' Typed text that matches no entry gives -1, and then nothing is deleted.
             If SelectedRow >= 0 Then
-                FormDataSet.ComboItemTable.Rows(SelectedRow).Delete()
+                _garvetecDatasDataSet.GetBannerTable().Rows(SelectedRow).Delete()
                 System.Media.SystemSounds.Asterisk.Play()
                 Me.Validate()
-                GetDataSource36.EndEdit()
-                GetRecordSet37.Update(FormDataSet.ComboItemTable)
-                GetRecordSet37.Fill(FormDataSet.ComboItemTable)
+                shippingOption2BindingSource.EndEdit()
+                shippingOption2TableAdapter.UpdateTable(_garvetecDatasDataSet.GetBannerTable())
+                shippingOption2TableAdapter.Fill(_garvetecDatasDataSet.GetBannerTable())
                 GetComboBox1.Text = String.Empty
             End If
         End If
