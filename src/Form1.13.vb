@@ -22,7 +22,7 @@ Partial Public Class Form1
         Dim GenreName As String = String.Empty
         ' Cancelling the first dialog aborts. Cancelling the second only sets ResultCount to 1 and
         ' carries on.
-        If Me.TsslOrderAuctionName.Text <> StringTable.GetString(1992219768) Then
+        If Me.ComboBox1.Text <> StringTable.GetString(1992219768) Then
             GenreName = StringTable.GetString(1992048616)
             GenreName += StringTable.GetString(1992048569)
             Dim dr = MessageBox.Show( _
@@ -67,26 +67,26 @@ Partial Public Class Form1
                 n = 3
         End Select
         If n = 0 Then
-            Me.GetComboBox01.SelectedIndex = index
-            _selectedValue = GetComboBox01.SelectedValue
+            Me.ComboBox01.SelectedIndex = index
+            _selectedValue = ComboBox01.SelectedValue
         ElseIf n = 1 Then
-            Me.GetComboBox05.SelectedIndex = index
-            _selectedValue = GetComboBox05.SelectedValue
+            Me.ComboBox05.SelectedIndex = index
+            _selectedValue = ComboBox05.SelectedValue
         ElseIf n = 2 Then
-            Me.GetComboBox04.SelectedIndex = index
-            _selectedValue = GetComboBox04.SelectedValue
+            Me.ComboBox04.SelectedIndex = index
+            _selectedValue = ComboBox04.SelectedValue
         ElseIf n = 3 Then
-            Me.ToolstripCombobox4.SelectedIndex = index
-            _selectedValue = ToolstripCombobox4.SelectedValue
+            Me.ComboBox03.SelectedIndex = index
+            _selectedValue = ComboBox03.SelectedValue
         End If
         Tbcflg()
         ' When this setting matches, the message only goes to the clipboard and no page is opened.
-        If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226849)) = StringTable.GetString(1992044318) Then
+        If GarvetecDatas.GetVoteTable().Rows(0).Item(StringTable.GetString(1992226849)) = StringTable.GetString(1992044318) Then
             Clipboard.SetText(_selectedValue)
             System.Media.SystemSounds.Asterisk.Play()
             Exit Sub
         End If
-        Me.MainTabs.SelectedTab = Me.Now_Navigation
+        Me.MainTabs.SelectedTab = Me.TabPage5
         Dim k1 = String.Empty
         If itaNavi = StringTable.GetString(1992043723) Then
             Dim AamMoktericd = Me.ItemsGrid(StringTable.GetString(1992066969), CInt(Dgv1RowSelecetIndex)).Value
@@ -147,7 +147,7 @@ Partial Public Class Form1
             textname = StringTable.GetString(1992045156)
         End If
         ge = Dox.GetElementsByName(textname)
-        If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+        If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
             Clipboard.SetText(_selectedValue)
         Else
             ' If no element has that name, ge(0) throws. The text is then copied so it can be
@@ -167,13 +167,13 @@ Partial Public Class Form1
             Dim buy2 As HtmlElementCollection = ge1.GetElementsByTagName(StringTable.GetString(1992047392))
             Dim ge2 As HtmlElement = buy2(0)
             ge2.SetAttribute(StringTable.GetString(1992047572), StringTable.GetString(1992047373))
-            If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetVoteTable().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
 
                 System.Media.SystemSounds.Asterisk.Play()
                 Exit Sub
             End If
             ' When this setting matches, the first button click and its wait are skipped.
-            If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
             Else
                 For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
                     If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045377) Then
@@ -184,7 +184,7 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
             End If
-            Dim AutoMaker = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222616))
+            Dim AutoMaker = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
             ' A second click is made only when this setting matches. After each matching click,
             ' the results tab is shown once the page settles.
             If AutoMaker = StringTable.GetString(1992044318) Then
@@ -215,11 +215,11 @@ Partial Public Class Form1
                 ge2(3).InvokeMember(StringTable.GetString(1992045433))
             End If
 
-            If GarvetecDatas.gtn().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetVoteTable().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
                 System.Media.SystemSounds.Asterisk.Play()
                 Exit Sub
             End If
-            If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992226938)) = StringTable.GetString(1992044318) Then
             Else
                 For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
 
@@ -231,7 +231,7 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
             End If
-            Dim AutoMaker1 = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222616))
+            Dim AutoMaker1 = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
             If AutoMaker1 = StringTable.GetString(1992044318) Then
                 For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
                     If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045377) Then
@@ -246,6 +246,14 @@ Partial Public Class Form1
         End If
         ' The sound signals that the whole sequence finished.
         System.Media.SystemSounds.Asterisk.Play()
+    End Sub
+
+    ''' <summary>
+    ''' Called once the chosen text is in _selectedValue and before it is sent. The callers pass
+    ''' nothing and read nothing back, and no code shows any other work for it, so the chosen
+    ''' text is sent as it is.
+    ''' </summary>
+    Private Sub Tbcflg()
     End Sub
 
 End Class

@@ -17,7 +17,7 @@ Partial Public Class Form1
             Try
                 ' Any failure reading this setting is swallowed, and sotxt keeps its initial empty
                 ' value.
-                sotxt = CStr(GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222690)))
+                sotxt = CStr(GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222690)))
             Catch ex As Exception
                 'OK
             End Try
@@ -35,7 +35,7 @@ Partial Public Class Form1
                 ' one. With fse = 10 and fsed = 30 it takes 16 characters from index 14. Both
                 ' markers must be present, the second after the first, or Substring throws.
                 asy = asy.Substring(fse + 4, fsed - fse - 4)
-                asy = StringTable.GetString(1992044672) + asy + StringTable.GetString(1992044714) + selID.Text + StringTable.GetString(1992044894)
+                asy = StringTable.GetString(1992044672) + asy + StringTable.GetString(1992044714) + TbxWebControlClose.Text + StringTable.GetString(1992044894)
 
                 Dim hikakuUSERkakuninMsg As String = String.Empty
                 If Store = 0 Then
@@ -60,7 +60,7 @@ Partial Public Class Form1
                 Dim Ippantu As Integer = 0
                 ' Two more prompts appear only in this mode. Cancelling the first aborts;
                 ' cancelling the second still goes on.
-                If ModeLabel.Text <> StringTable.GetString(1992219768) Then
+                If ComboBox1.Text <> StringTable.GetString(1992219768) Then
                     hikakuUSERkakuninMsg = StringTable.GetString(1992048616)
                     hikakuUSERkakuninMsg += StringTable.GetString(1992048569)
                     Dim tuakuninMSGname3 = MessageBox.Show(hikakuUSERkakuninMsg, StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
@@ -80,17 +80,17 @@ Partial Public Class Form1
                 End If
                 Dim id_tag As Integer
                 ' The clicked item's Tag must hold an integer text that is a valid index into
-                ' GetComboBox02, or Parse or SelectedIndex throws.
+                ' ComboBox02, or Parse or SelectedIndex throws.
                 id_tag = Integer.Parse(CStr([as].ClickedItem.Tag))
-                GetComboBox02.SelectedIndex = id_tag
-                _selectedValue = GetComboBox02.SelectedValue
+                ComboBox02.SelectedIndex = id_tag
+                _selectedValue = ComboBox02.SelectedValue
                 ' MaxItems is 1 only while pknew runs; if pknew throws, it stays 1.
                 MaxItems = 1
                 pknew()
                 MaxItems = 0
                 'MODE
 
-                If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992227030)) = StringTable.GetString(1992044318) Then
+                If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992227030)) = StringTable.GetString(1992044318) Then
                     ' In this mode the value is only copied and no page is opened.
                     Clipboard.SetText(_selectedValue)
                     System.Media.SystemSounds.Asterisk.Play()
@@ -112,7 +112,7 @@ Partial Public Class Form1
 
                     ' Even with the page open, this setting copies the value instead of filling
                     ' the field.
-                    If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992227015)) = StringTable.GetString(1992044318) Then
+                    If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992227015)) = StringTable.GetString(1992044318) Then
                         Clipboard.SetText(_selectedValue)
                     Else
                         ' If no element has that name, the user is told, the value is copied, and
@@ -160,12 +160,12 @@ Partial Public Class Form1
 
                     End If
 
-                    If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992227015)) = StringTable.GetString(1992044318) Then
+                    If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992227015)) = StringTable.GetString(1992044318) Then
                         System.Media.SystemSounds.Asterisk.Play()
                     Else
                         ' With this setting the method stops before any click and only plays a
                         ' sound.
-                        If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992226897)) = StringTable.GetString(1992044318) Then
+                        If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992226897)) = StringTable.GetString(1992044318) Then
                             System.Media.SystemSounds.Asterisk.Play()
                         Else
                             ' Every matching element is invoked, not just the first, and then the
@@ -209,6 +209,14 @@ Partial Public Class Form1
             End If
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Called once the chosen text is in _selectedValue and before it is sent. The callers pass
+    ''' nothing and read nothing back, and no code shows any other work for it, so the chosen
+    ''' text is sent as it is.
+    ''' </summary>
+    Private Sub pknew()
     End Sub
 
 End Class

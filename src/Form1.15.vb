@@ -3,13 +3,13 @@ Partial Public Class Form1
 
     Public Dgv2RowSelecetIndex As Object
 
-    Private Sub OpenForm10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenForm10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton2.Click
         Dim o10 As New Form10
         o10.ShowDialog(Me)
         o10.Dispose()
     End Sub
 
-    Private Sub EditSelectedRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditSelectedRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsGrid.DoubleClick
         If ItemsGrid.RowCount = 0 Then Exit Sub
 
         ' The row index is captured before Fill reloads the grid. It must still be a valid row
@@ -18,7 +18,7 @@ Partial Public Class Form1
         Dim frm As New Form7
         frm.ShowDialog(Me)
         frm.Dispose()
-        Lookup.Fill(GarvetecDatas.Items)
+        Lookup.Fill(GarvetecDatas.GetMessageTable)
         HighlightRows()
 
         ItemsGrid.CurrentCell = ItemsGrid.Item(4, iii)
@@ -30,17 +30,17 @@ Partial Public Class Form1
         o8.Dispose()
     End Sub
 
-    Private Sub RememberClickedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub RememberClickedRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Dgv2RowSelecetIndex = e.RowIndex
     End Sub
 
-    Private Sub EditRowOrBeep(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If DetailsGrid.RowCount = 0 Then Exit Sub
+    Private Sub EditRowOrBeep(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
+        If DataGridView1.RowCount = 0 Then Exit Sub
         Dim strval As Object
         strval = Dgv2RowSelecetIndex
 
         ' If no cell was clicked yet, CInt(Nothing) is 0, so row 0 is checked.
-        If DetailsGrid(0, CInt(strval)).Value = StringTable.GetString(1992047164) Then
+        If DataGridView1(0, CInt(strval)).Value = StringTable.GetString(1992047164) Then
             Media.SystemSounds.Beep.Play()
             Exit Sub
         End If
@@ -51,40 +51,40 @@ Partial Public Class Form1
         frm.Dispose()
     End Sub
 
-    Private Sub OpenForm12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenForm12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button05.Click
         Dim o12 As New Form12
         o12.ShowDialog(Me)
         o12.Dispose()
     End Sub
 
-    Private Sub PushTextBoxValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ContactNameTextBox.Text = GetDatePicker01.Text
+    Private Sub PushTextBoxValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatePicker01.ValueChanged
+        ContactNameTextBox.Text = DatePicker01.Text
         ' Writes to the data source now instead of waiting for the control to validate.
         ContactNameTextBox.DataBindings("Text").WriteValue()
     End Sub
 
-    Private Sub PushOtherTextBoxValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        OtherContactNameTextBox.Text = GetComboBox06.Text
-        OtherContactNameTextBox.DataBindings("Text").WriteValue()
+    Private Sub PushOtherTextBoxValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox06.SelectedIndexChanged
+        BirthTimeTextBox.Text = ComboBox06.Text
+        BirthTimeTextBox.DataBindings("Text").WriteValue()
     End Sub
 
-    Private Sub UncheckFirstOption(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckFirstOption(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScheduleCheck.Click
         ShowCheck.Checked = False
     End Sub
 
-    Private Sub UncheckSecondOption(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckSecondOption(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowCheck.Click
         Me.ScheduleCheck.Checked = False
     End Sub
 
-    Private Sub UncheckThirdOption(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckThirdOption(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmCheck.Click
         AutoCheck.Checked = False
     End Sub
 
-    Private Sub UncheckFourthOption(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckFourthOption(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoCheck.Click
         ConfirmCheck.Checked = False
     End Sub
 
-    Private Sub SearchGridForText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SearchGridForText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button04.Click
 
         Dim ss As String = TextBox05.Text.ToString
         Dim columnindex As Integer = 0
@@ -130,7 +130,7 @@ Partial Public Class Form1
         Button07.PerformClick()
     End Sub
 
-    Private Sub SubmitSelectedRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitSelectedRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button07.Click
         Dim countRow As Integer
         Dim result As DialogResult
         If ItemsGrid.RowCount = 0 Then Exit Sub
@@ -146,12 +146,12 @@ Partial Public Class Form1
         ' data matches the grid.
         Me.Validate()
         Me.GridBindingSource.EndEdit()
-        Me.Lookup.Update(Me.GarvetecDatas.Items)
+        Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable)
 
         Dim columnindex As Integer = ItemsGrid.SortedColumn.DisplayIndex
         '========================找出 會議代表 序號名稱=========================
         If DelaySeconds = 0 Then DelaySeconds = 1
-        Dim Select_Text_Value As String = GarvetecDatas.Settings.Rows(0).Item("選取序號" + DelaySeconds.ToString).ToString
+        Dim Select_Text_Value As String = GarvetecDatas.GetAlertTable.Rows(0).Item("選取序號" + DelaySeconds.ToString).ToString
 
         countRow = 0
         For Each row As DataGridViewRow In ItemsGrid.SelectedRows
@@ -175,10 +175,10 @@ Partial Public Class Form1
             If result2 = DialogResult.OK Then
 
                 For Each row As DataGridViewRow In ItemsGrid.SelectedRows
-                    Dim titlemail = GarvetecDatas.Settings.Rows(0).Item("選取序號" + DelaySeconds.ToString)
-                    Dim mail = GarvetecDatas.Settings.Rows(0).Item("選取序號" + DelaySeconds.ToString + StringTable.GetString(1992034931))
+                    Dim titlemail = GarvetecDatas.GetAlertTable.Rows(0).Item("選取序號" + DelaySeconds.ToString)
+                    Dim mail = GarvetecDatas.GetAlertTable.Rows(0).Item("選取序號" + DelaySeconds.ToString + StringTable.GetString(1992034931))
                     '==============================================================
-                    MainTabs.SelectedTab = BrowserTab
+                    MainTabs.SelectedTab = TabPage5
                     PageViewer.Navigate(ItemsGrid.Item("url", row.Index).Value.ToString)
                     ' Navigate only starts loading. This loop pumps messages until the page is
                     ' complete and idle, so Document is not read half-loaded. DoEvents also lets
@@ -220,20 +220,20 @@ Partial Public Class Form1
                         Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
                         ' The second submit and the status and time write happen only when the
                         ' setting is "yes" or more than one row is selected.
-                        If GarvetecDatas.Settings.Rows(0).Item("無明細警告").ToString = "yes" _
+                        If GarvetecDatas.GetAlertTable.Rows(0).Item("無明細警告").ToString = "yes" _
                         Or countRow <> 1 Then
                             PageViewer.Document.Forms(0).InvokeMember("submit")
                             Do : Application.DoEvents()
                             Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
                             ItemsGrid.Item("會議代表", row.Index).Value = "A"
-                            Dim bb As String = GarvetecDatas.Options.Rows(0).Item("代更結果").ToString
+                            Dim bb As String = GarvetecDatas.GetVoteTable.Rows(0).Item("代更結果").ToString
                             ' "d H:mm" gives day of month plus 24-hour time, e.g. the 5th at 14:07
                             ' is "5 14:07". The column name is built around bb.
                             ItemsGrid.Item(StringTable.GetString(1992035024) + bb + StringTable.GetString(1992041819), row.Index).Value = Date.Now.ToString("d H:mm")
                         End If
                     End If
                 Next
-                If GarvetecDatas.Settings.Rows(0).Item("無明細警告").ToString = "yes" _
+                If GarvetecDatas.GetAlertTable.Rows(0).Item("無明細警告").ToString = "yes" _
                 Or countRow <> 1 Then
                     MsgBox("無明細資料無法進行下一輪動作" + vbCrLf + "請至福利品網頁查詢訊息顯示", , Nothing)
                     Me.MainTabs.SelectedTab = ResultsTab

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' For each selected grid row, fills a spreadsheet template with form, table and session
     ''' values, saves it to one fixed path, then passes that file to the workbook writer.
     ''' </summary>
-    Private Sub DeleteSelectedRows(sender As Object, e As EventArgs)
+    Private Sub DeleteSelectedRows(sender As Object, e As EventArgs) Handles Button11.Click
 
         ' With no grid rows, nothing is opened or written.
         If ItemsGrid.RowCount = 0 Then
@@ -13,19 +13,19 @@ Partial Public Class Form1
         End If
 
 
-        ' Read once from the first gtp row, so every row in this run gets the same sheet text.
-        Dim listid = GarvetecDatas.gtp.Rows(0).Item(StringTable.GetString(1992226102))
+        ' Read once from the first GetTransferTable row, so every row in this run gets the same sheet text.
+        Dim listid = GarvetecDatas.GetTransferTable.Rows(0).Item(StringTable.GetString(1992226102))
         Dim ainfo As String = String.Empty
         Dim aluid As String = String.Empty
-        ' A SelectedIndex of -1 takes the template path from the first gtp row. Any other
-        ' value takes it from that row of gtq.
+        ' A SelectedIndex of -1 takes the template path from the first GetTransferTable row. Any other
+        ' value takes it from that row of GetSettingTable.
         If SelectedIndex = -1 Then
-            aluid = GarvetecDatas.gtp.Rows(0).Item(StringTable.GetString(1992226089))
+            aluid = GarvetecDatas.GetTransferTable.Rows(0).Item(StringTable.GetString(1992226089))
         Else
 
-            aluid = GarvetecDatas.gtq.Rows(SelectedIndex).Item(StringTable.GetString(1992219401)).ToString
+            aluid = GarvetecDatas.GetSettingTable.Rows(SelectedIndex).Item(StringTable.GetString(1992219401)).ToString
         End If
-        ' Reset here so the next call falls back to gtp unless an index is set again before
+        ' Reset here so the next call falls back to GetTransferTable unless an index is set again before
         ' it.
         SelectedIndex = -1
         Dim path As String = CurrantDIR & StringTable.GetString(1992035068)
@@ -68,13 +68,13 @@ Partial Public Class Form1
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046230), FieldBox06.Text, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046267), FieldBox07.Text, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046408), FieldBox08.Text, False, False)
-                ' When the gtn flag matches, one placeholder gets the first value alone and
+                ' When the GetVoteTable flag matches, one placeholder gets the first value alone and
                 ' another gets all three values joined by the separator. Otherwise that second
                 ' placeholder gets the minimum price instead.
-                If GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222517)) = StringTable.GetString(1992043723) Then
-                    Dim space1 = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222522))
-                    Dim space2 = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222682))
-                    Dim space3 = GarvetecDatas.gtn.Rows(0).Item(StringTable.GetString(1992222677))
+                If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222517)) = StringTable.GetString(1992043723) Then
+                    Dim space1 = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222522))
+                    Dim space2 = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222682))
+                    Dim space3 = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222677))
                     CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046136), space1.ToString, False, False)
                     CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046319), space1 + StringTable.GetString(1992044286) + space2 + StringTable.GetString(1992044286) + space3, False, False)
                 Else
@@ -93,18 +93,18 @@ Partial Public Class Form1
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034371), NameBox.Text, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034410), EmailBox.Text, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034417), PhoneBox.Text, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034328), FieldBox16.Text, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034328), AddressBox.Text, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034343), NotesBox.Text, False, False)
                 ' The time is read on each pass, so copies made in one run can carry different
                 ' stamps.
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034510), Now.ToString(StringTable.GetString(1992035323)))
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034548), YahooUserId, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034458), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196142)).ToString, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034475), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196096)).ToString, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034469), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196113)).ToString, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034484), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196148)).ToString, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034630), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196295)).ToString, False, False)
-                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034647), GarvetecDatas.gsl.Rows(0).Item(StringTable.GetString(1992196306)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034458), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196142)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034475), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196096)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034469), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196113)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034484), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196148)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034630), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196295)).ToString, False, False)
+                CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992034647), GarvetecDatas.GetBuyerTable.Rows(0).Item(StringTable.GetString(1992196306)).ToString, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992045852), ProxyPort.ToString, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992045863), _firstTotal.ToString, False, False)
                 CallByName(pic, StringTable.GetString(1992035113), CallType.Get).ChangeFeild(StringTable.GetString(1992046024), ItemTitle.ToString, False, False)

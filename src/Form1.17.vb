@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Toggles a monthly summary: it adds one subtotal row per month holding the six summed columns
     ''' and the row count.
     ''' </summary>
-    Private Sub SummarizeRows(sender As Object, e As EventArgs)
+    Private Sub SummarizeRows(sender As Object, e As EventArgs) Handles ClickButton01.Click
         Dim HT, TR, SO As Int64
         Dim K As Int32
         Dim KI, NR As Int64
@@ -23,22 +23,22 @@ Partial Public Class Form1
         If DataGridView1.RowCount = 0 Then Exit Sub
         ' The Enabled state of GetClickButton02 is the only record of whether a summary is
         ' showing. The first press disables the buttons and builds subtotals. The next press
-        ' re-enables them, calls AuctionEND and returns.
+        ' re-enables them, calls FillTable and returns.
         If GetClickButton02.Enabled = False Then
             GetClickButton02.Enabled = True
-            GetClickButton04.Enabled = True
+            ClickButton04.Enabled = True
             CloseButton2.Enabled = True
             ExportButton.Enabled = True
             ClearButton.Enabled = True
-            Preferences.AuctionEND(GarvetecDatas.GetAddressTable)
+            Preferences.FillTable(GarvetecDatas.GetAddressTable)
             Exit Sub
         Else
             GetClickButton02.Enabled = False
-            GetClickButton04.Enabled = False
+            ClickButton04.Enabled = False
             CloseButton2.Enabled = False
             ExportButton.Enabled = False
             ClearButton.Enabled = False
-            Preferences.AuctionEND(GarvetecDatas.GetAddressTable)
+            Preferences.FillTable(GarvetecDatas.GetAddressTable)
             ' CheckState.ToString gives the enum member name, so the table string must match it
             ' exactly, including case.
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
@@ -141,7 +141,7 @@ Partial Public Class Form1
     ''' Toggles a monthly summary like SummarizeRows, but each added row holds the scaled fee sum
     ''' and that sum with CountryTAX added.
     ''' </summary>
-    Private Sub SummarizeRowsWithTax(sender As Object, e As EventArgs)
+    Private Sub SummarizeRowsWithTax(sender As Object, e As EventArgs) Handles ClickButton03.Click
         Dim RR As Decimal
         Dim K, I As Int32
         Dim XX As Int64
@@ -161,19 +161,19 @@ Partial Public Class Form1
         If DataGridView1.RowCount = 0 Then Exit Sub
         If GetClickButton02.Enabled = False Then
             GetClickButton02.Enabled = True
-            GetClickButton04.Enabled = True
+            ClickButton04.Enabled = True
             CloseButton2.Enabled = True
             ExportButton.Enabled = True
             ClearButton.Enabled = True
-            Preferences.AuctionEND(GarvetecDatas.GetAddressTable)
+            Preferences.FillTable(GarvetecDatas.GetAddressTable)
             Exit Sub
         Else
             GetClickButton02.Enabled = False
-            GetClickButton04.Enabled = False
+            ClickButton04.Enabled = False
             CloseButton2.Enabled = False
             ExportButton.Enabled = False
             ClearButton.Enabled = False
-            Preferences.AuctionEND(GarvetecDatas.GetAddressTable)
+            Preferences.FillTable(GarvetecDatas.GetAddressTable)
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
                 For N = 0 To ItemsGrid.RowCount - 1
                     B = ItemsGrid(0, N).Value
@@ -250,7 +250,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OpenDetailDialog(sender As Object, e As EventArgs)
+    Private Sub OpenDetailDialog(sender As Object, e As EventArgs) Handles ClickButton05.Click
         Dim OKB As New Form13
         OKB.ShowDialog(Me)
         ' ShowDialog only hides the form when it closes, so it has to be disposed explicitly.
@@ -260,7 +260,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Scans rows from the top and asks after each match whether to keep searching.
     ''' </summary>
-    Private Sub FindNextMatch(sender As Object, e As EventArgs)
+    Private Sub FindNextMatch(sender As Object, e As EventArgs) Handles ExportButton.Click
         Dim NUM As Integer
         Dim DRV As Integer
         Dim KEY As String = QueryBox.Text.ToString
@@ -302,7 +302,7 @@ Partial Public Class Form1
         MessageBox.Show(StringTable.GetString(1992034591))
     End Sub
 
-    Private Sub HighlightAndHideRows(sender As Object, e As EventArgs)
+    Private Sub HighlightAndHideRows(sender As Object, e As EventArgs) Handles CloseButton2.Click
         If DataGridView1.RowCount = 0 Then Exit Sub
         Dim DRV As Integer
         Dim KEY As String = QueryBox.Text.ToString
@@ -341,7 +341,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Keeps rows whose value lies strictly between the two entered bounds and hides the rest.
     ''' </summary>
-    Private Sub FilterByDateRange(sender As Object, e As EventArgs)
+    Private Sub FilterByDateRange(sender As Object, e As EventArgs) Handles ClearButton.Click
         If DataGridView1.RowCount = 0 Then Exit Sub
         Dim DRV As Integer
         Dim KEY2, KEY3 As Int64
@@ -353,7 +353,7 @@ Partial Public Class Form1
         X = 0
         DRV = 0
         KEY2 = Long.Parse(ZipMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
-        KEY3 = Long.Parse(DREROPE.Text.Replace(StringTable.GetString(1992043989), String.Empty))
+        KEY3 = Long.Parse(PhoneMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
         If KEY2 > KEY3 Then
             MessageBox.Show(StringTable.GetString(1992035576))
             Exit Sub

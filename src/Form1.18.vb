@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' then checks sign-in and reads every item page by page into the schedule table, which is
     ''' written back at the end. If sign-in fails, nothing is saved.
     ''' </summary>
-    Private Sub ScrapeListings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ScrapeListings(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Dim TotalRecCnt, PageRecCnt, itemST_count As Integer
         Dim Item_html As String
         Dim ItemNo As String

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' page text. It then fills columns 5, 3, 11, 7 and 6 from the page source and saves the list
     ''' at the end.
     ''' </summary>
-    Private Sub LoadRowsFromWeb(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadRowsFromWeb(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
         Dim UnLoadTotal As Integer = ResultGrid.RowCount
         LoadProgress.Visible = True
         LoadProgress.Minimum = 0
@@ -109,10 +109,10 @@ Partial Public Class Form1
             ResultGrid.Item(6, ii).Value = Valu5.Replace("-"c, "0"c)
         Next
         LoadProgress.Visible = False
-        ' Commits pending grid edits so Update writes them to yahooauctionList.
+        ' Commits pending grid edits so Update writes them to GetScheduleTable.
         Me.Validate()
         LookupBinding.EndEdit()
-        FifthModel.Update(GarvetecDatas.yahooauctionList)
+        FifthModel.Update(GarvetecDatas.GetScheduleTable())
 
 
         My.Computer.Audio.Play(CurrantDIR & "\tone\Buy.wav", AudioPlayMode.Background)
@@ -124,7 +124,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Asks for confirmation, then opens column 12 + "^-^" + column 1 for each selected row.
     ''' </summary>
-    Private Sub SubmitSelectedRows2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SubmitSelectedRows2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton2.Click
         Dim index As Integer = 0
         Dim i As Integer
         For Each selRows As DataGridViewRow In ResultGrid.SelectedRows

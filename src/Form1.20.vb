@@ -1,7 +1,12 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub ProcessSelectedRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Joins column 12 and column 1 into the page address, as SubmitSelectedRows2 does.
+    ''' </summary>
+    Private sosLink As String = "^-^"
+
+    Private Sub ProcessSelectedRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
         Dim IDcount As Int32 = 0
         For Each row As DataGridViewRow In ResultGrid.SelectedRows
             IDcount += 1
@@ -65,7 +70,7 @@ Partial Public Class Form1
         MessageBox.Show("失格 " & mei.ToString & "件" & vbCrLf & "実行 " & mug.ToString & "件" & vbCrLf & "終了。")
     End Sub
 
-    Private Sub ClearAllRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearAllRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles StopButton2.Click
         If ResultGrid.Rows.Count > 0 Then
             ' The count is read once when the loop starts. Removing index 0 that many times
             ' empties the grid.
@@ -75,12 +80,12 @@ Partial Public Class Form1
         End If
         Me.Validate()
         LookupBinding.EndEdit()
-        Me.FifthModel.AddInventoryRow(Me.GarvetecDatas.GetITMode)
+        Me.FifthModel.Update(Me.GarvetecDatas.GetScheduleTable)
 
         My.Computer.Audio.Play(CurrantDIR & "\Resources\gs.wav", AudioPlayMode.Background)
     End Sub
 
-    Private Sub FindInGrid(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FindInGrid(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button50.Click
         If ResultGrid.RowCount = 0 Then
 
         Else
@@ -88,11 +93,11 @@ Partial Public Class Form1
             Dim HitLN As Integer = 0, kougakuRN As Integer = 1
 
             For i As Integer = 0 To Me.ResultGrid.Rows.Count - 1
-                ' Column 0 is never searched. When License16Btn is checked, only column 2 is
+                ' Column 0 is never searched. When ModeRadio is checked, only column 2 is
                 ' searched.
                 For g As Integer = kougakuRN To Me.ResultGrid.Columns.Count - 1
 
-                    If License16Btn.Checked = True Then g = 2
+                    If ModeRadio.Checked = True Then g = 2
 
                     Dim YukiShanai = Me.ResultGrid(g, i).Value.ToString
                     Dim CurV As Integer = YukiShanai.IndexOf(KyouGenn)
@@ -100,7 +105,7 @@ Partial Public Class Form1
                         HitLN = 1
                         Exit For
                     Else
-                        If License16Btn.Checked = True Then Exit For
+                        If ModeRadio.Checked = True Then Exit For
                     End If
 
                 Next
@@ -127,7 +132,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub FilterRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FilterRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button51.Click
         If ResultGrid.RowCount = 0 Then
 
         Else
@@ -143,13 +148,13 @@ Partial Public Class Form1
             Do Until i = -1
 
                 For g As Integer = kougakuRN To ResultGrid.Columns.Count - 1
-                    If License16Btn.Checked = True Then g = 2
+                    If ModeRadio.Checked = True Then g = 2
                     Dim YukiShanai = Me.ResultGrid(g, i).Value.ToString
                     Dim CurV As Integer = YukiShanai.IndexOf(SMJ)
                     If CurV > -1 Then
                         HitLN = 1
                     End If
-                    If License16Btn.Checked = True Then Exit For
+                    If ModeRadio.Checked = True Then Exit For
                 Next
 
                 If HitLN = 1 Then
@@ -164,7 +169,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SelectMatchingRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SelectMatchingRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchButton.Click
         If ItemsGrid.RowCount = 0 Then
 
         Else
@@ -191,7 +196,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ExportToFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExportToFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenButton.Click
         If ResultGrid.RowCount = 0 Then
 
         Else
@@ -260,7 +265,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SyncTextBinding(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SyncTextBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles ServerCombo.TextChanged
         ItemIdBox.Text = ServerCombo.Text
         ' The value is pushed to the binding before loading. An empty value is written too, and
         ' then nothing is loaded.

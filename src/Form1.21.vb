@@ -12,23 +12,23 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Walks the downloaded page text for the selected row and writes the figure it finds into
-    ''' tbZHL. Any missing piece along the way exits without changing anything.
+    ''' TextBox4. Any missing piece along the way exits without changing anything.
     ''' </summary>
     Private Sub LoadValueFromGrid()
         If Not ItemsGrid.RowCount = 0 Then
             Dim myItemType As String = String.Empty
             ' Only the first row of the item type table decides the type. The two named flag
             ' columns are checked before the numbered ones.
-            If GarvetecDatas.GetItemTypeTable().Rows(0).Item(StringTable.GetString(1992272011)).ToString = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetQuestionTable().Rows(0).Item(StringTable.GetString(1992272011)).ToString = StringTable.GetString(1992044318) Then
                 myItemType = StringTable.GetString(1992219688)
-            ElseIf GarvetecDatas.GetItemTypeTable().Rows(0).Item(StringTable.GetString(1992178839)).ToString = StringTable.GetString(1992044318) Then
+            ElseIf GarvetecDatas.GetQuestionTable().Rows(0).Item(StringTable.GetString(1992178839)).ToString = StringTable.GetString(1992044318) Then
                 myItemType = StringTable.GetString(1992219680)
             Else
                 ' No Exit For, so when several numbered columns match, the highest number wins.
                 ' When none match, myItemType stays empty and the column name built below has no
                 ' number in it.
                 For iii As Integer = 1 To 6
-                    If GarvetecDatas.GetItemTypeTable().Rows(0).Item(StringTable.GetString(1992035024) & iii.ToString).ToString = StringTable.GetString(1992044318) Then
+                    If GarvetecDatas.GetQuestionTable().Rows(0).Item(StringTable.GetString(1992035024) & iii.ToString).ToString = StringTable.GetString(1992044318) Then
                         myItemType = iii.ToString
                     End If
                 Next
@@ -180,20 +180,20 @@ Partial Public Class Form1
                 Exit Sub
             End Try
             Try
-                ' A figure that does not parse as an Integer leaves tbZHL and its bound source
+                ' A figure that does not parse as an Integer leaves TextBox4 and its bound source
                 ' untouched, and no error is shown.
                 Dim temp_int_num As Integer = Integer.Parse(temp_str_num)
-                tbZHL.Text = temp_int_num.ToString
+                TextBox4.Text = temp_int_num.ToString
                 ' Pushes the new text to the bound data source at once, rather than waiting for
                 ' validation.
-                tbZHL.DataBindings(StringTable.GetString(1992072426)).WriteValue()
+                TextBox4.DataBindings(StringTable.GetString(1992072426)).WriteValue()
             Catch ex As Exception
 
             End Try
         End If
     End Sub
 
-    Private Sub ShowForm17(sender As Object, e As EventArgs)
+    Private Sub ShowForm17(sender As Object, e As EventArgs) Handles 送料自動入力表作成ToolStripMenuItem.Click
         Dim temp_clss_fm As New Form17
         temp_clss_fm.Show()
     End Sub
@@ -210,18 +210,18 @@ Partial Public Class Form1
             Dim temp_int_Yahooitem As Integer = 0
             Try
                 Dim temp_row() As DataRow
-                temp_row = GarvetecDatas.GetYahooItemTable().Select(StringTable.GetString(1992041660) & temp_str_SERVNAME.ToString & String.Empty)
+                temp_row = GarvetecDatas.GetReturnTable().Select(StringTable.GetString(1992041660) & temp_str_SERVNAME.ToString & String.Empty)
                 ' When no row matches, temp_row(0) throws and the method exits. ItemList is
                 ' already cleared at that point, so it stays empty.
-                temp_int_Yahooitem = GarvetecDatas.GetYahooItemTable().Rows.IndexOf(temp_row(0))
+                temp_int_Yahooitem = GarvetecDatas.GetReturnTable().Rows.IndexOf(temp_row(0))
             Catch ex As Exception
                 Exit Sub
             End Try
             Dim temp_int_Profititem As Integer = 0
             Try
                 Dim temp_row_2() As DataRow
-                temp_row_2 = GarvetecDatas.GetProfitTable().Select(StringTable.GetString(1992041660) & temp_str_SERVNAME.ToString & String.Empty)
-                temp_int_Profititem = GarvetecDatas.GetProfitTable().Rows.IndexOf(temp_row_2(0))
+                temp_row_2 = GarvetecDatas.GetRefundTable().Select(StringTable.GetString(1992041660) & temp_str_SERVNAME.ToString & String.Empty)
+                temp_int_Profititem = GarvetecDatas.GetRefundTable().Rows.IndexOf(temp_row_2(0))
             Catch ex As Exception
                 Exit Sub
             End Try
@@ -233,7 +233,7 @@ Partial Public Class Form1
                 ' Counts the filled numbered columns, up to 30, until the first empty one. A read
                 ' that throws, such as a null cell, ends the count at the entries counted so far.
                 For ii As Integer = 1 To 30
-                    Dim chk_if_empty As String = GarvetecDatas.GetYahooItemTable().Rows(temp_int_Yahooitem).Item(ii.ToString)
+                    Dim chk_if_empty As String = GarvetecDatas.GetReturnTable().Rows(temp_int_Yahooitem).Item(ii.ToString)
                     If chk_if_empty = String.Empty Then Exit For
                     temp_int_i += 1
                 Next
@@ -242,7 +242,7 @@ Partial Public Class Form1
             ' The count comes from the item table but is applied to the profit row. Both rows must
             ' keep their entries in the same numbered columns.
             For iiii As Integer = 1 To temp_int_i
-                temp_str_ProfitTitleMemo = GarvetecDatas.GetProfitTable().Rows(temp_int_Profititem).Item(iiii.ToString)
+                temp_str_ProfitTitleMemo = GarvetecDatas.GetRefundTable().Rows(temp_int_Profititem).Item(iiii.ToString)
                 ' Each memo must hold at least three separators: title, user id, then min. The
                 ' rest is ignored. A memo with fewer separators makes Substring throw, and nothing
                 ' here catches it.
@@ -263,7 +263,7 @@ Partial Public Class Form1
                 Else
                     lvitem.ImageIndex = 1
                     strAboutYahooItem = StringTable.GetString(1992219768)
-                    Dim chk_If_Buyer As Object = GarvetecDatas.GetYahooItemTable().Rows(temp_int_Yahooitem).Item(iiii.ToString)
+                    Dim chk_If_Buyer As Object = GarvetecDatas.GetReturnTable().Rows(temp_int_Yahooitem).Item(iiii.ToString)
                     ' This is a late-bound comparison of an Object cell with a String. It depends
                     ' on Option Strict being off.
                     If chk_If_Buyer = StringTable.GetString(1992219768) Then lvitem.ImageIndex = 2

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "ItemListのItemクリックイベント"
-    Private Sub OnListItemActivated(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub OnListItemActivated(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles ItemList.ItemActivate
 
         If Me.ItemsGrid.RowCount = 0 Then
             Exit Sub
@@ -26,8 +26,8 @@ Partial Public Class Form1
         Try
             ' Escaping single quotes keeps the shop code valid inside the DataTable.Select filter.
             ' If no row matches, indexing (0) throws and the handler exits without any message.
-            HairSubjectRow = Me.GarvetecDatas.ChannelInventory.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
-            SubjectRowIndex = Me.GarvetecDatas.ChannelInventory.Rows.IndexOf(HairSubjectRow(0))
+            HairSubjectRow = Me.GarvetecDatas.GetInvoiceTable.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
+            SubjectRowIndex = Me.GarvetecDatas.GetInvoiceTable.Rows.IndexOf(HairSubjectRow(0))
         Catch ex As Exception
             Exit Sub
         End Try
@@ -36,16 +36,16 @@ Partial Public Class Form1
         Dim MatterRowIndex As Integer
 
         Try
-            HairMatterRow = Me.GarvetecDatas.ChannelInfo.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
-            MatterRowIndex = Me.GarvetecDatas.ChannelInfo.Rows.IndexOf(HairMatterRow(0))
+            HairMatterRow = Me.GarvetecDatas.GetRefundTable.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
+            MatterRowIndex = Me.GarvetecDatas.GetRefundTable.Rows.IndexOf(HairMatterRow(0))
         Catch ex As Exception
             Exit Sub
         End Try
 
         ' Grid columns are named "1", "2", … so list item n reads column n+1.
-        Dim c_KSyubetu As Object = Me.GarvetecDatas.ChannelInventory.Rows(SubjectRowIndex).Item((GetUhb + 1).ToString)
+        Dim c_KSyubetu As Object = Me.GarvetecDatas.GetInvoiceTable.Rows(SubjectRowIndex).Item((GetUhb + 1).ToString)
 
-        Dim c_KSyo As Object = Me.GarvetecDatas.ChannelInfo.Rows(MatterRowIndex).Item((GetUhb + 1).ToString)
+        Dim c_KSyo As Object = Me.GarvetecDatas.GetRefundTable.Rows(MatterRowIndex).Item((GetUhb + 1).ToString)
 
         Dim c_KSyoIndex As Object
         ' The value returned here is passed as the second argument of the next call, which
@@ -56,7 +56,7 @@ Partial Public Class Form1
         c_KSyubetu = c_KSyubetu.Replace(ErrorMessages.GetString(1992044173), ErrorMessages.GetString(1992085681))
 
         ' Stays 0 unless the icon-2 branch runs, so the scan below then reads row 0 of
-        ' ChannelStatus.
+        ' GetReturnTable.
         Dim IcnRowNo As Integer = 0
 
 
@@ -67,8 +67,8 @@ Partial Public Class Form1
             Dim ICNSubjectRow As DataRow()
 
             Try
-                ICNSubjectRow = Me.GarvetecDatas.ChannelStatus.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
-                IcnRowNo = Me.GarvetecDatas.ChannelStatus.Rows.IndexOf(ICNSubjectRow(0))
+                ICNSubjectRow = Me.GarvetecDatas.GetReturnTable.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
+                IcnRowNo = Me.GarvetecDatas.GetReturnTable.Rows.IndexOf(ICNSubjectRow(0))
             Catch ex As Exception
                 Exit Sub
             End Try
@@ -77,11 +77,11 @@ Partial Public Class Form1
             Me.ItemList.Items(GetUhb).ImageIndex = 1 '黄色に
             Me.ItemList.Items(GetUhb).BackColor = System.Drawing.Color.Cornsilk
 
-            Me.GarvetecDatas.ChannelStatus.Rows(IcnRowNo).Item((GetUhb + 1).ToString) = "修正"
+            Me.GarvetecDatas.GetReturnTable.Rows(IcnRowNo).Item((GetUhb + 1).ToString) = "修正"
 
             Me.Validate()
             Me.GetDataSource06.EndEdit()
-            Me.GetRecordSet06.Update(Me.GarvetecDatas.ChannelStatus)
+            Me.GetRecordSet06.Update(Me.GarvetecDatas.GetReturnTable)
             Me.GetDataSource07.EndEdit()
 
         End If
@@ -113,7 +113,7 @@ Partial Public Class Form1
         ' scan, keeping whatever flag was already set.
         Try
             For RikenRowIndex As Integer = 1 To 30
-                If Me.GarvetecDatas.ChannelStatus.Rows(IcnRowNo).Item(RikenRowIndex.ToString) = ErrorMessages.GetString(1992219768) Then
+                If Me.GarvetecDatas.GetReturnTable.Rows(IcnRowNo).Item(RikenRowIndex.ToString) = ErrorMessages.GetString(1992219768) Then
                     addRikenF = 1
                 End If
             Next
@@ -133,7 +133,7 @@ Partial Public Class Form1
 
 #Region "一覧画面に戻る"
 
-    Private Sub OnSaveClicked(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub OnSaveClicked(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles RefreshButton.Click
         If Me.ItemsGrid.RowCount = 0 Then
             Exit Sub
         End If
@@ -147,7 +147,7 @@ Partial Public Class Form1
         Try
             Me.Validate()
             Me.GridBindingSource.EndEdit()
-            Me.Lookup.Update(Me.GarvetecDatas.Cartoon)
+            Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable)
 
         Catch ex As Exception
             ' A failed save is reported, but Form5 still opens.
@@ -222,7 +222,7 @@ Partial Public Class Form1
         senderRadio = e.checked
         Dim radio As Integer = 0
 
-        ' A value matching none of these leaves radio at 0, which selects GetComboBox01.
+        ' A value matching none of these leaves radio at 0, which selects ComboBox01.
         If senderRadio = "medinassr" Then
             radio = 0
         ElseIf senderRadio = "mediumassr" Then
@@ -236,30 +236,30 @@ Partial Public Class Form1
 
         If radio = 0 Then
 
-            Me.GetComboBox01.SelectedIndex = ComboBoxSelectedIndex
-            _selectedValue = Me.GetComboBox01.SelectedValue
+            Me.ComboBox01.SelectedIndex = ComboBoxSelectedIndex
+            _selectedValue = Me.ComboBox01.SelectedValue
         ElseIf radio = 1 Then
 
 
-            Me.GetComboBox05.SelectedIndex = ComboBoxSelectedIndex
-            _selectedValue = Me.GetComboBox05.SelectedValue
+            Me.ComboBox05.SelectedIndex = ComboBoxSelectedIndex
+            _selectedValue = Me.ComboBox05.SelectedValue
         ElseIf radio = 2 Then
 
 
-            Me.GetComboBox04.SelectedIndex = ComboBoxSelectedIndex
-            _selectedValue = Me.GetComboBox04.SelectedValue
+            Me.ComboBox04.SelectedIndex = ComboBoxSelectedIndex
+            _selectedValue = Me.ComboBox04.SelectedValue
         ElseIf radio = 3 Then
 
 
-            Me.ComboBox8.SelectedIndex = ComboBoxSelectedIndex
-            _selectedValue = Me.ComboBox8.SelectedValue
+            Me.ComboBox03.SelectedIndex = ComboBoxSelectedIndex
+            _selectedValue = Me.ComboBox03.SelectedValue
         End If
 
         txtMAREAChanged()
 
         Dim l2 As Integer = 0
 
-        If Me.GarvetecDatas.CategoryAdminView.Rows(0).Item("nm_cactagory") <> "その他" Then
+        If Me.GarvetecDatas.GetVoteTable.Rows(0).Item("nm_cactagory") <> "その他" Then
 
             Dim c_scode As String
             c_scode = _selectedValue
@@ -301,7 +301,7 @@ Partial Public Class Form1
 
             ' For "その他" or oversized text, the URL carries no body and the text is placed on the
             ' clipboard.
-            If Me.GarvetecDatas.CategoryAdminView.Rows(0).Item("nm_cactagory") = "その他" Or l2 >= 1150 Then
+            If Me.GarvetecDatas.GetVoteTable.Rows(0).Item("nm_cactagory") = "その他" Or l2 >= 1150 Then
                 Url = ErrorMessages.GetString(1992033909) & Me.s_NmTenpo.Text & ErrorMessages.GetString(1992033799) & c_mail_text & ErrorMessages.GetString(1992033815)
 
                 Clipboard.SetText(_selectedValue)
@@ -327,5 +327,13 @@ Partial Public Class Form1
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' Called once the chosen text is in _selectedValue and before it is sent. The callers pass
+    ''' nothing and read nothing back, and no code shows any other work for it, so the chosen
+    ''' text is sent as it is.
+    ''' </summary>
+    Private Sub txtMAREAChanged()
+    End Sub
 
 End Class

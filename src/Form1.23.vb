@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Fills the first sheet of the template with the selected ItemsGrid rows. Each record takes
     ''' four rows in one column: number, surname, address, and an optional fourth line. Layout
-    ''' numbers come from row 0 of CopyNewDetail20. If that table is empty or a value is blank, the
+    ''' numbers come from row 0 of GetSettingTable. If that table is empty or a value is blank, the
     ''' outer Catch shows one generic message.
     ''' </summary>
     Private Sub ExportSelectedRowsWorkbookOne()
@@ -34,10 +34,10 @@ Partial Public Class Form1
             Dim TypeListINTs As String
 
             ' A null OpenFileName falls back to the template in CurrantDIR.
-            If IsDBNull(GarvetecDatas.CopyNewDetail20.Rows(0).Item("OpenFileName")) = True Then
+            If IsDBNull(GarvetecDatas.GetSettingTable.Rows(0).Item("OpenFileName")) = True Then
                 Sh = xlApp.Workbooks.Open(CurrantDIR & "\ОбработкаПереч.xls")
             Else
-                Sh = xlApp.Workbooks.Open(GarvetecDatas.CopyNewDetail20.Rows(0).Item("OpenFileName"))
+                Sh = xlApp.Workbooks.Open(GarvetecDatas.GetSettingTable.Rows(0).Item("OpenFileName"))
             End If
 
 
@@ -45,12 +45,12 @@ Partial Public Class Form1
 
             ' Integer.Parse throws on a blank or non-numeric setting, which ends the whole export
             ' before anything is saved.
-            CulumRecName = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("CulumRecName").ToString)
-            CurRec = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("CurRec").ToString)
-            IncCul = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("IncCul").ToString)
-            IncRec = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("IncRec").ToString)
-            AddLines = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("AddLines").ToString)
-            TypeListINTs = GarvetecDatas.CopyNewDetail20.Rows(0).Item("TypeListINTs").ToString
+            CulumRecName = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("CulumRecName").ToString)
+            CurRec = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("CurRec").ToString)
+            IncCul = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("IncCul").ToString)
+            IncRec = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("IncRec").ToString)
+            AddLines = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("AddLines").ToString)
+            TypeListINTs = GarvetecDatas.GetSettingTable.Rows(0).Item("TypeListINTs").ToString
 
             Dim sdelka As String
 
@@ -162,7 +162,7 @@ Partial Public Class Form1
             ' The writer reopens the file just saved.
             Rep.FilePath = CurrantDIR + "\Mounth\Обработка.xls"
 
-            Dim NameListINT As Object = GarvetecDatas.ReportSettings.Rows(0).Item("NameList")
+            Dim NameListINT As Object = GarvetecDatas.GetTransferTable.Rows(0).Item("NameList")
             ' An empty NameList leaves SheetText unset.
             If NameListINT = String.Empty Then
             Else
@@ -195,10 +195,10 @@ Partial Public Class Form1
             xlApp.Visible = False
             xlApp.Application.DisplayAlerts = False
 
-            If IsDBNull(GarvetecDatas.CopyNewDetail20.Rows(0).Item("OpenFileNameVolgaEng")) = True Then
+            If IsDBNull(GarvetecDatas.GetSettingTable.Rows(0).Item("OpenFileNameVolgaEng")) = True Then
                 Sh = xlApp.Workbooks.Open(CurrantDIR + "\ОбработкаПеречВЕ.xls")
             Else
-                Sh = xlApp.Workbooks.Open(GarvetecDatas.CopyNewDetail20.Rows(0).Item("OpenFileNameVolgaEng"))
+                Sh = xlApp.Workbooks.Open(GarvetecDatas.GetSettingTable.Rows(0).Item("OpenFileNameVolgaEng"))
             End If
 
             ShW = Sh.Worksheets(1)
@@ -210,12 +210,12 @@ Partial Public Class Form1
             Dim AddLines As Integer
             Dim TypeListINTs As String
 
-            CulumRecName = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("CulumRecNameVolgaEng").ToString)
-            CurRec = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("CurRecVolgaEng").ToString)
-            IncCul = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("IncCulVolgaEng").ToString)
-            IncRec = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("IncRecVolgaEng").ToString)
-            AddLines = Integer.Parse(GarvetecDatas.CopyNewDetail20.Rows(0).Item("AddLinesVolgaEng").ToString)
-            TypeListINTs = GarvetecDatas.CopyNewDetail20.Rows(0).Item("TypeListINTsVolgaEng").ToString
+            CulumRecName = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("CulumRecNameVolgaEng").ToString)
+            CurRec = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("CurRecVolgaEng").ToString)
+            IncCul = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("IncCulVolgaEng").ToString)
+            IncRec = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("IncRecVolgaEng").ToString)
+            AddLines = Integer.Parse(GarvetecDatas.GetSettingTable.Rows(0).Item("AddLinesVolgaEng").ToString)
+            TypeListINTs = GarvetecDatas.GetSettingTable.Rows(0).Item("TypeListINTsVolgaEng").ToString
 
             Dim sdelka As String
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
 
             Rep.FilePath = CurrantDIR + "\Mounth\Обработка.xls"
 
-            Dim NameListINT As Object = GarvetecDatas.ReportSettings.Rows(0).Item("NameList")
+            Dim NameListINT As Object = GarvetecDatas.GetTransferTable.Rows(0).Item("NameList")
             If NameListINT = String.Empty Then
             Else
                 Rep.SheetText = NameListINT
@@ -327,7 +327,7 @@ Partial Public Class Form1
     ''' Empties three Access tables and refills three datasets. Each delete commits on its own, so a
     ''' failure leaves the tables before it already emptied, and the exception leaves this handler.
     ''' </summary>
-    Private Sub RunFirstDatabaseReset(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunFirstDatabaseReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 取引中ナビデーター全消去ToolStripMenuItem.Click
 
         Dim QueryString As String
         Dim SQLNames As String = ";Persist Security Info = False"
@@ -354,9 +354,9 @@ Partial Public Class Form1
 
         ' DataAdapter.Fill adds to or merges with the rows already in the dataset tables. It does
         ' not clear them first.
-        GetRecordSet08.Fill(GarvetecDatas.DataOpsELK)
-        GetRecordSet07.Fill(GarvetecDatas.DataOpsME)
-        GetRecordSet06.Fill(GarvetecDatas.DataOpsEMG)
+        GetRecordSet08.Fill13(GarvetecDatas.GetInvoiceTable)
+        GetRecordSet07.Fill(GarvetecDatas.GetRefundTable)
+        GetRecordSet06.Fill(GarvetecDatas.GetReturnTable)
 
         ItemList.Items.Clear()
 
@@ -369,7 +369,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as RunFirstDatabaseReset, with a different set of tables and datasets.
     ''' </summary>
-    Private Sub RunSecondDatabaseReset(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunSecondDatabaseReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 取引完了ToolStripMenuItem.Click
 
         Dim QueryString As String
         Dim SQLNames As String = ";Persist Security Info = False"
@@ -391,9 +391,9 @@ Partial Public Class Form1
         DS.CommandText = "delete from Service"
         DS.ExecuteNonQuery()
 
-        GetRecordSet05.Fill(GarvetecDatas.Refrash_bezNz)
-        GetRecordSet04.Fill(GarvetecDatas.RefrashNz)
-        GetRecordSet03.Fill(GarvetecDatas.CalacZamen)
+        GetRecordSet05.Fill6(GarvetecDatas.GetLogTable)
+        GetRecordSet04.Fill(GarvetecDatas.GetSessionTable)
+        GetRecordSet03.Fill(GarvetecDatas.GetReportTable)
 
         ItemList.Items.Clear()
 
@@ -405,7 +405,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Removes every grid row, then saves the deletions to the database and reloads.
     ''' </summary>
-    Private Sub ClearAndSaveFirstGrid(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearAndSaveFirstGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 取引中リスト全消去ToolStripMenuItem.Click
 
         If ItemsGrid.Rows.Count > 0 Then
             ' The loop bound is read once, so each pass removes row 0 rather than row i.
@@ -420,27 +420,27 @@ Partial Public Class Form1
         GridBindingSource.EndEdit()
         ' Update must come before Fill so the deleted rows are written to the database before the
         ' reload.
-        Lookup.Update(GarvetecDatas.Lookups)
-        Lookup.Fill(GarvetecDatas.Lookups)
+        Lookup.UpdateTable(GarvetecDatas.GetMessageTable)
+        Lookup.Fill(GarvetecDatas.GetMessageTable)
         System.Media.SystemSounds.Asterisk.Play()
         MessageBox.Show("Готово")
     End Sub
 
     ''' <summary>
-    ''' Same steps as ClearAndSaveFirstGrid, for RulesGrid and the Rules table.
+    ''' Same steps as ClearAndSaveFirstGrid, for DataGridView1 and GetAddressTable.
     ''' </summary>
-    Private Sub ClearAndSaveSecondGrid(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearAndSaveSecondGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 取引完了リスト全消去ToolStripMenuItem.Click
 
-        If RulesGrid.Rows.Count > 0 Then
-            For i As Integer = 0 To RulesGrid.Rows.Count - 1
-                RulesGrid.Rows.RemoveAt(0)
+        If DataGridView1.Rows.Count > 0 Then
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
+                DataGridView1.Rows.RemoveAt(0)
             Next
         End If
 
         Me.Validate()
         RulesBindingSource.EndEdit()
-        Preferences.Update(GarvetecDatas.Rules)
-        Preferences.Fill(GarvetecDatas.Rules)
+        Preferences.UpdateTable(GarvetecDatas.GetAddressTable)
+        Preferences.FillTable(GarvetecDatas.GetAddressTable)
         System.Media.SystemSounds.Asterisk.Play()
         MessageBox.Show("Готово")
     End Sub

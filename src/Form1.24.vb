@@ -5,7 +5,7 @@ Imports Microsoft.Office.Interop
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub DeleteSelectedItem(sender As Object, e As EventArgs)
+    Private Sub DeleteSelectedItem(sender As Object, e As EventArgs) Handles 指定中DATAナビ初期化するToolStripMenuItem.Click
         Dim ProductID = TextBox06.Text.ToString
         Dim foundRows As DataRow()
         Dim indexl As Object
@@ -14,13 +14,13 @@ Partial Public Class Form1
         ' Quotes are doubled so an apostrophe in the ID cannot break the filter. LIKE with %
         ' removes the first row whose ProductID starts with the text. An empty box matches every
         ' row.
-        foundRows = GarvetecDatas.tblCurrant.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+        foundRows = GarvetecDatas.GetReturnTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
         Try
             ' foundRows(0) throws when nothing matches. The catch then plays the error sound and
             ' sets i, which stops the success sound.
-            indexl = GarvetecDatas.tblCurrant.Rows.IndexOf(foundRows(0))
+            indexl = GarvetecDatas.GetReturnTable.Rows.IndexOf(foundRows(0))
 
-            GarvetecDatas.tblCurrant.Rows(indexl).Delete()
+            GarvetecDatas.GetReturnTable.Rows(indexl).Delete()
         Catch ex As Exception
             System.Media.SystemSounds.Hand.Play()
             i = 1
@@ -28,18 +28,18 @@ Partial Public Class Form1
         Try
             ' An item missing from this list, or the next, is skipped silently and does not affect
             ' i.
-            foundRows = GarvetecDatas.tblMyList.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+            foundRows = GarvetecDatas.GetRefundTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
 
-            indexl = GarvetecDatas.tblMyList.Rows.IndexOf(foundRows(0))
-            GarvetecDatas.tblMyList.Rows(indexl).Delete()
+            indexl = GarvetecDatas.GetRefundTable.Rows.IndexOf(foundRows(0))
+            GarvetecDatas.GetRefundTable.Rows(indexl).Delete()
         Catch ex As Exception
 
         End Try
         Try
-            foundRows = GarvetecDatas.tblBestD.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+            foundRows = GarvetecDatas.GetInvoiceTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
 
-            indexl = GarvetecDatas.tblBestD.Rows.IndexOf(foundRows(0))
-            GarvetecDatas.tblBestD.Rows(indexl).Delete()
+            indexl = GarvetecDatas.GetInvoiceTable.Rows.IndexOf(foundRows(0))
+            GarvetecDatas.GetInvoiceTable.Rows(indexl).Delete()
         Catch ex As Exception
 
         End Try
@@ -49,16 +49,16 @@ Partial Public Class Form1
             ' tables are saved.
             Me.Validate()
             Me.GetDataSource06.EndEdit()
-            Me.GetRecordSet06.Update(GarvetecDatas.tblCurrant)
+            Me.GetRecordSet06.Update(GarvetecDatas.GetReturnTable)
 
             Me.GetDataSource07.EndEdit()
-            Me.GetRecordSet07.Update(GarvetecDatas.tblMyList)
+            Me.GetRecordSet07.Update(GarvetecDatas.GetRefundTable)
 
             Me.GetDataSource08.EndEdit()
-            Me.GetRecordSet08.Update(GarvetecDatas.tblBestD)
-            Me.GetRecordSet06.Fill(GarvetecDatas.tblCurrant)
-            Me.GetRecordSet07.Fill(GarvetecDatas.tblMyList)
-            Me.GetRecordSet08.Fill(GarvetecDatas.tblBestD)
+            Me.GetRecordSet08.UpdateTable(GarvetecDatas.GetInvoiceTable)
+            Me.GetRecordSet06.Fill(GarvetecDatas.GetReturnTable)
+            Me.GetRecordSet07.Fill(GarvetecDatas.GetRefundTable)
+            Me.GetRecordSet08.Fill13(GarvetecDatas.GetInvoiceTable)
         Catch ex As Exception
 
         End Try
@@ -69,7 +69,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PaintRightAlignedCell(sender As Object, e As DataGridViewCellPaintingEventArgs)
+    Private Sub PaintRightAlignedCell(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles DataGridView1.CellPainting
         ' Only columns after index 6 are right-aligned. Others paint normally.
         If e.ColumnIndex > 6 Then
 
@@ -94,7 +94,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnRowSelected(sender As Object, e As EventArgs)
+    Private Sub OnRowSelected(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
 
         ' With no rows, CurrentCell would be Nothing.
         If DataGridView1.RowCount = 0 Then
