@@ -59,9 +59,9 @@ Public NotInheritable Class FixedPhrase1TableAdapter
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
         tableMapping.DataSetTable = StringTable.GetString(1992186618)
-        tableMapping.ColumnMappings.Add("ID", "ID_定型文1")
-        tableMapping.ColumnMappings.Add("Title", "名称")
-        tableMapping.ColumnMappings.Add("本文", "本文")
+        tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
+        tableMapping.ColumnMappings.Add("Title", StringTable.GetString(1992219517))
+        tableMapping.ColumnMappings.Add("本文", StringTable.GetString(1992186507))
         Me._adapter.TableMappings.Add(tableMapping)
         Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
         Me._adapter.DeleteCommand.Connection = Me.GetConnection

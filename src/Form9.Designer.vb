@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form9
     Inherits System.Windows.Forms.Form
 
@@ -114,11 +115,11 @@ Partial Class Form9
         Me.GetLanguageCombo = New System.Windows.Forms.ComboBox
         Me.ItemBindings = New System.Windows.Forms.BindingSource(Me._components)
         Me.GetStatusLabel = New System.Windows.Forms.Label
-        Me.GetItemsAdapter = New GarvetecDatasTableAdapter2
+        Me.GetItemsAdapter = New FixedPhrase1TableAdapter
         Me.GetCategoriesAdapter = New TableAdapterManager
-        Me.RegionsAdapter = New GarvetecDatasTableAdapter5
-        Me.StatusAdapter = New GarvetecDatasTableAdapter7
-        Me.GetSortAdapter = New GarvetecDatasTableAdapter8
+        Me.RegionsAdapter = New FixedPhrase2TableAdapter
+        Me.StatusAdapter = New FixedPhrase3TableAdapter
+        Me.GetSortAdapter = New FixedPhrase4TableAdapter
         Me.GetPageSizeCombo = New System.Windows.Forms.ComboBox
         Me.GetPrevButton = New System.Windows.Forms.Button
         Me.GetExportRadio = New System.Windows.Forms.RadioButton
@@ -773,7 +774,7 @@ Partial Class Form9
         '
         'StockBindings
         '
-        Me.StockBindings.DataMember = "BindingSource3"
+        Me.StockBindings.DataMember = StringTable.GetString(1992222454)
         Me.StockBindings.DataSource = Me.GetData
         '
         'GetData
@@ -807,7 +808,7 @@ Partial Class Form9
         '
         'GetItemsBindingSource
         '
-        Me.GetItemsBindingSource.DataMember = "BindingSource2"
+        Me.GetItemsBindingSource.DataMember = StringTable.GetString(1992186618)
         Me.GetItemsBindingSource.DataSource = Me.GetData
         '
         'GetMainTabs
@@ -973,18 +974,18 @@ Partial Class Form9
         'GetCategoryCombo
         '
         Me.GetCategoryCombo.DataSource = Me.GetStatusBindingSource
-        Me.GetCategoryCombo.DisplayMember = "nam"
+        Me.GetCategoryCombo.DisplayMember = StringTable.GetString(1992219517)
         Me.GetCategoryCombo.Font = New System.Drawing.Font("Mangal", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GetCategoryCombo.FormattingEnabled = True
         Me.GetCategoryCombo.Location = New System.Drawing.Point(13, 19)
         Me.GetCategoryCombo.Name = "BanksCombo"
         Me.GetCategoryCombo.Size = New System.Drawing.Size(304, 23)
         Me.GetCategoryCombo.TabIndex = 75
-        Me.GetCategoryCombo.ValueMember = "noid"
+        Me.GetCategoryCombo.ValueMember = StringTable.GetString(1992206404)
         '
         'GetStatusBindingSource
         '
-        Me.GetStatusBindingSource.DataMember = "bank"
+        Me.GetStatusBindingSource.DataMember = StringTable.GetString(1992187163)
         Me.GetStatusBindingSource.DataSource = Me.GetData
         '
         'GetSortByRadio
@@ -1000,18 +1001,18 @@ Partial Class Form9
         'GetSortCombo
         '
         Me.GetSortCombo.DataSource = Me.GetRegionsBindingSource
-        Me.GetSortCombo.DisplayMember = "nam"
+        Me.GetSortCombo.DisplayMember = StringTable.GetString(1992219517)
         Me.GetSortCombo.Font = New System.Drawing.Font("Mangal", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GetSortCombo.FormattingEnabled = True
         Me.GetSortCombo.Location = New System.Drawing.Point(13, 19)
         Me.GetSortCombo.Name = "ComboBox12"
         Me.GetSortCombo.Size = New System.Drawing.Size(304, 23)
         Me.GetSortCombo.TabIndex = 74
-        Me.GetSortCombo.ValueMember = "noid"
+        Me.GetSortCombo.ValueMember = StringTable.GetString(1992206404)
         '
         'GetRegionsBindingSource
         '
-        Me.GetRegionsBindingSource.DataMember = "BindingSource2"
+        Me.GetRegionsBindingSource.DataMember = StringTable.GetString(1992186839)
         Me.GetRegionsBindingSource.DataSource = Me.GetData
         '
         'GetAscendingRadio
@@ -1027,18 +1028,18 @@ Partial Class Form9
         'GetRegionCombo
         '
         Me.GetRegionCombo.DataSource = Me.GetCategoriesBindingSource
-        Me.GetRegionCombo.DisplayMember = "nam"
+        Me.GetRegionCombo.DisplayMember = StringTable.GetString(1992219517)
         Me.GetRegionCombo.Font = New System.Drawing.Font("Mangal", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GetRegionCombo.FormattingEnabled = True
         Me.GetRegionCombo.Location = New System.Drawing.Point(13, 19)
         Me.GetRegionCombo.Name = "ComboBox13"
         Me.GetRegionCombo.Size = New System.Drawing.Size(304, 23)
         Me.GetRegionCombo.TabIndex = 73
-        Me.GetRegionCombo.ValueMember = "noid"
+        Me.GetRegionCombo.ValueMember = StringTable.GetString(1992206404)
         '
         'GetCategoriesBindingSource
         '
-        Me.GetCategoriesBindingSource.DataMember = "BindingSource31"
+        Me.GetCategoriesBindingSource.DataMember = StringTable.GetString(1992186941)
         Me.GetCategoriesBindingSource.DataSource = Me.GetData
         '
         'SearchButton
@@ -1096,14 +1097,14 @@ Partial Class Form9
         'GetStatusCombo
         '
         Me.GetStatusCombo.DataSource = Me.GetItemsBindingSource
-        Me.GetStatusCombo.DisplayMember = "nam"
+        Me.GetStatusCombo.DisplayMember = StringTable.GetString(1992219517)
         Me.GetStatusCombo.Font = New System.Drawing.Font("Mangal", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GetStatusCombo.FormattingEnabled = True
         Me.GetStatusCombo.Location = New System.Drawing.Point(13, 19)
         Me.GetStatusCombo.Name = "ComboBox7"
         Me.GetStatusCombo.Size = New System.Drawing.Size(304, 23)
         Me.GetStatusCombo.TabIndex = 22
-        Me.GetStatusCombo.ValueMember = "noid"
+        Me.GetStatusCombo.ValueMember = StringTable.GetString(1992206404)
         '
         'GetSecondTabPage
         '
@@ -1316,18 +1317,18 @@ Partial Class Form9
         'GetLanguageCombo
         '
         Me.GetLanguageCombo.DataSource = Me.ItemBindings
-        Me.GetLanguageCombo.DisplayMember = "nam"
+        Me.GetLanguageCombo.DisplayMember = StringTable.GetString(1992219517)
         Me.GetLanguageCombo.Font = New System.Drawing.Font("Mangal", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GetLanguageCombo.FormattingEnabled = True
         Me.GetLanguageCombo.Location = New System.Drawing.Point(13, 19)
         Me.GetLanguageCombo.Name = StringTable.GetString(1992069903)
         Me.GetLanguageCombo.Size = New System.Drawing.Size(304, 23)
         Me.GetLanguageCombo.TabIndex = 22
-        Me.GetLanguageCombo.ValueMember = "noid"
+        Me.GetLanguageCombo.ValueMember = StringTable.GetString(1992206404)
         '
         'ItemBindings
         '
-        Me.ItemBindings.DataMember = "BindingSource51"
+        Me.ItemBindings.DataMember = StringTable.GetString(1992187489)
         Me.ItemBindings.DataSource = Me.GetData
         '
         'GetStatusLabel
@@ -1347,49 +1348,49 @@ Partial Class Form9
         '
         'GetCategoriesAdapter
         '
-        Me.GetCategoriesAdapter.SetBackupDataSetBeforeUpdate(False)
-        Me.GetCategoriesAdapter.SetTableAdapter01(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter02(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter03(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter04(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter05(Nothing)
-        Me.GetCategoriesAdapter.SetUpdateOrder(TableAdapterManager.TableAdapterOne.InsertUpdateDelete)
-        Me.GetCategoriesAdapter.SetTableAdapter06(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter07(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter08(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter09(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter10(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter11(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter12(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter13(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter14(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter15(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter16(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter17(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter18(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter19(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter20(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter21(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter22(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter23(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter24(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter25(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter26(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter27(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter28(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter29(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter30(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter31(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter32(Me.GetItemsAdapter)
-        Me.GetCategoriesAdapter.SetTableAdapter33(Me.RegionsAdapter)
-        Me.GetCategoriesAdapter.SetTableAdapter34(Me.StatusAdapter)
-        Me.GetCategoriesAdapter.SetTableAdapter35(Me.GetSortAdapter)
-        Me.GetCategoriesAdapter.SetTableAdapter36(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter37(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter38(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter39(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter40(Nothing)
-        Me.GetCategoriesAdapter.SetTableAdapter41(Nothing)
+        Me.GetCategoriesAdapter.BackupDataSetBeforeUpdate = False
+        Me.GetCategoriesAdapter.DGV1TableAdapter = Nothing
+        Me.GetCategoriesAdapter.DGV2TableAdapter = Nothing
+        Me.GetCategoriesAdapter.DGVsortTableAdapter = Nothing
+        Me.GetCategoriesAdapter.Form2CHKTableAdapter = Nothing
+        Me.GetCategoriesAdapter.From8statesTableAdapter = Nothing
+        Me.GetCategoriesAdapter.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.GetCategoriesAdapter.UserInfoTableAdapter = Nothing
+        Me.GetCategoriesAdapter.User項目SetC1TableAdapter = Nothing
+        Me.GetCategoriesAdapter.User項目SetC2TableAdapter = Nothing
+        Me.GetCategoriesAdapter.User項目SetC3TableAdapter = Nothing
+        Me.GetCategoriesAdapter.User項目SetC4TableAdapter = Nothing
+        Me.GetCategoriesAdapter.User項目SetTableAdapter = Nothing
+        Me.GetCategoriesAdapter.webORGsetTableAdapter = Nothing
+        Me.GetCategoriesAdapter.その他設定TableAdapter = Nothing
+        Me.GetCategoriesAdapter.オプションTableAdapter = Nothing
+        Me.GetCategoriesAdapter.出品中TableAdapter = Nothing
+        Me.GetCategoriesAdapter.出品中データー出力TableAdapter = Nothing
+        Me.GetCategoriesAdapter.印刷ラベルTableAdapter = Nothing
+        Me.GetCategoriesAdapter.印刷リストTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取引ナビCTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取引ナビDTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取引ナビMTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取引中TableAdapter = Nothing
+        Me.GetCategoriesAdapter.取引完了TableAdapter = Nothing
+        Me.GetCategoriesAdapter.取得ツールCTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取得ツールFTableAdapter = Nothing
+        Me.GetCategoriesAdapter.取得ツールRTableAdapter = Nothing
+        Me.GetCategoriesAdapter.口座登録TableAdapter = Nothing
+        Me.GetCategoriesAdapter.完了データー出力TableAdapter = Nothing
+        Me.GetCategoriesAdapter.完了ナビCTableAdapter = Nothing
+        Me.GetCategoriesAdapter.完了ナビDTableAdapter = Nothing
+        Me.GetCategoriesAdapter.完了ナビMTableAdapter = Nothing
+        Me.GetCategoriesAdapter.定型文1TableAdapter = Me.GetItemsAdapter
+        Me.GetCategoriesAdapter.定型文2TableAdapter = Me.RegionsAdapter
+        Me.GetCategoriesAdapter.定型文3TableAdapter = Me.StatusAdapter
+        Me.GetCategoriesAdapter.定型文4TableAdapter = Me.GetSortAdapter
+        Me.GetCategoriesAdapter.掲示板TableAdapter = Nothing
+        Me.GetCategoriesAdapter.時間指定TableAdapter = Nothing
+        Me.GetCategoriesAdapter.発送Option2TableAdapter = Nothing
+        Me.GetCategoriesAdapter.発送OptionTableAdapter = Nothing
+        Me.GetCategoriesAdapter.発送種類TableAdapter = Nothing
+        Me.GetCategoriesAdapter.評価文TableAdapter = Nothing
         '
         'RegionsAdapter
         '
@@ -1574,4 +1575,59 @@ Partial Class Form9
         Me.ResumeLayout(False)
 
     End Sub
+
+    Private _components As System.ComponentModel.IContainer
+    Friend WithEvents AmountLabel As System.Windows.Forms.Label
+    Friend WithEvents GetOptionsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents GetData As GarvetecDatasDataSet
+    Friend WithEvents GetFirstOptionRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetSecondOptionRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GetMainTabs As System.Windows.Forms.TabControl
+    Friend WithEvents GetFirstTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents NoticeLabel As System.Windows.Forms.Label
+    Friend WithEvents GetSearchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetFilterGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents GetCategoryCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetStatusBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GetSortByRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetSortCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetRegionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GetAscendingRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetRegionCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetCategoriesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SearchButton As System.Windows.Forms.Button
+    Friend WithEvents GetBuyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetClearButton As System.Windows.Forms.Button
+    Friend WithEvents GetSellRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetResetButton As System.Windows.Forms.Button
+    Friend WithEvents GetStatusCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetSecondTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents GetNotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetDetailsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents GetMonthRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetQuarterRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetReportGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents GetApplyButton As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents HelpInfoButton As System.Windows.Forms.Button
+    Friend WithEvents GetLanguageCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents GetItemsAdapter As FixedPhrase1TableAdapter
+    Friend WithEvents GetCategoriesAdapter As TableAdapterManager
+    Friend WithEvents RegionsAdapter As FixedPhrase2TableAdapter
+    Friend WithEvents StatusAdapter As FixedPhrase3TableAdapter
+    Friend WithEvents GetSortAdapter As FixedPhrase4TableAdapter
+    Friend WithEvents GetPageSizeCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetPrevButton As System.Windows.Forms.Button
+    Friend WithEvents GetExportRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetNextButton As System.Windows.Forms.Button
+    Friend WithEvents ListRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetPrintButton As System.Windows.Forms.Button
+    Friend WithEvents GetExportCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents DetailRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetViewCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents GetSummaryRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GetYearCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents PendingLabel As System.Windows.Forms.Label
 End Class

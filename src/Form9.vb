@@ -5,7 +5,7 @@ Partial Public Class Form9
 
     Friend WithEvents CategoryBox As System.Windows.Forms.ComboBox
     Friend WithEvents ItemBindings As System.Windows.Forms.BindingSource
-    Friend WithEvents RecordSource As BulletinTableAdapter
+    Friend WithEvents RecordSource As GarvetecDatasTableAdapter9
     Friend WithEvents ByteCounter As System.Windows.Forms.Label
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
@@ -53,12 +53,12 @@ Partial Public Class Form9
     Private Sub LoadData(ByVal sender As System.Object, _
                          ByVal e As System.EventArgs) _
           Handles MyBase.Load
-        Catalog.Fill21(GetData.Options)
-        RecordSource.FillTable(GetData.Bulletins)
-        GetSortAdapter.Fill(GetData.Statuses)
-        GetRegionsAdapter.Fill(GetData.Regions)
-        GetCategoriesAdapter.Fill(GetData.Categories)
-        GetItemsAdapter.Fill(GetData.Items)
+        Catalog.Fill21(GetData.GetVoteTable())
+        RecordSource.FillTable(GetData.GetWatchTable())
+        GetSortAdapter.Fill(GetData.GetProfileTable())
+        RegionsAdapter.Fill(GetData.GetDiscountTable())
+        StatusAdapter.Fill(GetData.GetTagTable())
+        GetItemsAdapter.Fill(GetData.GetCouponTable())
         ' Every sort is set after the fills so each list is ordered over the loaded rows.
         GetItemsBindingSource.Sort = StringTable.GetString(1992219517)
         GetCategoriesBindingSource.Sort = StringTable.GetString(1992219517)
@@ -68,16 +68,16 @@ Partial Public Class Form9
 
         ' Rows(0) assumes Options holds at least one row after the fill. An empty table throws
         ' before any visibility is set.
-        If GetData.Options.Rows(0)(StringTable.GetString(1992222646)) = StringTable.GetString(1992043723) Then
-            SlotPanel.Visible = True
+        If GetData.GetVoteTable().Rows(0)(StringTable.GetString(1992222646)) = StringTable.GetString(1992043723) Then
+            SellPanel.Visible = True
             SlotOneRadio.Visible = True
             SlotTwoRadio.Visible = True
             SlotThreeRadio.Visible = True
         Else
-            SlotPanel.Visible = False
+            SellPanel.Visible = False
             ' When Store is 0 the slot radios keep their designer visibility even though SlotPanel
             ' is hidden.
-            If AppRuntime.GetForms.MainForm.Store <> 0 Then
+            If My.Forms.Form1.Store <> 0 Then
                 SlotOneRadio.Visible = False
                 SlotTwoRadio.Visible = False
                 SlotThreeRadio.Visible = False
@@ -129,17 +129,17 @@ Partial Public Class Form9
         GetItemsBindingSource.EndEdit()
         ' Closing is never cancelled here, so an exception from any Update stops the remaining
         ' tables from being saved.
-        GetItemsAdapter.Update(GetData.Items)
+        GetItemsAdapter.Update(GetData.GetCouponTable())
         GetCategoriesBindingSource.EndEdit()
-        GetCategoriesAdapter.Update(GetData.Categories)
+        StatusAdapter.Update(GetData.GetTagTable())
         GetRegionsBindingSource.EndEdit()
-        GetRegionsAdapter.Update(GetData.Regions)
+        RegionsAdapter.Update(GetData.GetDiscountTable())
         GetStatusBindingSource.EndEdit()
-        GetSortAdapter.Update(GetData.Statuses)
+        GetSortAdapter.Update(GetData.GetProfileTable())
         ItemBindings.EndEdit()
-        RecordSource.UpdateTable(GetData.Bulletins)
+        RecordSource.UpdateTable(GetData.GetWatchTable())
         StockBindings.EndEdit()
-        Catalog.UpdateData(GetData.Options)
+        Catalog.UpdateData(GetData.GetVoteTable())
 
     End Sub
 
@@ -150,7 +150,7 @@ Partial Public Class Form9
     ''' <param name="e">e as system.eventargs</param>
     ''' <remarks>label.text へ残り入力バイト数 (1024 まで) を表示するイベント</remarks>
     Private Sub UpdateByteCount(ByVal sender As System.Object, _
-                             ByVal e As System.EventArgs)
+                             ByVal e As System.EventArgs) Handles GetNotesTextBox.TextChanged
 
         Dim s As String = GetNotesTextBox.Text
         ' Shift_JIS counts one byte per ASCII character and two per full-width character, so
@@ -185,7 +185,7 @@ Partial Public Class Form9
     ''' <param name="E">イベントアーギュメント</param>
     ''' <remarks></remarks>
     Private Sub SelectPrimaryItem(ByVal Sender As System.Object, _
-                                  ByVal E As System.EventArgs)
+                                  ByVal E As System.EventArgs) Handles GetStatusCombo.SelectedIndexChanged
 
         ' A non-numeric or Nothing SelectedValue makes Parse throw, which is silently ignored, so
         ' the search text keeps its old value.
@@ -195,9 +195,9 @@ Partial Public Class Form9
             ' _hostState holds the code here and is then overwritten with the row index. If no row
             ' matches, row(0) throws and the catch leaves the search text unchanged. If several
             ' rows match, only the first is used.
-            Dim row As DataRow() = Me.GetData.Items.Select("Code" & "=" & _hostState & String.Empty)
-            _hostState = Me.GetData.Items.Rows.IndexOf(row(0))
-            GetSearchTextBox.Text = Me.GetData.Items.Rows(_hostState).Item("Vol")
+            Dim row As DataRow() = Me.GetData.GetCouponTable().Select("Code" & "=" & _hostState & String.Empty)
+            _hostState = Me.GetData.GetCouponTable().Rows.IndexOf(row(0))
+            GetSearchTextBox.Text = Me.GetData.GetCouponTable().Rows(_hostState).Item("Vol")
 
         Catch ex As Exception
 
@@ -213,16 +213,16 @@ Partial Public Class Form9
     ''' <param name="E">イベントアーギュメント</param>
     ''' <remarks></remarks>
     Private Sub SelectSecondaryItem(ByVal Sender As System.Object, _
-                                    ByVal E As System.EventArgs)
+                                    ByVal E As System.EventArgs) Handles GetRegionCombo.SelectedIndexChanged
 
         Try
             _hostState = Integer.Parse(GetRegionCombo.SelectedValue)
 
             ' Same flow as the status combo but against Categories: a missing code ends in the
             ' empty catch and a duplicate code takes the first row.
-            Dim row As DataRow() = Me.GetData.Categories.Select("Code" & "=" & _hostState & String.Empty)
-            _hostState = Me.GetData.Categories.Rows.IndexOf(row(0))
-            GetSearchTextBox.Text = Me.GetData.Categories.Rows(_hostState).Item("Vol")
+            Dim row As DataRow() = Me.GetData.GetTagTable().Select("Code" & "=" & _hostState & String.Empty)
+            _hostState = Me.GetData.GetTagTable().Rows.IndexOf(row(0))
+            GetSearchTextBox.Text = Me.GetData.GetTagTable().Rows(_hostState).Item("Vol")
 
         Catch ex As Exception
 

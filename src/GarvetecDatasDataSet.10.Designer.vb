@@ -121,19 +121,19 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitializeColumns()
-            Me._columnOne = MyBase.Columns("id")
-            Me._columnTwo = MyBase.Columns("定型")
-            Me._bodyColumn = MyBase.Columns("定型文")
+            Me._columnOne = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._columnTwo = MyBase.Columns(StringTable.GetString(1992219517))
+            Me._bodyColumn = MyBase.Columns(StringTable.GetString(1992186507))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub BuildColumns()
-            Me._columnOne = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnOne = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._columnOne)
-            Me._columnTwo = New Global.System.Data.DataColumn("定型", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnTwo = New Global.System.Data.DataColumn(StringTable.GetString(1992219517), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._columnTwo)
-            Me._bodyColumn = New Global.System.Data.DataColumn("定型文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._bodyColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992186507), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._bodyColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._columnOne}, true))
             Me._columnOne.AllowDBNull = false
@@ -428,16 +428,16 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitializeColumns()
-            Me._idColumn = MyBase.Columns("id")
-            Me._nameColumn = MyBase.Columns("発送Option2")
+            Me._idColumn = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._nameColumn = MyBase.Columns(StringTable.GetString(1992271944))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub BuildColumns()
-            Me._idColumn = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._idColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idColumn)
-            Me._nameColumn = New Global.System.Data.DataColumn("発送Option2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._nameColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992271944), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._nameColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AllowDBNull = false

@@ -324,19 +324,19 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me._idColumn = MyBase.Columns("ID")
-            Me._shortTextColumn = MyBase.Columns("タイトル")
-            Me._longTextColumn = MyBase.Columns("本文")
+            Me._idColumn = MyBase.Columns(StringTable.GetString(1992206404))
+            Me._shortTextColumn = MyBase.Columns(StringTable.GetString(1992219517))
+            Me._longTextColumn = MyBase.Columns(StringTable.GetString(1992186507))
         End Sub
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me._idColumn = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me._idColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idColumn)
-            Me._shortTextColumn = New Global.System.Data.DataColumn("タイトル", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._shortTextColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992219517), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._shortTextColumn)
-            Me._longTextColumn = New Global.System.Data.DataColumn("本文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._longTextColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992186507), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._longTextColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AllowDBNull = false

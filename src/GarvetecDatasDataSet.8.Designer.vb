@@ -55,19 +55,19 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.IdColumn = MyBase.Columns("ID_掲示板")
-            Me.NameColumn = MyBase.Columns("名称")
-            Me.MessageColumn = MyBase.Columns("本文")
+            Me.IdColumn = MyBase.Columns(StringTable.GetString(1992206404))
+            Me.NameColumn = MyBase.Columns(StringTable.GetString(1992219517))
+            Me.MessageColumn = MyBase.Columns(StringTable.GetString(1992186507))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.IdColumn = New Global.System.Data.DataColumn("ID_掲示板", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.IdColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.IdColumn)
-            Me.NameColumn = New Global.System.Data.DataColumn("名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.NameColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992219517), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.NameColumn)
-            Me.MessageColumn = New Global.System.Data.DataColumn("本文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.MessageColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992186507), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.MessageColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.IdColumn}, true))
             Me.IdColumn.AllowDBNull = false
@@ -396,19 +396,19 @@ Partial Public NotInheritable Class GarvetecDatasDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.IdColumn = MyBase.Columns("ID_定型文1")
-            Me.NameColumn = MyBase.Columns("名称")
-            Me.MessageColumn = MyBase.Columns("本文")
+            Me.IdColumn = MyBase.Columns(StringTable.GetString(1992206404))
+            Me.NameColumn = MyBase.Columns(StringTable.GetString(1992219517))
+            Me.MessageColumn = MyBase.Columns(StringTable.GetString(1992186507))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.IdColumn = New Global.System.Data.DataColumn("ID_定型文1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.IdColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992206404), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.IdColumn)
-            Me.NameColumn = New Global.System.Data.DataColumn("名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.NameColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992219517), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.NameColumn)
-            Me.MessageColumn = New Global.System.Data.DataColumn("本文", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.MessageColumn = New Global.System.Data.DataColumn(StringTable.GetString(1992186507), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.MessageColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.IdColumn}, true))
             Me.IdColumn.AllowDBNull = false

@@ -104,9 +104,9 @@ Public NotInheritable Class GarvetecDatasTableAdapter9
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
         tableMapping.DataSetTable = StringTable.GetString(1992187489)
-        tableMapping.ColumnMappings.Add("ID", "ID_掲示板")
-        tableMapping.ColumnMappings.Add("Auxiliary", "名称")
-        tableMapping.ColumnMappings.Add("Illustrate", "本文")
+        tableMapping.ColumnMappings.Add("ID", StringTable.GetString(1992206404))
+        tableMapping.ColumnMappings.Add("Auxiliary", StringTable.GetString(1992219517))
+        tableMapping.ColumnMappings.Add("Illustrate", StringTable.GetString(1992186507))
         Me._adapter.TableMappings.Add(tableMapping)
         Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
         Me._adapter.DeleteCommand.Connection = Me.GetConnection
