@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits Form
 
 
-    Private Sub OnSortedColumnChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSortedColumnChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResultGrid.Sorted
 
         Dim column As DataGridViewColumn = ResultGrid.SortedColumn
         ' The header of column 10 is reset unless the sort is on column 10 or column 14.
@@ -40,7 +40,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ConfirmAndSave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfirmAndSave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
         If ItemsGrid.RowCount = 0 Then Exit Sub
 
@@ -73,16 +73,16 @@ Partial Public Class Form1
                         Dim dr2 As DataRow = drv2.Row
                         Dim indexRow2 As Integer = dr2.Table.Rows.IndexOf(dr2)
 
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Страхователь") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Страхователь")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("ЕРПО") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("ЕРПО")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Объект страхования") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Объект страхования")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Риск") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Риск")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Страховая сумма/Лимит ответственности") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Страховая сумма/Лимит ответственности")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Ставка") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Ставка")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Cрок страхования") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Cрок страхования")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Страховая премия") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Страховая премия")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Документ") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Документ")
-                        Me.GarvetecDatas.ActiveRecords.Rows(indexRow2)("Приложение") = Me.GarvetecDatas.ActiveRecords.Rows(indexRow)("Приложение")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Страхователь") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Страхователь")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("ЕРПО") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("ЕРПО")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Объект страхования") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Объект страхования")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Риск") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Риск")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Страховая сумма/Лимит ответственности") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Страховая сумма/Лимит ответственности")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Ставка") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Ставка")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Cрок страхования") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Cрок страхования")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Страховая премия") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Страховая премия")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Документ") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Документ")
+                        Me.GarvetecDatas.GetMessageTable().Rows(indexRow2)("Приложение") = Me.GarvetecDatas.GetMessageTable().Rows(indexRow)("Приложение")
                     End If
                 Next
 
@@ -95,8 +95,8 @@ Partial Public Class Form1
                 Me.Validate()
                 Me.GridBindingSource.EndEdit()
 
-                Me.Lookup.Update(Me.GarvetecDatas.ActiveRecords)
-                Me.Lookup.UpdateRecords(Me.GarvetecDatas.ActiveRecords)
+                Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
+                Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
                 HighlightRows()
                 My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
             Catch ex As Exception
@@ -134,12 +134,12 @@ Partial Public Class Form1
             MaxPriceBox.Text = String.Empty
             ItemIdBox.Text = String.Empty
             MinPriceBox.Text = String.Empty
-            EntryField26.Text = String.Empty
+            TextBox07.Text = String.Empty
             SearchBox3.Text = String.Empty
             NameBox.Text = String.Empty
             EmailBox.Text = String.Empty
             PhoneBox.Text = String.Empty
-            EntryField31.Text = String.Empty
+            AddressBox.Text = String.Empty
             NotesBox.Text = String.Empty
             ModeCombo.Text = String.Empty
             ServerCombo.Text = String.Empty
@@ -162,7 +162,7 @@ Partial Public Class Form1
             Browser.Navigate("about:blank")
         End If
     End Sub
-    Private Sub DeleteSelectedRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
 
         If ItemsGrid.RowCount = 0 Then Exit Sub
@@ -202,17 +202,17 @@ Partial Public Class Form1
                         ' row for this number, dds(0) throws. The empty Catch then skips the
                         ' remaining detail tables for this record, and the record itself is still
                         ' deleted below.
-                        dds = GarvetecDatas.ActiveDetails1.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii As Integer = GarvetecDatas.ActiveDetails1.Rows.IndexOf(dds(0))
-                        GarvetecDatas.ActiveDetails1.Rows(iiii).Delete()
+                        dds = GarvetecDatas.GetReturnTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii As Integer = GarvetecDatas.GetReturnTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetReturnTable().Rows(iiii).Delete()
 
-                        dds = GarvetecDatas.ActiveDetails2.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii2 As Integer = GarvetecDatas.ActiveDetails2.Rows.IndexOf(dds(0))
-                        GarvetecDatas.ActiveDetails2.Rows(iiii2).Delete()
+                        dds = GarvetecDatas.GetRefundTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii2 As Integer = GarvetecDatas.GetRefundTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetRefundTable().Rows(iiii2).Delete()
 
-                        dds = GarvetecDatas.ActiveDetails3.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii3 As Integer = GarvetecDatas.ActiveDetails3.Rows.IndexOf(dds(0))
-                        GarvetecDatas.ActiveDetails3.Rows(iiii3).Delete()
+                        dds = GarvetecDatas.GetInvoiceTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii3 As Integer = GarvetecDatas.GetInvoiceTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetInvoiceTable().Rows(iiii3).Delete()
 
                     Catch ex As Exception
                     End Try
@@ -220,23 +220,23 @@ Partial Public Class Form1
                     ' Delete marks an unchanged row as Deleted and keeps it in Rows until the
                     ' changes are accepted. Positions taken for the other selected rows therefore
                     ' still point at the same rows.
-                    GarvetecDatas.ActiveRecords.Rows(index).Delete()
+                    GarvetecDatas.GetMessageTable().Rows(index).Delete()
                 Next
 
                 Me.Validate()
                 Me.GridBindingSource.EndEdit()
                 ' The main table is saved first, then the detail tables. If one Update throws, the
                 ' Catch runs and the tables after it are not saved in this call.
-                Me.Lookup.Update(Me.GarvetecDatas.ActiveRecords)
+                Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
 
                 Me.GetDataSource06.EndEdit()
-                Me.GetRecordSet06.Update(Me.GarvetecDatas.ActiveDetails1)
+                Me.GetRecordSet06.Update(Me.GarvetecDatas.GetReturnTable())
 
                 Me.GetDataSource07.EndEdit()
-                Me.GetRecordSet07.Update(Me.GarvetecDatas.ActiveDetails2)
+                Me.GetRecordSet07.Update(Me.GarvetecDatas.GetRefundTable())
 
                 Me.GetDataSource08.EndEdit()
-                Me.GetRecordSet08.Update(Me.GarvetecDatas.ActiveDetails3)
+                Me.GetRecordSet08.UpdateTable(Me.GarvetecDatas.GetInvoiceTable())
                 My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
 
             End If
@@ -252,15 +252,15 @@ Partial Public Class Form1
         Progress = 0
     End Sub
 
-    Private Sub DeleteSelectedItems(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetClickButton02.Click
 
-        If CopiesGrid.RowCount = 0 Then Exit Sub
+        If DataGridView1.RowCount = 0 Then Exit Sub
 
         Try
 
             Dim countrow = 0
 
-            For Each dr As DataGridViewRow In CopiesGrid.SelectedRows
+            For Each dr As DataGridViewRow In DataGridView1.SelectedRows
                 countrow += 1
             Next
 
@@ -273,47 +273,47 @@ Partial Public Class Form1
 
                 ' The copy tables are handled the same way as the active tables in
                 ' DeleteSelectedRecords, with the same skip when a detail row is missing.
-                For Each dr As DataGridViewRow In CopiesGrid.SelectedRows
+                For Each dr As DataGridViewRow In DataGridView1.SelectedRows
 
-                    Dim drv As DataRowView = CopiesGrid.Rows.Item(dr.Index).DataBoundItem
+                    Dim drv As DataRowView = DataGridView1.Rows.Item(dr.Index).DataBoundItem
                     Dim dr2 As DataRow = drv.Row
                     Dim index As Integer = dr2.Table.Rows.IndexOf(dr2)
                     Try
                         Dim nnn As Object
-                        nnn = CopiesGrid.Rows.Item(dr.Index).Cells.Item(0).Value
+                        nnn = DataGridView1.Rows.Item(dr.Index).Cells.Item(0).Value
                         Dim dds As DataRow()
 
-                        dds = GarvetecDatas.CopyDetails1.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii As Integer = GarvetecDatas.CopyDetails1.Rows.IndexOf(dds(0))
-                        GarvetecDatas.CopyDetails1.Rows(iiii).Delete()
+                        dds = GarvetecDatas.GetReportTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii As Integer = GarvetecDatas.GetReportTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetReportTable().Rows(iiii).Delete()
 
-                        dds = GarvetecDatas.CopyDetails2.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii2 As Integer = GarvetecDatas.CopyDetails2.Rows.IndexOf(dds(0))
-                        GarvetecDatas.CopyDetails2.Rows(iiii2).Delete()
+                        dds = GarvetecDatas.GetSessionTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii2 As Integer = GarvetecDatas.GetSessionTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetSessionTable().Rows(iiii2).Delete()
 
-                        dds = GarvetecDatas.CopyDetails3.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii3 As Integer = GarvetecDatas.CopyDetails3.Rows.IndexOf(dds(0))
-                        GarvetecDatas.CopyDetails3.Rows(iiii3).Delete()
+                        dds = GarvetecDatas.GetLogTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii3 As Integer = GarvetecDatas.GetLogTable().Rows.IndexOf(dds(0))
+                        GarvetecDatas.GetLogTable().Rows(iiii3).Delete()
 
 
                     Catch ex As Exception
 
                     End Try
-                    GarvetecDatas.CopyRecords.Rows(index).Delete()
+                    GarvetecDatas.GetAddressTable().Rows(index).Delete()
                 Next
 
                 Me.Validate()
                 Me.RulesBindingSource.EndEdit()
-                Me.Preferences.Update(Me.GarvetecDatas.CopyRecords)
+                Me.Preferences.UpdateTable(Me.GarvetecDatas.GetAddressTable())
 
                 Me.GetDataSource03.EndEdit()
-                Me.GetRecordSet03.Update(Me.GarvetecDatas.CopyDetails1)
+                Me.GetRecordSet03.Update(Me.GarvetecDatas.GetReportTable())
 
                 Me.GetDataSource04.EndEdit()
-                Me.GetRecordSet04.Update(Me.GarvetecDatas.CopyDetails2)
+                Me.GetRecordSet04.Update(Me.GarvetecDatas.GetSessionTable())
 
                 Me.GetDataSource05.EndEdit()
-                Me.GetRecordSet05.Update(Me.GarvetecDatas.CopyDetails3)
+                Me.GetRecordSet05.UpdateTable(Me.GarvetecDatas.GetLogTable())
 
                 My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
 
@@ -324,7 +324,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub MoveSelectedRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MoveSelectedRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
         If ItemsGrid.RowCount = 0 Then Exit Sub
 
@@ -336,7 +336,7 @@ Partial Public Class Form1
             ' ones and the active table has no leftover changes.
             Validate()
             GridBindingSource.EndEdit()
-            Lookup.Update(GarvetecDatas.ActiveRecords)
+            Lookup.UpdateTable(GarvetecDatas.GetMessageTable())
 
             Dim countrow = 0
 
@@ -359,25 +359,25 @@ Partial Public Class Form1
                         nnn = ItemsGrid.Rows.Item(dr.Index).Cells.Item(0).Value
                         Dim dds As DataRow()
 
-                        dds = Me.GarvetecDatas.ActiveDetails1.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii As Integer = Me.GarvetecDatas.ActiveDetails1.Rows.IndexOf(dds(0))
+                        dds = Me.GarvetecDatas.GetReturnTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii As Integer = Me.GarvetecDatas.GetReturnTable().Rows.IndexOf(dds(0))
                         ' LoadDataRow copies the values by position, so each copy table needs the
                         ' same column order as its active table. Passing False leaves the new row
                         ' Added (or Modified, if a row with the same key exists), which is what
                         ' makes the later Update write it. The copy has to be taken before Delete,
                         ' because the values of a Deleted row can no longer be read.
-                        Me.GarvetecDatas.CopyDetails1.LoadDataRow(Me.GarvetecDatas.ActiveDetails1.Rows(iiii).ItemArray, False)
-                        Me.GarvetecDatas.ActiveDetails1.Rows(iiii).Delete()
+                        Me.GarvetecDatas.GetReportTable().LoadDataRow(Me.GarvetecDatas.GetReturnTable().Rows(iiii).ItemArray, False)
+                        Me.GarvetecDatas.GetReturnTable().Rows(iiii).Delete()
 
-                        dds = Me.GarvetecDatas.ActiveDetails2.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii2 As Integer = Me.GarvetecDatas.ActiveDetails2.Rows.IndexOf(dds(0))
-                        Me.GarvetecDatas.CopyDetails2.LoadDataRow(Me.GarvetecDatas.ActiveDetails2.Rows(iiii2).ItemArray, False)
-                        Me.GarvetecDatas.ActiveDetails2.Rows(iiii2).Delete()
+                        dds = Me.GarvetecDatas.GetRefundTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii2 As Integer = Me.GarvetecDatas.GetRefundTable().Rows.IndexOf(dds(0))
+                        Me.GarvetecDatas.GetSessionTable().LoadDataRow(Me.GarvetecDatas.GetRefundTable().Rows(iiii2).ItemArray, False)
+                        Me.GarvetecDatas.GetRefundTable().Rows(iiii2).Delete()
 
-                        dds = Me.GarvetecDatas.ActiveDetails3.Select("TagebuchNr='" + nnn.ToString + "'")
-                        Dim iiii3 As Integer = Me.GarvetecDatas.ActiveDetails3.Rows.IndexOf(dds(0))
-                        Me.GarvetecDatas.CopyDetails3.LoadDataRow(Me.GarvetecDatas.ActiveDetails3.Rows(iiii3).ItemArray, False)
-                        Me.GarvetecDatas.ActiveDetails3.Rows(iiii3).Delete()
+                        dds = Me.GarvetecDatas.GetInvoiceTable().Select("TagebuchNr='" + nnn.ToString + "'")
+                        Dim iiii3 As Integer = Me.GarvetecDatas.GetInvoiceTable().Rows.IndexOf(dds(0))
+                        Me.GarvetecDatas.GetLogTable().LoadDataRow(Me.GarvetecDatas.GetInvoiceTable().Rows(iiii3).ItemArray, False)
+                        Me.GarvetecDatas.GetInvoiceTable().Rows(iiii3).Delete()
 
 
                     Catch ex As Exception
@@ -385,10 +385,10 @@ Partial Public Class Form1
 
                     ' If a detail lookup above failed, the record is still moved. Its detail rows
                     ' that were not reached stay in the active tables.
-                    Me.GarvetecDatas.CopyRecords.LoadDataRow(Me.GarvetecDatas.ActiveRecords.Rows(index).ItemArray, False)
+                    Me.GarvetecDatas.GetAddressTable().LoadDataRow(Me.GarvetecDatas.GetMessageTable().Rows(index).ItemArray, False)
 
 
-                    Me.GarvetecDatas.ActiveRecords.Rows(index).Delete()
+                    Me.GarvetecDatas.GetMessageTable().Rows(index).Delete()
 
                 Next
 
@@ -396,28 +396,28 @@ Partial Public Class Form1
                 ' the Catch runs and the tables after it are not saved in this call.
                 Me.Validate()
                 Me.GridBindingSource.EndEdit()
-                Me.Lookup.Update(Me.GarvetecDatas.ActiveRecords)
+                Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
 
                 Me.RulesBindingSource.EndEdit()
-                Me.Preferences.Update(Me.GarvetecDatas.CopyRecords)
+                Me.Preferences.UpdateTable(Me.GarvetecDatas.GetAddressTable())
 
                 Me.GetDataSource06.EndEdit()
-                Me.GetRecordSet06.Update(Me.GarvetecDatas.ActiveDetails1)
+                Me.GetRecordSet06.Update(Me.GarvetecDatas.GetReturnTable())
 
                 Me.GetDataSource07.EndEdit()
-                Me.GetRecordSet07.Update(Me.GarvetecDatas.ActiveDetails2)
+                Me.GetRecordSet07.Update(Me.GarvetecDatas.GetRefundTable())
 
                 Me.GetDataSource08.EndEdit()
-                Me.GetRecordSet08.Update(Me.GarvetecDatas.ActiveDetails3)
+                Me.GetRecordSet08.UpdateTable(Me.GarvetecDatas.GetInvoiceTable())
 
                 Me.GetDataSource03.EndEdit()
-                Me.GetRecordSet03.Update(Me.GarvetecDatas.CopyDetails1)
+                Me.GetRecordSet03.Update(Me.GarvetecDatas.GetReportTable())
 
                 Me.GetDataSource04.EndEdit()
-                Me.GetRecordSet04.Update(Me.GarvetecDatas.CopyDetails2)
+                Me.GetRecordSet04.Update(Me.GarvetecDatas.GetSessionTable())
 
                 Me.GetDataSource05.EndEdit()
-                Me.GetRecordSet05.Update(Me.GarvetecDatas.CopyDetails3)
+                Me.GetRecordSet05.UpdateTable(Me.GarvetecDatas.GetLogTable())
                 My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
 
                 ' Unlike in DeleteSelectedRecords, this runs only after a confirmed move.

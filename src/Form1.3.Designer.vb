@@ -5,7 +5,7 @@ Partial Class Form1
     Friend WithEvents ItemsGrid As System.Windows.Forms.DataGridView
     Friend WithEvents GarvetecDatas As ZalvaZo.GarvetecDatasDataSet
     Friend WithEvents GridBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Lookup As ZalvaZo.InProgressTableAdapter
+    Friend WithEvents Lookup As ZalvaZo.OleDbTableAdapter3
     Friend WithEvents SearchFilter As ZalvaZo.TableAdapterManager
     Friend WithEvents DateMask As System.Windows.Forms.MaskedTextBox
     Friend WithEvents DetailBindingSource As System.Windows.Forms.BindingSource

@@ -26,7 +26,7 @@ Partial Class Form1
     Friend WithEvents DataSource07 As System.Windows.Forms.BindingSource
     Friend WithEvents TradeNaviDTableAdapter As ZalvaZo.TradeNavDTableAdapter
     Friend WithEvents DataSource08 As System.Windows.Forms.BindingSource
-    Friend WithEvents TradeNaviMTableAdapter As ZalvaZo.TradeNavMTableAdapter
+    Friend WithEvents TradeNaviMTableAdapter As ZalvaZo.GarvetecDatasTableAdapter15
     Friend WithEvents ImagePanel As System.Windows.Forms.Panel
     Friend WithEvents PictureBox01 As System.Windows.Forms.PictureBox
     Friend WithEvents MenuItem02 As System.Windows.Forms.ToolStripMenuItem
@@ -36,7 +36,7 @@ Partial Class Form1
     Friend WithEvents MenuItem05 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem06 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataSource09 As System.Windows.Forms.BindingSource
-    Friend WithEvents BoardTableAdapter As ZalvaZo.BulletinTableAdapter
+    Friend WithEvents BoardTableAdapter As ZalvaZo.GarvetecDatasTableAdapter9
     Friend WithEvents DataSource10 As System.Windows.Forms.BindingSource
     Friend WithEvents Template1TableAdapter As ZalvaZo.FixedPhrase1TableAdapter
     Friend WithEvents DataSource11 As System.Windows.Forms.BindingSource

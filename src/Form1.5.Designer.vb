@@ -17,7 +17,7 @@ Partial Class Form1
     Friend WithEvents FilterBinding As System.Windows.Forms.BindingSource
     Friend WithEvents ThirdModel As ZalvaZo.OtherSettingsTableAdapter
     Friend WithEvents ExportBinding As System.Windows.Forms.BindingSource
-    Friend WithEvents FourthModel As ZalvaZo.PrintListTableAdapter
+    Friend WithEvents FourthModel As ZalvaZo.GarvetecDatasTableAdapter3
     Friend WithEvents GridMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
     Friend WithEvents ResultGrid As System.Windows.Forms.DataGridView
@@ -34,7 +34,7 @@ Partial Class Form1
     Friend WithEvents LookupBinding As System.Windows.Forms.BindingSource
     Friend WithEvents FifthModel As FifthRecord
     Friend WithEvents ListBinding As System.Windows.Forms.BindingSource
-    Friend WithEvents SixthModel As ZalvaZo.ShippingOption2TableAdapter
+    Friend WithEvents SixthModel As ZalvaZo.GarvetecDatasTableAdapter12
     Private WithEvents ItemList As System.Windows.Forms.ListView
     Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
     Friend WithEvents SizeColumn As System.Windows.Forms.ColumnHeader

@@ -150,7 +150,7 @@ Partial Public Class Form1
                 ' Each guarded Fill follows the same rule. A failing Fill runs the schema commands
                 ' in its catch and fills again. If the refill also throws, the outer catch at 289
                 ' reports and exits.
-                EighthModel.Fill(GarvetecDatas.EighthModelTable)
+                PrintLabelTableAdapter.Fill(GarvetecDatas.GetExportTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -163,7 +163,7 @@ Partial Public Class Form1
                 CMD_1.CommandText = StringTable.GetString(1992087060)
                 CMD_1.ExecuteNonQuery()
                 accdbconn.Close()
-                EighthModel.Fill(GarvetecDatas.EighthModelTable)
+                PrintLabelTableAdapter.Fill(GarvetecDatas.GetExportTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -175,10 +175,10 @@ Partial Public Class Form1
                 Application.Exit()
             End Try
             ' Fills without an inner Try go straight to the outer catch on failure.
-            SeventhModel.Fill(GarvetecDatas.SeventhModelTable)
-            SixthModel.Fill(GarvetecDatas.SixthModelTable)
+            SeventhModel.Fill(GarvetecDatas.GetPromotionTable())
+            SixthModel.Fill(GarvetecDatas.GetBannerTable())
             Try
-                FifthModel.Fill(GarvetecDatas.FifthModelTable)
+                FifthModel.Fill(GarvetecDatas.GetScheduleTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -187,7 +187,7 @@ Partial Public Class Form1
                 CMD_2.CommandText = StringTable.GetString(1992087177)
                 CMD_2.ExecuteNonQuery()
                 accdbconn.Close()
-                FifthModel.Fill(GarvetecDatas.FifthModelTable)
+                FifthModel.Fill(GarvetecDatas.GetScheduleTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -195,9 +195,9 @@ Partial Public Class Form1
                 sw_5.Close()
                 Application.Exit()
             End Try
-            FourthModel.Fill(GarvetecDatas.FourthModelTable)
+            FourthModel.Fill5(GarvetecDatas.GetSettingTable())
             Try
-                ThirdModel.Fill(GarvetecDatas.ThirdModelTable)
+                ThirdModel.Fill(GarvetecDatas.GetTransferTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -206,7 +206,7 @@ Partial Public Class Form1
                 CMD_3.CommandText = StringTable.GetString(1992087378)
                 CMD_3.ExecuteNonQuery()
                 accdbconn.Close()
-                ThirdModel.Fill(GarvetecDatas.ThirdModelTable)
+                ThirdModel.Fill(GarvetecDatas.GetTransferTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -214,10 +214,10 @@ Partial Public Class Form1
                 sw_5.Close()
                 Application.Exit()
             End Try
-            SecondaryModel.Fill(GarvetecDatas.SecondaryModelTable)
-            PrimaryModel.Fill(GarvetecDatas.PrimaryModelTable)
+            SecondaryModel.Fill(GarvetecDatas.GetAlertTable())
+            PrimaryModel.Fill(GarvetecDatas.GetRegionTable())
             Try
-                GetRecordSet15.Fill(GarvetecDatas.GetRecordSet15Table)
+                OptionTableAdapter.Fill21(GarvetecDatas.GetVoteTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -234,7 +234,7 @@ Partial Public Class Form1
                 CMD_4.CommandText = StringTable.GetString(1992042766)
                 CMD_4.ExecuteNonQuery()
                 accdbconn.Close()
-                GetRecordSet15.Fill(GarvetecDatas.GetRecordSet15Table)
+                OptionTableAdapter.Fill21(GarvetecDatas.GetVoteTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -242,21 +242,21 @@ Partial Public Class Form1
                 sw_5.Close()
                 Application.Exit()
             End Try
-            GetRecordSet14.Fill(GarvetecDatas.GetRecordSet14Table)
-            GetRecordSet13.Fill(GarvetecDatas.GetRecordSet13Table)
-            GetRecordSet12.Fill(GarvetecDatas.GetRecordSet12Table)
-            GetRecordSet11.Fill(GarvetecDatas.GetRecordSet11Table)
-            GetRecordSet10.Fill(GarvetecDatas.GetRecordSet10Table)
-            GetRecordSet09.Fill(GarvetecDatas.GetRecordSet09Table)
-            GetRecordSet08.Fill(GarvetecDatas.GetRecordSet08Table)
-            GetRecordSet07.Fill(GarvetecDatas.GetRecordSet07Table)
-            GetRecordSet06.Fill(GarvetecDatas.GetRecordSet06Table)
-            GetRecordSet05.Fill(GarvetecDatas.GetRecordSet05Table)
-            GetRecordSet04.Fill(GarvetecDatas.GetRecordSet04Table)
-            GetRecordSet03.Fill(GarvetecDatas.GetRecordSet03Table)
-            GetRecordSet02.Fill(GarvetecDatas.GetRecordSet02Table)
+            ShippingOptionTableAdapter.Fill(GarvetecDatas.GetQuestionTable())
+            Template4TableAdapter.Fill(GarvetecDatas.GetProfileTable())
+            Template3TableAdapter.Fill(GarvetecDatas.GetTagTable())
+            Template2TableAdapter.Fill(GarvetecDatas.GetDiscountTable())
+            Template1TableAdapter.Fill(GarvetecDatas.GetCouponTable())
+            BoardTableAdapter.FillTable(GarvetecDatas.GetWatchTable())
+            GetRecordSet08.Fill13(GarvetecDatas.GetInvoiceTable())
+            GetRecordSet07.Fill(GarvetecDatas.GetRefundTable())
+            GetRecordSet06.Fill(GarvetecDatas.GetReturnTable())
+            GetRecordSet05.Fill6(GarvetecDatas.GetLogTable())
+            GetRecordSet04.Fill(GarvetecDatas.GetSessionTable())
+            GetRecordSet03.Fill(GarvetecDatas.GetReportTable())
+            GetRecordSet02.Fill(GarvetecDatas.GetNoticeTable())
             Try
-                GetRecordSet01.Fill(GarvetecDatas.GetRecordSet01Table)
+                GetRecordSet01.Fill(GarvetecDatas.GetFeedbackTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -269,7 +269,7 @@ Partial Public Class Form1
                 CMD_4.CommandText = StringTable.GetString(1992043065)
                 CMD_4.ExecuteNonQuery()
                 accdbconn.Close()
-                GetRecordSet01.Fill(GarvetecDatas.GetRecordSet01Table)
+                GetRecordSet01.Fill(GarvetecDatas.GetFeedbackTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -277,12 +277,12 @@ Partial Public Class Form1
                 sw_5.Close()
                 Application.Exit()
             End Try
-            Statistics.Fill(GarvetecDatas.StatisticsTable)
-            Preferences.Fill(GarvetecDatas.PreferencesTable)
-            Appearance.Fill(GarvetecDatas.AppearanceTable)
-            Reports.Fill(GarvetecDatas.ReportsTable)
+            Statistics.Fill(GarvetecDatas.GetSellerTable())
+            Preferences.FillTable(GarvetecDatas.GetAddressTable())
+            UserSetC2TableAdapter.Fill(GarvetecDatas.GetImageTable())
+            Reports.Fill(GarvetecDatas.GetCategoryTable())
             Try
-                Cache.Fill(GarvetecDatas.CacheTable)
+                Cache.Fill(GarvetecDatas.GetOrderTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -293,7 +293,7 @@ Partial Public Class Form1
                 CMD_4.CommandText = StringTable.GetString(1992043313)
                 CMD_4.ExecuteNonQuery()
                 accdbconn.Close()
-                Cache.Fill(GarvetecDatas.CacheTable)
+                Cache.Fill(GarvetecDatas.GetOrderTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -302,7 +302,7 @@ Partial Public Class Form1
                 Application.Exit()
             End Try
             Try
-                Options.Fill(GarvetecDatas.OptionsTable)
+                Options.Fill(GarvetecDatas.GetBuyerTable())
             Catch ex As Exception
                 Dim pass As String = StringTable.GetString(1992086250)
                 Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
@@ -311,7 +311,7 @@ Partial Public Class Form1
                 CMD_4.CommandText = StringTable.GetString(1992043412)
                 CMD_4.ExecuteNonQuery()
                 accdbconn.Close()
-                Options.Fill(GarvetecDatas.OptionsTable)
+                Options.Fill(GarvetecDatas.GetBuyerTable())
                 MessageBox.Show(StringTable.GetString(1992086714))
                 Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
                 BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -319,45 +319,45 @@ Partial Public Class Form1
                 sw_5.Close()
                 Application.Exit()
             End Try
-            Config.Fill(GarvetecDatas.ConfigTable)
-            Profile.Fill(GarvetecDatas.ProfileTable)
-            Lookup.Fill(GarvetecDatas.LookupTable)
+            Config.Fill(GarvetecDatas.GetBidTable())
+            Profile.Fill(GarvetecDatas.GetAuctionTable())
+            Lookup.Fill(GarvetecDatas.GetMessageTable())
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992043603))
             Application.Exit()
         End Try
-        AddHandler GetMenuItem03.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
-        AddHandler MenuItem14.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
-        AddHandler GetMenuItem05.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
-        AddHandler GetMenuItem06.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
-        AddHandler GetContextMenu03.ItemClicked, AddressOf HandleMenuItemClick2
+        AddHandler MenuItem03.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
+        AddHandler MenuItem04.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
+        AddHandler MenuItem05.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
+        AddHandler MenuItem06.DropDownItemClicked, AddressOf Me.HandleMenuItemClick
+        AddHandler ContextMenu03.ItemClicked, AddressOf HandleMenuItemClick2
         AddHandler RowMenu.ItemClicked, AddressOf OnColumnMenuItemClicked
         AddHandler GridMenu.ItemClicked, AddressOf OnToolStripActionClicked
-        AddHandler ToolStripMenuItem1.DropDownItemClicked, AddressOf OnMenuItemClicked
+        AddHandler ActionItem.DropDownItemClicked, AddressOf OnMenuItemClicked
         AddHandler DeleteItem.DropDownItemClicked, AddressOf OnMenuItemClicked
         AddHandler RenameItem.DropDownItemClicked, AddressOf OnMenuItemClicked
         AddHandler CopyItem.DropDownItemClicked, AddressOf OnMenuItemClicked
         ' OptionsTable must have at least one row. No catch covers this line.
-        If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992043554)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992043554)) = StringTable.GetString(1992043723) Then
             Dim m As New Form15
             m.ShowDialog(Me)
             m.Dispose()
         End If
         Try
-            If IsDBNull(GarvetecDatas.ThirdModelTable.Rows(0)(StringTable.GetString(1992226247))) Then Category = String.Empty Else Category = GarvetecDatas.ThirdModelTable.Rows(0)(StringTable.GetString(1992226247))
-            If IsDBNull(GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222341))) Then HtmlPicDIR = String.Empty Else HtmlPicDIR = GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222341)).ToString()
+            If IsDBNull(GarvetecDatas.GetTransferTable().Rows(0)(StringTable.GetString(1992226247))) Then Category = String.Empty Else Category = GarvetecDatas.GetTransferTable().Rows(0)(StringTable.GetString(1992226247))
+            If IsDBNull(GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222341))) Then HtmlPicDIR = String.Empty Else HtmlPicDIR = GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222341)).ToString()
             ' An empty picture folder falls back to a folder under CurrantDIR.
             If HtmlPicDIR = String.Empty Then
                 HtmlPicDIR = CurrantDIR & StringTable.GetString(1992043717)
             End If
-            If IsDBNull(GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992043754))) Then BackUpDIR = String.Empty Else BackUpDIR = GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992043754)).ToString()
-            If IsDBNull(GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222546))) Then
+            If IsDBNull(GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992043754))) Then BackUpDIR = String.Empty Else BackUpDIR = GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992043754)).ToString()
+            If IsDBNull(GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222546))) Then
                 Me.SallPicDIR = CurrantDIR & StringTable.GetString(1992043770)
             Else
                 If SallPicDIR = String.Empty Then
                     Me.SallPicDIR = CurrantDIR & StringTable.GetString(1992043770)
                 Else
-                    Me.SallPicDIR = GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222546)).ToString()
+                    Me.SallPicDIR = GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222546)).ToString()
                 End If
             End If
         Catch ex As Exception
@@ -368,13 +368,13 @@ Partial Public Class Form1
         Try
             ' The fallback rates are 0.08 here and 0.05 at 359. Both replacement rates default to
             ' 0.
-            CountryTAX = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196377))
+            CountryTAX = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196377))
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992043687))
             CountryTAX = 0.08D
         End Try
         Try
-            CountryTAXDate = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196372))
+            CountryTAXDate = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196372))
             ' A stored date equal to this sentinel is replaced by the default date.
             If CountryTAXDate = StringTable.GetString(1992043870) Then CountryTAXDate = StringTable.GetString(1992043887)
         Catch ex As Exception
@@ -382,7 +382,7 @@ Partial Public Class Form1
             CountryTAXDate = StringTable.GetString(1992043887)
         End Try
         Try
-            CountryTAXNew = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196390))
+            CountryTAXNew = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196390))
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992043817))
             CountryTAXNew = 0.0
@@ -400,20 +400,20 @@ Partial Public Class Form1
             CountryTAX = CountryTAXNew
         End If
         Try
-            YahooTAX = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196401))
+            YahooTAX = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196401))
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992044013))
             YahooTAX = 0.05D
         End Try
         Try
-            YahooTAXDate = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196547))
+            YahooTAXDate = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196547))
             If YahooTAXDate = StringTable.GetString(1992043870) Then YahooTAXDate = StringTable.GetString(1992043887)
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992043922))
             YahooTAXDate = StringTable.GetString(1992043887)
         End Try
         Try
-            YahooTAXNew = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196572))
+            YahooTAXNew = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196572))
         Catch ex As Exception
             MessageBox.Show(StringTable.GetString(1992044123))
             YahooTAXNew = 0.0
@@ -455,19 +455,19 @@ Partial Public Class Form1
         End Try
         ' The four Replace calls strip those substrings from the stored id before it is shown and
         ' used in URLs.
-        YahooUserId = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196208)).ToString.Replace(StringTable.GetString(1992044262), String.Empty).Replace(StringTable.GetString(1992044286), String.Empty).Replace(StringTable.GetString(1992044277), String.Empty).Replace(StringTable.GetString(1992044173), String.Empty)
+        YahooUserId = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196208)).ToString.Replace(StringTable.GetString(1992044262), String.Empty).Replace(StringTable.GetString(1992044286), String.Empty).Replace(StringTable.GetString(1992044277), String.Empty).Replace(StringTable.GetString(1992044173), String.Empty)
         If YahooUserId = String.Empty Then
             MessageBox.Show(StringTable.GetString(1992044165))
         End If
         Me.Text = LicenseTicket + StringTable.GetString(1992044366) + YahooUserId + StringTable.GetString(1992044395)
         ' Store is set to 0, 1, 2 or 3 here. If none of the three flags at 423, 426 and 429 match,
         ' Store keeps whatever value it had before.
-        If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196333)) = StringTable.GetString(1992044384) Then
+        If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196333)) = StringTable.GetString(1992044384) Then
             Store = 0
             Button02.Visible = False
             AutoRefreshCheck.Visible = False
         Else
-            If GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222646)) = StringTable.GetString(1992043723) Then
+            If GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222646)) = StringTable.GetString(1992043723) Then
                 itaNavi = StringTable.GetString(1992043723)
                 Button09.Text = StringTable.GetString(1992044412)
                 Button12.Text = StringTable.GetString(1992044301)
@@ -477,23 +477,23 @@ Partial Public Class Form1
                 Button02.Location = New Point(268, 3)
             Else
                 Button09.Visible = False
-                GetMouseButton01.Visible = False
+                MouseButton01.Visible = False
                 Button12.Visible = False
                 Button02.Location = New Point(182, 3)
             End If
-            If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196417)) = StringTable.GetString(1992044318) Then
+            If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196417)) = StringTable.GetString(1992044318) Then
                 Store = 1
             Else
-                If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196432)) = StringTable.GetString(1992044318) Then
+                If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196432)) = StringTable.GetString(1992044318) Then
                     Store = 2
                 Else
-                    If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196455)) = StringTable.GetString(1992044318) Then
+                    If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196455)) = StringTable.GetString(1992044318) Then
                         Store = 3
                     End If
                 End If
             End If
         End If
-        Dim rew0 As DataRow = GarvetecDatas.ProfileTable.Rows(0)
+        Dim rew0 As DataRow = GarvetecDatas.GetAuctionTable().Rows(0)
         Dim xij As Integer
         ' ProfileTable needs at least two rows. Row 0 gives the widths and row 1 the header texts,
         ' for the columns named with the shared prefix plus 1 to 16. ItemsGrid needs at least 16
@@ -501,11 +501,11 @@ Partial Public Class Form1
         For xij = 1 To 16
             Me.ItemsGrid.Columns(xij - 1).Width = Integer.Parse(rew0(StringTable.GetString(1992044331) & xij.ToString))
         Next
-        Dim rew1 As DataRow = GarvetecDatas.ProfileTable.Rows(1)
+        Dim rew1 As DataRow = GarvetecDatas.GetAuctionTable().Rows(1)
         For xij = 1 To 16
             Me.ItemsGrid.Columns(xij - 1).HeaderText = rew1(StringTable.GetString(1992044331) & xij.ToString)
         Next
-        Dim rew As DataRow = GarvetecDatas.CacheTable.Rows(0)
+        Dim rew As DataRow = GarvetecDatas.GetOrderTable().Rows(0)
         ' Cache flags 1 to 9 map to ItemsGrid columns 7 to 15.
         For xij = 1 To 9
             If rew(StringTable.GetString(1992044331) & xij.ToString) = StringTable.GetString(1992043723) Then
@@ -518,7 +518,7 @@ Partial Public Class Form1
         If rew(StringTable.GetString(1992206483)) = StringTable.GetString(1992043723) Then
             Me.ItemsGrid.Columns(2).Visible = False
         End If
-        Dim rew2 As DataRow = GarvetecDatas.ConfigTable.Rows(0)
+        Dim rew2 As DataRow = GarvetecDatas.GetBidTable().Rows(0)
         If rew2(StringTable.GetString(1992209824)) = StringTable.GetString(1992044346) Then
             ' The sort column index comes from the config row. Only this one value selects
             ' ascending order; anything else sorts descending.
@@ -526,7 +526,7 @@ Partial Public Class Form1
         Else
             Me.ItemsGrid.Sort(Me.ItemsGrid.Columns(Integer.Parse(rew2(StringTable.GetString(1992209833)))), System.ComponentModel.ListSortDirection.Descending)
         End If
-        If GarvetecDatas.CacheTable.Rows(0)(StringTable.GetString(1992206502)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetOrderTable().Rows(0)(StringTable.GetString(1992206502)) = StringTable.GetString(1992043723) Then
             Dim I_1 As Integer
             ' DataGridView freezes every column to the left of a frozen one. If both flags are
             ' set, the first seven columns end up frozen.
@@ -534,90 +534,90 @@ Partial Public Class Form1
                 Me.ItemsGrid.Columns(I_1).Frozen = True
             Next
         End If
-        If GarvetecDatas.CacheTable.Rows(0)(StringTable.GetString(1992206665)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetOrderTable().Rows(0)(StringTable.GetString(1992206665)) = StringTable.GetString(1992043723) Then
             Dim I_2 As Integer
             For I_2 = 0 To 4
                 Me.ItemsGrid.Columns(I_2).Frozen = True
             Next
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206419)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206419)) = StringTable.GetString(1992043723) Then
             SearchBox3.BackColor = Color.LightYellow
             SearchBox3.TextAlign = HorizontalAlignment.Right
             SearchBox3.Size = New System.Drawing.Size(100, 20)
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206432)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206432)) = StringTable.GetString(1992043723) Then
             NameBox.BackColor = Color.LightYellow
             NameBox.TextAlign = HorizontalAlignment.Right
             NameBox.Size = New System.Drawing.Size(100, 20)
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206453)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206453)) = StringTable.GetString(1992043723) Then
             EmailBox.BackColor = Color.LightYellow
             EmailBox.TextAlign = HorizontalAlignment.Right
             EmailBox.Size = New System.Drawing.Size(100, 20)
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206362)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206362)) = StringTable.GetString(1992043723) Then
             PhoneBox.BackColor = Color.LightYellow
             PhoneBox.TextAlign = HorizontalAlignment.Right
             PhoneBox.Size = New System.Drawing.Size(100, 20)
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206383)) = StringTable.GetString(1992043723) Then
-            TextBox72.BackColor = Color.LightYellow
-            TextBox72.TextAlign = HorizontalAlignment.Right
-            TextBox72.Size = New System.Drawing.Size(100, 20)
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206383)) = StringTable.GetString(1992043723) Then
+            AddressBox.BackColor = Color.LightYellow
+            AddressBox.TextAlign = HorizontalAlignment.Right
+            AddressBox.Size = New System.Drawing.Size(100, 20)
         End If
-        If GarvetecDatas.AppearanceTable.Rows(0)(StringTable.GetString(1992206396)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetImageTable().Rows(0)(StringTable.GetString(1992206396)) = StringTable.GetString(1992043723) Then
             NotesBox.BackColor = Color.LightYellow
             NotesBox.TextAlign = HorizontalAlignment.Right
             NotesBox.Size = New System.Drawing.Size(100, 20)
         End If
-        Dim rew00 As DataRow = GarvetecDatas.GetRecordSet02Table.Rows(0)
+        Dim rew00 As DataRow = GarvetecDatas.GetNoticeTable().Rows(0)
         Dim xij_2 As Integer
-        ' DataGridV7 needs at least 55 columns, with widths taken from row 0 of
+        ' DataGridView1 needs at least 55 columns, with widths taken from row 0 of
         ' GetRecordSet02Table.
         For xij_2 = 1 To 55
-            Me.DataGridV7.Columns(xij_2 - 1).Width = Integer.Parse(rew00(StringTable.GetString(1992044331) & xij_2.ToString))
+            Me.DataGridView1.Columns(xij_2 - 1).Width = Integer.Parse(rew00(StringTable.GetString(1992044331) & xij_2.ToString))
         Next
-        Dim rew01 As DataRow = GarvetecDatas.StatisticsTable.Rows(0)
+        Dim rew01 As DataRow = GarvetecDatas.GetSellerTable().Rows(0)
         ' Header texts and the hide flags at 514 both address columns 44 to 49.
         For xij_2 = 1 To 6
-            Me.DataGridV7.Columns(xij_2 - 1 + 44).HeaderText = rew01(StringTable.GetString(1992044331) & xij_2.ToString)
+            Me.DataGridView1.Columns(xij_2 - 1 + 44).HeaderText = rew01(StringTable.GetString(1992044331) & xij_2.ToString)
         Next
-        Dim rew02 As DataRow = GarvetecDatas.GetRecordSet01Table.Rows(0)
+        Dim rew02 As DataRow = GarvetecDatas.GetFeedbackTable().Rows(0)
         For xij_2 = 1 To 6
-            If rew02(StringTable.GetString(1992044331) & xij_2.ToString) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(xij_2 - 1 + 44).Visible = False
+            If rew02(StringTable.GetString(1992044331) & xij_2.ToString) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(xij_2 - 1 + 44).Visible = False
         Next
-        If rew02(StringTable.GetString(1992206529)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(0).Visible = False
-        If rew02(StringTable.GetString(1992206550)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(2).Visible = False
-        If rew02(StringTable.GetString(1992206587)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(StringTable.GetString(1992092375)).Visible = False
-        If rew02(StringTable.GetString(1992206472)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(StringTable.GetString(1992093416)).Visible = False
+        If rew02(StringTable.GetString(1992206529)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(0).Visible = False
+        If rew02(StringTable.GetString(1992206550)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(2).Visible = False
+        If rew02(StringTable.GetString(1992206587)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(StringTable.GetString(1992092375)).Visible = False
+        If rew02(StringTable.GetString(1992206472)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(StringTable.GetString(1992093416)).Visible = False
         ' A null flag hides the column, the same as the hide value does.
         If IsDBNull(rew02(StringTable.GetString(1992206665))) Then
-            Me.DataGridV7.Columns(StringTable.GetString(1992093544)).Visible = False
+            Me.DataGridView1.Columns(StringTable.GetString(1992093544)).Visible = False
         Else
-            If rew02(StringTable.GetString(1992206665)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(StringTable.GetString(1992093544)).Visible = False
+            If rew02(StringTable.GetString(1992206665)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(StringTable.GetString(1992093544)).Visible = False
         End If
         If IsDBNull(rew02(StringTable.GetString(1992206684))) Then
-            Me.DataGridV7.Columns(StringTable.GetString(1992089700)).Visible = False
+            Me.DataGridView1.Columns(StringTable.GetString(1992089700)).Visible = False
         Else
-            If rew02(StringTable.GetString(1992206684)) = StringTable.GetString(1992043723) Then Me.DataGridV7.Columns(StringTable.GetString(1992089700)).Visible = False
+            If rew02(StringTable.GetString(1992206684)) = StringTable.GetString(1992043723) Then Me.DataGridView1.Columns(StringTable.GetString(1992089700)).Visible = False
         End If
-        If GarvetecDatas.GetRecordSet01Table.Rows(0)(StringTable.GetString(1992206483)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetFeedbackTable().Rows(0)(StringTable.GetString(1992206483)) = StringTable.GetString(1992043723) Then
             Dim I_7 As Integer
             For I_7 = 0 To 6
-                Me.DataGridV7.Columns(I_7).Frozen = True
+                Me.DataGridView1.Columns(I_7).Frozen = True
             Next
         End If
-        If GarvetecDatas.GetRecordSet01Table.Rows(0)(StringTable.GetString(1992206502)) = StringTable.GetString(1992043723) Then
+        If GarvetecDatas.GetFeedbackTable().Rows(0)(StringTable.GetString(1992206502)) = StringTable.GetString(1992043723) Then
             Dim I_8 As Integer
             For I_8 = 0 To 4
-                Me.DataGridV7.Columns(I_8).Frozen = True
+                Me.DataGridView1.Columns(I_8).Frozen = True
             Next
         End If
-        Me.DataGridV7.Sort(Me.DataGridV7.Columns(StringTable.GetString(1992090612)), System.ComponentModel.ListSortDirection.Descending)
+        Me.DataGridView1.Sort(Me.DataGridView1.Columns(StringTable.GetString(1992090612)), System.ComponentModel.ListSortDirection.Descending)
         Try
             ' The outer Try swallows any other error here, and ServerCombo keeps its designer
             ' visibility.
-            If GarvetecDatas.GetRecordSet14Table.Rows(0)(StringTable.GetString(1992272122)).ToString = StringTable.GetString(1992043723) Then
+            If GarvetecDatas.GetQuestionTable().Rows(0)(StringTable.GetString(1992272122)).ToString = StringTable.GetString(1992043723) Then
                 Me.ServerCombo.Visible = True
                 Try
                     Dim DataInM As New IO.StreamReader(CurrantDIR & StringTable.GetString(1992044490), System.Text.Encoding.GetEncoding(StringTable.GetString(1992085648)))
@@ -635,7 +635,7 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         Try
-            If GarvetecDatas.GetRecordSet15Table.Rows(0)(StringTable.GetString(1992222517)) = StringTable.GetString(1992044423) Then
+            If GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222517)) = StringTable.GetString(1992044423) Then
                 Me.ModeCombo.Visible = False
                 Me.MinPriceBox.Size = New System.Drawing.Size(204, 20)
             Else
@@ -644,40 +644,40 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
         End Try
-        If GarvetecDatas.PrimaryModelTable.Rows(0)(StringTable.GetString(1992187772)) = StringTable.GetString(1992044423) Then
-            Me.GetDatePicker01.Visible = False
+        If GarvetecDatas.GetRegionTable().Rows(0)(StringTable.GetString(1992187772)) = StringTable.GetString(1992044423) Then
+            Me.DatePicker01.Visible = False
         End If
-        If GarvetecDatas.PrimaryModelTable.Rows(0)(StringTable.GetString(1992187575)) = StringTable.GetString(1992044423) Then
-            Me.GetComboBox06.Visible = False
+        If GarvetecDatas.GetRegionTable().Rows(0)(StringTable.GetString(1992187575)) = StringTable.GetString(1992044423) Then
+            Me.ComboBox06.Visible = False
         Else
             ' The first two branches add the same seven entries. The third shares six of them and
             ' adds two different ones in place of the last.
-            If GarvetecDatas.PrimaryModelTable.Rows(0)(StringTable.GetString(1992187725)) = StringTable.GetString(1992044318) Then
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992044439))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992044448))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992044467))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992040518))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992040553))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992040572))
-                Me.GetComboBox06.Items.Add(StringTable.GetString(1992040455))
+            If GarvetecDatas.GetRegionTable().Rows(0)(StringTable.GetString(1992187725)) = StringTable.GetString(1992044318) Then
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992044439))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992044448))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992044467))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992040518))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992040553))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992040572))
+                Me.ComboBox06.Items.Add(StringTable.GetString(1992040455))
             Else
-                If GarvetecDatas.PrimaryModelTable.Rows(0)(StringTable.GetString(1992187740)) = StringTable.GetString(1992044318) Then
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044439))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044448))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044467))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040518))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040553))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040572))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040455))
-                ElseIf GarvetecDatas.PrimaryModelTable.Rows(0)(StringTable.GetString(1992187747)) = StringTable.GetString(1992044318) Then
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044439))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044448))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992044467))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040518))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040553))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040572))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040490))
-                    Me.GetComboBox06.Items.Add(StringTable.GetString(1992040509))
+                If GarvetecDatas.GetRegionTable().Rows(0)(StringTable.GetString(1992187740)) = StringTable.GetString(1992044318) Then
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044439))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044448))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044467))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040518))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040553))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040572))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040455))
+                ElseIf GarvetecDatas.GetRegionTable().Rows(0)(StringTable.GetString(1992187747)) = StringTable.GetString(1992044318) Then
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044439))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044448))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992044467))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040518))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040553))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040572))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040490))
+                    Me.ComboBox06.Items.Add(StringTable.GetString(1992040509))
                 End If
             End If
         End If
@@ -687,8 +687,8 @@ Partial Public Class Form1
         LoadProgress.Visible = False
         Me.ResultGrid.Sort(Me.ResultGrid.Columns(StringTable.GetString(1992226709)), System.ComponentModel.ListSortDirection.Descending)
         Try
-            If GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196246)) = StringTable.GetString(1992043723) Then
-                Dim NettoS As Object = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196258))
+            If GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196246)) = StringTable.GetString(1992043723) Then
+                Dim NettoS As Object = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196258))
                 If NettoS = String.Empty Then
                     System.Windows.Forms.MessageBox.Show(StringTable.GetString(1992040640))
                     Exit Try
@@ -718,9 +718,9 @@ Partial Public Class Form1
                                 Application.DoEvents()
                             Loop While Not (PageViewer.ReadyState = System.Windows.Forms.WebBrowserReadyState.Complete And Not PageViewer.IsBusy)
                             Dim bhf As String = String.Empty
-                            If IsDBNull(GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196590))) Then
+                            If IsDBNull(GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196590))) Then
                             Else
-                                bhf = GarvetecDatas.OptionsTable.Rows(0)(StringTable.GetString(1992196590))
+                                bhf = GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992196590))
                             End If
                             ' When the login name column is null or empty, the user id is used as
                             ' the login name.

@@ -28,19 +28,19 @@ Partial Public Class Form1
     Friend WithEvents GetDataSource07 As BindingSource
     Friend WithEvents GetDataSource08 As BindingSource
 
-    Friend WithEvents GetRecordSet01 As GarvetecDatasDataSetTableAdapters.RecordSet01TableAdapter
-    Friend WithEvents GetRecordSet02 As GarvetecDatasDataSetTableAdapters.RecordSet02TableAdapter
-    Friend WithEvents GetRecordSet03 As GarvetecDatasDataSetTableAdapters.RecordSet03TableAdapter
-    Friend WithEvents GetRecordSet04 As GarvetecDatasDataSetTableAdapters.RecordSet04TableAdapter
-    Friend WithEvents GetRecordSet05 As GarvetecDatasDataSetTableAdapters.RecordSet05TableAdapter
-    Friend WithEvents GetRecordSet06 As GarvetecDatasDataSetTableAdapters.RecordSet06TableAdapter
-    Friend WithEvents GetRecordSet07 As GarvetecDatasDataSetTableAdapters.RecordSet07TableAdapter
-    Friend WithEvents GetRecordSet08 As GarvetecDatasDataSetTableAdapters.RecordSet08TableAdapter
+    Friend WithEvents GetRecordSet01 As ZalvaZo.UserSetC4TableAdapter
+    Friend WithEvents GetRecordSet02 As RecordSet02
+    Friend WithEvents GetRecordSet03 As GarvetecDatasTableAdapter23
+    Friend WithEvents GetRecordSet04 As GarvetecDatasTableAdapter
+    Friend WithEvents GetRecordSet05 As GarvetecDatasTableAdapter4
+    Friend WithEvents GetRecordSet06 As ZalvaZo.TradeNavCTableAdapter
+    Friend WithEvents GetRecordSet07 As ZalvaZo.TradeNavDTableAdapter
+    Friend WithEvents GetRecordSet08 As GarvetecDatasTableAdapter15
 
-    Private Sub AutoFillLogin(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AutoFillLogin(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヤフーログイン.Click
         Try
             ' Requires glIN to have at least one row; otherwise the Catch below reports it.
-            Dim YpID = GarvetecDatas.glIN.Rows(0)("YP_ID")
+            Dim YpID = GarvetecDatas.GetBuyerTable().Rows(0)("YP_ID")
 
             If YpID = String.Empty Then
                 MessageBox.Show("ｼｽﾃﾑ設定からヤフーIDを設定入力してください。")
@@ -62,9 +62,9 @@ Partial Public Class Form1
             Dim YAHOOMAIL As String = String.Empty
             ' DBNull is checked first because comparing it to a string would throw. A blank stored
             ' value falls back to YahooUserId.
-            If IsDBNull(GarvetecDatas.glIN.Rows(0)("YP_MAIL")) = True Then
+            If IsDBNull(GarvetecDatas.GetBuyerTable().Rows(0)("YP_MAIL")) = True Then
             Else
-                YAHOOMAIL = GarvetecDatas.glIN.Rows(0)("YP_MAIL")
+                YAHOOMAIL = GarvetecDatas.GetBuyerTable().Rows(0)("YP_MAIL")
             End If
 
             If YAHOOMAIL = String.Empty Then
@@ -90,7 +90,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub OpenWebPageAndPlay(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenWebPageAndPlay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヤフーログアウトToolStripMenuItem.Click
 
         ResultViewer.Navigate("https://auctions.yahoo.co.jp/sell/jp/show/mystatus?select=closeTodayNum")
         Do
@@ -101,7 +101,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LaunchWorkingProgram(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LaunchWorkingProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 銀行ログインToolStripMenuItem.Click
 
         ' Category is an Object, so Nothing also compares equal to String.Empty here and falls
         ' back to CurrantDIR.
@@ -143,14 +143,14 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub CloseActiveForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseActiveForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
 
         ActiveForm.Close()
 
 
     End Sub
 
-    Private Sub SaveSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSettingsButton.Click
 
         SaveSettings()
 
@@ -160,7 +160,7 @@ Partial Public Class Form1
     Private Sub SaveSettings()
 
         If GetClickButton02.Enabled = False Then
-            Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+            Preferences.FillTable(GarvetecDatas.GetAddressTable())
         End If
 
         ' Tabs and menu stay disabled while the message pumps below run, so no new edit starts
@@ -172,13 +172,13 @@ Partial Public Class Form1
             Me.Validate()
 
             ' Column names are 1-based, indexes 0-based: COLWIDTH1 holds Columns(0).Width.
-            ' ItemsGrid needs at least 16 columns and SubItemsGrid at least 55.
+            ' ItemsGrid needs at least 16 columns and DataGridView1 at least 55.
             For chc = 1 To 16
-                GarvetecDatas.DTtest.Rows(0)("COLWIDTH" & chc.ToString) = ItemsGrid.Columns(chc - 1).Width
+                GarvetecDatas.GetAuctionTable().Rows(0)("COLWIDTH" & chc.ToString) = ItemsGrid.Columns(chc - 1).Width
             Next
 
             For chc = 1 To 55
-                GarvetecDatas.DTtestbatu.Rows(0)("COLWIDTH" & chc.ToString) = SubItemsGrid.Columns(chc - 1).Width
+                GarvetecDatas.GetNoticeTable().Rows(0)("COLWIDTH" & chc.ToString) = DataGridView1.Columns(chc - 1).Width
             Next
 
             ' Precondition: ItemsGrid has a sorted column. Otherwise sortColumn is Nothing and the
@@ -186,47 +186,47 @@ Partial Public Class Form1
             Dim sortColumn As DataGridViewColumn = ItemsGrid.SortedColumn
             Dim sortDirection As SortOrder = ItemsGrid.Columns(sortColumn.Index).HeaderCell.SortGlyphDirection
 
-            GarvetecDatas.DTtest1.Rows(0)("COLMUMBA") = sortColumn.Index.ToString
+            GarvetecDatas.GetBidTable().Rows(0)("COLMUMBA") = sortColumn.Index.ToString
             ' Stored as the enum name, e.g. "Ascending".
-            GarvetecDatas.DTtest1.Rows(0)("COLMUMBADir") = sortDirection.ToString
+            GarvetecDatas.GetBidTable().Rows(0)("COLMUMBADir") = sortDirection.ToString
 
             ' Each EndEdit commits the pending edit in its binding source before the matching
             ' adapter writes the table.
             DetailBindingSource.EndEdit()
-            Profile.Update(GarvetecDatas.DTtest)
+            Profile.Update(GarvetecDatas.GetAuctionTable())
 
             GetDataSource02.EndEdit()
-            GetRecordSet02.Update(GarvetecDatas.DTtestbatu)
+            GetRecordSet02.Update(GarvetecDatas.GetNoticeTable())
 
             HistoryBindingSource.EndEdit()
-            Config.Update(GarvetecDatas.DTtest1)
+            Config.Update(GarvetecDatas.GetBidTable())
 
             GetDataSource06.EndEdit()
-            GetRecordSet06.Update(GarvetecDatas.RecordSet06Table)
+            GetRecordSet06.Update(GarvetecDatas.GetReturnTable())
 
             GetDataSource07.EndEdit()
-            GetRecordSet07.Update(GarvetecDatas.RecordSet07Table)
+            GetRecordSet07.Update(GarvetecDatas.GetRefundTable())
 
             GetDataSource08.EndEdit()
-            GetRecordSet08.Update(GarvetecDatas.RecordSet08Table)
+            GetRecordSet08.UpdateTable(GarvetecDatas.GetInvoiceTable())
 
             GetDataSource03.EndEdit()
-            GetRecordSet03.Update(GarvetecDatas.RecordSet03Table)
+            GetRecordSet03.Update(GarvetecDatas.GetReportTable())
 
             GetDataSource04.EndEdit()
-            GetRecordSet04.Update(GarvetecDatas.RecordSet04Table)
+            GetRecordSet04.Update(GarvetecDatas.GetSessionTable())
 
             GetDataSource05.EndEdit()
-            GetRecordSet05.Update(GarvetecDatas.RecordSet05Table)
+            GetRecordSet05.UpdateTable(GarvetecDatas.GetLogTable())
 
             GetDataSource01.EndEdit()
-            GetRecordSet01.Update(GarvetecDatas.RecordSet01Table)
+            GetRecordSet01.Update(GarvetecDatas.GetFeedbackTable())
 
             GridBindingSource.EndEdit()
-            Lookup.Update(GarvetecDatas.LookupTable)
+            Lookup.UpdateTable(GarvetecDatas.GetMessageTable())
 
             RulesBindingSource.EndEdit()
-            Preferences.Update(GarvetecDatas.PreferencesTable)
+            Preferences.UpdateTable(GarvetecDatas.GetAddressTable())
 
             ' 11 rounds of 100 ms, about 1.1 s, with the UI still pumping.
             For chk = 0 To 10
@@ -248,7 +248,7 @@ Partial Public Class Form1
                 ' The date is added to the name only when BR_KyouKen is "する". Otherwise every save
                 ' overwrites BackUpDIR\garvetec.db3. With the date, the result is one file per day, and
                 ' saves on the same day overwrite it.
-                If GarvetecDatas.DTtest3Setting.Rows(0)("BR_KyouKen") = "する" Then
+                If GarvetecDatas.GetVoteTable().Rows(0)("BR_KyouKen") = "する" Then
 
                     Dim date5 As DateTime = DateTime.Now
                     itemInitDate = date5.ToString("yyyy年MM月dd号") & String.Empty
@@ -300,7 +300,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnTabSelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTabSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTabs.SelectedIndexChanged
 
         ' The preference rows are restored on each of these tabs whenever GetClickButton02 is
         ' disabled, matching SaveSettings.
@@ -309,7 +309,7 @@ Partial Public Class Form1
             Dim buttonstatususer = Me.GetClickButton02.Enabled
             If buttonstatususer = False Then
 
-                Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+                Preferences.FillTable(GarvetecDatas.GetAddressTable())
             End If
 
         End If
@@ -319,7 +319,7 @@ Partial Public Class Form1
             Dim buttonstatususer = Me.GetClickButton02.Enabled
             If buttonstatususer = False Then
 
-                Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+                Preferences.FillTable(GarvetecDatas.GetAddressTable())
             End If
 
         End If
@@ -328,7 +328,7 @@ Partial Public Class Form1
             Dim buttonstatususer = Me.GetClickButton02.Enabled
             If buttonstatususer = False Then
 
-                Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+                Preferences.FillTable(GarvetecDatas.GetAddressTable())
             End If
 
         End If
@@ -337,7 +337,7 @@ Partial Public Class Form1
             Dim buttonstatususer = Me.GetClickButton02.Enabled
             If buttonstatususer = False Then
 
-                Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+                Preferences.FillTable(GarvetecDatas.GetAddressTable())
             End If
 
         End If
@@ -347,11 +347,11 @@ Partial Public Class Form1
             Dim buttonstatususer = Me.GetClickButton02.Enabled
             If buttonstatususer = False Then
 
-                Preferences.RestoreRows(GarvetecDatas.PreferencesTable)
+                Preferences.FillTable(GarvetecDatas.GetAddressTable())
             End If
 
             ' Reapplies the saved view mode through its menu item, which reloads the grid.
-            If GarvetecDatas.DTtest1.Rows(0)("BR_Repttype") = "標" Then
+            If GarvetecDatas.GetBidTable().Rows(0)("BR_Repttype") = "標" Then
                 HelpMenuItem.PerformClick()
             Else
                 PlainViewMenuItem.PerformClick()
@@ -363,7 +363,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ReadPageSource(ByVal sender As System.Object, _
-                               ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+                               ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles ResultViewer.DocumentCompleted
 
 
         ' The buffer is sized from the stream length so the whole document is read at once.
@@ -411,7 +411,7 @@ Partial Public Class Form1
     End Function
 
 
-    Private Sub ToggleNavigationPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleNavigationPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button01.Click
 
         Try
 
@@ -443,7 +443,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToggleNavigationSize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleNavigationSize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton2.Click
 
         Try
             If NavimationSize = 0 Then
@@ -473,7 +473,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ResetFormSize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetFormSize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ウィンドウサイズ初期化ToolStripMenuItem.Click
 
         Dim FORMSIZE As New Size(1150, 780)
         Me.Size = FORMSIZE
@@ -487,13 +487,13 @@ Partial Public Class Form1
         ' The grid is saved before the dialog and refilled after it, so changes made in Form2 show
         ' up. The view mode is then reapplied because Fill replaces the rows.
         GridBindingSource.EndEdit()
-        Lookup.Update(GarvetecDatas.LookupTable)
+        Lookup.UpdateTable(GarvetecDatas.GetMessageTable())
 
         Dim insertFRM As New Form2
         insertFRM.ShowDialog(Me)
         insertFRM.Dispose()
 
-        Lookup.Fill(GarvetecDatas.LookupTable)
+        Lookup.Fill(GarvetecDatas.GetMessageTable())
 
         If _editMode = "標" Then
             HelpMenuItem.PerformClick()
@@ -505,7 +505,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ShowForm3Dialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowForm3Dialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 基本設定ToolStripMenuItem.Click
 
         Dim insertFRM As New Form3
         insertFRM.ShowDialog(Me)
@@ -513,7 +513,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LoadThumbnails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadThumbnails(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click
 
         If ItemsGrid.RowCount = 0 Then
             Exit Sub
@@ -522,9 +522,9 @@ Partial Public Class Form1
         Me.Validate()
 
         GridBindingSource.EndEdit()
-        Lookup.Update(GarvetecDatas.LookupTable)
+        Lookup.UpdateTable(GarvetecDatas.GetMessageTable())
 
-        Dim PicDir As String = GarvetecDatas.DTtest3Setting.Rows(0)("BR_HtmlPic").ToString
+        Dim PicDir As String = GarvetecDatas.GetVoteTable().Rows(0)("BR_HtmlPic").ToString
 
         If PicDir = String.Empty Then
             PicDir = HtmlPicDIR
@@ -539,13 +539,13 @@ Partial Public Class Form1
         Dim rowh As Integer = 0
 
         ' Priority is 88, then 66, then 44. If none is marked "○", rowh stays 0.
-        If GarvetecDatas.DTtest5Rowac.Rows(0)("LSetRow88") = "○" Then
+        If GarvetecDatas.GetOrderTable().Rows(0)("LSetRow88") = "○" Then
             rowh = 88
 
-        ElseIf GarvetecDatas.DTtest5Rowac.Rows(0)("LSetRow66") = "○" Then
+        ElseIf GarvetecDatas.GetOrderTable().Rows(0)("LSetRow66") = "○" Then
             rowh = 66
 
-        ElseIf GarvetecDatas.DTtest5Rowac.Rows(0)("LSetRow44") = "○" Then
+        ElseIf GarvetecDatas.GetOrderTable().Rows(0)("LSetRow44") = "○" Then
             rowh = 44
 
         End If
@@ -554,7 +554,7 @@ Partial Public Class Form1
         ItemsGrid.RowTemplate.Height = rowh
         ItemsGrid.Columns("Pic").Visible = True
 
-        Lookup.Fill(GarvetecDatas.LookupTable)
+        Lookup.Fill(GarvetecDatas.GetMessageTable())
 
         For chop = 0 To ItemsGrid.RowCount - 1
             ' For rA "123" this is PicDir\garvetec123.jpg. A missing or unreadable file leaves the cell
@@ -571,7 +571,7 @@ Partial Public Class Form1
 
 
         ' Persisted so tab selection and the Form2 dialog restore the same mode.
-        GarvetecDatas.DTtest1.Rows(0)("BR_Repttype") = "標"
+        GarvetecDatas.GetBidTable().Rows(0)("BR_Repttype") = "標"
 
         ItemsGrid.CurrentCell = ItemsGrid.Rows(CAtid).Cells(0)
 
@@ -579,7 +579,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub HideThumbnails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HideThumbnails(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlainViewMenuItem.Click
 
         If ItemsGrid.RowCount = 0 Then
             Exit Sub
@@ -590,14 +590,14 @@ Partial Public Class Form1
         Me.Validate()
 
         GridBindingSource.EndEdit()
-        Lookup.Update(GarvetecDatas.LookupTable)
+        Lookup.UpdateTable(GarvetecDatas.GetMessageTable())
 
         _editMode = "白"
         ItemsGrid.RowTemplate.Height = 21
         ItemsGrid.Columns("Pic").Visible = False
 
-        Lookup.Fill(GarvetecDatas.LookupTable)
-        GarvetecDatas.DTtest1.Rows(0)("BR_Repttype") = "白"
+        Lookup.Fill(GarvetecDatas.GetMessageTable())
+        GarvetecDatas.GetBidTable().Rows(0)("BR_Repttype") = "白"
 
         ItemsGrid.CurrentCell = ItemsGrid.Rows(CAtid).Cells(0)
 
@@ -606,7 +606,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PushTextToBinding(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PushTextToBinding(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeCombo.SelectedIndexChanged
         MinPriceBox.Text = ModeCombo.Text
         ' Pushes the copied text to the SE_seiname binding now instead of waiting for validation.
         MinPriceBox.DataBindings("SE_seiname").WriteValue()

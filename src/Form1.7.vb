@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub OnGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub OnGridCellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemsGrid.CellClick
 
 
         ' Clicks are ignored while Progress is 1.
@@ -17,12 +17,12 @@ Partial Public Class Form1
         dgvid = e.RowIndex
         Dgv1RowSelecetIndex = e.RowIndex
 
-        GetComboBox06.Text = ItemsGrid.Item(1, dgvid).Value.ToString
+        ComboBox06.Text = ItemsGrid.Item(1, dgvid).Value.ToString
 
 
         ServerCombo.Text = ItemsGrid.Item(37, dgvid).Value.ToString
         Dim dddd As String
-        dddd = GarvetecDatas.mnp.Rows(0)("htmpicdir").ToString
+        dddd = GarvetecDatas.GetVoteTable().Rows(0)("htmpicdir").ToString
         ' An empty configured directory falls back to HtmlPicDIR.
         If dddd = String.Empty Then dddd = HtmlPicDIR
 
@@ -49,14 +49,14 @@ Partial Public Class Form1
         ' Without a column 43 value, the related buttons and combo are disabled.
         If ItemsGrid.Item(43, dgvid).Value = String.Empty Then
 
-            StatusLabel2.Visible = True
+            StatusLabel3.Visible = True
             Button15.Enabled = False
             SearchButton.Enabled = False
             ComboBox1.Enabled = False
             RefreshButton2.Enabled = False
 
         Else
-            StatusLabel2.Visible = False
+            StatusLabel3.Visible = False
             Button15.Enabled = True
             SearchButton.Enabled = True
             ComboBox1.Enabled = True
@@ -78,7 +78,7 @@ Partial Public Class Form1
 
 
             For i = 1 To 6
-                If GarvetecDatas.mSize.Rows(0)("size" & i.ToString) = "1" Then
+                If GarvetecDatas.GetCategoryTable().Rows(0)("size" & i.ToString) = "1" Then
                     Dim rbox As Control = OptionsGroup.Controls("TextBox" & (i + 36).ToString)
                     If rbox.Text.ToString <> String.Empty Then
                         ' Full-width characters are narrowed, then pushed to the bound source.
@@ -90,7 +90,7 @@ Partial Public Class Form1
             Next
 
             For j = 1 To 6
-                If GarvetecDatas.mSpecial.Rows(0)("size" & j.ToString) = "1" Then
+                If GarvetecDatas.GetImageTable().Rows(0)("size" & j.ToString) = "1" Then
                     Dim rbox1 As Control = OptionsGroup.Controls("TextBox" & (j + 36).ToString)
                     If rbox1.Text.ToString <> String.Empty Then
                         Try
@@ -119,12 +119,12 @@ Partial Public Class Form1
             Dim ecdd = ItemsGrid.Rows(dgvid).Cells(0).Value
             ' If the id matches no row, the exception is swallowed, bas stays 0 and Button13 is
             ' hidden.
-            Dim pecdd = GarvetecDatas.mCenter.Select("id = " & ecdd.ToString & "")
-            ecdd = GarvetecDatas.mCenter.Rows.IndexOf(pecdd(0))
+            Dim pecdd = GarvetecDatas.GetReturnTable().Select("id = " & ecdd.ToString & "")
+            ecdd = GarvetecDatas.GetReturnTable().Rows.IndexOf(pecdd(0))
 
             ' Button13 is shown if any of the columns "1" to "30" in the matching row is "1".
             For j = 1 To 30
-                If GarvetecDatas.mCenter.Rows(ecdd)(j.ToString) = "1" Then
+                If GarvetecDatas.GetReturnTable().Rows(ecdd)(j.ToString) = "1" Then
                     bas = 1
                 End If
             Next
@@ -135,9 +135,9 @@ Partial Public Class Form1
         If bas = 1 Then Button13.Visible = True Else Button13.Visible = False
 
 
-        If GarvetecDatas.mainSet.Rows(0)("chanss") <> "0" Then
+        If GarvetecDatas.GetRegionTable().Rows(0)("chanss") <> "0" Then
             For i As Integer = 1 To 6
-                If GarvetecDatas.mainSet.Rows(0)("chan" + (6 + i).ToString).ToString = "1" Then
+                If GarvetecDatas.GetRegionTable().Rows(0)("chan" + (6 + i).ToString).ToString = "1" Then
                     Dim dddddd = ItemsGrid.Item(6 + i, dgvid).Value.ToString
                     dddddd = StrConv(dddddd, vbNarrow, 1041)
                     Try
@@ -155,7 +155,7 @@ Partial Public Class Form1
                                     ad = ad.AddYears(1)
                                 End If
                                 dddddd = ad.ToString("yyyy-MM-dd")
-                                GetDatePicker01.Value = CDate(dddddd)
+                                DatePicker01.Value = CDate(dddddd)
                             End If
                         End If
                     Catch ex As Exception
@@ -168,9 +168,9 @@ Partial Public Class Form1
             Next
         End If
 
-        If GarvetecDatas.mainSet.Rows(0)("agechan") <> "0" Then
+        If GarvetecDatas.GetRegionTable().Rows(0)("agechan") <> "0" Then
             For i As Integer = 1 To 6
-                If GarvetecDatas.mainSet.Rows(0)("chan" + i.ToString).ToString = "1" Then
+                If GarvetecDatas.GetRegionTable().Rows(0)("chan" + i.ToString).ToString = "1" Then
                     Dim ddddddss = ItemsGrid.Item(6 + i, dgvid).Value.ToString
 
                     ddddddss = StrConv(ddddddss, vbNarrow, 1041)
@@ -200,17 +200,17 @@ Partial Public Class Form1
                         If ddddddss.IndexOf("력") > -1 Then
 
 
-                            GetComboBox06.Text = "양력"
-                            BirthTimeTextBox.Text = GetComboBox06.Text
+                            ComboBox06.Text = "양력"
+                            BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
                         ElseIf ddddddss.IndexOf("음") > -1 Then
-                            GetComboBox06.Text = "음력"
-                            BirthTimeTextBox.Text = GetComboBox06.Text
+                            ComboBox06.Text = "음력"
+                            BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
                         ElseIf ddddddss.IndexOf("생") > -1 Then
-                            GetComboBox06.Text = "생력"
-                            BirthTimeTextBox.Text = GetComboBox06.Text
+                            ComboBox06.Text = "생력"
+                            BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
                         Else
                             ddddddss = Regex.Replace(ddddddss, "\D", String.Empty)
@@ -229,12 +229,12 @@ Partial Public Class Form1
                                 End If
                                 tempstr2 = (Int32.Parse(ddddddss) + 2).ToString
                                 If tempstr2 = "32" Then tempstr2 = "30"
-                                GetComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
-                                BirthTimeTextBox.Text = GetComboBox06.Text
+                                ComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
+                                BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
                             ElseIf tsst = 3 Then
-                                GetComboBox06.Text = "양력"
-                                BirthTimeTextBox.Text = GetComboBox06.Text
+                                ComboBox06.Text = "양력"
+                                BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
                             ElseIf tsst = 4 Then
@@ -242,8 +242,8 @@ Partial Public Class Form1
                                 ' "13-15시".
                                 tempstr1 = ddddddss.Substring(0, 2)
                                 tempstr2 = ddddddss.Substring(2, 2)
-                                GetComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
-                                BirthTimeTextBox.Text = GetComboBox06.Text
+                                ComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
+                                BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
                             End If
@@ -278,7 +278,7 @@ Partial Public Class Form1
         For i = 1 To 6
 
             ' Only enabled options add to the total.
-            If GarvetecDatas.mSpecial.Rows(0)("size" & i.ToString) = "1" Then
+            If GarvetecDatas.GetImageTable().Rows(0)("size" & i.ToString) = "1" Then
                 Dim tempstt As String
                 Try
                     tempstt = ItemsGrid.Item(7 + i, dgvid).Value
@@ -315,14 +315,14 @@ Partial Public Class Form1
 
         Browser.Navigate("about:<!DOCTYPE HTML><div contenteditable></div>")
         ModeCombo.Text = MinPriceBox.Text
-        RefreshSummary()
+        UpdateTotalFromRows(TextBox19, EventArgs.Empty)
         ' The symbols are replaced before WriteValue, so the bound record stores the replaced
         ' text.
         TextBox04.Text = TextBox04.Text.Replace("└", "L").Replace("⊙", "0").Replace("⊃", "㉠").Replace("⊂", "㉢").Replace("∏", "TT")
         TextBox04.DataBindings.Item(0).WriteValue()
     End Sub
 
-    Private Sub UpdateTotalFromRows(sender As Object, e As EventArgs)
+    Private Sub UpdateTotalFromRows(sender As Object, e As EventArgs) Handles TextBox19.TextChanged
 
 
         If Timeout <> 1 Then

@@ -6,7 +6,7 @@ Partial Public Class Form1
 #Region "Functions"
 
 
-    Private Sub FillBrowserForm(ByVal e As Object, ByVal [as] As System.EventArgs)
+    Private Sub FillBrowserForm(ByVal e As Object, ByVal [as] As System.EventArgs) Handles Button15.Click
 
         If ItemsGrid.RowCount = 0 Then Exit Sub
 
@@ -72,12 +72,12 @@ Partial Public Class Form1
             If myhtml.IndexOf("sbtn") > 0 Then
 
                 ' When the stored search text is empty, the "sbtn" check never ends the loop.
-                If GarvetecDatas.SearchTable.Rows(0).Item("検索") <> String.Empty Then
+                If GarvetecDatas.GetVoteTable().Rows(0).Item("検索") <> String.Empty Then
 
                     ' Submits the stored search only once. The next page that still contains
                     ' "sbtn" is taken as the result page and ends the wait.
                     If i = 0 Then
-                        PageViewer.Document.Forms(0).All("q").InnerText = GarvetecDatas.SearchTable.Rows(0).Item("検索")
+                        PageViewer.Document.Forms(0).All("q").InnerText = GarvetecDatas.GetVoteTable().Rows(0).Item("検索")
                         PageViewer.Document.Forms(0).InvokeMember("submit")
                         i = 1
                     Else
@@ -343,7 +343,7 @@ Partial Public Class Form1
 
         ' "-" keeps the literal "-", which falls through to image 0. "中古" reads the row's "山田"
         ' column. Any other value names a column between the prefix and suffix.
-        Dim ranka = GarvetecDatas.OptionTable.Rows(0).Item("山田")
+        Dim ranka = GarvetecDatas.GetVoteTable().Rows(0).Item("山田")
 
         If ranka = "-" Then
 
@@ -450,7 +450,7 @@ Partial Public Class Form1
 
         Dim elem4 = hogehoge4.GetElementsByTagName("IMG")
 
-        Dim rankb = GarvetecDatas.OptionTable.Rows(0).Item("田中")
+        Dim rankb = GarvetecDatas.GetVoteTable().Rows(0).Item("田中")
 
         If rankb = "-" Then
 
@@ -526,12 +526,12 @@ Partial Public Class Form1
 
         ' A setting equal to "⃝" selects option 0. Any other value, including empty, selects
         ' option 1.
-        If GarvetecDatas.OptionTable.Rows(0).Item("新品") <> "⃝" Then
+        If GarvetecDatas.GetVoteTable().Rows(0).Item("新品") <> "⃝" Then
             m = 1
 
 
         End If
-        If GarvetecDatas.OptionTable.Rows(0).Item("中古") <> "⃝" Then
+        If GarvetecDatas.GetVoteTable().Rows(0).Item("中古") <> "⃝" Then
             m2 = 1
 
         End If
@@ -551,7 +551,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OnSourceTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs)
+    Private Sub OnSourceTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs) Handles TextBox7.DragEnter
 
         ' Only string data is accepted. For anything else the effect stays unset, and the drop
         ' is refused.
@@ -560,7 +560,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnSourceTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs)
+    Private Sub OnSourceTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox7.DragDrop
         Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
 
 
@@ -578,14 +578,14 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OnPlainTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs)
+    Private Sub OnPlainTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs) Handles TextBox5.DragEnter
 
         If as1.Data.GetDataPresent(GetType(String)) Then
             as1.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnPlainTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs)
+    Private Sub OnPlainTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox5.DragDrop
         Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
 
         ' The dropped text is appended, not replaced, after both space kinds are removed.
@@ -594,14 +594,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnNoteTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs)
+    Private Sub OnNoteTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs) Handles TextBox3.DragEnter
 
         If as1.Data.GetDataPresent(GetType(String)) Then
             as1.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnNoteTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs)
+    Private Sub OnNoteTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox3.DragDrop
         Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
 
         TextBox3.Text = TextBox3.Text + fruitName.Replace("　", String.Empty).Replace(" ", String.Empty)
@@ -610,14 +610,14 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OnCodeTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs)
+    Private Sub OnCodeTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs) Handles TextBox185.DragEnter
 
         If as1.Data.GetDataPresent(GetType(String)) Then
             as1.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnCodeTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs)
+    Private Sub OnCodeTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox185.DragDrop
         Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
 
         fruitName = StrConv(fruitName, VbStrConv.Narrow, 0)
@@ -633,7 +633,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OnTailTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs)
+    Private Sub OnTailTextDragEnter(ByVal e As Object, ByVal as1 As DragEventArgs) Handles TextBox4.DragEnter
 
         If as1.Data.GetDataPresent(GetType(String)) Then
             as1.Effect = DragDropEffects.Copy

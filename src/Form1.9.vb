@@ -7,21 +7,21 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnDropAppendText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropAppendText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TextBox4.DragDrop
         TextBox4.Text += e.Data.GetData(GetType(System.String))
         ' WriteValue pushes the new text into the data source now rather than waiting for
         ' validation.
         TextBox4.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterAcceptText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterAcceptText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TextBox71.DragEnter
         ' Effect stays None for anything that is not text, so no drop is raised.
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropStripDashes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropStripDashes(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TextBox71.DragDrop
         Dim dt As String = CStr(e.Data.GetData(GetType(System.String)))
         ' Narrow turns full-width characters into half-width ones, so full-width separators are
         ' also removed, e.g. "１，２００" becomes "1200".
@@ -41,74 +41,74 @@ Partial Public Class Form1
         TextBox5.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterVerifyText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterVerifyText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles SearchBox3.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatFormatted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropConcatFormatted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles SearchBox3.DragDrop
         ' The dropped text is appended to the existing text with its commas and periods removed.
         SearchBox3.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
         SearchBox3.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterTestText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterTestText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NameBox.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatMasked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropConcatMasked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NameBox.DragDrop
         NameBox.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
         NameBox.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterProbeText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterProbeText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EmailBox.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatPadded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropConcatPadded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles EmailBox.DragDrop
         EmailBox.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
         EmailBox.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterScanText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterScanText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PhoneBox.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatBracketed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropConcatBracketed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PhoneBox.DragDrop
         PhoneBox.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
         PhoneBox.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterReviewText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterReviewText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles AddressBox.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatQuoted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
-        TextBox62.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
-        TextBox62.DataBindings.Item("Text").WriteValue()
+    Private Sub OnDropConcatQuoted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles AddressBox.DragDrop
+        AddressBox.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
+        AddressBox.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDragEnterInspectText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDragEnterInspectText(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NotesBox.DragEnter
         If e.Data.GetDataPresent(GetType(System.String)) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub OnDropConcatTrimmed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub OnDropConcatTrimmed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NotesBox.DragDrop
         NotesBox.Text += e.Data.GetData(GetType(System.String)).Replace(",", String.Empty).Replace(".", String.Empty)
         NotesBox.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnPhoneTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPhoneTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox54.TextChanged
 
         Dim inputText As String = TextBox54.Text
         inputText = StrConv(inputText, VbStrConv.Narrow).Replace("-", String.Empty).Replace(",", String.Empty).Replace(".", String.Empty)
@@ -133,7 +133,7 @@ Partial Public Class Form1
         TextBox54.SelectionStart = TextBox54.Text.Length
     End Sub
 
-    Private Sub OnPhoneLongTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPhoneLongTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged
         Dim inputText As String = TextBox15.Text
         inputText = StrConv(inputText, VbStrConv.Narrow).Replace("-", String.Empty).Replace(",", String.Empty).Replace(".", String.Empty)
         Dim pattern As String = "[ァ-ヶ|ー]"
@@ -154,7 +154,7 @@ Partial Public Class Form1
         TextBox15.SelectionStart = TextBox15.Text.Length
     End Sub
 
-    Private Sub OnCleanTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCleanTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox71.TextChanged
 
         Dim inputText As String = TextBox71.Text
         inputText = StrConv(inputText, VbStrConv.Narrow).Replace("-", String.Empty).Replace(",", String.Empty).Replace(".", String.Empty)
@@ -162,7 +162,7 @@ Partial Public Class Form1
         TextBox71.DataBindings.Item("Text").WriteValue()
     End Sub
 
-    Private Sub OnDigitsOnlyKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnDigitsOnlyKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox03.KeyPress
         Dim isKeyError As Integer
         ' AndAlso binds tighter than OrElse, so this accepts a digit in range or Backspace.
         If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
@@ -176,7 +176,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnByteLimitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnByteLimitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox54.KeyPress
         Dim isKeyError As Integer
         ' Holding Ctrl lets shortcut keys such as copy and paste through.
         If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) OrElse e.KeyChar = "-" OrElse
@@ -210,7 +210,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnDigitsDotKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnDigitsDotKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox15.KeyPress
         Dim isKeyError As Integer
         If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) OrElse e.KeyChar = "-" OrElse
         (Control.ModifierKeys And Keys.Control) = Keys.Control Then
@@ -223,11 +223,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnClearZeroDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnClearZeroDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         ' The "変動" marker is cleared on any key, even a rejected one, so typed digits never append
         ' to it.
-        If TextBox12.Text = "変動" Then
-            TextBox12.Text = String.Empty
+        If TextBox2.Text = "変動" Then
+            TextBox2.Text = String.Empty
         End If
         Dim isKeyError As Integer
         If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
@@ -239,9 +239,9 @@ Partial Public Class Form1
             e.Handled = True
         End If
     End Sub
-    Private Sub OnClearZeroDigitsDotKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If TextBox12.Text = "変動" Then
-            TextBox12.Text = String.Empty
+    Private Sub OnClearZeroDigitsDotKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
+        If TextBox2.Text = "変動" Then
+            TextBox2.Text = String.Empty
         End If
         Dim isKeyError As Integer
         If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) OrElse e.KeyChar = "-" Then
@@ -254,10 +254,10 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnConditionalDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnConditionalDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SearchBox3.KeyPress
         ' Digits are enforced only when the first gsp row marks this field as "数値". Otherwise
         ' every key is accepted. gsp must have at least one row.
-        If GarvetecDatas.gsp.Rows(0)("表示項目51") = "数値" Then
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目51") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -265,8 +265,8 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnSecondaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If GarvetecDatas.gsp.Rows(0)("表示項目52") = "数値" Then
+    Private Sub OnSecondaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NameBox.KeyPress
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目52") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -274,8 +274,8 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnTertiaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If GarvetecDatas.gsp.Rows(0)("表示項目53") = "数値" Then
+    Private Sub OnTertiaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles EmailBox.KeyPress
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目53") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -283,8 +283,8 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnQuaternaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If GarvetecDatas.gsp.Rows(0)("表示項目54") = "数値" Then
+    Private Sub OnQuaternaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PhoneBox.KeyPress
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目54") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -292,8 +292,8 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnQuinaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If GarvetecDatas.gsp.Rows(0)("表示項目55") = "数値" Then
+    Private Sub OnQuinaryDigitsKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AddressBox.KeyPress
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目55") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -302,11 +302,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnClearZeroConditionalKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnClearZeroConditionalKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NotesBox.KeyPress
         If NotesBox.Text = "変動" Then
             NotesBox.Text = String.Empty
         End If
-        If GarvetecDatas.gsp.Rows(0)("表示項目16") = "数値" Then
+        If GarvetecDatas.GetImageTable().Rows(0)("表示項目16") = "数値" Then
             If e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c OrElse e.KeyChar = ChrW(Keys.Back) Then
 
             Else
@@ -315,7 +315,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub RecalculateAmountTotal(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RecalculateAmountTotal(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox03.TextChanged
         ' With no rows there is no selected row to read, so nothing is recalculated.
         If ItemsGrid.RowCount = 0 Then
 
@@ -368,7 +368,7 @@ Partial Public Class Form1
             ElseIf Store = 2 Then
                 TextBox2.Text = Math.Ceiling(Q1 * Q7 * taxDec)   '切り上げ
             ElseIf Store = 3 Then
-                TextBox2.Text = ToHalfAdjust(Q1 * Q7 * taxDec, 2)   '四捨五入
+                TextBox2.Text = Form4.ToHalfAdjust(Q1 * Q7 * taxDec, 2)   '四捨五入
             ElseIf Store = 0 Then
                 TextBox2.Text = "変動"   '切り捨てなし
             End If
@@ -391,10 +391,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Column 11 is multiplied by column 1, and the value typed in TextBox12 is added. Column 2 is
+    ''' Column 11 is multiplied by column 1, and the value typed in TextBox2 is added. Column 2 is
     ''' added only when AutoRefreshCheck is on.
     ''' </summary>
-    Private Sub RecalculateAmountTotalPlain(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RecalculateAmountTotalPlain(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         If ItemsGrid.RowCount = 0 Then
 
         Else
@@ -408,11 +408,11 @@ Partial Public Class Form1
             Dim Q7 As Integer
             Dim i As Integer = 0
 
-            If TextBox12.Text = String.Empty Then
-                TextBox12.Text = 0
+            If TextBox2.Text = String.Empty Then
+                TextBox2.Text = 0
             Else
-                i = CInt(TextBox12.Text)
-                TextBox12.SelectionStart = TextBox12.Text.Length()
+                i = CInt(TextBox2.Text)
+                TextBox2.SelectionStart = TextBox2.Text.Length()
             End If
             Q1 = Integer.Parse(CStr(ItemsGrid.Item(11, CInt(dgvid)).Value))
             Q2 = Integer.Parse(CStr(ItemsGrid.Item(1, CInt(dgvid)).Value))
@@ -430,7 +430,7 @@ Partial Public Class Form1
                 TextBox22.Text = Q1 * Q2 + Q3 + Q4 + Q6
             End If
 
-            TextBox12.DataBindings.Item("Text").WriteValue()
+            TextBox2.DataBindings.Item("Text").WriteValue()
             TextBox22.DataBindings.Item("Text").WriteValue()
         End If
     End Sub
@@ -438,7 +438,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Every operand comes from the selected grid row, and only the total is written back.
     ''' </summary>
-    Private Sub RecalculateAmountNoDiscount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RecalculateAmountNoDiscount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.CheckedChanged
         If ItemsGrid.RowCount = 0 Then
 
         Else

@@ -123,7 +123,7 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents GarvetecDatasDataSet As GarvetecDatasDataSet
     Friend WithEvents 取引中BindingSource As BindingSource
-    Friend WithEvents InProgressTradeTableAdapter As ZalvaZo.InProgressTableAdapter
+    Friend WithEvents InProgressTradeTableAdapter As ZalvaZo.OleDbTableAdapter3
     ''' <summary>
     ''' UpdateAll writes only the tables whose adapter property is set on this manager. It runs them
     ''' in one transaction, so one failing row rolls back the whole batch.
@@ -227,7 +227,7 @@ Partial Public Class Form1
     Friend WithEvents その他設定BindingSource As BindingSource
     Friend WithEvents OtherSettingsTableAdapter As ZalvaZo.OtherSettingsTableAdapter
     Friend WithEvents 印刷リストBindingSource As BindingSource
-    Friend WithEvents PrintListTableAdapter As ZalvaZo.PrintListTableAdapter
+    Friend WithEvents PrintListTableAdapter As ZalvaZo.GarvetecDatasTableAdapter3
     Friend WithEvents ContextMenuStrip5 As ContextMenuStrip
     ''' <summary>
     ''' Setting Value outside Minimum to Maximum throws ArgumentOutOfRangeException, so clamp any
@@ -250,7 +250,7 @@ Partial Public Class Form1
     Friend WithEvents 出品中BindingSource As BindingSource
     Friend WithEvents ListingTableAdapter As FifthRecord
     Friend WithEvents 発送Option2BindingSource As BindingSource
-    Friend WithEvents Shipping2TableAdapter As ZalvaZo.ShippingOption2TableAdapter
+    Friend WithEvents Shipping2TableAdapter As ZalvaZo.GarvetecDatasTableAdapter12
     Friend WithEvents ListView1 As ListView
     Friend WithEvents ColumnHeader1 As ColumnHeader
     Friend WithEvents ColumnHeader2 As ColumnHeader

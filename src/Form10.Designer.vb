@@ -149,7 +149,7 @@ Partial Class Form10
         '
         '発送種類TableAdapter
         '
-        Me.発送種類TableAdapter.ClearBeforeFill = True
+        Me.発送種類TableAdapter.SetClearBeforeFill(True)
         '
         'TableAdapterManager
         '

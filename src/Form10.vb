@@ -24,6 +24,7 @@ Public Class Form10
         Form1.ComboBox1.DataBindings("Text").WriteValue()
         Dim checkText As String = String.Empty
         If Not IsDBNull(DataGridView1.Item(2, ht.RowIndex).Value) Then
+            checkText = DataGridView1.Item(2, ht.RowIndex).Value
             If Not checkText = String.Empty Then
                 Form1.TextBox4.Text = DataGridView1.Item(2, ht.RowIndex).Value
                 Form1.TextBox4.DataBindings("Text").WriteValue()

@@ -7,7 +7,7 @@ Partial Class Form11
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles MyBase.Load
+    Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form11))
         Me.TextBoxSlot01 = New System.Windows.Forms.TextBox
@@ -1100,49 +1100,49 @@ Partial Class Form11
         '
         'TableAdapterManagerSlot01
         '
-        Me.TableAdapterManagerSlot01.SetBackupDataSetBeforeUpdate(False)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot01(Me.Dgv1TableAdapterSlot01)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot02(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot03(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot04(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot05(Nothing)
-        Me.TableAdapterManagerSlot01.SetUpdateOrder(TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot06(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot07(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot08(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot09(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot10(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot11(Me.UserItemSetTableAdapterSlot01)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot12(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot13(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot14(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot15(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot16(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot17(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot18(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot19(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot20(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot21(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot22(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot23(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot24(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot25(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot26(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot27(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot28(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot29(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot30(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot31(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot32(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot33(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot34(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot35(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot36(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot37(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot38(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot39(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot40(Nothing)
-        Me.TableAdapterManagerSlot01.SetTableAdapterSlot41(Nothing)
+        Me.TableAdapterManagerSlot01.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManagerSlot01.DGV1TableAdapter = Me.Dgv1TableAdapterSlot01
+        Me.TableAdapterManagerSlot01.DGV2TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.DGVsortTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.Form2CHKTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.From8statesTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManagerSlot01.UserInfoTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.User項目SetC1TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.User項目SetC2TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.User項目SetC3TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.User項目SetC4TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.User項目SetTableAdapter = Me.UserItemSetTableAdapterSlot01
+        Me.TableAdapterManagerSlot01.webORGsetTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.その他設定TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.オプションTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.出品中TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.出品中データー出力TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.印刷ラベルTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.印刷リストTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取引ナビCTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取引ナビDTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取引ナビMTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取引中TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取引完了TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取得ツールCTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取得ツールFTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.取得ツールRTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.口座登録TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.完了データー出力TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.完了ナビCTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.完了ナビDTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.完了ナビMTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.定型文1TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.定型文2TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.定型文3TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.定型文4TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.掲示板TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.時間指定TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.発送Option2TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.発送OptionTableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.発送種類TableAdapter = Nothing
+        Me.TableAdapterManagerSlot01.評価文TableAdapter = Nothing
         '
         'Dgv1TableAdapterSlot01
         '

@@ -7,78 +7,83 @@ Partial Public Class Form11
     ''' </summary>
     Dim _loadStateA, _loadStateB
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
-    ''' Fills the form from row _loadStateA of Auction.DataGridView1, sets the badge, then builds
-    ''' the history list from the Sanggoh_dt and Chat_dt rows that match the key in TextBox57.
+    ''' Fills the form from row _loadStateA of Form1.DataGridView1, sets the badge, then builds
+    ''' the history list from the 完了ナビC and 完了ナビD rows that match the key in TextBoxSlot22.
     ''' </summary>
-    Private Sub LoadDetails(ByVal e As Object, ByVal e2 As System.EventArgs)
+    Private Sub LoadDetails(ByVal e As Object, ByVal e2 As System.EventArgs) Handles MyBase.Load
+        _loadStateA = Form1.Dgv2RowSelecetIndex
 
         ' Each cell is read by column name, so a renamed column or an empty (Nothing) cell throws
         ' here and stops the load before the history list is built.
-        Me.DetailField01.Text = Auction.DataGridView1(StringTable.GetString(1992070874), CInt(_loadStateA)).Value.ToString
-        Me.DetailField02.Text = Auction.DataGridView1(StringTable.GetString(1992070811), CInt(_loadStateA)).Value.ToString
-        Me.DetailField03.Text = Auction.DataGridView1(StringTable.GetString(1992070917), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot17.Text = Auction.DataGridView1(StringTable.GetString(1992071108), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot16.Text = Auction.DataGridView1(StringTable.GetString(1992071088), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot09.Text = Auction.DataGridView1(StringTable.GetString(1992091761), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot08.Text = Auction.DataGridView1(StringTable.GetString(1992091691), CInt(_loadStateA)).Value.ToString
-        Me.DetailField04.Text = Auction.DataGridView1(StringTable.GetString(1992091853), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot06.Text = Auction.DataGridView1(StringTable.GetString(1992091879), CInt(_loadStateA)).Value.ToString
-        Me.DetailField05.Text = Auction.DataGridView1(StringTable.GetString(1992091801), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot04.Text = Auction.DataGridView1(StringTable.GetString(1992091827), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot03.Text = Auction.DataGridView1(StringTable.GetString(1992091989), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot02.Text = Auction.DataGridView1(StringTable.GetString(1992091919), CInt(_loadStateA)).Value.ToString
-        Me.MaskedTextBoxSlot01.Text = Auction.DataGridView1(StringTable.GetString(1992091937), CInt(_loadStateA)).Value.ToString
-        Me.DetailField06.Text = Auction.DataGridView1(StringTable.GetString(1992092123), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot18.Text = Auction.DataGridView1(StringTable.GetString(1992092253), CInt(_loadStateA)).Value.ToString
-        Me.DetailField07.Text = Auction.DataGridView1(StringTable.GetString(1992092178), CInt(_loadStateA)).Value.ToString
-        Me.DetailField08.Text = Auction.DataGridView1(StringTable.GetString(1992092375), CInt(_loadStateA)).Value.ToString
-        Me.DetailField09.Text = Auction.DataGridView1(StringTable.GetString(1992092927), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot13.Text = Auction.DataGridView1(StringTable.GetString(1992092860), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot14.Text = Auction.DataGridView1(StringTable.GetString(1992093041), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot12.Text = Auction.DataGridView1(StringTable.GetString(1992092978), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot15.Text = Auction.DataGridView1(StringTable.GetString(1992039500), CInt(_loadStateA)).Value.ToString
-        Me.DetailField10.Text = Auction.DataGridView1(StringTable.GetString(1992093097), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot02.Text = Auction.DataGridView1(StringTable.GetString(1992093290), CInt(_loadStateA)).Value.ToString
-        Me.DetailField11.Text = Auction.DataGridView1(StringTable.GetString(1992093227), CInt(_loadStateA)).Value.ToString
-        Me.DetailField12.Text = Auction.DataGridView1(StringTable.GetString(1992093416), CInt(_loadStateA)).Value.ToString
-        Me.DetailField13.Text = Auction.DataGridView1(StringTable.GetString(1992093359), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot10.Text = Auction.DataGridView1(StringTable.GetString(1992093544), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot08.Text = Auction.DataGridView1(StringTable.GetString(1992093485), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot11.Text = Auction.DataGridView1(StringTable.GetString(1992093666), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot09.Text = Auction.DataGridView1(StringTable.GetString(1992093607), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot07.Text = Auction.DataGridView1(StringTable.GetString(1992089700), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot03.Text = Auction.DataGridView1(StringTable.GetString(1992089657), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot06.Text = Auction.DataGridView1(StringTable.GetString(1992089854), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot04.Text = Auction.DataGridView1(StringTable.GetString(1992089750), CInt(_loadStateA)).Value.ToString
-        Me.TextBoxSlot01.Text = Auction.DataGridView1(StringTable.GetString(1992089934), CInt(_loadStateA)).Value.ToString
-        Me.DetailField14.Text = Auction.DataGridView1(StringTable.GetString(1992089958), CInt(_loadStateA)).Value.ToString
-        Me.DetailField15.Text = Auction.DataGridView1(StringTable.GetString(1992089886), CInt(_loadStateA)).Value.ToString
-        Me.DetailField16.Text = Auction.DataGridView1(StringTable.GetString(1992089910), CInt(_loadStateA)).Value.ToString
-        Me.DetailField17.Text = Auction.DataGridView1(StringTable.GetString(1992090255), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot10.Text = Form1.DataGridView1(StringTable.GetString(1992070874), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot11.Text = Form1.DataGridView1(StringTable.GetString(1992070811), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot27.Text = Form1.DataGridView1(StringTable.GetString(1992070917), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot17.Text = Form1.DataGridView1(StringTable.GetString(1992071108), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot16.Text = Form1.DataGridView1(StringTable.GetString(1992071088), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot09.Text = Form1.DataGridView1(StringTable.GetString(1992091761), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot08.Text = Form1.DataGridView1(StringTable.GetString(1992091691), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot07.Text = Form1.DataGridView1(StringTable.GetString(1992091853), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot06.Text = Form1.DataGridView1(StringTable.GetString(1992091879), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot05.Text = Form1.DataGridView1(StringTable.GetString(1992091801), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot04.Text = Form1.DataGridView1(StringTable.GetString(1992091827), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot03.Text = Form1.DataGridView1(StringTable.GetString(1992091989), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot02.Text = Form1.DataGridView1(StringTable.GetString(1992091919), CInt(_loadStateA)).Value.ToString
+        Me.MaskedTextBoxSlot01.Text = Form1.DataGridView1(StringTable.GetString(1992091937), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot28.Text = Form1.DataGridView1(StringTable.GetString(1992092123), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot18.Text = Form1.DataGridView1(StringTable.GetString(1992092253), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot26.Text = Form1.DataGridView1(StringTable.GetString(1992092178), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot19.Text = Form1.DataGridView1(StringTable.GetString(1992092375), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot32.Text = Form1.DataGridView1(StringTable.GetString(1992092927), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot13.Text = Form1.DataGridView1(StringTable.GetString(1992092860), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot14.Text = Form1.DataGridView1(StringTable.GetString(1992093041), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot12.Text = Form1.DataGridView1(StringTable.GetString(1992092978), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot15.Text = Form1.DataGridView1(StringTable.GetString(1992039500), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot20.Text = Form1.DataGridView1(StringTable.GetString(1992093097), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot02.Text = Form1.DataGridView1(StringTable.GetString(1992093290), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot21.Text = Form1.DataGridView1(StringTable.GetString(1992093227), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot24.Text = Form1.DataGridView1(StringTable.GetString(1992093416), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot25.Text = Form1.DataGridView1(StringTable.GetString(1992093359), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot10.Text = Form1.DataGridView1(StringTable.GetString(1992093544), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot08.Text = Form1.DataGridView1(StringTable.GetString(1992093485), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot11.Text = Form1.DataGridView1(StringTable.GetString(1992093666), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot09.Text = Form1.DataGridView1(StringTable.GetString(1992093607), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot07.Text = Form1.DataGridView1(StringTable.GetString(1992089700), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot03.Text = Form1.DataGridView1(StringTable.GetString(1992089657), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot06.Text = Form1.DataGridView1(StringTable.GetString(1992089854), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot04.Text = Form1.DataGridView1(StringTable.GetString(1992089750), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot01.Text = Form1.DataGridView1(StringTable.GetString(1992089934), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot31.Text = Form1.DataGridView1(StringTable.GetString(1992089958), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot30.Text = Form1.DataGridView1(StringTable.GetString(1992089886), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot29.Text = Form1.DataGridView1(StringTable.GetString(1992089910), CInt(_loadStateA)).Value.ToString
+        Me.TextBoxSlot23.Text = Form1.DataGridView1(StringTable.GetString(1992090255), CInt(_loadStateA)).Value.ToString
 
         ' A radio button is only ever set to checked here; a non-matching value leaves its current
         ' state unchanged.
-        If (Auction.DataGridView1(StringTable.GetString(1992090539), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
-            Me.RadioButton13.Checked = True
+        If (Form1.DataGridView1(StringTable.GetString(1992090539), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
+            Me.CheckBoxSlot01.Checked = True
         End If
-        If (Auction.DataGridView1(StringTable.GetString(1992090734), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
-            Me.RadioButton1.Checked = True
+        If (Form1.DataGridView1(StringTable.GetString(1992090734), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
+            Me.CheckBoxSlot02.Checked = True
         End If
-        If (Auction.DataGridView1(StringTable.GetString(1992090669), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
-            Me.RadioButton3.Checked = True
+        If (Form1.DataGridView1(StringTable.GetString(1992090669), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
+            Me.CheckBoxSlot03.Checked = True
         End If
-        If (Auction.DataGridView1(StringTable.GetString(1992090860), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
-            Me.RadioButton5.Checked = True
+        If (Form1.DataGridView1(StringTable.GetString(1992090860), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
+            Me.CheckBoxSlot04.Checked = True
         End If
-        If (Auction.DataGridView1(StringTable.GetString(1992090797), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
-            Me.RadioButton7.Checked = True
+        If (Form1.DataGridView1(StringTable.GetString(1992090797), CInt(_loadStateA)).Value = StringTable.GetString(1992043723)) Then
+            Me.CheckBoxSlot05.Checked = True
         End If
 
         Try
             ' Any failure, including a missing image file, hides the badge, and nothing in this
             ' method makes it visible again.
-            If (Auction.DataGridView1(StringTable.GetString(1992090173), CInt(_loadStateA)).Value.ToString = StringTable.GetString(1992219768)) Then
+            If (Form1.DataGridView1(StringTable.GetString(1992090173), CInt(_loadStateA)).Value.ToString = StringTable.GetString(1992219768)) Then
                 Me.PictureBoxSlot01.Image = Image.FromFile(StringTable.GetString(1992041699))
             Else
                 Me.PictureBoxSlot01.Visible = False
@@ -89,15 +94,15 @@ Partial Public Class Form11
 
         '==============================================================================
 
-        _loadStateB = Me.TextBox57.Text
+        _loadStateB = Me.TextBoxSlot22.Text
 
         Dim indexRow
         Try
             ' Doubling single quotes keeps a quote inside the key from closing the filter literal
             ' early. With no match, rowsr(0) throws and the method exits before the list is
             ' touched.
-            Dim rowsr() As DataRow = PublicActiveDataProc.Sanggoh_dt.Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
-            indexRow = PublicActiveDataProc.Sanggoh_dt.Rows.IndexOf(rowsr(0))
+            Dim rowsr() As DataRow = Form1.GarvetecDatas.GetReportTable().Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
+            indexRow = Form1.GarvetecDatas.GetReportTable().Rows.IndexOf(rowsr(0))
         Catch ex As Exception
             Exit Sub
         End Try
@@ -107,8 +112,8 @@ Partial Public Class Form11
         Dim indexRow2
         Try
             ' Chat_dt must also hold a row for the same key, or the list stays empty.
-            Dim rowsa() As DataRow = PublicActiveDataProc.Chat_dt.Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
-            indexRow2 = PublicActiveDataProc.Chat_dt.Rows.IndexOf(rowsa(0))
+            Dim rowsa() As DataRow = Form1.GarvetecDatas.GetSessionTable().Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
+            indexRow2 = Form1.GarvetecDatas.GetSessionTable().Rows.IndexOf(rowsa(0))
         Catch ex As Exception
             Exit Sub
         End Try
@@ -125,7 +130,7 @@ Partial Public Class Form11
             ' and 5 is empty, loopOffset is 4. A value that cannot become a String ends the count
             ' at the number reached so far.
             For d As Integer = 1 To 30
-                d1 = PublicActiveDataProc.Sanggoh_dt.Rows(indexRow).Item(d.ToString)
+                d1 = Form1.GarvetecDatas.GetReportTable().Rows(indexRow).Item(d.ToString)
                 If (d1 = String.Empty) Then
                     Exit For
                 End If
@@ -139,7 +144,7 @@ Partial Public Class Form11
         For t As Integer = 1 To loopOffset
             ' Chat_dt column t is read for each counted Sanggoh_dt column, so both rows must be
             ' filled at least that far. A missing or non-string value throws here uncaught.
-            value = PublicActiveDataProc.Chat_dt.Rows(indexRow2).Item(t.ToString)
+            value = Form1.GarvetecDatas.GetSessionTable().Rows(indexRow2).Item(t.ToString)
             ' The value needs at least three separators. For separator S, "aSbScSd" gives num1 =
             ' "a", num2 = "b" and num3 = "c". With fewer separators IndexOf returns -1 and
             ' Substring throws.
@@ -160,12 +165,12 @@ Partial Public Class Form11
 
             ' Image 0 marks the user's own entries and 1 marks others. Image 2 marks others whose
             ' Sanggoh_dt column t holds the flag value.
-            If (num2 = Auction.MeYahooID) Then
+            If (num2 = Form1.YahooUserId) Then
                 lvi.ImageIndex = 0
             Else
                 lvi.ImageIndex = 1
                 sTextLeft = StringTable.GetString(1992219768)
-                If (PublicActiveDataProc.Sanggoh_dt.Rows(indexRow).Item(t.ToString) = StringTable.GetString(1992219768)) Then
+                If (Form1.GarvetecDatas.GetReportTable().Rows(indexRow).Item(t.ToString) = StringTable.GetString(1992219768)) Then
                     lvi.ImageIndex = 2
                 End If
             End If
@@ -179,10 +184,10 @@ Partial Public Class Form11
                 If (num4 = StringTable.GetString(1992033419)) Then
                     num4 = StringTable.GetString(1992033410)
                 Else
-                    If (num4 = StringTable.GetString(1992033433) And num2 <> Auction.MeYahooID) Then
+                    If (num4 = StringTable.GetString(1992033433) And num2 <> Form1.YahooUserId) Then
                         num4 = StringTable.GetString(1992033424)
                     Else
-                        If (num4 = StringTable.GetString(1992033433) And num2 = Auction.MeYahooID) Then
+                        If (num4 = StringTable.GetString(1992033433) And num2 = Form1.YahooUserId) Then
                             num4 = StringTable.GetString(1992033455)
                         Else
                             If (num4 = StringTable.GetString(1992033446)) Then
@@ -214,7 +219,7 @@ Partial Public Class Form11
     ''' Shows the message for the focused history entry. This relies on list position n matching
     ''' table column n + 1, which holds because LoadDetails adds the rows in column order.
     ''' </summary>
-    Private Sub OnContactSelected(ByVal e As Object, ByVal e2 As System.EventArgs)
+    Private Sub OnContactSelected(ByVal e As Object, ByVal e2 As System.EventArgs) Handles ListViewSlot01.Click
 
         Dim myView As ListView
         myView = DirectCast(e, ListView)
@@ -223,29 +228,29 @@ Partial Public Class Form11
         Dim selectedImg As Int32 = myView.FocusedItem.Index
         Dim numOfLanguage As Int32 = Me.ListViewSlot01.SelectedItems.Item(0).ImageIndex
 
-        _loadStateB = Me.TextBox57.Text
+        _loadStateB = Me.TextBoxSlot22.Text
 
         Dim indexRowv
         Try
             ' If either the Message_dt or Chat_dt lookup fails, TextBoxSlot05 keeps its previous
             ' text.
-            Dim rowsv() As DataRow = PublicActiveDataProc.Message_dt.Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
-            indexRowv = PublicActiveDataProc.Message_dt.Rows.IndexOf(rowsv(0))
+            Dim rowsv() As DataRow = Form1.GarvetecDatas.GetLogTable().Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
+            indexRowv = Form1.GarvetecDatas.GetLogTable().Rows.IndexOf(rowsv(0))
         Catch ex As Exception
             Exit Sub
         End Try
 
         Dim indexRow
         Try
-            Dim rowsb() As DataRow = PublicActiveDataProc.Chat_dt.Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
-            indexRow = PublicActiveDataProc.Chat_dt.Rows.IndexOf(rowsb(0))
+            Dim rowsb() As DataRow = Form1.GarvetecDatas.GetSessionTable().Select(StringTable.GetString(1992041660) + _loadStateB.ToString.Replace("'", "''") + "'")
+            indexRow = Form1.GarvetecDatas.GetSessionTable().Rows.IndexOf(rowsb(0))
         Catch ex As Exception
             Exit Sub
         End Try
 
         ' Columns are named from "1" while list indices start at 0, so index 2 reads column "3".
-        Dim g = PublicActiveDataProc.Message_dt.Rows(indexRowv).Item((selectedImg + 1).ToString)
-        Dim num = PublicActiveDataProc.Chat_dt.Rows(indexRow).Item((selectedImg + 1).ToString)
+        Dim g = Form1.GarvetecDatas.GetLogTable().Rows(indexRowv).Item((selectedImg + 1).ToString)
+        Dim num = Form1.GarvetecDatas.GetSessionTable().Rows(indexRow).Item((selectedImg + 1).ToString)
 
         Dim idx = CallByName(num, StringTable.GetString(1992040629), CallType.Method, StringTable.GetString(1992033494), 0)
 
