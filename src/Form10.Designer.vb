@@ -123,7 +123,7 @@ Partial Class Form10
         '
         '発送TDataGridViewTextBoxColumn
         '
-        Me.発送TDataGridViewTextBoxColumn.DataPropertyName = "発送T"
+        Me.発送TDataGridViewTextBoxColumn.DataPropertyName = "発送種類"
         Me.発送TDataGridViewTextBoxColumn.HeaderText = "発送種類"
         Me.発送TDataGridViewTextBoxColumn.Name = "発送TDataGridViewTextBoxColumn"
         Me.発送TDataGridViewTextBoxColumn.ReadOnly = True
@@ -131,7 +131,7 @@ Partial Class Form10
         '
         '送料DataGridViewTextBoxColumn
         '
-        Me.送料DataGridViewTextBoxColumn.DataPropertyName = "送料"
+        Me.送料DataGridViewTextBoxColumn.DataPropertyName = "発送名"
         Me.送料DataGridViewTextBoxColumn.HeaderText = "送料"
         Me.送料DataGridViewTextBoxColumn.Name = "送料DataGridViewTextBoxColumn"
         Me.送料DataGridViewTextBoxColumn.ReadOnly = True
@@ -139,7 +139,7 @@ Partial Class Form10
         '
         '発送種類BindingSource
         '
-        Me.発送種類BindingSource.DataMember = "発送種類"
+        Me.発送種類BindingSource.DataMember = StringTable.GetString(1992273110)
         Me.発送種類BindingSource.DataSource = Me.GarvetecDatasDataSet
         '
         'GarvetecDatasDataSet
@@ -167,7 +167,6 @@ Partial Class Form10
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "TitleText", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = My.MySettings.Default.form10
         Me.MaximumSize = New System.Drawing.Size(315, 385)

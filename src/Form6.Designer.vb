@@ -40,7 +40,7 @@ Partial Class Form6
         Me.TradeCTableAdapter = New ZalvaZo.TradeNavCTableAdapter()
         Me.DataAdapterManager = New ZalvaZo.TableAdapterManager()
         Me.TradeDTableAdapter = New ZalvaZo.TradeNavDTableAdapter()
-        Me.TradeMTableAdapter = New ZalvaZo.TradeNavMTableAdapter()
+        Me.TradeMTableAdapter = New ZalvaZo.GarvetecDatasTableAdapter15()
         Me.TradeDBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TradeMBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.OptionsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -142,7 +142,7 @@ Partial Class Form6
         '
         'TradeCBindingSource
         '
-        Me.TradeCBindingSource.DataMember = "取引ナビC"
+        Me.TradeCBindingSource.DataMember = ErrorMessages.GetString(1992219753)
         Me.TradeCBindingSource.DataSource = Me.TradeDataSet
         '
         'TradeCTableAdapter
@@ -154,9 +154,9 @@ Partial Class Form6
         Me.DataAdapterManager.BackupDataSetBeforeUpdate = False
         Me.DataAdapterManager.Connection = Nothing
         Me.DataAdapterManager.UpdateOrder = ZalvaZo.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        Me.DataAdapterManager.TradeNavCTableAdapter = Me.TradeCTableAdapter
-        Me.DataAdapterManager.TradeNavDTableAdapter = Me.TradeDTableAdapter
-        Me.DataAdapterManager.TradeNavMTableAdapter = Me.TradeMTableAdapter
+        Me.DataAdapterManager.取引ナビCTableAdapter = Me.TradeCTableAdapter
+        Me.DataAdapterManager.取引ナビDTableAdapter = Me.TradeDTableAdapter
+        Me.DataAdapterManager.取引ナビMTableAdapter = Me.TradeMTableAdapter
         '
         'TradeDTableAdapter
         '
@@ -168,17 +168,17 @@ Partial Class Form6
         '
         'TradeDBindingSource
         '
-        Me.TradeDBindingSource.DataMember = "取引ナビD"
+        Me.TradeDBindingSource.DataMember = ErrorMessages.GetString(1992173771)
         Me.TradeDBindingSource.DataSource = Me.TradeDataSet
         '
         'TradeMBindingSource
         '
-        Me.TradeMBindingSource.DataMember = "取引ナビM"
+        Me.TradeMBindingSource.DataMember = ErrorMessages.GetString(1992172139)
         Me.TradeMBindingSource.DataSource = Me.TradeDataSet
         '
         'OptionsBindingSource
         '
-        Me.OptionsBindingSource.DataMember = "オプション"
+        Me.OptionsBindingSource.DataMember = ErrorMessages.GetString(1992222454)
         Me.OptionsBindingSource.DataSource = Me.TradeDataSet
         '
         'OptionsTableAdapter
@@ -240,7 +240,7 @@ Partial Class Form6
     Friend WithEvents DataAdapterManager As ZalvaZo.TableAdapterManager
     Friend WithEvents TradeDTableAdapter As ZalvaZo.TradeNavDTableAdapter
     Friend WithEvents TradeDBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TradeMTableAdapter As ZalvaZo.TradeNavMTableAdapter
+    Friend WithEvents TradeMTableAdapter As ZalvaZo.GarvetecDatasTableAdapter15
     Friend WithEvents TradeMBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SmallIcons As System.Windows.Forms.ImageList
     Friend WithEvents OptionsBindingSource As System.Windows.Forms.BindingSource

@@ -17,11 +17,11 @@ Public Class Form6
         Me.OptionsTableAdapter.Fill21(Me.TradeDataSet.GetVoteTable())
         Me.TradeMTableAdapter.Fill13(Me.TradeDataSet.GetInvoiceTable())
         Me.TradeDTableAdapter.Fill(Me.TradeDataSet.GetRefundTable())
-        Me.TradeCTableAdapter.Fill9(Me.TradeDataSet.GetReturnTable())
+        Me.TradeCTableAdapter.Fill(Me.TradeDataSet.GetReturnTable())
         Me.LoadProgress.Visible = False
         Me.PageBrowser.Visible = False
-        ' Snapshot of the Dgv1 row count at load; the check loop visits only this many rows.
-        HyoujiNo = Form1.Dgv1.Rows.Count
+        ' Snapshot of the ItemsGrid row count at load; the check loop visits only this many rows.
+        HyoujiNo = Form1.ItemsGrid.Rows.Count
         Me.CountLabel.Text = ErrorMessages.GetString(1992055306) & HyoujiNo.ToString() & ErrorMessages.GetString(1992055323)
     End Sub
 
@@ -33,7 +33,7 @@ Public Class Form6
             System.Media.SystemSounds.Hand.Play()
             e.Cancel = True
         End If
-        Form1.NaviCatcherButton.Enabled = True
+        Form1.MouseButton01.Enabled = True
 
         ' Validate and EndEdit push the bound checkbox value into the options row before
         ' UpdateData writes it.
@@ -115,19 +115,19 @@ Public Class Form6
         End If
 
         'YahooIDを取得
-        YahooID = Form1.MeYahooID
+        YahooID = Form1.YahooUserId
 
         TorihikiNaviBottomTxt = String.Empty
         TorihikiNaviTopTxt = String.Empty
         YahooNaviStartNo = 0
         For YahooNaviStartNo = 0 To HyoujiNo - 1
             Me.LoadProgress.Value = YahooNaviStartNo
-            TorihikiNaviTopTxt = Form1.Dgv1(ErrorMessages.GetString(1992068858), YahooNaviStartNo).Value
-            TorihikiNaviBottomTxt = Form1.Dgv1(ErrorMessages.GetString(1992068271), YahooNaviStartNo).Value
-            ItemID = Form1.Dgv1(0, YahooNaviStartNo).Value
+            TorihikiNaviTopTxt = Form1.ItemsGrid(ErrorMessages.GetString(1992068858), YahooNaviStartNo).Value
+            TorihikiNaviBottomTxt = Form1.ItemsGrid(ErrorMessages.GetString(1992068271), YahooNaviStartNo).Value
+            ItemID = Form1.ItemsGrid(0, YahooNaviStartNo).Value
 
             If Form1.itaNavi = ErrorMessages.GetString(1992043723) And Form1.Store <> 0 Then
-                PassNaviTxt = Form1.Dgv1(ErrorMessages.GetString(1992066969), CInt(Form1.Dgv1RowSelecetIndex)).Value
+                PassNaviTxt = Form1.ItemsGrid(ErrorMessages.GetString(1992066969), CInt(Form1.Dgv1RowSelecetIndex)).Value
                 NaviSt = 0
                 NaviEd = 0
                 NaviSt = PassNaviTxt.IndexOf(ErrorMessages.GetString(1992044771), 0)
@@ -387,7 +387,7 @@ Public Class Form6
                     lvItem.SubItems.Add(ProductIndex)
                     lvItem.SubItems.Add(GetNaviSTTxt)
                     ' Column 4 is the key that Click and DoubleClick match against. In store mode
-                    ' it equals top plus bottom key, the same text searched for in Dgv1 below.
+                    ' it equals top plus bottom key, the same text searched for in ItemsGrid below.
                     lvItem.SubItems.Add(GetNaviEDTxt + YahooNaviDateTxt)
                     Me.ListView1.Items.Add(lvItem).BackColor = Color.Yellow
 
@@ -400,8 +400,8 @@ Public Class Form6
             ' Compares the checkbox state by its enum name. The same comparison guards the
             ' end-of-run sound, so per-listing navigation and the final sound never both happen.
             If Me.AutoRunCheckBox.CheckState.ToString() = ErrorMessages.GetString(1992043723) Then
-                For RowIndex = 0 To Form1.Dgv1.Rows.Count - 1
-                    KakuninTxt = Form1.Dgv1(ErrorMessages.GetString(1992179260), CInt(RowIndex)).Value.ToString()
+                For RowIndex = 0 To Form1.ItemsGrid.Rows.Count - 1
+                    KakuninTxt = Form1.ItemsGrid(ErrorMessages.GetString(1992179260), CInt(RowIndex)).Value.ToString()
                     KakuninIndex = KakuninTxt.IndexOf(TorihikiNaviTopTxt + TorihikiNaviBottomTxt)
                     If KakuninIndex > -1 Then
                         KahukaiSyoriFlg = 1
@@ -409,8 +409,8 @@ Public Class Form6
                     End If
                 Next
                 If KahukaiSyoriFlg = 1 Then
-                    Form1.Dgv1.CurrentCell = Form1.Dgv1.Rows(RowIndex).Cells(0)
-                    Form1.Dgv1.FirstDisplayedScrollingRowIndex = RowIndex
+                    Form1.ItemsGrid.CurrentCell = Form1.ItemsGrid.Rows(RowIndex).Cells(0)
+                    Form1.ItemsGrid.FirstDisplayedScrollingRowIndex = RowIndex
                 End If
 
                 ' NavimationSize is forced to 1 while Form5 is open, and restored only if this
@@ -420,7 +420,7 @@ Public Class Form6
                     Form1.NavimationSize = 1
                     HikitsugiFlg = 1
                 End If
-                Form1.loadbox.Enabled = False
+                Form1.Button09.Enabled = False
                 ob = New Form5
                 ob.ShowDialog(Me)
                 ob.Dispose()
@@ -471,11 +471,11 @@ Public Class Form6
         Dim NaviNOtext As String = lvItem2.SubItems(4).Text
         Dim NaviAllCount As Integer
 
-        For NaviAllCount = 0 To Form1.Dgv1.Rows.Count - 1
+        For NaviAllCount = 0 To Form1.ItemsGrid.Rows.Count - 1
             ' NaviNOtext is appended to the pattern unescaped, so any regex characters in it take
             ' effect. Only the first matching row is selected.
-            If System.Text.RegularExpressions.Regex.IsMatch(Form1.Dgv1.Rows(NaviAllCount).Cells(ErrorMessages.GetString(1992179260)).Value.ToString(), ErrorMessages.GetString(1992048105) & NaviNOtext.ToString()) Then
-                Form1.Dgv1.CurrentCell = Form1.Dgv1.Rows(NaviAllCount).Cells(0)
+            If System.Text.RegularExpressions.Regex.IsMatch(Form1.ItemsGrid.Rows(NaviAllCount).Cells(ErrorMessages.GetString(1992179260)).Value.ToString(), ErrorMessages.GetString(1992048105) & NaviNOtext.ToString()) Then
+                Form1.ItemsGrid.CurrentCell = Form1.ItemsGrid.Rows(NaviAllCount).Cells(0)
                 Exit For
             End If
         Next
@@ -487,8 +487,8 @@ Public Class Form6
         Dim Sender2 As ListView = CType(sender, ListView)
         Dim CurrentRwsSS As Integer = Sender2.FocusedItem.Index
 
-        Form10.Close()
-        Form1.loadbox.Enabled = False
+        Form5.Close()
+        Form1.Button09.Enabled = False
 
         ' Double-clicking a new item (icon 2) marks every item with the same key as read: icon 1
         ' and the list's default background.
@@ -507,11 +507,11 @@ Public Class Form6
             Next
         End If
 
-        ' NavimationSize picks the target: Button113 on Form1 when 1, otherwise Form10.
+        ' NavimationSize picks the target: RefreshButton on Form1 when 1, otherwise Form5.
         If Form1.NavimationSize = 1 Then
-            Form1.Button113.PerformClick()
+            Form1.RefreshButton.PerformClick()
         Else
-            Form10.Show()
+            Form5.Show()
         End If
 
     End Sub

@@ -52,7 +52,7 @@ Partial Class Form7
         Me.Label11 = New System.Windows.Forms.Label()
         Me.GarvetecDataSet = New ZalvaZo.GarvetecDatasDataSet()
         Me.ActiveTradeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.ActiveTradeTableAdapter = New ZalvaZo.InProgressTableAdapter()
+        Me.ActiveTradeTableAdapter = New ZalvaZo.OleDbTableAdapter3()
         Me.TableAdapterManager = New ZalvaZo.TableAdapterManager()
         CType(Me.GarvetecDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ActiveTradeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -343,31 +343,18 @@ Partial Class Form7
         '
         'ActiveTradeBindingSource
         '
-        Me.ActiveTradeBindingSource.DataMember = "取引中"
+        Me.ActiveTradeBindingSource.DataMember = StringTable.GetString(1992178571)
         Me.ActiveTradeBindingSource.DataSource = Me.GarvetecDataSet
         '
         'ActiveTradeTableAdapter
         '
-        Me.ActiveTradeTableAdapter.ClearBeforeFill = True
+        Me.ActiveTradeTableAdapter.SetEnabled(True)
         '
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.ETC = Nothing
-        Me.TableAdapterManager.KOJYANAME = Nothing
-        Me.TableAdapterManager.KOJYSUB = Nothing
-        Me.TableAdapterManager.KTSchedule = Nothing
-        Me.TableAdapterManager.MK取込 = Nothing
-        Me.TableAdapterManager.NO = Nothing
-        Me.TableAdapterManager.ODBC取込 = Nothing
-        Me.TableAdapterManager.UAG入荷 = Nothing
         Me.TableAdapterManager.UpdateOrder = ZalvaZo.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        Me.TableAdapterManager.branch = Nothing
-        Me.TableAdapterManager.tentou = Nothing
-        Me.TableAdapterManager.取引中 = Me.ActiveTradeTableAdapter
-        Me.TableAdapterManager.香具師マスタ = Nothing
-        Me.TableAdapterManager.名称マスタ = Nothing
-        Me.TableAdapterManager.履歴 = Nothing
+        Me.TableAdapterManager.取引中TableAdapter = Me.ActiveTradeTableAdapter
         '
         'Form7
         '
@@ -442,6 +429,6 @@ Partial Class Form7
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents GarvetecDataSet As ZalvaZo.GarvetecDatasDataSet
     Friend WithEvents ActiveTradeBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ActiveTradeTableAdapter As ZalvaZo.InProgressTableAdapter
+    Friend WithEvents ActiveTradeTableAdapter As ZalvaZo.OleDbTableAdapter3
     Friend WithEvents TableAdapterManager As ZalvaZo.TableAdapterManager
 End Class

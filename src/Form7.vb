@@ -9,7 +9,7 @@ Public Class Form7
             For i = 1 To 9 Step 1
                 ' Controls are looked up by their Name property, not their field name; for
                 ' example, FieldLabel1 has the Name "Label1".
-                Caption = Form6.DataGridView1.Columns("Label" & i.ToString & "1").HeaderText
+                Caption = Form1.ItemsGrid.Columns("Label" & i.ToString & "1").HeaderText
                 Controls("Label" & i).Text = Caption
             Next
         Catch ex As Exception
@@ -18,15 +18,15 @@ Public Class Form7
         Dim text1 As String
         Try
             For i = 1 To 9 Step 1
-                text1 = Form6.DataGridView1("Label" & i.ToString & "1", Form6.dgvid).Value.ToString()
-                Controls("Label1" & i).Text = text1
+                text1 = Form1.ItemsGrid("Label" & i.ToString & "1", Form1.dgvid).Value.ToString()
+                Controls("MaskedTextBox" & i).Text = text1
             Next
         Catch ex As Exception
         End Try
 
-        PriceTextBox.Text = Form6.Label10.Text
-        NameTextBox.Text = Form6.TextBox11.Text
-        NoteTextBox.Text = Form6.TextBox5.Text
+        PriceTextBox.Text = Form1.Label10.Text
+        NameTextBox.Text = Form1.TextBox11.Text
+        NoteTextBox.Text = Form1.TextBox5.Text
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
@@ -37,7 +37,7 @@ Public Class Form7
             For i = 1 To 9
                 ' Slashes, backslashes and spaces are removed, so "2009/12/31" becomes 20091231,
                 ' which is below 20100101 and is rejected. An empty entry is skipped.
-                Dim str As String = Controls("Label1" & i).Text.Replace("/", String.Empty).Replace("\", String.Empty).Replace(" ", String.Empty)
+                Dim str As String = Controls("MaskedTextBox" & i).Text.Replace("/", String.Empty).Replace("\", String.Empty).Replace(" ", String.Empty)
                 If str <> String.Empty Then
                     zz = Long.Parse(str)
                     If zz < 20100101 Then
@@ -52,13 +52,13 @@ Public Class Form7
         Dim row As Integer = 0
         Try
             For i = 1 To 9
-                Dim yy = Form6.DataGridView1("Label", Form6.dgvid).Value
+                Dim yy = Form1.ItemsGrid("Label", Form1.dgvid).Value
                 ' The row is found by the id in Form6's grid row at dgvid, so Form6 must still be
                 ' open with that row selected.
                 Dim x As DataRow() = GarvetecDataSet.GetMessageTable.Select("id = " & yy.ToString & "")
                 row = GarvetecDataSet.GetMessageTable.Rows.IndexOf(x(0))
-                If Me.Controls("Label1" & i).Text.ToString <> "" Then
-                    Me.GarvetecDataSet.GetMessageTable.Rows(row)("Label" & i.ToString) = Me.Controls("Label1" & i).Text.ToString
+                If Me.Controls("MaskedTextBox" & i).Text.ToString <> "" Then
+                    Me.GarvetecDataSet.GetMessageTable.Rows(row)("Label" & i.ToString) = Me.Controls("MaskedTextBox" & i).Text.ToString
                 End If
             Next
         Catch ex As Exception
@@ -72,7 +72,7 @@ Public Class Form7
         Me.Validate()
         Me.ActiveTradeBindingSource.EndEdit()
 
-        Me.ActiveTradeTableAdapter.Update(Me.GarvetecDataSet.GetMessageTable)
+        Me.ActiveTradeTableAdapter.UpdateTable(Me.GarvetecDataSet.GetMessageTable)
         Me.Close()
     End Sub
 
