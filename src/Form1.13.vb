@@ -18,7 +18,7 @@ Partial Public Class Form1
         If Me.ItemsGrid.RowCount = 0 Then
             Exit Sub
         End If
-        RefreshSummary()
+        UpdateTotalFromRows(TextBox19, EventArgs.Empty)
         Dim GenreName As String = String.Empty
         ' Cancelling the first dialog aborts. Cancelling the second only sets ResultCount to 1 and
         ' carries on.
@@ -97,7 +97,7 @@ Partial Public Class Form1
             ' The value is cut out between the two markers, skipping four characters after the
             ' first. For example, dn = 10 and hs = 30 give the 16 characters starting at 14.
             AamMoktericd = CallByName(AamMoktericd, StringTable.GetString(1992044784), CallType.Get, dn + 4, hs - dn - 4)
-            k1 = StringTable.GetString(1992044672) + AamMoktericd + StringTable.GetString(1992044714) + Me.TbxWebControlClose.Text + StringTable.GetString(1992044894)
+            k1 = StringTable.GetString(1992044672) + AamMoktericd + StringTable.GetString(1992044714) + Me.TextBox7.Text + StringTable.GetString(1992044894)
         Else
             Dim sreader As StreamReader
             sreader = New StreamReader(StringTable.GetString(1992044911), Encoding.GetEncoding(StringTable.GetString(1992085648)))
@@ -110,7 +110,7 @@ Partial Public Class Form1
             fnum = htmlSource.IndexOf(StringTable.GetString(1992044064), i)
             k1 = htmlSource.Substring(i + 3, fnum - i - 3)
             sreader.Close()
-            Dim a1 = Me.TbxWebControlClose.Text
+            Dim a1 = Me.TextBox7.Text
             Dim c1 = YahooUserId
             Dim b1 = Me.Textbox2.Text
             Dim d1 = Me.ItemsGrid.Rows(dgvid).Cells(0).Value

@@ -35,7 +35,7 @@ Partial Public Class Form1
                 ' one. With fse = 10 and fsed = 30 it takes 16 characters from index 14. Both
                 ' markers must be present, the second after the first, or Substring throws.
                 asy = asy.Substring(fse + 4, fsed - fse - 4)
-                asy = StringTable.GetString(1992044672) + asy + StringTable.GetString(1992044714) + TbxWebControlClose.Text + StringTable.GetString(1992044894)
+                asy = StringTable.GetString(1992044672) + asy + StringTable.GetString(1992044714) + TextBox7.Text + StringTable.GetString(1992044894)
 
                 Dim hikakuUSERkakuninMsg As String = String.Empty
                 If Store = 0 Then

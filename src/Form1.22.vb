@@ -177,7 +177,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        RefreshSummary()
+        UpdateTotalFromRows(TextBox19, EventArgs.Empty)
 
         ' Cancel on the first prompt aborts. Cancel on the second only sets ResultCount, and
         ' sending continues.

@@ -96,7 +96,7 @@ Partial Class Form1
     Friend WithEvents TextBox92 As System.Windows.Forms.TextBox
     Friend WithEvents ContactNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents BirthTimeTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TbxWebControlClose As System.Windows.Forms.TextBox
+    Friend WithEvents StopCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents s_NmTenpo As System.Windows.Forms.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -194,7 +194,10 @@ Partial Class Form1
         Me.FieldBox15 = New System.Windows.Forms.TextBox()
         Me.ContactNameTextBox = New System.Windows.Forms.TextBox()
         Me.BirthTimeTextBox = New System.Windows.Forms.TextBox()
-        Me.TbxWebControlClose = New System.Windows.Forms.TextBox()
+        Me.StopCheckBox = New System.Windows.Forms.CheckBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
         Me.s_NmTenpo = New System.Windows.Forms.TextBox()
         Me.RegionSelector = New System.Windows.Forms.ComboBox()
         Me.StatusLabel3 = New System.Windows.Forms.Label()
@@ -843,7 +846,10 @@ Partial Class Form1
         Me.Panel02.Controls.Add(Me.FieldBox15)
         Me.Panel02.Controls.Add(Me.ContactNameTextBox)
         Me.Panel02.Controls.Add(Me.BirthTimeTextBox)
-        Me.Panel02.Controls.Add(Me.TbxWebControlClose)
+        Me.Panel01.Controls.Add(Me.StopCheckBox)
+        Me.Panel02.Controls.Add(Me.TextBox8)
+        Me.Panel02.Controls.Add(Me.Label10)
+        Me.ResultsTab.Controls.Add(Me.Panel3)
         Me.Panel02.Controls.Add(Me.s_NmTenpo)
         Me.Panel02.Controls.Add(Me.RegionSelector)
         Me.Panel02.Controls.Add(Me.StatusLabel3)
@@ -1404,11 +1410,31 @@ Partial Class Form1
         Me.BirthTimeTextBox.Name = "BirthTimeTextBox"
         Me.BirthTimeTextBox.Size = New System.Drawing.Size(120, 20)
         '
-        'TbxWebControlClose
+        'StopCheckBox
         '
-        Me.TbxWebControlClose.Location = New System.Drawing.Point(762, 240)
-        Me.TbxWebControlClose.Name = "TbxWebControlClose"
-        Me.TbxWebControlClose.Size = New System.Drawing.Size(120, 20)
+        Me.StopCheckBox.Location = New System.Drawing.Point(888, 6)
+        Me.StopCheckBox.Name = "StopCheckBox"
+        Me.StopCheckBox.Size = New System.Drawing.Size(20, 20)
+        '
+        'Panel3
+        '
+        Me.Panel3.Location = New System.Drawing.Point(0, 0)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(0, 0)
+        '
+        'TextBox8
+        '
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GridBindingSource, Global.StringTable.GetString(1992206404), True))
+        Me.TextBox8.Location = New System.Drawing.Point(762, 240)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.ReadOnly = True
+        Me.TextBox8.Size = New System.Drawing.Size(120, 20)
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(762, 266)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(120, 20)
         '
         's_NmTenpo
         '

@@ -19,7 +19,7 @@ Public Class Form10
         '発送方法と送料を設定
         Form1.ComboBox1.Text = DataGridView1.Item(1, ht.RowIndex).Value
         ' Column 1 is 発送T, because column 0 is the hidden ID.
-        Form1.ComboBox2.Text = DataGridView1.Item(1, ht.RowIndex).Value
+        Form1.ComboBox01.Text = DataGridView1.Item(1, ht.RowIndex).Value
         ' Text set in code is written back to its bound source here.
         Form1.ComboBox1.DataBindings("Text").WriteValue()
         Dim checkText As String = String.Empty

@@ -117,7 +117,7 @@ Partial Class Form4
         '
         'UserInfoBindingSource
         '
-        Me.UserInfoBindingSource.DataMember = "UserInfo"
+        Me.UserInfoBindingSource.DataMember = Global.StringTable.GetString(1992196199)
         Me.UserInfoBindingSource.DataSource = Me.DataSetInstance
         '
         'DataSetInstance
@@ -127,27 +127,27 @@ Partial Class Form4
         '
         'UserItemSetBindingSource
         '
-        Me.UserItemSetBindingSource.DataMember = "User項目Set"
+        Me.UserItemSetBindingSource.DataMember = Global.StringTable.GetString(1992224692)
         Me.UserItemSetBindingSource.DataSource = Me.DataSetInstance
         '
         'ToolRBindingSource
         '
-        Me.ToolRBindingSource.DataMember = "取得ツールR"
+        Me.ToolRBindingSource.DataMember = Global.StringTable.GetString(1992191991)
         Me.ToolRBindingSource.DataSource = Me.DataSetInstance
         '
         'ToolCSecondBindingSource
         '
-        Me.ToolCSecondBindingSource.DataMember = "取得ツールC"
+        Me.ToolCSecondBindingSource.DataMember = Global.StringTable.GetString(1992190108)
         Me.ToolCSecondBindingSource.DataSource = Me.DataSetInstance
         '
         'WebOrgSetBindingSource
         '
-        Me.WebOrgSetBindingSource.DataMember = "WebORGset"
+        Me.WebOrgSetBindingSource.DataMember = Global.StringTable.GetString(1992221378)
         Me.WebOrgSetBindingSource.DataSource = Me.DataSetInstance
         '
         'ToolCBindingSource
         '
-        Me.ToolCBindingSource.DataMember = "取得ツールC"
+        Me.ToolCBindingSource.DataMember = Global.StringTable.GetString(1992190108)
         Me.ToolCBindingSource.DataSource = Me.DataSetInstance
         '
         'ToolCAdapter
@@ -166,7 +166,7 @@ Partial Class Form4
         '
         'ToolFBindingSource
         '
-        Me.ToolFBindingSource.DataMember = "取得ツールF"
+        Me.ToolFBindingSource.DataMember = Global.StringTable.GetString(1992190781)
         Me.ToolFBindingSource.DataSource = Me.DataSetInstance
         '
         'ToolFAdapter
@@ -183,7 +183,7 @@ Partial Class Form4
         '
         'TradingBindingSource
         '
-        Me.TradingBindingSource.DataMember = "取引中"
+        Me.TradingBindingSource.DataMember = Global.StringTable.GetString(1992178571)
         Me.TradingBindingSource.DataSource = Me.DataSetInstance
         '
         'TradingAdapter
@@ -196,7 +196,7 @@ Partial Class Form4
         '
         'オプションBindingSource
         '
-        Me.オプションBindingSource.DataMember = "オプション"
+        Me.オプションBindingSource.DataMember = Global.StringTable.GetString(1992222454)
         Me.オプションBindingSource.DataSource = Me.DataSetInstance
         '
         'OptionAdapter

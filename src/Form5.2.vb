@@ -33,7 +33,7 @@ Partial Public Class Form5
 
         taitoru = My.Forms.Form1.TextBox7.Text
         Meyahoo = My.Forms.Form1.YahooUserId
-        MakerID = My.Forms.Form1.TextBox6.Text
+        MakerID = My.Forms.Form1.TextBox2.Text
         ' This branch builds the listing URL from the selected grid row. The other branch builds
         ' it from a template file.
         If My.Forms.Form1.itaNavi = StringTable.GetString(1992043723) And My.Forms.Form1.Store <> 0 Then

@@ -25,7 +25,7 @@ Public Class Form7
         End Try
 
         PriceTextBox.Text = Form1.Label10.Text
-        NameTextBox.Text = Form1.TextBox11.Text
+        NameTextBox.Text = Form1.SecondaryTextBox.Text
         NoteTextBox.Text = Form1.TextBox5.Text
 
     End Sub
