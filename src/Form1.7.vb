@@ -347,7 +347,7 @@ Partial Public Class Form1
                         End If
 
                     Next
-                    SearchTextBox.Text = Int32.Parse(_runningTotal) + Int32.Parse(TextBox19.Text).ToString("#,##0")
+                    SearchTextBox.Text = (Int32.Parse(_runningTotal) + Int32.Parse(TextBox19.Text)).ToString("#,##0")
                 End If
 
             End If

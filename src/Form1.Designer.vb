@@ -745,7 +745,7 @@ Partial Class Form1
         Me.NavigationPanel.Controls.Add(Me.ItemList)
         Me.NavigationPanel.Controls.Add(Me.RefreshButton)
         Me.NavigationPanel.Controls.Add(Me.Browser)
-        Me.NavigationPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.NavigationPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.NavigationPanel.Name = "NavigationPanel"
         Me.NavigationPanel.Size = New System.Drawing.Size(300, 300)
         '
@@ -1120,6 +1120,7 @@ Partial Class Form1
         '
         'TextBox19
         '
+        Me.TextBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GridBindingSource, Global.StringTable.GetString(1992179058), True))
         Me.TextBox19.Location = New System.Drawing.Point(762, 84)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(120, 20)
