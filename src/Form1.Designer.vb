@@ -2224,17 +2224,17 @@ Partial Class Form1
         'aIDandyID
         '
         Me.aIDandyID.DataPropertyName = Global.StringTable.GetString(1992179260)
-        Me.aIDandyID.Name = "aIDandyID"
+        Me.aIDandyID.Name = Global.StringTable.GetString(1992179260)
         '
         '入札URL
         '
         Me.入札URL.DataPropertyName = Global.StringTable.GetString(1992179404)
-        Me.入札URL.Name = "入札URL"
+        Me.入札URL.Name = Global.StringTable.GetString(1992179404)
         '
         'DateTimeCHK
         '
         Me.DateTimeCHK.DataPropertyName = Global.StringTable.GetString(1992179411)
-        Me.DateTimeCHK.Name = "DateTimeCHK"
+        Me.DateTimeCHK.Name = Global.StringTable.GetString(1992179411)
         '
         'こわれものDataGridViewTextBoxColumn
         '
