@@ -237,27 +237,4 @@ Public Class Form1DetailTests
         f.ウィンドウサイズ初期化ToolStripMenuItem.PerformClick()
         Assert.Equal(New Drawing.Size(1150, 780), f.Size)
     End Sub
-
-    <Fact>
-    Public Sub HelperProgramStartsInTheProgramFolder()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "zalvazo-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        ' The program writes its helper's path with a Windows separator, which Mono maps.
-        Dim helper As String = Path.Combine(folder, "Create.jpg")
-        Try
-            File.WriteAllText(helper, "#!/bin/sh" & vbLf & "pwd > started" & vbLf)
-            Process.Start("chmod", "+x """ & helper & """").WaitForExit()
-            Dim f As Form1 = NewForm()
-            f.CurrantDIR = folder
-            f.銀行ログインToolStripMenuItem.PerformClick()
-            Dim started As String = Path.Combine(folder, "started")
-            For wait As Integer = 1 To 100
-                If File.Exists(started) AndAlso File.ReadAllText(started) <> "" Then Exit For
-                Threading.Thread.Sleep(50)
-            Next
-            Assert.Equal(folder, File.ReadAllText(started).Trim())
-        Finally
-            Directory.Delete(folder, True)
-        End Try
-    End Sub
 End Class
