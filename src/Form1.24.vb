@@ -65,7 +65,7 @@ Partial Public Class Form1
         Browser.Navigate("http://www.sdnet.ir/bourse.aspx")
         ItemList.Items.Clear()
         If i = 0 Then
-            My.Computer.Audio.Play(CurrantDIR & "0.wav", AudioPlayMode.Background)
+            My.Computer.Audio.Play(CurrantDIR & "\0.wav", AudioPlayMode.Background)
         End If
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public Class Form1
             MessageBox.Show(ex.ToString, "Reials IDX")
             Exit Sub
         End Try
-        My.Computer.Audio.Play(CurrantDIR & "0.wav", AudioPlayMode.Background)
+        My.Computer.Audio.Play(CurrantDIR & "\0.wav", AudioPlayMode.Background)
 
     End Sub
 

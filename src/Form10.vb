@@ -32,7 +32,7 @@ Public Class Form10
         End If
 
         '効果音
-        My.Computer.Audio.Play(Form1.CurrantDIR & "Sounds\kyu.wav", AudioPlayMode.Background)
+        My.Computer.Audio.Play(Form1.CurrantDIR & "\Sounds\kyu.wav", AudioPlayMode.Background)
 
         ' The sound plays in the background, so closing does not cut it off.
         Me.Close()

@@ -430,7 +430,7 @@ Partial Public Class Form12
             Sw.Close()
             ' This call sits inside the Try, so an error while playing the sound shows the failure
             ' message even though the file has already been written.
-            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR + "SE\seikomi.wav", AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR + "\SE\seikomi.wav", AudioPlayMode.Background)
             MessageBox.Show(KONM + "の出力が正常に終了しました。", "完了")
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "顧客リスト出力失敗")

@@ -396,9 +396,8 @@ Partial Public Class Form13
             FstrmW.Write(DirtStr)
             FstrmW.Close()
 
-            ' CurrantDIR is joined directly to "Beep.wav", so it must already end with a path
-            ' separator.
-            My.Computer.Audio.Play(Form1.CurrantDIR + "Beep.wav", AudioPlayMode.Background)
+            ' CurrantDIR has no separator at its end, so the file name starts with one.
+            My.Computer.Audio.Play(Form1.CurrantDIR + "\Beep.wav", AudioPlayMode.Background)
 
             MessageBox.Show(Msg + "書込みが完了しました。", "情報")
         Catch ex As Exception

@@ -151,7 +151,7 @@ Public Class Form17
             sw.Close()
             ' This call is inside the Try, so a failure to play START.wav shows the write-failure
             ' message even though the file is already written.
-            My.Computer.Audio.Play(Form1.CurrantDIR & "START.wav",
+            My.Computer.Audio.Play(Form1.CurrantDIR & "\START.wav",
            AudioPlayMode.Background)
             OutputTextBox.Text = "データ取り出し処理は終了しました"
         Catch e1
@@ -278,7 +278,7 @@ Public Class Form17
             sw = New IO.StreamWriter(kanzen, show, System.Text.Encoding.GetEncoding("utf-8"))
             sw.Write(s.Replace(vbLf, String.Empty))
             sw.Close()
-            My.Computer.Audio.Play(Form1.CurrantDIR & "START.wav",
+            My.Computer.Audio.Play(Form1.CurrantDIR & "\START.wav",
            AudioPlayMode.Background)
             OutputTextBox.Text = "データ取り出し処理は終了しました"
         Catch e1
@@ -401,7 +401,7 @@ Public Class Form17
             sw = New IO.StreamWriter(kanzen, show, System.Text.Encoding.GetEncoding("utf-8"))
             sw.Write(s.Replace(vbLf, String.Empty))
             sw.Close()
-            My.Computer.Audio.Play(Form1.CurrantDIR & "START.wav",
+            My.Computer.Audio.Play(Form1.CurrantDIR & "\START.wav",
             AudioPlayMode.Background)
             OutputTextBox.Text = "マックキンスティンク残骸データ追加終了終終"
         Catch e1
