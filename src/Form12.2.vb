@@ -336,14 +336,14 @@ Partial Public Class Form12
                 chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066065), irow).Value.ToString + StringTable.GetString(1992042030)
                 chk = chk + StringTable.GetString(1992032663) + Form1.ItemsGrid.Item(StringTable.GetString(1992066256), irow).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ChrW(13), " "c).Replace(ChrW(10), " "c) + StringTable.GetString(1992042030)
 
-                ' _cachedText has to be assigned before the formatter runs, because the two
-                ' mode-specific formatters work on this field and change it in place. Other modes
+                ' _cachedText has to be assigned before the formatter runs, because in these two
+                ' modes the formatter works on this field and changes it in place. Other modes
                 ' write the value unchanged.
                 _cachedText = Form1.ItemsGrid.Item(StringTable.GetString(1992066199), irow).Value.ToString
                 If CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039854) Then
                     ParseResponse()
                 ElseIf CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039835) Then
-                    FormatCachedTextSecondary()
+                    ParseResponse()
                 End If
                 chk = chk + (StringTable.GetString(1992032663) + _cachedText + StringTable.GetString(1992042030))
 

@@ -339,14 +339,14 @@ Partial Public Class Form13
                 chk = chk & StringTable.GetString(1992032663) & My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992093544), i).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & StringTable.GetString(1992042030)
                 chk = chk & StringTable.GetString(1992032663) & My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992093485), i).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & StringTable.GetString(1992042030)
                 chk = chk & StringTable.GetString(1992032663) & My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992093666), i).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & StringTable.GetString(1992042030)
-                ' _cellText is a field, so the variant routines called next can work on it. It is
-                ' read back after the call and written whatever they leave in it.
+                ' _cellText is a field, so the formatter called next can work on it. It is
+                ' read back after the call and written whatever it leaves in it.
                 _cellText = My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992093607), i).Value.ToString.Replace(StringTable.GetString(1992085681), StringTable.GetString(1992044262)).Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
 
                 If (CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039854)) Then
                     ParseResult()
                 ElseIf (CallByName(sender, StringTable.GetString(1992047628), CallType.Get) = StringTable.GetString(1992039835)) Then
-                    ProcessCellText2()
+                    ParseResult()
                 End If
 
                 chk = chk + (StringTable.GetString(1992032663) + _cellText + StringTable.GetString(1992042030))
