@@ -543,33 +543,39 @@ Partial Class Form1
         Me.ツールToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.基本設定ToolStripMenuItem, Me.送料自動入力表作成ToolStripMenuItem, Me.ウィンドウサイズ初期化ToolStripMenuItem})
         Me.ツールToolStripMenuItem.Name = "ツールToolStripMenuItem"
         Me.ツールToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.ツールToolStripMenuItem.Text = "ツール"
         '
         'リストで画像表示ToolStripMenuItem
         '
         Me.リストで画像表示ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuItem, Me.PlainViewMenuItem})
         Me.リストで画像表示ToolStripMenuItem.Name = "リストで画像表示ToolStripMenuItem"
         Me.リストで画像表示ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.リストで画像表示ToolStripMenuItem.Text = "リストで画像表示"
         '
         'ヤフーログイン
         '
         Me.ヤフーログイン.Name = "ヤフーログイン"
         Me.ヤフーログイン.Size = New System.Drawing.Size(120, 22)
+        Me.ヤフーログイン.Text = "ヤフーログイン"
         '
         'ヤフーログアウトToolStripMenuItem
         '
         Me.ヤフーログアウトToolStripMenuItem.Name = "ヤフーログアウトToolStripMenuItem"
         Me.ヤフーログアウトToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.ヤフーログアウトToolStripMenuItem.Text = "ヤフーログアウト"
         '
         '銀行ログインToolStripMenuItem
         '
         Me.銀行ログインToolStripMenuItem.Name = "銀行ログインToolStripMenuItem"
         Me.銀行ログインToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.銀行ログインToolStripMenuItem.Text = "銀行ログイン"
         '
         'デバックToolStripMenuItem
         '
         Me.デバックToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.取引中ナビデーター全消去ToolStripMenuItem, Me.取引完了ToolStripMenuItem, Me.取引中リスト全消去ToolStripMenuItem, Me.取引完了リスト全消去ToolStripMenuItem, Me.指定中DATAナビ初期化するToolStripMenuItem})
         Me.デバックToolStripMenuItem.Name = "デバックToolStripMenuItem"
         Me.デバックToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.デバックToolStripMenuItem.Text = "デバック"
         '
         'ExitMenuItem
         '
@@ -580,16 +586,19 @@ Partial Class Form1
         '
         Me.基本設定ToolStripMenuItem.Name = "基本設定ToolStripMenuItem"
         Me.基本設定ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.基本設定ToolStripMenuItem.Text = "基本設定"
         '
         '送料自動入力表作成ToolStripMenuItem
         '
         Me.送料自動入力表作成ToolStripMenuItem.Name = "送料自動入力表作成ToolStripMenuItem"
         Me.送料自動入力表作成ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.送料自動入力表作成ToolStripMenuItem.Text = "送料自動入力表作成"
         '
         'ウィンドウサイズ初期化ToolStripMenuItem
         '
         Me.ウィンドウサイズ初期化ToolStripMenuItem.Name = "ウィンドウサイズ初期化ToolStripMenuItem"
         Me.ウィンドウサイズ初期化ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.ウィンドウサイズ初期化ToolStripMenuItem.Text = "ウィンドウサイズ初期化"
         '
         'HelpMenuItem
         '
@@ -605,26 +614,31 @@ Partial Class Form1
         '
         Me.取引中ナビデーター全消去ToolStripMenuItem.Name = "取引中ナビデーター全消去ToolStripMenuItem"
         Me.取引中ナビデーター全消去ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.取引中ナビデーター全消去ToolStripMenuItem.Text = "取引中ナビデーター全消去"
         '
         '取引完了ToolStripMenuItem
         '
         Me.取引完了ToolStripMenuItem.Name = "取引完了ToolStripMenuItem"
         Me.取引完了ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.取引完了ToolStripMenuItem.Text = "取引完了"
         '
         '取引中リスト全消去ToolStripMenuItem
         '
         Me.取引中リスト全消去ToolStripMenuItem.Name = "取引中リスト全消去ToolStripMenuItem"
         Me.取引中リスト全消去ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.取引中リスト全消去ToolStripMenuItem.Text = "取引中リスト全消去"
         '
         '取引完了リスト全消去ToolStripMenuItem
         '
         Me.取引完了リスト全消去ToolStripMenuItem.Name = "取引完了リスト全消去ToolStripMenuItem"
         Me.取引完了リスト全消去ToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.取引完了リスト全消去ToolStripMenuItem.Text = "取引完了リスト全消去"
         '
         '指定中DATAナビ初期化するToolStripMenuItem
         '
         Me.指定中DATAナビ初期化するToolStripMenuItem.Name = "指定中DATAナビ初期化するToolStripMenuItem"
         Me.指定中DATAナビ初期化するToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.指定中DATAナビ初期化するToolStripMenuItem.Text = "指定中DATAナビ初期化する"
         '
         'MenuItem01
         '
