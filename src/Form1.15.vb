@@ -189,9 +189,9 @@ Partial Public Class Form1
                     Dim intHit As String = PageViewer.Document.Body.InnerText
                     Dim re = CObj(intHit).IsAuth(YahooUserId)
                     ' Return leaves the whole method, so the remaining selected rows are skipped.
-                    ' The DelaySeconds reset and the current-cell restore at the end also do not
-                    ' run.
-                    If re = -1 Then MessageBox.Show("查無名單詳細資料") : Return
+                    ' DelaySeconds is reset first, but the current-cell restore at the end does
+                    ' not run.
+                    If re = -1 Then MessageBox.Show("查無名單詳細資料") : DelaySeconds = 0 : Return
                     Dim All1 = PageViewer.Document.All
                     ' The page must contain at least one element named accEmail, since eles(0) is
                     ' written to directly.
