@@ -39,7 +39,7 @@ Partial Public Class Form1
                 Catch ex As Exception
                 End Try
             Loop
-            Dim WebPageInnerText = PageViewer.Document.Body.InnerText
+            Dim WebPageInnerText = ResultViewer.Document.Body.InnerText
 
             Dim BuyerNumber = WebPageInnerText.IndexOf(YahooUserId)
 
