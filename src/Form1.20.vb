@@ -180,9 +180,9 @@ Partial Public Class Form1
             Else
                 Dim Unks As Integer = 0
                 For Unko As Integer = Unks To ResultGrid.Rows.Count - 1
-                    ' Kansai is placed into the pattern unescaped, so regex metacharacters in it
-                    ' act as pattern syntax. The match is only against the start of column 9.
-                    If System.Text.RegularExpressions.Regex.IsMatch(ResultGrid.Rows(Unko).Cells(Thigh).Value.ToString, "^" & Kansai) Then
+                    ' Kansai is escaped, so its characters are matched literally. The match is
+                    ' only against the start of column 9.
+                    If System.Text.RegularExpressions.Regex.IsMatch(ResultGrid.Rows(Unko).Cells(Thigh).Value.ToString, "^" & System.Text.RegularExpressions.Regex.Escape(Kansai)) Then
                         hips = hips + 1
                         If hips = 1 Then
                             ' The first hit becomes the current cell, which replaces the
@@ -234,20 +234,19 @@ Partial Public Class Form1
             For i As Integer = 0 To ResultGrid.Rows.Count - 1
                 ' Columns are looked up by name, so each of these header names must exist in
                 ' ResultGrid.
-                VltColumn = VltColumn & ResultGrid("オークションID", i).Value.ToString
-                ' VB strings have no escapes, so "\," writes a backslash and a comma. Each field
-                ' after the ID gets one before and one after, so a row starts
-                ' "ID\,rating\,\,start\,", unlike the plain-comma header.
-                VltColumn = VltColumn & "\," & ResultGrid("評価", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("開始日付", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("終了日付", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("商品名", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("現在価格", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("即決価格", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("入札件数", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("出品者ID", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("出品者評価", i).Value.ToString & "\,"
-                VltColumn = VltColumn & "\," & ResultGrid("商品状態", i).Value.ToString & "\,"
+                VltColumn = VltColumn & CsvField(ResultGrid("オークションID", i).Value.ToString) & ","
+                ' Each field is followed by a comma, as in the header. Fields holding commas,
+                ' quotes or line breaks are enclosed in quotes.
+                VltColumn = VltColumn & CsvField(ResultGrid("評価", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("開始日付", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("終了日付", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("商品名", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("現在価格", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("即決価格", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("入札件数", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("出品者ID", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("出品者評価", i).Value.ToString) & ","
+                VltColumn = VltColumn & CsvField(ResultGrid("商品状態", i).Value.ToString) & ","
                 VltColumn = VltColumn & vbCrLf
             Next
 
@@ -264,6 +263,13 @@ Partial Public Class Form1
             End Try
         End If
     End Sub
+
+    Private Function CsvField(ByVal value As String) As String
+        If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) > -1 Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
     Private Sub SyncTextBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles ServerCombo.TextChanged
         ItemIdBox.Text = ServerCombo.Text
