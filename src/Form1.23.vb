@@ -16,9 +16,9 @@ Partial Public Class Form1
     ''' outer Catch shows one generic message.
     ''' </summary>
     Private Sub ExportSelectedRowsWorkbookOne()
+        Dim xlApp As Excel.Application = Nothing
 
         Try
-            Dim xlApp As Excel.Application
             Dim Sh As Excel.Workbook
             Dim ShW As Excel.Worksheet
 
@@ -67,7 +67,7 @@ Partial Public Class Form1
 
                 NPASP = ItemsGrid.Item("NPASP", row.Index).Value.ToString
 
-                NPASP = System.Text.RegularExpressions.Regex.Replace(NPASP, "[: \/-:]+", String.Empty).ToString
+                NPASP = System.Text.RegularExpressions.Regex.Replace(NPASP, "[: \/:-]+", String.Empty).ToString
                 ' A 7-character value is split 3+4 and prefixed with "0", giving 9 characters in
                 ' the form "0xxx xxxx". Other lengths are written unchanged.
                 C = NPASP.Length
@@ -111,7 +111,7 @@ Partial Public Class Form1
                             ShW.Cells(CurRec + 3, CulumRecName).Value = "тп " + FirstName
                         Else
 
-                            TypeListINTs = Regex.Replace(TypeListINTs, "[: \/-:]+", String.Empty).ToString
+                            TypeListINTs = Regex.Replace(TypeListINTs, "[: \/:-]+", String.Empty).ToString
 
                             ShW.Cells(CurRec + 3, CulumRecName).Value = ItemsGrid.Item("NameList" + TypeListINTs + "STR", row.Index).Value.ToString
                         End If
@@ -175,6 +175,8 @@ Partial Public Class Form1
             GC.Collect()
 
         Catch ex As Exception
+            If xlApp IsNot Nothing Then xlApp.Quit()
+            xlApp = Nothing
 
             MessageBox.Show("Ошибка в обработке детальной выгрузки")
         End Try
@@ -186,8 +188,8 @@ Partial Public Class Form1
     ''' other's result.
     ''' </summary>
     Private Sub ExportSelectedRowsWorkbookTwo()
+        Dim xlApp As Excel.Application = Nothing
         Try
-            Dim xlApp As Excel.Application
             Dim Sh As Excel.Workbook
             Dim ShW As Excel.Worksheet
 
@@ -232,7 +234,7 @@ Partial Public Class Form1
 
                 NPASP = ItemsGrid.Item("NPASP", row.Index).Value.ToString
 
-                NPASP = System.Text.RegularExpressions.Regex.Replace(NPASP, "[: \/-:]+", String.Empty).ToString
+                NPASP = System.Text.RegularExpressions.Regex.Replace(NPASP, "[: \/:-]+", String.Empty).ToString
                 C = NPASP.Length
                 If C = 7 Then
 
@@ -270,7 +272,7 @@ Partial Public Class Form1
                             ShW.Cells(CurRec + 3, CulumRecName).Value = "тп " + FirstName
                         Else
 
-                            TypeListINTs = Regex.Replace(TypeListINTs, "[: \/-:]+", String.Empty).ToString
+                            TypeListINTs = Regex.Replace(TypeListINTs, "[: \/:-]+", String.Empty).ToString
 
                             ShW.Cells(CurRec + 3, CulumRecName).Value = ItemsGrid.Item("NameList" + TypeListINTs + "STR", row.Index).Value.ToString
                         End If
@@ -319,6 +321,8 @@ Partial Public Class Form1
             GC.Collect()
 
         Catch ex As Exception
+            If xlApp IsNot Nothing Then xlApp.Quit()
+            xlApp = Nothing
             MessageBox.Show("Ошибка в обработке Английских файлов")
         End Try
     End Sub
@@ -345,12 +349,17 @@ Partial Public Class Form1
         Connection.Open()
 
 
-        DS.CommandText = "delete from NOT_ACTIVE"
-        DS.ExecuteNonQuery()
-        DS.CommandText = "delete from ВохРаботники"
-        DS.ExecuteNonQuery()
-        DS.CommandText = "delete from Face"
-        DS.ExecuteNonQuery()
+        Try
+            DS.CommandText = "delete from NOT_ACTIVE"
+            DS.ExecuteNonQuery()
+            DS.CommandText = "delete from ВохРаботники"
+            DS.ExecuteNonQuery()
+            DS.CommandText = "delete from Face"
+            DS.ExecuteNonQuery()
+        Catch
+            Connection.Close()
+            Throw
+        End Try
 
         ' DataAdapter.Fill adds to or merges with the rows already in the dataset tables. It does
         ' not clear them first.
@@ -384,12 +393,17 @@ Partial Public Class Form1
         DS.Connection = Connection
         Connection.Open()
 
-        DS.CommandText = "delete from NOT_ACTIVE"
-        DS.ExecuteNonQuery()
-        DS.CommandText = "delete from Face"
-        DS.ExecuteNonQuery()
-        DS.CommandText = "delete from Service"
-        DS.ExecuteNonQuery()
+        Try
+            DS.CommandText = "delete from NOT_ACTIVE"
+            DS.ExecuteNonQuery()
+            DS.CommandText = "delete from Face"
+            DS.ExecuteNonQuery()
+            DS.CommandText = "delete from Service"
+            DS.ExecuteNonQuery()
+        Catch
+            Connection.Close()
+            Throw
+        End Try
 
         GetRecordSet05.Fill6(GarvetecDatas.GetLogTable)
         GetRecordSet04.Fill(GarvetecDatas.GetSessionTable)
