@@ -11,8 +11,9 @@ Partial Public Class Form1
         If System.IO.File.Exists(filePATH) = True Then
         Else
             MessageBox.Show(StringTable.GetString(1992085713))
-            ' Application.Exit returns to this method, so the steps below still run after it.
+            ' Application.Exit returns to this method, so Exit Sub keeps the steps below from running.
             Application.Exit()
+            Exit Sub
         End If
         Dim WS As Integer = 1
         Dim WE As Integer = -1
@@ -125,18 +126,19 @@ Partial Public Class Form1
         ' exit happen only when all four succeed.
         Try
             Dim pass As String = StringTable.GetString(1992086250)
-            Dim accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
-            Dim CMD_5 As System.Data.OleDb.OleDbCommand = accdbconn.CreateCommand
-            accdbconn.Open()
-            CMD_5.CommandText = StringTable.GetString(1992086510)
-            CMD_5.ExecuteNonQuery()
-            CMD_5.CommandText = StringTable.GetString(1992086445)
-            CMD_5.ExecuteNonQuery()
-            CMD_5.CommandText = StringTable.GetString(1992086626)
-            CMD_5.ExecuteNonQuery()
-            CMD_5.CommandText = StringTable.GetString(1992086727)
-            CMD_5.ExecuteNonQuery()
-            accdbconn.Close()
+            Using accdbconn As New System.Data.OleDb.OleDbConnection(StringTable.GetString(1992086382) + AuDatas + StringTable.GetString(1992086290) + pass)
+                Dim CMD_5 As System.Data.OleDb.OleDbCommand = accdbconn.CreateCommand
+                accdbconn.Open()
+                CMD_5.CommandText = StringTable.GetString(1992086510)
+                CMD_5.ExecuteNonQuery()
+                CMD_5.CommandText = StringTable.GetString(1992086445)
+                CMD_5.ExecuteNonQuery()
+                CMD_5.CommandText = StringTable.GetString(1992086626)
+                CMD_5.ExecuteNonQuery()
+                CMD_5.CommandText = StringTable.GetString(1992086727)
+                CMD_5.ExecuteNonQuery()
+                accdbconn.Close()
+            End Using
             MessageBox.Show(StringTable.GetString(1992086714))
             Dim sw_5 As New System.IO.StreamWriter(CurrantDIR & StringTable.GetString(1992085785), False, System.Text.Encoding.GetEncoding(StringTable.GetString(1992086137)))
             BarSetStr = BarSetStr.Replace(StringTable.GetString(1992085805), StringTable.GetString(1992086025))
@@ -354,7 +356,7 @@ Partial Public Class Form1
             If IsDBNull(GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222546))) Then
                 Me.SallPicDIR = CurrantDIR & StringTable.GetString(1992043770)
             Else
-                If SallPicDIR = String.Empty Then
+                If GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222546)).ToString() = String.Empty Then
                     Me.SallPicDIR = CurrantDIR & StringTable.GetString(1992043770)
                 Else
                     Me.SallPicDIR = GarvetecDatas.GetVoteTable().Rows(0)(StringTable.GetString(1992222546)).ToString()
