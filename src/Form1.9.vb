@@ -374,7 +374,9 @@ Partial Public Class Form1
             End If
 
             ' Q4 is read back from the displayed text, so the total uses the rounded tax.
-            Q4 = Integer.Parse(TextBox2.Text)
+            If TextBox2.Text <> "変動" Then
+                Q4 = CInt(Form4.ToHalfAdjust(CDbl(TextBox2.Text), 0))
+            End If
 
             ' The tax is added only when AutoRefreshCheck is on. For example, 1000 x 2 + 200 tax +
             ' 500 + 0 + 0 = 2700, or 2500 without the tax.
@@ -410,7 +412,7 @@ Partial Public Class Form1
 
             If TextBox2.Text = String.Empty Then
                 TextBox2.Text = 0
-            Else
+            ElseIf TextBox2.Text <> "変動" Then
                 i = CInt(TextBox2.Text)
                 TextBox2.SelectionStart = TextBox2.Text.Length()
             End If

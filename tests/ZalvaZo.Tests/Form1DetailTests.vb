@@ -86,6 +86,11 @@ Public Class Form1DetailTests
         FormEvents.Raise(f.TextBox03, "OnTextChanged", EventArgs.Empty)
         Assert.Equal("197", f.TextBox2.Text)
         Assert.Equal("2968", f.TextBox22.Text)
+        f.AutoRefreshCheck.Checked = True
+        f.Store = 3                                     ' half-adjust keeps 197.44; the total adds 197
+        FormEvents.Raise(f.TextBox03, "OnTextChanged", EventArgs.Empty)
+        Assert.Equal("197.44", f.TextBox2.Text)
+        Assert.Equal("3165", f.TextBox22.Text)
         f.TextBox03.Text = ""                           ' an empty quantity shows and counts as 0
         Assert.Equal("0", f.TextBox03.Text)
         Assert.Equal("500", f.TextBox22.Text)
