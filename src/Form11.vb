@@ -84,7 +84,9 @@ Partial Public Class Form11
             ' Any failure, including a missing image file, hides the badge, and nothing in this
             ' method makes it visible again.
             If (Form1.DataGridView1(StringTable.GetString(1992090173), CInt(_loadStateA)).Value.ToString = StringTable.GetString(1992219768)) Then
-                Me.PictureBoxSlot01.Image = Image.FromFile(StringTable.GetString(1992041699))
+                Using fileImage As Image = Image.FromFile(StringTable.GetString(1992041699))
+                    Me.PictureBoxSlot01.Image = New Bitmap(fileImage)
+                End Using
             Else
                 Me.PictureBoxSlot01.Visible = False
             End If
