@@ -5,12 +5,13 @@ Partial Public Class Form12
 
 #Region "Разбор данных в _cachedText"
     ''' <summary>
-    ''' Any exception is swallowed, so a failed parse leaves _cachedText in whatever partly
-    ''' converted state it had reached.
+    ''' Any exception is swallowed, and a failed parse puts back the narrowed text it started
+    ''' from.
     ''' </summary>
     Private Sub ParseResponse()
         ' Locale 1041 is passed because narrow conversion needs an East Asian locale.
         _cachedText = StrConv(_cachedText, vbNarrow, 1041)
+        Dim original As String = _cachedText
         Dim inte, outte As String
         Dim piece, textLength, spacePos, s7 As Object
         Try
@@ -61,6 +62,7 @@ Partial Public Class Form12
                 End If
             End If
         Catch ex As Exception
+            _cachedText = original
         End Try
     End Sub
 #End Region

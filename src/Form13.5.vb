@@ -6,6 +6,7 @@ Partial Public Class Form13
 
     Private Sub ParseResult()
         _cellText = StrConv(_cellText, vbNarrow, 1041)
+        Dim original As String = _cellText
         Try
             Dim dateX, dateDay As String
 
@@ -62,7 +63,7 @@ Partial Public Class Form13
 
 
         Catch exp As Exception
-
+            _cellText = original
         End Try
 
     End Sub
