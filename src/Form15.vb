@@ -14,7 +14,8 @@ Partial Public Class Form15
     End Sub
 
     Private Sub SubmitButton_Click(sender As Object, e As EventArgs) Handles SubmitButton.Click
-        If Me.GarvetecDatas.GetBuyerTable().Rows(0)(StringTable.GetString(1992037599)) = Me.PasswordTextBox.Text Then
+        Dim buyerTable = Me.GarvetecDatas.GetBuyerTable()
+        If buyerTable.Rows.Count > 0 AndAlso Not IsDBNull(buyerTable.Rows(0)(StringTable.GetString(1992037599))) AndAlso buyerTable.Rows(0)(StringTable.GetString(1992037599)) = Me.PasswordTextBox.Text Then
             passwordAccepted = 1 : Me.Close()
         Else
             My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & StringTable.GetString(1992042490), AudioPlayMode.Background)
