@@ -54,7 +54,7 @@ Public Class Form4
     End Sub
 
     Private Sub Form4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Closing is blocked once DoTrading has started, since task is set to 1 there.
+        ' Closing is blocked while DoTrading runs, since task is set to 1 there.
         If task = 1 Then
             System.Media.SystemSounds.Hand.Play()
             e.Cancel = True
@@ -190,11 +190,11 @@ Public Class Form4
         Dim halfTax As Double
         Dim numValue As Integer
 
-        ' Unless strCol is 1, the dropped text must contain the delimiter after strCol. With
+        ' Unless strCol is 0 or 1, the dropped text must contain the delimiter after strCol. With
         ' strCol 5 and endPos 40, the URL is Substring(4, 36), the characters from index 4 through
         ' 39.
         endPos = imin.IndexOf(ErrorMessages.GetString(1992085681), strCol)
-        If strCol = 1 And endPos = -1 Then
+        If strCol <= 1 And endPos = -1 Then
             url = imin
         Else
             url = imin.Substring(strCol - 1, endPos - strCol + 1)
@@ -363,6 +363,7 @@ Public Class Form4
                     WaitLabel.Visible = True
                     TitleLabel.Visible = False
                     MessageBox.Show(ErrorMessages.GetString(1992050043))
+                    task = 0
                     Exit Sub
                 End If
 
@@ -491,6 +492,7 @@ Public Class Form4
                                             myWC.Dispose()
                                         Catch ex As Exception
                                             errorFlag = 1
+                                            myWC.Dispose()
                                         End Try
                                     End If
                                 End If
@@ -700,7 +702,7 @@ Public Class Form4
                             ' The tax is added to the total only when this buyer flag matches.
                             ' With the example above that is 1999 + 160 = 2159.
                             If DataSetInstance.GetBuyerTable().Rows(0)(ErrorMessages.GetString(1992196362)) = ErrorMessages.GetString(1992044423) Then
-                                totalText = CStr(Integer.Parse(priceText) * Integer.Parse(quantityText) + Integer.Parse(CStr(countryTax)))
+                                totalText = CStr(Integer.Parse(priceText) * Integer.Parse(quantityText) + CInt(ToHalfAdjust(CDbl(countryTax), 0)))
                             Else
                                 totalText = CStr(Integer.Parse(priceText) * Integer.Parse(quantityText))
                             End If
@@ -754,7 +756,7 @@ Public Class Form4
                             newRow(ErrorMessages.GetString(1992179227)) = numValue.ToString(ErrorMessages.GetString(1992042032))
                             numValue = Integer.Parse(totalText)
                             newRow(ErrorMessages.GetString(1992179058)) = numValue.ToString(ErrorMessages.GetString(1992042032))
-                            numValue = Integer.Parse(CStr(countryTax))
+                            numValue = CInt(ToHalfAdjust(CDbl(countryTax), 0))
                             newRow(ErrorMessages.GetString(1992178947)) = numValue.ToString(ErrorMessages.GetString(1992042032))
                             ' Removing the separators again gives back the 12 plain digits of date
                             ' and time.
@@ -801,8 +803,8 @@ Public Class Form4
                 WaitLabel.Visible = True
                 TitleLabel.Visible = False
             End If
-            task = 1
         End If
+        task = 0
 
     End Sub
 #End Region
@@ -878,7 +880,9 @@ Public Class Form4
                             rows = DataSetInstance.GetMessageTable().Select(ErrorMessages.GetString(1992041660) & Form1.ItemsGrid.Rows(rowIndex).Cells(0).Value & String.Empty)
                             targetRow = DataSetInstance.GetMessageTable().Rows.IndexOf(rows(0))
                         Catch ex As Exception
-                            targetRow = CInt(String.Empty)
+                            My.Computer.Audio.Play(Form1.CurrantDIR & ErrorMessages.GetString(1992042490), AudioPlayMode.Background)
+                            MessageBox.Show(ex.ToString(), ErrorMessages.GetString(1992032862))
+                            Exit Sub
                         End Try
 
                         mark = DataSetInstance.GetShippingTable().Rows(0)(ErrorMessages.GetString(1992196142))
@@ -915,8 +919,8 @@ Public Class Form4
                         If markLen <> 0 Then
                             startPos = imin.IndexOf(mark, 0)
                             If startPos > 0 Then
+                                valueLen = imin.IndexOf(endMark, startPos + 1) - startPos
                                 If valueLen > 0 Then
-                                    valueLen = imin.IndexOf(endMark, startPos + 1) - startPos
                                     value = imin.Substring(startPos + markLen, valueLen - markLen).Replace(ErrorMessages.GetString(1992044173), String.Empty).Replace(ErrorMessages.GetString(1992044277), String.Empty)
                                     DataSetInstance.GetMessageTable().Rows(targetRow)(ErrorMessages.GetString(1992196155)) = value
                                 End If
