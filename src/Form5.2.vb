@@ -51,6 +51,11 @@ Partial Public Class Form5
             chk = 0
             aito = quaestio1.IndexOf(StringTable.GetString(1992044771), 0)
             chk = quaestio1.IndexOf(StringTable.GetString(1992044792), 0)
+            If aito = -1 OrElse chk < aito + 4 Then
+                MessageBox.Show(StringTable.GetString(1992050344))
+                _lastIndex = 0
+                Exit Sub
+            End If
             ' Both markers must be present, with the end marker after the start. The 4 skips the
             ' start marker. Example: start at 10 and end at 30 gives 16 characters from index 14.
             ' This runs outside any Try.
