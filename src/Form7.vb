@@ -62,6 +62,8 @@ Public Class Form7
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show("対象のデータが見つかりません")
+            Exit Sub
         End Try
 
         Me.GarvetecDataSet.GetMessageTable.Rows(row)("商品") = Me.PriceTextBox.Text.ToString
