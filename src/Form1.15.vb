@@ -187,7 +187,7 @@ Partial Public Class Form1
                         Application.DoEvents()
                     Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
                     Dim intHit As String = PageViewer.Document.Body.InnerText
-                    Dim re = CObj(intHit).IsAuth(YahooUserId)
+                    Dim re = intHit.IndexOf(YahooUserId)
                     ' Return leaves the whole method, so the remaining selected rows are skipped.
                     ' DelaySeconds is reset first, but the current-cell restore at the end does
                     ' not run.
