@@ -14,27 +14,27 @@ Partial Public Class Form5
 
         Else
             Try
-                Dim lista = DirectCast(e, ListView)
-                Dim indexas = lista.FocusedItem.Index
+                Dim clickedList = DirectCast(e, ListView)
+                Dim itemIndex = clickedList.FocusedItem.Index
                 Dim image = ListView1.SelectedItems(0).ImageIndex
 
 
-                Dim ket = StringTable.GetString(1992040629)
-                Dim puslapis = GarvetecDatasDataSet.GetInvoiceTable().Rows(CInt(_itemRowIndex))((indexas + 1).ToString())
-                Dim detale = GarvetecDatasDataSet.GetRefundTable().Rows(CInt(_detailRowIndex))((indexas + 1).ToString())
-                Dim naudo = CallByName(detale, ket, CallType.Method, StringTable.GetString(1992033494), 0)
-                detale = CallByName(detale, StringTable.GetString(1992044784), CallType.Method, 0, naudo)
+                Dim methodName = StringTable.GetString(1992040629)
+                Dim pageMarkup = GarvetecDatasDataSet.GetInvoiceTable().Rows(CInt(_itemRowIndex))((itemIndex + 1).ToString())
+                Dim detailText = GarvetecDatasDataSet.GetRefundTable().Rows(CInt(_detailRowIndex))((itemIndex + 1).ToString())
+                Dim separatorIndex = CallByName(detailText, methodName, CallType.Method, StringTable.GetString(1992033494), 0)
+                detailText = CallByName(detailText, StringTable.GetString(1992044784), CallType.Method, 0, separatorIndex)
 
-                puslapis = CallByName(puslapis, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992044173), StringTable.GetString(1992085681))
+                pageMarkup = CallByName(pageMarkup, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992044173), StringTable.GetString(1992085681))
 
                 ' An item still showing image 2 is switched to image 1 and a Cornsilk background,
                 ' and a marker is written to its column in the TradeNavC row so the change is
                 ' kept.
                 If ListView1.SelectedItems(0).ImageIndex = 2 Then
                     Dim item = New ListViewItem
-                    ListView1.Items(indexas).ImageIndex = 1
-                    ListView1.Items(indexas).BackColor = Color.Cornsilk
-                    GarvetecDatasDataSet.GetReturnTable().Rows(CInt(_fourthValue))((indexas + 1).ToString()) = StringTable.GetString(1992047164)
+                    ListView1.Items(itemIndex).ImageIndex = 1
+                    ListView1.Items(itemIndex).BackColor = Color.Cornsilk
+                    GarvetecDatasDataSet.GetReturnTable().Rows(CInt(_fourthValue))((itemIndex + 1).ToString()) = StringTable.GetString(1992047164)
 
                 End If
 
@@ -48,10 +48,10 @@ Partial Public Class Form5
                 WebBrowser2.Document.OpenNew(True) 'wbcleaning,nes kitaip neversdavo record daugiau
                 ' The page text is changed again and placed between a fixed prefix and suffix
                 ' before it is written into the emptied document.
-                puslapis = StringTable.GetString(1992033460) + CallByName(puslapis, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992085681), StringTable.GetString(1992033597)) + StringTable.GetString(1992033738)
+                pageMarkup = StringTable.GetString(1992033460) + CallByName(pageMarkup, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992085681), StringTable.GetString(1992033597)) + StringTable.GetString(1992033738)
 
-                CallByName(WebBrowser2.Document.DomDocument, StringTable.GetString(1992033757), CallType.Method, puslapis)
-                TextBox3.Text = CStr(detale)
+                CallByName(WebBrowser2.Document.DomDocument, StringTable.GetString(1992033757), CallType.Method, pageMarkup)
+                TextBox3.Text = CStr(detailText)
             Catch
                 MessageBox.Show(StringTable.GetString(1992055058))
 
@@ -69,20 +69,20 @@ Partial Public Class Form5
             ee.Cancel = True
         End If
 
-        Dim jokiot As Integer = 0
+        Dim otherBidderFound As Integer = 0
         Try
             ' Columns "1" to "30" are checked. Any error, such as a missing row, ends the loop and
             ' keeps whatever was found so far.
             For i = 1 To 30
                 If GarvetecDatasDataSet.GetReturnTable().Rows(CInt(_fourthValue))(i.ToString()) = StringTable.GetString(1992219768) Then
-                    jokiot = 1
+                    otherBidderFound = 1
                 End If
             Next i
         Catch ex As Exception
 
         End Try
 
-        If jokiot = 1 Then
+        If otherBidderFound = 1 Then
             My.Forms.Form1.Button15.Visible = True
         Else
             My.Forms.Form1.Button15.Visible = False
@@ -122,10 +122,10 @@ Partial Public Class Form5
     End Sub
 
     Private Sub SubmitLoginForm()
-        Dim tekstas = StringTable.GetString(1992057736)
+        Dim promptText = StringTable.GetString(1992057736)
         Dim info As HtmlElementCollection
         ' Answering No leaves the page untouched.
-        If MessageBox.Show(tekstas, StringTable.GetString(1992057925), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+        If MessageBox.Show(promptText, StringTable.GetString(1992057925), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
 
