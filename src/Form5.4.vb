@@ -31,9 +31,9 @@ Partial Public Class Form5
                     End If
                     ' This Column9 check gates the whole run. If it gives zero or less, no
                     ' field is written, nothing is saved and the grid is not touched.
-                    Dim length As Object = mode.Invoke(col12, 0)
-                    If length > 0 Then
-                        Dim law As String = ""
+                    Dim startPosition As Object = mode.Invoke(col12, 0)
+                    If startPosition > 0 Then
+                        Dim headerLayout As String = ""
                         Dim addr As String = "No Data"
 
                         ' These are form fields, not locals, so they are reset here. Otherwise
@@ -41,41 +41,41 @@ Partial Public Class Form5
                         ' further down.
                         _thirdValue = 0
                         _secondValue = 0
-                        Dim size As Integer
+                        Dim matchedRowIndex As Integer
                         Dim paf As Integer = 0
                         Dim endLen As Integer = 0
                         Dim rowIndex As Object
 
-                        law = Me.GarvetecDatasDataSet.GetPaymentTable().Rows(0).Item("Column2")
+                        headerLayout = Me.GarvetecDatasDataSet.GetPaymentTable().Rows(0).Item("Column2")
 
-                        ' law is only used to decide whether end markers are read. When it is
+                        ' headerLayout is only used to decide whether end markers are read. When it is
                         ' not "表側.名称", addr is never reassigned and stays "No Data" for every
                         ' field, so every end lookup searches for that text.
-                        If law = "TRUE" Then
-                            law = "表側.名称"
+                        If headerLayout = "TRUE" Then
+                            headerLayout = "表側.名称"
                         Else
-                            law = "表頭.名称"
+                            headerLayout = "表頭.名称"
                         End If
 
                         ' The name only decides whether anything is written. The row that gets
                         ' written is found from _lastSelectedItem, not from the grid row
                         ' matched here.
-                        Dim target_coll As String = Txb_User.Text
+                        Dim userName As String = Txb_User.Text
 
-                        Dim robsr As Boolean = False
+                        Dim nameMatched As Boolean = False
 
                         ' The loop does not stop at the first match. A Nothing cell compares
                         ' equal to an empty text box under VB string comparison, so an empty
                         ' name can match.
                         For i As Integer = 0 To My.Forms.Form1.ItemsGrid.RowCount - 1
                             Dim cellText As String = My.Forms.Form1.ItemsGrid.Rows(i).Cells.Item(5).Value
-                            If target_coll = cellText Then
-                                robsr = True
-                                size = i
+                            If userName = cellText Then
+                                nameMatched = True
+                                matchedRowIndex = i
                             End If
 
                         Next
-                        If robsr = True Then
+                        If nameMatched = True Then
 
                             Dim dr_arraySheet() As DataRow
 
@@ -100,7 +100,7 @@ Partial Public Class Form5
                             End If
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column9")) = True Then
                                     addr = ""
                                 Else
@@ -144,7 +144,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column10")) = True Then
                                     addr = ""
                                 Else
@@ -184,7 +184,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column11")) = True Then
                                     addr = ""
                                 Else
@@ -223,7 +223,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column13")) = True Then
                                     addr = ""
                                 Else
@@ -255,7 +255,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column14")) = True Then
                                     addr = ""
                                 Else
@@ -289,7 +289,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column19")) = True Then
                                     addr = ""
                                 Else
@@ -321,7 +321,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column20")) = True Then
                                     addr = ""
                                 Else
@@ -355,7 +355,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column15")) = True Then
                                     addr = ""
                                 Else
@@ -390,7 +390,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column16")) = True Then
                                     addr = ""
                                 Else
@@ -422,7 +422,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column17")) = True Then
                                     addr = ""
                                 Else
@@ -454,7 +454,7 @@ Partial Public Class Form5
 
                             paf = col12.Length
 
-                            If law = "表側.名称" Then
+                            If headerLayout = "表側.名称" Then
                                 If IsDBNull(Me.GarvetecDatasDataSet.GetReviewTable().Rows(0).Item("Column18")) = True Then
                                     addr = ""
                                 Else
@@ -494,7 +494,7 @@ Partial Public Class Form5
 
                                 paf = col12.Length
 
-                                If law = "表側.名称" Then
+                                If headerLayout = "表側.名称" Then
                                     If IsDBNull(Me.GarvetecDatasDataSet.GetSellerTable().Rows(2).Item("Column" & ref_id.ToString() & "")) = True Then
                                         addr = ""
                                     Else
