@@ -21,18 +21,18 @@ Partial Public Class Form1
 
 
         ServerCombo.Text = ItemsGrid.Item(37, dgvid).Value.ToString
-        Dim dddd As String
-        dddd = GarvetecDatas.GetVoteTable().Rows(0)("htmpicdir").ToString
+        Dim pictureDir As String
+        pictureDir = GarvetecDatas.GetVoteTable().Rows(0)("htmpicdir").ToString
         ' An empty configured directory falls back to HtmlPicDIR.
-        If dddd = String.Empty Then dddd = HtmlPicDIR
+        If pictureDir = String.Empty Then pictureDir = HtmlPicDIR
 
         If _editMode = "1" Then
             ' Edit mode reloads the thumbnail of every row, not just the selected one. A missing
             ' or unreadable file leaves the cell empty.
             For i = 0 To ItemsGrid.RowCount - 1
-                Dim sdddd As String = dddd + "\" + ItemsGrid.Item(33, i).Value + "_1.jfif"
+                Dim thumbnailPath As String = pictureDir + "\" + ItemsGrid.Item(33, i).Value + "_1.jfif"
                 Try
-                    ItemsGrid.Item(32, i).Value = New Bitmap(sdddd)
+                    ItemsGrid.Item(32, i).Value = New Bitmap(thumbnailPath)
                 Catch ex As Exception
                     ItemsGrid.Item(32, i).Value = Nothing
                 End Try
@@ -64,10 +64,10 @@ Partial Public Class Form1
 
         End If
 
-        Dim aa As Object
-        aa = ItemsGrid.Item(44, dgvid).Value
+        Dim checkValue As Object
+        checkValue = ItemsGrid.Item(44, dgvid).Value
         ' Only the exact text "0" unchecks the box. Any other value checks it.
-        If aa = "0" Then
+        If checkValue = "0" Then
             CheckBox3.Checked = False
         Else
             CheckBox3.Checked = True
@@ -114,48 +114,48 @@ Partial Public Class Form1
         ' This runs after the column 43 block, so the CheckBox3 state decides whether ComboBox1
         ' ends up enabled.
         If CheckBox3.Checked = False Then ComboBox1.Enabled = True Else ComboBox1.Enabled = False
-        Dim bas As Integer = 0
+        Dim anyReturnFlag As Integer = 0
         Try
-            Dim ecdd = ItemsGrid.Rows(dgvid).Cells(0).Value
-            ' If the id matches no row, the exception is swallowed, bas stays 0 and Button13 is
-            ' hidden.
-            Dim pecdd = GarvetecDatas.GetReturnTable().Select("id = " & ecdd.ToString & "")
-            ecdd = GarvetecDatas.GetReturnTable().Rows.IndexOf(pecdd(0))
+            Dim returnRow = ItemsGrid.Rows(dgvid).Cells(0).Value
+            ' If the id matches no row, the exception is swallowed, anyReturnFlag stays 0 and
+            ' Button13 is hidden.
+            Dim matchingRows = GarvetecDatas.GetReturnTable().Select("id = " & returnRow.ToString & "")
+            returnRow = GarvetecDatas.GetReturnTable().Rows.IndexOf(matchingRows(0))
 
             ' Button13 is shown if any of the columns "1" to "30" in the matching row is "1".
             For j = 1 To 30
-                If GarvetecDatas.GetReturnTable().Rows(ecdd)(j.ToString) = "1" Then
-                    bas = 1
+                If GarvetecDatas.GetReturnTable().Rows(returnRow)(j.ToString) = "1" Then
+                    anyReturnFlag = 1
                 End If
             Next
         Catch ex As Exception
 
         End Try
 
-        If bas = 1 Then Button13.Visible = True Else Button13.Visible = False
+        If anyReturnFlag = 1 Then Button13.Visible = True Else Button13.Visible = False
 
 
         If GarvetecDatas.GetRegionTable().Rows(0)("chanss") <> "0" Then
             For i As Integer = 1 To 6
                 If GarvetecDatas.GetRegionTable().Rows(0)("chan" + (6 + i).ToString).ToString = "1" Then
-                    Dim dddddd = ItemsGrid.Item(6 + i, dgvid).Value.ToString
-                    dddddd = StrConv(dddddd, vbNarrow, 1041)
+                    Dim dateText = ItemsGrid.Item(6 + i, dgvid).Value.ToString
+                    dateText = StrConv(dateText, vbNarrow, 1041)
                     Try
 
 
                         ' Date parsing is tried only when one of the three markers is present and
                         ' the year or month marker is missing.
-                        If dddddd.IndexOf("면") > -1 Or dddddd.IndexOf("안") > -1 Or dddddd.IndexOf("exam") > -1 Then
-                            If dddddd.IndexOf("년") = -1 Or dddddd.IndexOf("월") = -1 Then
-                                Dim ad = Date.Parse(dddddd)
-                                Dim cc = Date.Now
-                                Dim fur As String = cc.ToString("yyyy")
-                                Dim mmm As String = ad.ToString("yyyy")
-                                If fur = "1900" And mmm = "1900" Then
-                                    ad = ad.AddYears(1)
+                        If dateText.IndexOf("면") > -1 Or dateText.IndexOf("안") > -1 Or dateText.IndexOf("exam") > -1 Then
+                            If dateText.IndexOf("년") = -1 Or dateText.IndexOf("월") = -1 Then
+                                Dim parsedDate = Date.Parse(dateText)
+                                Dim currentDate = Date.Now
+                                Dim currentYear As String = currentDate.ToString("yyyy")
+                                Dim parsedYear As String = parsedDate.ToString("yyyy")
+                                If currentYear = "1900" And parsedYear = "1900" Then
+                                    parsedDate = parsedDate.AddYears(1)
                                 End If
-                                dddddd = ad.ToString("yyyy-MM-dd")
-                                DatePicker01.Value = CDate(dddddd)
+                                dateText = parsedDate.ToString("yyyy-MM-dd")
+                                DatePicker01.Value = CDate(dateText)
                             End If
                         End If
                     Catch ex As Exception
@@ -171,78 +171,78 @@ Partial Public Class Form1
         If GarvetecDatas.GetRegionTable().Rows(0)("agechan") <> "0" Then
             For i As Integer = 1 To 6
                 If GarvetecDatas.GetRegionTable().Rows(0)("chan" + i.ToString).ToString = "1" Then
-                    Dim ddddddss = ItemsGrid.Item(6 + i, dgvid).Value.ToString
+                    Dim ageText = ItemsGrid.Item(6 + i, dgvid).Value.ToString
 
-                    ddddddss = StrConv(ddddddss, vbNarrow, 1041)
+                    ageText = StrConv(ageText, vbNarrow, 1041)
 
                     Try
 
-                        Dim tempstr1, tempstr2 As String
-                        tempstr1 = String.Empty
-                        tempstr2 = String.Empty
+                        Dim startHour, endHour As String
+                        startHour = String.Empty
+                        endHour = String.Empty
                         Do
-                            If ddddddss.IndexOf("만") > -1 Then
-                                Dim stlen As Integer = ddddddss.Length
-                                Dim stst As Integer = ddddddss.IndexOf("만", 0)
+                            If ageText.IndexOf("만") > -1 Then
+                                Dim textLength As Integer = ageText.Length
+                                Dim markerIndex As Integer = ageText.IndexOf("만", 0)
                                 ' Takes the marker and the two characters after it, drops the
                                 ' marker and adds 12, then keeps the rest of the text. For
                                 ' example, a marker followed by "05" becomes "17". The loop runs
                                 ' until no marker is left. Fewer than two characters after a
                                 ' marker throws, which is caught below and reported.
-                                Dim chst As String = ddddddss.Substring(stst, 3)
-                                chst = (Int32.Parse(chst.Replace("만", String.Empty)) + 12).ToString
-                                ddddddss = chst + ddddddss.Substring(stst + 3, stlen - (stst + 3))
+                                Dim hourText As String = ageText.Substring(markerIndex, 3)
+                                hourText = (Int32.Parse(hourText.Replace("만", String.Empty)) + 12).ToString
+                                ageText = hourText + ageText.Substring(markerIndex + 3, textLength - (markerIndex + 3))
                             Else
                                 Exit Do
                             End If
                         Loop
 
-                        If ddddddss.IndexOf("력") > -1 Then
+                        If ageText.IndexOf("력") > -1 Then
 
 
                             ComboBox06.Text = "양력"
                             BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
-                        ElseIf ddddddss.IndexOf("음") > -1 Then
+                        ElseIf ageText.IndexOf("음") > -1 Then
                             ComboBox06.Text = "음력"
                             BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
-                        ElseIf ddddddss.IndexOf("생") > -1 Then
+                        ElseIf ageText.IndexOf("생") > -1 Then
                             ComboBox06.Text = "생력"
                             BirthTimeTextBox.Text = ComboBox06.Text
                             BirthTimeTextBox.DataBindings.Item(0).WriteValue()
                         Else
-                            ddddddss = Regex.Replace(ddddddss, "\D", String.Empty)
+                            ageText = Regex.Replace(ageText, "\D", String.Empty)
 
 
-                            Dim tsst = ddddddss.Length
+                            Dim digitCount = ageText.Length
                             ' With two digits, the start is the value plus one, except for the
                             ' listed values, which stay as they are. The end is the value plus
                             ' two, and 32 is capped to 30. For example, "13" gives "14-15시" and
                             ' "30" gives "30-30시".
-                            If tsst = 2 Then
-                                tempstr1 = ddddddss
-                                If tempstr1 = "15" Or tempstr1 = "20" Or tempstr1 = "30" Or tempstr1 = "34" Or tempstr1 = "35" Then
+                            If digitCount = 2 Then
+                                startHour = ageText
+                                If startHour = "15" Or startHour = "20" Or startHour = "30" Or startHour = "34" Or startHour = "35" Then
                                 Else
-                                    tempstr1 = (Int32.Parse(ddddddss) + 1).ToString
+                                    startHour = (Int32.Parse(ageText) + 1).ToString
                                 End If
-                                tempstr2 = (Int32.Parse(ddddddss) + 2).ToString
-                                If tempstr2 = "32" Then tempstr2 = "30"
-                                ComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
+                                endHour = (Int32.Parse(ageText) + 2).ToString
+                                If endHour = "32" Then endHour = "30"
+                                ComboBox06.Text = startHour + "-" + endHour + "시"
                                 BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
-                            ElseIf tsst = 3 Then
+                            ElseIf digitCount = 3 Then
                                 ComboBox06.Text = "양력"
                                 BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
-                            ElseIf tsst = 4 Then
+                            ElseIf digitCount = 4 Then
                                 ' Four digits are read as start and end. For example, "1315" gives
                                 ' "13-15시".
-                                tempstr1 = ddddddss.Substring(0, 2)
-                                tempstr2 = ddddddss.Substring(2, 2)
-                                ComboBox06.Text = tempstr1 + "-" + tempstr2 + "시"
+                                startHour = ageText.Substring(0, 2)
+                                endHour = ageText.Substring(2, 2)
+                                ComboBox06.Text = startHour + "-" + endHour + "시"
                                 BirthTimeTextBox.Text = ComboBox06.Text
                                 BirthTimeTextBox.DataBindings.Item(0).WriteValue()
 
@@ -268,35 +268,35 @@ Partial Public Class Form1
             LoadValueFromGrid()
         End If
 
-        Dim aad As Integer = Int32.Parse(CStr(ItemsGrid.Item(24, dgvid).Value))
-        Dim bad As Integer = Int32.Parse(CStr(ItemsGrid.Item(25, dgvid).Value))
-        Dim cad As Integer = Int32.Parse(CStr(ItemsGrid.Item(26, dgvid).Value))
-        Dim dad As Integer = Int32.Parse(CStr(ItemsGrid.Item(27, dgvid).Value))
-        Dim ead As Integer = Int32.Parse(CStr(ItemsGrid.Item(28, dgvid).Value))
-        Dim tottttt As Integer = 0
+        Dim column24Value As Integer = Int32.Parse(CStr(ItemsGrid.Item(24, dgvid).Value))
+        Dim column25Value As Integer = Int32.Parse(CStr(ItemsGrid.Item(25, dgvid).Value))
+        Dim column26Value As Integer = Int32.Parse(CStr(ItemsGrid.Item(26, dgvid).Value))
+        Dim column27Value As Integer = Int32.Parse(CStr(ItemsGrid.Item(27, dgvid).Value))
+        Dim column28Value As Integer = Int32.Parse(CStr(ItemsGrid.Item(28, dgvid).Value))
+        Dim optionTotal As Integer = 0
 
         For i = 1 To 6
 
             ' Only enabled options add to the total.
             If GarvetecDatas.GetImageTable().Rows(0)("size" & i.ToString) = "1" Then
-                Dim tempstt As String
+                Dim optionText As String
                 Try
-                    tempstt = ItemsGrid.Item(7 + i, dgvid).Value
+                    optionText = ItemsGrid.Item(7 + i, dgvid).Value
                 Catch ex As Exception
-                    tempstt = 0
+                    optionText = 0
                 End Try
 
                 ' Non-digits are stripped, so "12x" counts as 12. An empty result writes 0 back to
                 ' the grid cell.
-                tempstt = Regex.Replace(tempstt, "\D", String.Empty)
-                If tempstt = String.Empty Then
+                optionText = Regex.Replace(optionText, "\D", String.Empty)
+                If optionText = String.Empty Then
                     ItemsGrid.Item(7 + i, dgvid).Value = 0
                     StepValues(i) = 0
                 Else
-                    StepValues(i) = Int32.Parse(tempstt)
+                    StepValues(i) = Int32.Parse(optionText)
 
                 End If
-                tottttt = tottttt + StepValues(i)
+                optionTotal = optionTotal + StepValues(i)
             End If
         Next
 
@@ -304,9 +304,9 @@ Partial Public Class Form1
             ' The fee is the first two row values multiplied, plus the other row values and the
             ' option counts. For example, 3*1000 + 200 + 100 + 50 = 3350, and 500 more is added
             ' when AutoRefreshCheck is checked.
-            TextBox19.Text = ((aad * bad) + ead + cad + dad + tottttt).ToString
+            TextBox19.Text = ((column24Value * column25Value) + column28Value + column26Value + column27Value + optionTotal).ToString
         Else
-            TextBox19.Text = ((aad * bad) + cad + dad + tottttt).ToString
+            TextBox19.Text = ((column24Value * column25Value) + column26Value + column27Value + optionTotal).ToString
         End If
 
 
@@ -327,9 +327,9 @@ Partial Public Class Form1
 
         If Timeout <> 1 Then
             If Button06.Text <> "외국인" Or Button06.Text <> String.Empty Then
-                Dim ssd As Object
-                ssd = ItemsGrid.Item(39, dgvid).Value
-                If ssd.ToString <> "" Then
+                Dim selectedGroup As Object
+                selectedGroup = ItemsGrid.Item(39, dgvid).Value
+                If selectedGroup.ToString <> "" Then
                     _runningTotal = 0
 
                     For i = 0 To ItemsGrid.Rows.Count - 1
@@ -338,10 +338,10 @@ Partial Public Class Form1
                         ' the selected row are counted. Their column 20 values are summed after
                         ' the marker is removed. For example, "3" and "5" give 8.
                         If ItemsGrid.Item(0, dgvid).Value <> ItemsGrid.Rows(i).Cells(0).Value Then
-                            Dim dddd As String = ItemsGrid.Rows(i).Cells(39).Value.ToString
-                            If dddd = ssd Then
-                                Dim ff = ItemsGrid.Item(20, i).Value.ToString.Replace("회", String.Empty)
-                                _runningTotal = _runningTotal + Int32.Parse(ff)
+                            Dim rowGroup As String = ItemsGrid.Rows(i).Cells(39).Value.ToString
+                            If rowGroup = selectedGroup Then
+                                Dim countText = ItemsGrid.Item(20, i).Value.ToString.Replace("회", String.Empty)
+                                _runningTotal = _runningTotal + Int32.Parse(countText)
                             End If
 
                         End If
