@@ -98,10 +98,10 @@ Partial Public Class Form1
         Dim title As String = String.Empty
 
         '　htmlへのリンクを所得
-        Dim links = PageViewer.Document.All
+        Dim allElements = PageViewer.Document.All
 
         ' The length is taken after full-width spaces were replaced.
-        Dim mykxy As Integer = TextBox5.Text.Length
+        Dim textLength As Integer = TextBox5.Text.Length
 
         ' The text is split at the first "(". For "Main St(Shop)", k is 7, so addr becomes
         ' "Main St" and title becomes "Shop)", which is Substring(8, 13-7-1). With no "(" or a
@@ -110,26 +110,26 @@ Partial Public Class Form1
 
         If k > 0 Then
             addr = TextBox5.Text.Substring(0, k)
-            title = TextBox5.Text.Substring(k + 1, mykxy - k - 1)
+            title = TextBox5.Text.Substring(k + 1, textLength - k - 1)
         End If
 
 
-        Dim result = links.GetElementsByName("addr")
+        Dim result = allElements.GetElementsByName("addr")
         result(0).InnerText = addr
 
-        Dim result1 = links.GetElementsByName("key")
+        Dim result1 = allElements.GetElementsByName("key")
         result1(0).InnerText = title
 
-        Dim result2 = links.GetElementsByName("comm")
+        Dim result2 = allElements.GetElementsByName("comm")
         result2(0).InnerText = TextBox185.Text
 
 
         '　携帯メールを登録する
 
-        Dim moburl = TextBox1.Text
+        Dim mobileMail = TextBox1.Text
 
         ' With no mobile text, the lookup and the "meadd" field are skipped entirely.
-        If moburl = String.Empty Then
+        If mobileMail = String.Empty Then
             GoTo 10
         End If
 
@@ -153,52 +153,52 @@ Partial Public Class Form1
 
         Dim markid As String = "myid@"
 
-        Dim kxy As Integer = markid.Length
+        Dim measuredLength As Integer = markid.Length
 
-        Dim mzx As Integer
+        Dim endIndex As Integer
 
         'myid@で始まる文字列があるか
 
-        Dim lp As Integer = WebMail.IndexOf(markid, 0)
-        If lp > 0 Then
+        Dim foundIndex As Integer = WebMail.IndexOf(markid, 0)
+        If foundIndex > 0 Then
 
             ' <がありその終わり<までの文字列を取得
 
 
-            Dim mrk As String = "<"
+            Dim endMark As String = "<"
 
 
-            ' Both positions must be above 0. Otherwise moburl stays the raw text box value.
-            mzx = WebMail.IndexOf(mrk, lp + kxy)
+            ' Both positions must be above 0. Otherwise mobileMail stays the raw text box value.
+            endIndex = WebMail.IndexOf(endMark, foundIndex + measuredLength)
 
-            If mzx > 0 Then
+            If endIndex > 0 Then
 
 
-                Dim headchrk As String = WebMail.Substring(lp + kxy, 8)
+                Dim headText As String = WebMail.Substring(foundIndex + measuredLength, 8)
 
                 ' If either header string follows the marker, the text box value is kept
                 ' unchanged.
-                If headchrk = ">管理人" Or headchrk = "ンペ管理" Then
+                If headText = ">管理人" Or headText = "ンペ管理" Then
 
                 Else
                     ' This takes the text from 8 characters past the marker up to "<". It then
                     ' takes 4 characters ending 2 before its end. For "abcdefghij" that gives
                     ' "efgh".
-                    Dim tre As String = WebMail.Substring(lp + 8 + kxy, mzx - lp - 8 - kxy)
+                    Dim idText As String = WebMail.Substring(foundIndex + 8 + measuredLength, endIndex - foundIndex - 8 - measuredLength)
 
-                    kxy = tre.Length
+                    measuredLength = idText.Length
 
-                    moburl = tre.Substring(kxy - 6, 4)
+                    mobileMail = idText.Substring(measuredLength - 6, 4)
 
-                    lp = TextBox1.Text.IndexOf(moburl, 0)
+                    foundIndex = TextBox1.Text.IndexOf(mobileMail, 0)
 
                     ' If those 4 characters are found at index > 0, only the text after them
                     ' is kept. For "xxefghyy", that is "yy".
-                    If lp > 0 Then
+                    If foundIndex > 0 Then
 
-                        kxy = TextBox1.Text.Length
+                        measuredLength = TextBox1.Text.Length
 
-                        moburl = TextBox1.Text.Substring(lp + 4, kxy - lp - 4)
+                        mobileMail = TextBox1.Text.Substring(foundIndex + 4, measuredLength - foundIndex - 4)
 
                     End If
 
@@ -209,15 +209,15 @@ Partial Public Class Form1
 
         End If
 
-        Dim result12 = links.GetElementsByName("meadd")
-        result12(0).InnerText = moburl
+        Dim result12 = allElements.GetElementsByName("meadd")
+        result12(0).InnerText = mobileMail
 
 10:
 
 
-        Dim order1 As String = String.Empty
-        Dim order2 As String = String.Empty
-        Dim order3 As String = String.Empty
+        Dim telPart1 As String = String.Empty
+        Dim telPart2 As String = String.Empty
+        Dim telPart3 As String = String.Empty
 
         ' Phone digits are split into three fields. 11 digits split 3-4-4, and 10 digits split
         ' 3-3-4. For 12 or more digits, the last 4 and the 4 before them are split off, so
@@ -225,33 +225,33 @@ Partial Public Class Form1
         ' none, all go to tel1.
         Dim telstr = TextBox7.Text.Replace("-", String.Empty).Replace(" ", String.Empty)
 
-        mykxy = telstr.Length
+        textLength = telstr.Length
 
-        If mykxy = 11 Then
-            order1 = telstr.Substring(0, 3)
-            order2 = telstr.Substring(3, 4)
-            order3 = telstr.Substring(7, 4)
-
-        End If
-        If mykxy = 10 Then
-            order1 = telstr.Substring(0, 3)
-            order2 = telstr.Substring(3, 3)
-            order3 = telstr.Substring(6, 4)
+        If textLength = 11 Then
+            telPart1 = telstr.Substring(0, 3)
+            telPart2 = telstr.Substring(3, 4)
+            telPart3 = telstr.Substring(7, 4)
 
         End If
+        If textLength = 10 Then
+            telPart1 = telstr.Substring(0, 3)
+            telPart2 = telstr.Substring(3, 3)
+            telPart3 = telstr.Substring(6, 4)
 
-        If mykxy <> 11 Then
-            If mykxy <> 10 Then
-                If mykxy > 9 Then
-                    order3 = telstr.Substring(mykxy - 4, 4)
-                    order2 = telstr.Substring(mykxy - 8, 4)
-                    order1 = telstr.Substring(0, mykxy - 8)
+        End If
+
+        If textLength <> 11 Then
+            If textLength <> 10 Then
+                If textLength > 9 Then
+                    telPart3 = telstr.Substring(textLength - 4, 4)
+                    telPart2 = telstr.Substring(textLength - 8, 4)
+                    telPart1 = telstr.Substring(0, textLength - 8)
 
                 Else
 
-                    order3 = String.Empty
-                    order2 = String.Empty
-                    order1 = telstr
+                    telPart3 = String.Empty
+                    telPart2 = String.Empty
+                    telPart1 = telstr
 
 
                 End If
@@ -263,34 +263,34 @@ Partial Public Class Form1
 
 
 
-        Dim result3 = links.GetElementsByName("tel1")
-        result3(0).InnerText = order1
-        Dim result4 = links.GetElementsByName("tel2")
-        result4(0).InnerText = order2
-        Dim result5 = links.GetElementsByName("tel3")
-        result5(0).InnerText = order3
+        Dim result3 = allElements.GetElementsByName("tel1")
+        result3(0).InnerText = telPart1
+        Dim result4 = allElements.GetElementsByName("tel2")
+        result4(0).InnerText = telPart2
+        Dim result5 = allElements.GetElementsByName("tel3")
+        result5(0).InnerText = telPart3
 
         '　名前とか
-        Dim result6 = links.GetElementsByName("name")
+        Dim result6 = allElements.GetElementsByName("name")
         result6(0).InnerText = TextBox92.Text
 
 
-        Dim result7 = links.GetElementsByName("name")
+        Dim result7 = allElements.GetElementsByName("name")
         result7(0).InnerText = TextBox92.Text
 
 
-        Dim result9 = links.GetElementsByName("mail")
+        Dim result9 = allElements.GetElementsByName("mail")
         result9(0).InnerText = TextBox2.Text
 
-        Dim gcomm As String = String.Empty
+        Dim rankText As String = String.Empty
 
 
-        Dim rowii = ItemsGrid.Item("内容", dgvid).Value.ToString
+        Dim rowContent = ItemsGrid.Item("内容", dgvid).Value.ToString
 
 
         '　ランクを調べる
 
-        If rowii.IndexOf("http:") > -1 Then
+        If rowContent.IndexOf("http:") > -1 Then
 
             ' A row containing "http:" selects rank option index 1.
             k = 1
@@ -299,24 +299,24 @@ Partial Public Class Form1
 
             ' Locale 1041 narrows full-width text, so "Ａ１" matches "A1". A1 through C1 map to
             ' indexes 2 to 6, and anything else maps to 0.
-            gcomm = StrConv(rowii, VbStrConv.Narrow, 1041)
+            rankText = StrConv(rowContent, VbStrConv.Narrow, 1041)
 
-            gcomm = Regex.Replace(gcomm, "ｈｔｔｐ:.*\s", String.Empty)
+            rankText = Regex.Replace(rankText, "ｈｔｔｐ:.*\s", String.Empty)
 
-            If gcomm = "A1" Then
+            If rankText = "A1" Then
 
                 k = 2
 
-            ElseIf gcomm = "A2" Then
+            ElseIf rankText = "A2" Then
                 k = 3
 
-            ElseIf gcomm = "B1" Then
+            ElseIf rankText = "B1" Then
                 k = 4
 
-            ElseIf gcomm = "B2" Then
+            ElseIf rankText = "B2" Then
                 k = 5
 
-            ElseIf gcomm = "C1" Then
+            ElseIf rankText = "C1" Then
                 k = 6
 
             Else
@@ -327,19 +327,19 @@ Partial Public Class Form1
         End If
 
 
-        Dim result8 = links.GetElementsByName("rank")
+        Dim result8 = allElements.GetElementsByName("rank")
         ' k is the index into the "rank" radio group, so that group needs at least 7 entries
         ' for C1.
-        Dim hoge = result8.Item(k)
-        hoge.SetAttribute("checked", "true")
+        Dim rankOption = result8.Item(k)
+        rankOption.SetAttribute("checked", "true")
 
         'ドキュメント内にあるフォームの中に格納されている
 
-        Dim Atag3 = PageViewer.Document.GetElementsByTagName("FORM")
+        Dim formTagsA = PageViewer.Document.GetElementsByTagName("FORM")
 
-        Dim typehogehoge3 = Atag3.Item("FORM_NAME_1")
+        Dim rankAForm = formTagsA.Item("FORM_NAME_1")
 
-        Dim ele3 = typehogehoge3.GetElementsByTagName("IMG")
+        Dim rankAImages = rankAForm.GetElementsByTagName("IMG")
 
         ' "-" keeps the literal "-", which falls through to image 0. "中古" reads the row's "山田"
         ' column. Any other value names a column between the prefix and suffix.
@@ -364,91 +364,91 @@ Partial Public Class Form1
         ' and anything else→0.
         If ranka = "A1" Then
 
-            Dim element3 = ele3.Item(0)
+            Dim element3 = rankAImages.Item(0)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "B2" Then
 
-            Dim element3 = ele3.Item(1)
+            Dim element3 = rankAImages.Item(1)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "B1" Then
 
-            Dim element3 = ele3.Item(1)
+            Dim element3 = rankAImages.Item(1)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "C1" Then
 
-            Dim element3 = ele3.Item(2)
+            Dim element3 = rankAImages.Item(2)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "D1" Then
 
-            Dim element3 = ele3.Item(2)
+            Dim element3 = rankAImages.Item(2)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "D2" Then
 
-            Dim element3 = ele3.Item(2)
+            Dim element3 = rankAImages.Item(2)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "E2" Then
 
-            Dim element3 = ele3.Item(3)
+            Dim element3 = rankAImages.Item(3)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "F1" Then
 
-            Dim element3 = ele3.Item(3)
+            Dim element3 = rankAImages.Item(3)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "F2" Then
 
-            Dim element3 = ele3.Item(3)
+            Dim element3 = rankAImages.Item(3)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "G1" Then
 
-            Dim element3 = ele3.Item(3)
+            Dim element3 = rankAImages.Item(3)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "H1" Then
 
-            Dim element3 = ele3.Item(4)
+            Dim element3 = rankAImages.Item(4)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "H2" Then
 
-            Dim element3 = ele3.Item(4)
+            Dim element3 = rankAImages.Item(4)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "I2" Then
 
-            Dim element3 = ele3.Item(4)
+            Dim element3 = rankAImages.Item(4)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "K1" Then
 
-            Dim element3 = ele3.Item(5)
+            Dim element3 = rankAImages.Item(5)
             element3.SetAttribute("onclick", "true")
 
         ElseIf ranka = "L2" Then
 
-            Dim element3 = ele3.Item(5)
+            Dim element3 = rankAImages.Item(5)
             element3.SetAttribute("onclick", "true")
 
         Else
 
-            Dim element3 = ele3.Item(0)
+            Dim element3 = rankAImages.Item(0)
             element3.SetAttribute("onclick", "true")
 
         End If
 
-        Dim Atag4 = PageViewer.Document.GetElementsByTagName("FORM")
+        Dim formTagsB = PageViewer.Document.GetElementsByTagName("FORM")
 
-        Dim hogehoge4 = Atag4.Item("FORM_NAME_2")
+        Dim rankBForm = formTagsB.Item("FORM_NAME_2")
 
-        Dim elem4 = hogehoge4.GetElementsByTagName("IMG")
+        Dim rankBImages = rankBForm.GetElementsByTagName("IMG")
 
         Dim rankb = GarvetecDatas.GetVoteTable().Rows(0).Item("田中")
 
@@ -471,50 +471,50 @@ Partial Public Class Form1
         ' and anything else→0.
         If rankb = "A1" Then
 
-            Dim element4 = elem4.Item(0)
+            Dim element4 = rankBImages.Item(0)
             element4.SetAttribute("onclick", "true")
 
         ElseIf rankb = "B1" Then
 
-            Dim element4 = elem4.Item(1)
+            Dim element4 = rankBImages.Item(1)
             element4.SetAttribute("onclick", "true")
 
         ElseIf rankb = "B2" Then
 
-            Dim element4 = elem4.Item(1)
+            Dim element4 = rankBImages.Item(1)
             element4.SetAttribute("onclick", "true")
 
 
         ElseIf rankb = "C1" Then
 
-            Dim element4 = elem4.Item(2)
+            Dim element4 = rankBImages.Item(2)
             element4.SetAttribute("onclick", "true")
 
 
         ElseIf rankb = "D1" Then
 
-            Dim element4 = elem4.Item(3)
+            Dim element4 = rankBImages.Item(3)
             element4.SetAttribute("onclick", "true")
 
         ElseIf rankb = "F2" Then
 
-            Dim element4 = elem4.Item(4)
+            Dim element4 = rankBImages.Item(4)
             element4.SetAttribute("onclick", "true")
 
         ElseIf rankb = "G1" Then
 
-            Dim element4 = elem4.Item(4)
+            Dim element4 = rankBImages.Item(4)
             element4.SetAttribute("onclick", "true")
 
         ElseIf rankb = "H1" Then
 
-            Dim element4 = elem4.Item(5)
+            Dim element4 = rankBImages.Item(5)
             element4.SetAttribute("onclick", "true")
 
 
         Else
 
-            Dim element4 = elem4.Item(0)
+            Dim element4 = rankBImages.Item(0)
             element4.SetAttribute("onclick", "true")
 
         End If
@@ -537,13 +537,13 @@ Partial Public Class Form1
         End If
 
 
-        Dim result13 = links.GetElementsByName("paj")
-        Dim hoge13 = result13.Item(m)
-        hoge13.SetAttribute("checked", "true")
+        Dim result13 = allElements.GetElementsByName("paj")
+        Dim pajOption = result13.Item(m)
+        pajOption.SetAttribute("checked", "true")
 
-        Dim result14 = links.GetElementsByName("pad")
-        Dim hoge14 = result14.Item(m2)
-        hoge14.SetAttribute("checked", "true")
+        Dim result14 = allElements.GetElementsByName("pad")
+        Dim padOption = result14.Item(m2)
+        padOption.SetAttribute("checked", "true")
 
         ' Background mode returns immediately instead of waiting for the sound to finish.
         My.Computer.Audio.Play(CurrantDIR & "\hoge.wav", AudioPlayMode.Background)
@@ -561,17 +561,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OnSourceTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox7.DragDrop
-        Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
+        Dim droppedText As String = CType(as2.Data.GetData(GetType(String)), String)
 
 
         ' Narrowing first turns full-width digits into ASCII so that the filter keeps them.
         ' For example, "０９０-１２３４" becomes "0901234".
-        fruitName = StrConv(fruitName, VbStrConv.Narrow, 0)
+        droppedText = StrConv(droppedText, VbStrConv.Narrow, 0)
 
 
-        fruitName = Regex.Replace(fruitName, "[^0-9]", String.Empty)
+        droppedText = Regex.Replace(droppedText, "[^0-9]", String.Empty)
 
-        TextBox7.Text = fruitName
+        TextBox7.Text = droppedText
         ' This pushes the value to the bound source at once, so it needs a binding on Text.
         TextBox7.DataBindings.Item("Text").WriteValue()
 
@@ -586,10 +586,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OnPlainTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox5.DragDrop
-        Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
+        Dim droppedText As String = CType(as2.Data.GetData(GetType(String)), String)
 
         ' The dropped text is appended, not replaced, after both space kinds are removed.
-        TextBox5.Text = TextBox5.Text + fruitName.Replace("　", String.Empty).Replace(" ", String.Empty)
+        TextBox5.Text = TextBox5.Text + droppedText.Replace("　", String.Empty).Replace(" ", String.Empty)
         TextBox5.DataBindings.Item("Text").WriteValue()
 
     End Sub
@@ -602,9 +602,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OnNoteTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox3.DragDrop
-        Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
+        Dim droppedText As String = CType(as2.Data.GetData(GetType(String)), String)
 
-        TextBox3.Text = TextBox3.Text + fruitName.Replace("　", String.Empty).Replace(" ", String.Empty)
+        TextBox3.Text = TextBox3.Text + droppedText.Replace("　", String.Empty).Replace(" ", String.Empty)
         TextBox3.DataBindings.Item("Text").WriteValue()
 
     End Sub
@@ -618,15 +618,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OnCodeTextDragDrop(ByVal ass As Object, ByVal as2 As DragEventArgs) Handles TextBox185.DragDrop
-        Dim fruitName As String = CType(as2.Data.GetData(GetType(String)), String)
+        Dim droppedText As String = CType(as2.Data.GetData(GetType(String)), String)
 
-        fruitName = StrConv(fruitName, VbStrConv.Narrow, 0)
+        droppedText = StrConv(droppedText, VbStrConv.Narrow, 0)
 
 
-        fruitName = Regex.Replace(fruitName, "[^0-9]", String.Empty)
+        droppedText = Regex.Replace(droppedText, "[^0-9]", String.Empty)
 
         ' This field becomes "comm" on the listing form, digits only.
-        TextBox185.Text = fruitName
+        TextBox185.Text = droppedText
 
         TextBox185.DataBindings.Item("Text").WriteValue()
 
