@@ -7,26 +7,26 @@ Partial Public Class Form1
     ''' at the end.
     ''' </summary>
     Private Sub LoadRowsFromWeb(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
-        Dim UnLoadTotal As Integer = ResultGrid.RowCount
+        Dim RowTotal As Integer = ResultGrid.RowCount
         LoadProgress.Visible = True
         LoadProgress.Minimum = 0
-        LoadProgress.Maximum = UnLoadTotal
+        LoadProgress.Maximum = RowTotal
         LoadProgress.Value = 0
-        For ii As Integer = 0 To UnLoadTotal - 1
-            ' Set before the row is processed, so the bar stops at UnLoadTotal - 1 and never
+        For ii As Integer = 0 To RowTotal - 1
+            ' Set before the row is processed, so the bar stops at RowTotal - 1 and never
             ' reaches Maximum.
             LoadProgress.Value = ii
-            Dim Hozon_Code = ResultGrid.Item(13, ii).Value
-            Dim SearhPath = ""
-            Dim NumberOfLineS = 0
-            Dim NumberOfLineE = 0
+            Dim PageAddress = ResultGrid.Item(13, ii).Value
+            Dim SearchPath = ""
+            Dim ScanPosition = 0
+            Dim LabelPosition = 0
             Dim MatchPosition = String.Empty
-            Dim Valu1 = String.Empty
-            Dim Valu7_ng_No_Use = String.Empty
-            Dim Valu3 = String.Empty
-            Dim Valu6 = String.Empty
-            Dim Valu5 = String.Empty
-            ResultViewer.Navigate(Hozon_Code)
+            Dim Column3Value = String.Empty
+            Dim Column5Value = String.Empty
+            Dim Column11Value = String.Empty
+            Dim Column7Value = String.Empty
+            Dim Column6Value = String.Empty
+            ResultViewer.Navigate(PageAddress)
             Do
                 Application.DoEvents()
             Loop Until ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not ResultViewer.IsBusy
@@ -41,9 +41,9 @@ Partial Public Class Form1
             Loop
             Dim WebPageInnerText = ResultViewer.Document.Body.InnerText
 
-            Dim BuyerNumber = WebPageInnerText.IndexOf(YahooUserId)
+            Dim UserIdPosition = WebPageInnerText.IndexOf(YahooUserId)
 
-            If BuyerNumber = -1 Then
+            If UserIdPosition = -1 Then
                 MessageBox.Show("キャンセル枠です ≡KEY≡47614198289" & vbCrLf &
                                "　取り込みを中止します。")
                 ' Returns before Update, so values already written to earlier rows stay in the
@@ -51,62 +51,62 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            NumberOfLineS = _pageSource.IndexOf("", 0)
+            ScanPosition = _pageSource.IndexOf("", 0)
 
-            If NumberOfLineS <> -1 Then
+            If ScanPosition <> -1 Then
                 ' The two Store layouts differ only in the skip after the marker: 16 characters
                 ' when Store is 0, otherwise 15.
                 If Store = 0 Then
-                    NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 4)
-                    NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 16)
+                    LabelPosition = _pageSource.IndexOf("", ScanPosition + 4)
+                    ScanPosition = _pageSource.IndexOf("", LabelPosition + 16)
                     ' Takes the text between the skip and the next marker. For example, with
-                    ' NumberOfLineE = 100 and the next match at 130, Substring(116, 14) takes
+                    ' LabelPosition = 100 and the next match at 130, Substring(116, 14) takes
                     ' characters 116 to 129.
-                    Valu7_ng_No_Use = _pageSource.Substring(NumberOfLineE + 16, NumberOfLineS - NumberOfLineE - 16).Replace("", System.String.Empty).Replace("", System.String.Empty)
+                    Column5Value = _pageSource.Substring(LabelPosition + 16, ScanPosition - LabelPosition - 16).Replace("", System.String.Empty).Replace("", System.String.Empty)
                 Else
-                    NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 4)
-                    NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 4)
-                    NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 15)
-                    Valu7_ng_No_Use = _pageSource.Substring(NumberOfLineE + 15, NumberOfLineS - NumberOfLineE - 15).Replace("", System.String.Empty).Replace("", System.String.Empty)
+                    LabelPosition = _pageSource.IndexOf("", ScanPosition + 4)
+                    LabelPosition = _pageSource.IndexOf("", ScanPosition + 4)
+                    ScanPosition = _pageSource.IndexOf("", LabelPosition + 15)
+                    Column5Value = _pageSource.Substring(LabelPosition + 15, ScanPosition - LabelPosition - 15).Replace("", System.String.Empty).Replace("", System.String.Empty)
                 End If
             Else
-                Valu7_ng_No_Use = ""
+                Column5Value = ""
             End If
 
             ' Values longer than expected are blanked, not truncated.
-            If Valu7_ng_No_Use.Length > 10 Then Valu7_ng_No_Use = ""
+            If Column5Value.Length > 10 Then Column5Value = ""
 
-            NumberOfLineS = _pageSource.IndexOf("", 0)
-            NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 6)
-            NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 9)
-            Valu1 = _pageSource.Substring(NumberOfLineE + 9, NumberOfLineS - NumberOfLineE - 9)
-            If Valu1.Length > 3 Then Valu1 = ""
+            ScanPosition = _pageSource.IndexOf("", 0)
+            LabelPosition = _pageSource.IndexOf("", ScanPosition + 6)
+            ScanPosition = _pageSource.IndexOf("", LabelPosition + 9)
+            Column3Value = _pageSource.Substring(LabelPosition + 9, ScanPosition - LabelPosition - 9)
+            If Column3Value.Length > 3 Then Column3Value = ""
 
             ' Each search starts after the previous match, so the fields must be read in this
             ' order.
-            NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 1)
-            NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 9)
-            Valu3 = _pageSource.Substring(NumberOfLineE + 9, NumberOfLineS - NumberOfLineE - 9)
-            Valu3 = Valu3.Replace("", System.String.Empty).Replace("商品を発送した", System.String.Empty).Replace(".", System.String.Empty)
-            If Valu3.Length > 15 Then Valu3 = ""
+            LabelPosition = _pageSource.IndexOf("", ScanPosition + 1)
+            ScanPosition = _pageSource.IndexOf("", LabelPosition + 9)
+            Column11Value = _pageSource.Substring(LabelPosition + 9, ScanPosition - LabelPosition - 9)
+            Column11Value = Column11Value.Replace("", System.String.Empty).Replace("商品を発送した", System.String.Empty).Replace(".", System.String.Empty)
+            If Column11Value.Length > 15 Then Column11Value = ""
 
-            NumberOfLineS = _pageSource.IndexOf("", NumberOfLineS + 1)
-            NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 4)
-            NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 6)
-            Valu6 = _pageSource.Substring(NumberOfLineE + 6, NumberOfLineS - NumberOfLineE - 6)
-            If Valu6.Length > 6 Then Valu6 = ""
+            ScanPosition = _pageSource.IndexOf("", ScanPosition + 1)
+            LabelPosition = _pageSource.IndexOf("", ScanPosition + 4)
+            ScanPosition = _pageSource.IndexOf("", LabelPosition + 6)
+            Column7Value = _pageSource.Substring(LabelPosition + 6, ScanPosition - LabelPosition - 6)
+            If Column7Value.Length > 6 Then Column7Value = ""
 
-            NumberOfLineE = _pageSource.IndexOf("", NumberOfLineS + 1)
-            NumberOfLineS = _pageSource.IndexOf("", NumberOfLineE + 6)
-            Valu5 = _pageSource.Substring(NumberOfLineE + 6, NumberOfLineS - NumberOfLineE - 6)
-            If Valu5.Length > 6 Then Valu5 = ""
+            LabelPosition = _pageSource.IndexOf("", ScanPosition + 1)
+            ScanPosition = _pageSource.IndexOf("", LabelPosition + 6)
+            Column6Value = _pageSource.Substring(LabelPosition + 6, ScanPosition - LabelPosition - 6)
+            If Column6Value.Length > 6 Then Column6Value = ""
 
             ' Dashes become zeros in the numeric columns 5, 7 and 6 only.
-            ResultGrid.Item(5, ii).Value = Valu7_ng_No_Use.Replace("-"c, "0"c)
-            ResultGrid.Item(3, ii).Value = Valu1
-            ResultGrid.Item(11, ii).Value = Valu3
-            ResultGrid.Item(7, ii).Value = Valu6.Replace("-"c, "0"c)
-            ResultGrid.Item(6, ii).Value = Valu5.Replace("-"c, "0"c)
+            ResultGrid.Item(5, ii).Value = Column5Value.Replace("-"c, "0"c)
+            ResultGrid.Item(3, ii).Value = Column3Value
+            ResultGrid.Item(11, ii).Value = Column11Value
+            ResultGrid.Item(7, ii).Value = Column7Value.Replace("-"c, "0"c)
+            ResultGrid.Item(6, ii).Value = Column6Value.Replace("-"c, "0"c)
         Next
         LoadProgress.Visible = False
         ' Commits pending grid edits so Update writes them to GetScheduleTable.
@@ -125,16 +125,16 @@ Partial Public Class Form1
     ''' Asks for confirmation, then opens column 12 + "^-^" + column 1 for each selected row.
     ''' </summary>
     Private Sub SubmitSelectedRows2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton2.Click
-        Dim index As Integer = 0
+        Dim selectedCount As Integer = 0
         Dim i As Integer
         For Each selRows As DataGridViewRow In ResultGrid.SelectedRows
-            index += 1
+            selectedCount += 1
         Next
 
-        Dim UnLoadTotal As Integer = 0
-        Dim UnLoadCount As Integer = 0
+        Dim MarkedCount As Integer = 0
+        Dim SubmittedCount As Integer = 0
 
-        Dim result = MessageBox.Show("選択された" & index.ToString & "件を　取り込みますか？",
+        Dim result = MessageBox.Show("選択された" & selectedCount.ToString & "件を　取り込みますか？",
                      "自動化の確認",
                      MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation,
                      MessageBoxDefaultButton.Button2)
@@ -142,7 +142,7 @@ Partial Public Class Form1
             LoadProgress.Visible = True
             i = 0
             LoadProgress.Minimum = 0
-            LoadProgress.Maximum = index.ToString
+            LoadProgress.Maximum = selectedCount.ToString
             LoadProgress.Value = 0
 
             MainTabs.SelectedTab = SettingsTab
@@ -168,25 +168,25 @@ Partial Public Class Form1
                 Loop
 
                 Dim WebPageInnerText = PageViewer.Document.Body.InnerText
-                Dim BuyerNumber = WebPageInnerText.IndexOf(YahooUserId)
+                Dim UserIdPosition = WebPageInnerText.IndexOf(YahooUserId)
 
-                If BuyerNumber = -1 Then
+                If UserIdPosition = -1 Then
                     MessageBox.Show("キャンセル枠です ≡KEY≡47614198289" & vbCrLf &
                                    "　取り込みを中止します。")
                     Exit Sub
                 End If
 
-                ' Without the marker, the first form is submitted and UnLoadCount grows. With it,
-                ' only UnLoadTotal grows.
+                ' Without the marker, the first form is submitted and SubmittedCount grows. With it,
+                ' only MarkedCount grows.
                 Dim MarkerIndex = WebPageInnerText.IndexOf("")
                 If MarkerIndex = -1 Then
                     PageViewer.Document.Forms(0).InvokeMember("")
                     Do
                         Application.DoEvents()
                     Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
-                    UnLoadCount += 1
+                    SubmittedCount += 1
                 Else
-                    UnLoadTotal += 1
+                    MarkedCount += 1
                 End If
 
             Next
@@ -194,8 +194,8 @@ Partial Public Class Form1
         End If
         ' Also runs on Cancel, so the summary then shows two zero counts.
         LoadProgress.Visible = False
-        MessageBox.Show("落札者無しの件数は " & UnLoadTotal.ToString & "件" & vbCrLf &
-                       "取り込みスキップ件数は " & UnLoadCount.ToString & "件")
+        MessageBox.Show("落札者無しの件数は " & MarkedCount.ToString & "件" & vbCrLf &
+                       "取り込みスキップ件数は " & SubmittedCount.ToString & "件")
 
     End Sub
 
