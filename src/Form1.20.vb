@@ -12,7 +12,7 @@ Partial Public Class Form1
             IDcount += 1
         Next
 
-        Dim mei As Integer = 0, mug As Integer = 0
+        Dim MarkedCount As Integer = 0, SubmittedCount As Integer = 0
         Dim result As DialogResult = MessageBox.Show("対象アイテム" & IDcount.ToString & "件 実行しますか？", "一括落札", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If result = DialogResult.OK Then
             LoadProgress.Visible() = True
@@ -22,11 +22,11 @@ Partial Public Class Form1
             LoadProgress.Maximum = IDcount.ToString
             LoadProgress.Value = 0
             MainTabs.SelectedTab = SettingsTab
-            For Each GID As DataGridViewRow In ResultGrid.SelectedRows
+            For Each GridRow As DataGridViewRow In ResultGrid.SelectedRows
                 Iteration += 1
                 LoadProgress.Value = Iteration
-                Dim SuperSox As Object = ResultGrid(12, GID.Index).Value + sosLink + ResultGrid(1, GID.Index).Value
-                PageViewer.Navigate(SuperSox)
+                Dim PageAddress As Object = ResultGrid(12, GridRow.Index).Value + sosLink + ResultGrid(1, GridRow.Index).Value
+                PageViewer.Navigate(PageAddress)
                 ' And evaluates both sides. The loop pumps messages until the load is complete and
                 ' the browser is idle, so the page text read below belongs to the new page.
                 Do : Application.DoEvents() : Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
@@ -35,8 +35,8 @@ Partial Public Class Form1
                 While 1
                     Application.DoEvents()
                     Try
-                        Dim bacon As Object = _pageSource.IndexOf("h3")
-                        If bacon > 0 Then
+                        Dim HeadingPosition As Object = _pageSource.IndexOf("h3")
+                        If HeadingPosition > 0 Then
                             Exit While
                         End If
                     Catch ex As Exception
@@ -46,20 +46,20 @@ Partial Public Class Form1
                 Dim CheckText As String = PageViewer.Document.Body.InnerText
                 ' If the page body lacks YahooUserId, the whole batch stops here. Return skips
                 ' hiding the progress bar and the final tally.
-                Dim nep As Object = CheckText.IndexOf(YahooUserId)
-                If nep = -1 Then
+                Dim UserIdPosition As Object = CheckText.IndexOf(YahooUserId)
+                If UserIdPosition = -1 Then
                     MessageBox.Show("汝は、使用権を持たない。")
                     Return
                 Else
-                    Dim cow As Integer = CheckText.IndexOf("このオーク商品は次の")
-                    ' Pages that contain this marker are counted in mei and not submitted. All
-                    ' other pages submit their first form and count in mug.
-                    If cow = -1 Then
+                    Dim MarkerPosition As Integer = CheckText.IndexOf("このオーク商品は次の")
+                    ' Pages that contain this marker are counted in MarkedCount and not submitted. All
+                    ' other pages submit their first form and count in SubmittedCount.
+                    If MarkerPosition = -1 Then
                         PageViewer.Document.Forms(0).InvokeMember("submit")
                         Do : Application.DoEvents() : Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
-                        mug += 1
+                        SubmittedCount += 1
                     Else
-                        mei += 1
+                        MarkedCount += 1
                     End If
                 End If
             Next
@@ -67,7 +67,7 @@ Partial Public Class Form1
         End If
         ' This also runs after Cancel, so the summary then reports 0 and 0.
         LoadProgress.Visible() = False
-        MessageBox.Show("失格 " & mei.ToString & "件" & vbCrLf & "実行 " & mug.ToString & "件" & vbCrLf & "終了。")
+        MessageBox.Show("失格 " & MarkedCount.ToString & "件" & vbCrLf & "実行 " & SubmittedCount.ToString & "件" & vbCrLf & "終了。")
     End Sub
 
     Private Sub ClearAllRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles StopButton2.Click
@@ -89,20 +89,20 @@ Partial Public Class Form1
         If ResultGrid.RowCount = 0 Then
 
         Else
-            Dim KyouGenn As String = SearchBox2.Text.ToString
-            Dim HitLN As Integer = 0, kougakuRN As Integer = 1
+            Dim SearchText As String = SearchBox2.Text.ToString
+            Dim HitFlag As Integer = 0, FirstColumn As Integer = 1
 
             For i As Integer = 0 To Me.ResultGrid.Rows.Count - 1
                 ' Column 0 is never searched. When ModeRadio is checked, only column 2 is
                 ' searched.
-                For g As Integer = kougakuRN To Me.ResultGrid.Columns.Count - 1
+                For g As Integer = FirstColumn To Me.ResultGrid.Columns.Count - 1
 
                     If ModeRadio.Checked = True Then g = 2
 
-                    Dim YukiShanai = Me.ResultGrid(g, i).Value.ToString
-                    Dim CurV As Integer = YukiShanai.IndexOf(KyouGenn)
-                    If CurV > -1 Then
-                        HitLN = 1
+                    Dim CellText = Me.ResultGrid(g, i).Value.ToString
+                    Dim MatchIndex As Integer = CellText.IndexOf(SearchText)
+                    If MatchIndex > -1 Then
+                        HitFlag = 1
                         Exit For
                     Else
                         If ModeRadio.Checked = True Then Exit For
@@ -110,16 +110,16 @@ Partial Public Class Form1
 
                 Next
 
-                If HitLN = 1 Then
+                If HitFlag = 1 Then
                     Me.ResultGrid.CurrentCell = Me.ResultGrid.Rows(i).Cells(0)
                     Me.ResultGrid.FirstDisplayedScrollingRowIndex = i
 
-                    Dim MT As DialogResult = MessageBox.Show("検索文字が見つかりました。" & vbCrLf & "続きを検索しますか？", "一括落札", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-                    If MT = DialogResult.OK Then
+                    Dim Answer As DialogResult = MessageBox.Show("検索文字が見つかりました。" & vbCrLf & "続きを検索しますか？", "一括落札", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                    If Answer = DialogResult.OK Then
 
                         ' Clearing the hit lets the search go on from the next row. Cancel leaves
                         ' the sub without the end message.
-                        HitLN = 0
+                        HitFlag = 0
 
                     Else : Exit Sub
 
@@ -136,32 +136,32 @@ Partial Public Class Form1
         If ResultGrid.RowCount = 0 Then
 
         Else
-            Dim SMJ As String = SearchBox2.Text.ToString
+            Dim SearchText As String = SearchBox2.Text.ToString
             ' A DataGridView row holding the current cell cannot be hidden, so the current cell is
             ' cleared before any row is made invisible.
             ResultGrid.CurrentCell = Nothing
 
-            Dim HitLN As Integer = 0, kougakuRN As Integer = 1
+            Dim HitFlag As Integer = 0, FirstColumn As Integer = 1
 
             Dim i As Integer = Me.ResultGrid.Rows.Count - 1
             ' Rows are visited from last to first. Matches are highlighted and non-matches hidden.
             Do Until i = -1
 
-                For g As Integer = kougakuRN To ResultGrid.Columns.Count - 1
+                For g As Integer = FirstColumn To ResultGrid.Columns.Count - 1
                     If ModeRadio.Checked = True Then g = 2
-                    Dim YukiShanai = Me.ResultGrid(g, i).Value.ToString
-                    Dim CurV As Integer = YukiShanai.IndexOf(SMJ)
-                    If CurV > -1 Then
-                        HitLN = 1
+                    Dim CellText = Me.ResultGrid(g, i).Value.ToString
+                    Dim MatchIndex As Integer = CellText.IndexOf(SearchText)
+                    If MatchIndex > -1 Then
+                        HitFlag = 1
                     End If
                     If ModeRadio.Checked = True Then Exit For
                 Next
 
-                If HitLN = 1 Then
-                    HitLN = 0
+                If HitFlag = 1 Then
+                    HitFlag = 0
                     ResultGrid.Rows(i).DefaultCellStyle.BackColor = Color.LightYellow
                 Else : ResultGrid.Rows(i).Visible = False
-                    HitLN = 0
+                    HitFlag = 0
                 End If
                 i -= 1
             Loop
@@ -173,22 +173,22 @@ Partial Public Class Form1
         If ItemsGrid.RowCount = 0 Then
 
         Else
-            Dim hips As Integer = 0, Thigh As Integer = 9
+            Dim HitCount As Integer = 0, MatchColumn As Integer = 9
             MainTabs.SelectedTab = WebTab
-            Dim Kansai As String = ItemsGrid("5", dgvid).Value.ToString
-            If Kansai.ToString = String.Empty Then
+            Dim SearchPrefix As String = ItemsGrid("5", dgvid).Value.ToString
+            If SearchPrefix.ToString = String.Empty Then
             Else
-                Dim Unks As Integer = 0
-                For Unko As Integer = Unks To ResultGrid.Rows.Count - 1
-                    ' Kansai is escaped, so its characters are matched literally. The match is
+                Dim FirstRow As Integer = 0
+                For RowIndex As Integer = FirstRow To ResultGrid.Rows.Count - 1
+                    ' SearchPrefix is escaped, so its characters are matched literally. The match is
                     ' only against the start of column 9.
-                    If System.Text.RegularExpressions.Regex.IsMatch(ResultGrid.Rows(Unko).Cells(Thigh).Value.ToString, "^" & System.Text.RegularExpressions.Regex.Escape(Kansai)) Then
-                        hips = hips + 1
-                        If hips = 1 Then
+                    If System.Text.RegularExpressions.Regex.IsMatch(ResultGrid.Rows(RowIndex).Cells(MatchColumn).Value.ToString, "^" & System.Text.RegularExpressions.Regex.Escape(SearchPrefix)) Then
+                        HitCount = HitCount + 1
+                        If HitCount = 1 Then
                             ' The first hit becomes the current cell, which replaces the
                             ' selection. Later hits add their column 0 cell to it.
-                            ResultGrid.CurrentCell = ResultGrid.Rows(Unko).Cells(3)
-                        Else : ResultGrid(0, Unko).Selected = True
+                            ResultGrid.CurrentCell = ResultGrid.Rows(RowIndex).Cells(3)
+                        Else : ResultGrid(0, RowIndex).Selected = True
                         End If
                     End If
                 Next
@@ -201,59 +201,59 @@ Partial Public Class Form1
 
         Else
             Dim myStreamWriter As System.IO.StreamWriter
-            Dim Pessy As String = String.Empty
+            Dim SavePath As String = String.Empty
 
-            Dim SFDI As New System.Windows.Forms.SaveFileDialog()
-            SFDI.FileName = "出品一覧"
-            SFDI.Filter = "CSVファイル(*.csv)|*.csv|すべてのファイル(*.*)|*.*"
-            SFDI.InitialDirectory = "C:\ブレイクオールダウン"
-            SFDI.Title = "リストの書込場所を指定してください"
-            SFDI.RestoreDirectory = True
-            SFDI.OverwritePrompt = True
-            SFDI.CheckPathExists = True
+            Dim SaveDialog As New System.Windows.Forms.SaveFileDialog()
+            SaveDialog.FileName = "出品一覧"
+            SaveDialog.Filter = "CSVファイル(*.csv)|*.csv|すべてのファイル(*.*)|*.*"
+            SaveDialog.InitialDirectory = "C:\ブレイクオールダウン"
+            SaveDialog.Title = "リストの書込場所を指定してください"
+            SaveDialog.RestoreDirectory = True
+            SaveDialog.OverwritePrompt = True
+            SaveDialog.CheckPathExists = True
 
-            If SFDI.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Pessy = SFDI.FileName
+            If SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                SavePath = SaveDialog.FileName
             Else : Return
             End If
 
-            Dim VltColumn As String = String.Empty
-            VltColumn = VltColumn & "オークションID" & ","
-            VltColumn = VltColumn & "評価" & ","
-            VltColumn = VltColumn & "開始日付" & ","
-            VltColumn = VltColumn & "終了日付" & ","
-            VltColumn = VltColumn & "商品名" & ","
-            VltColumn = VltColumn & "現在価格" & ","
-            VltColumn = VltColumn & "即決価格" & ","
-            VltColumn = VltColumn & "入札件数" & ","
-            VltColumn = VltColumn & "出品者ID" & ","
-            VltColumn = VltColumn & "出品者評価" & ","
-            VltColumn = VltColumn & "商品状態" & ","
-            VltColumn = VltColumn & vbCrLf
+            Dim CsvText As String = String.Empty
+            CsvText = CsvText & "オークションID" & ","
+            CsvText = CsvText & "評価" & ","
+            CsvText = CsvText & "開始日付" & ","
+            CsvText = CsvText & "終了日付" & ","
+            CsvText = CsvText & "商品名" & ","
+            CsvText = CsvText & "現在価格" & ","
+            CsvText = CsvText & "即決価格" & ","
+            CsvText = CsvText & "入札件数" & ","
+            CsvText = CsvText & "出品者ID" & ","
+            CsvText = CsvText & "出品者評価" & ","
+            CsvText = CsvText & "商品状態" & ","
+            CsvText = CsvText & vbCrLf
 
             For i As Integer = 0 To ResultGrid.Rows.Count - 1
                 ' Columns are looked up by name, so each of these header names must exist in
                 ' ResultGrid.
-                VltColumn = VltColumn & CsvField(ResultGrid("オークションID", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("オークションID", i).Value.ToString) & ","
                 ' Each field is followed by a comma, as in the header. Fields holding commas,
                 ' quotes or line breaks are enclosed in quotes.
-                VltColumn = VltColumn & CsvField(ResultGrid("評価", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("開始日付", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("終了日付", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("商品名", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("現在価格", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("即決価格", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("入札件数", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("出品者ID", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("出品者評価", i).Value.ToString) & ","
-                VltColumn = VltColumn & CsvField(ResultGrid("商品状態", i).Value.ToString) & ","
-                VltColumn = VltColumn & vbCrLf
+                CsvText = CsvText & CsvField(ResultGrid("評価", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("開始日付", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("終了日付", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("商品名", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("現在価格", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("即決価格", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("入札件数", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("出品者ID", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("出品者評価", i).Value.ToString) & ","
+                CsvText = CsvText & CsvField(ResultGrid("商品状態", i).Value.ToString) & ","
+                CsvText = CsvText & vbCrLf
             Next
 
             Try
 
-                myStreamWriter = New System.IO.StreamWriter(Pessy, False, System.Text.Encoding.GetEncoding("UTF-8"))
-                myStreamWriter.Write(VltColumn)
+                myStreamWriter = New System.IO.StreamWriter(SavePath, False, System.Text.Encoding.GetEncoding("UTF-8"))
+                myStreamWriter.Write(CsvText)
                 myStreamWriter.Close()
                 My.Computer.Audio.Play(CurrantDIR & "\Resources\gs.wav", AudioPlayMode.Background)
                 MessageBox.Show("リストを保存しました。", "一括落札")
