@@ -50,132 +50,132 @@ Partial Public Class Form1
                 If myBids = String.Empty Then Exit Sub
             Else
                 Dim myDeciderText As Object = Me.ItemsGrid(StringTable.GetString(1992066516), dgvid).Value
-                Dim TempIm As String = Me.ItemsGrid(StringTable.GetString(1992041800) & myItemType & StringTable.GetString(1992041819), dgvid).Value.ToString
+                Dim myTypeCellText As String = Me.ItemsGrid(StringTable.GetString(1992041800) & myItemType & StringTable.GetString(1992041819), dgvid).Value.ToString
                 myBids = Me.ItemsGrid(StringTable.GetString(1992041800) & myItemType & StringTable.GetString(1992041819), dgvid).Value.ToString
                 myBids = StrConv(myBids, VbStrConv.Narrow, 1041)
                 myBids = Regex.Replace(myBids, StringTable.GetString(1992032879), String.Empty)
                 If myBids = String.Empty Then Exit Sub
             End If
-            ' The first listed text that AAA contains wins. Keep longer keys above any shorter key
+            ' The first listed text that myProfitCellText contains wins. Keep longer keys above any shorter key
             ' they contain, or the shorter one will match first.
-            Dim AAA As String = Me.ItemsGrid(StringTable.GetString(1992065652), dgvid).Value.ToString
-            If AAA.IndexOf(StringTable.GetString(1992032895)) > -1 Then
+            Dim myProfitCellText As String = Me.ItemsGrid(StringTable.GetString(1992065652), dgvid).Value.ToString
+            If myProfitCellText.IndexOf(StringTable.GetString(1992032895)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032895)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032778)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032778)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032778)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032773)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032773)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032773)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032784)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032784)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032784)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032803)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032803)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032803)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032830)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032830)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032830)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032969)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032969)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032969)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032964)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032964)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032964)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032983)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032983)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032983)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032994)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032994)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032994)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033021)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033021)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033021)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032904)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032904)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032904)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032923)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032923)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032923)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032918)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032918)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032918)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032935)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032935)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032935)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992032946)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992032946)) > -1 Then
                 myProfitDef = StringTable.GetString(1992032946)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033101)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033101)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033101)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033112)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033112)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033112)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033131)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033131)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033131)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033126)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033126)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033126)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033137)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033137)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033137)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033036)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033036)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033036)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033055)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033055)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033055)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033066)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033066)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033066)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033061)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033061)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033061)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033072)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033072)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033072)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033219)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033219)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033219)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033246)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033246)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033246)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033257)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033257)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033257)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033252)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033252)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033252)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033269)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033269)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033269)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033152)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033152)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033152)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033171)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033171)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033171)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033198)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033198)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033198)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033209)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033209)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033209)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033204)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033204)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033204)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033351)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033351)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033351)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033362)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033362)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033362)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033389)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033389)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033389)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033400)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033400)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033400)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033291)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033291)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033291)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033286)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033286)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033286)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033297)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033297)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033297)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033324)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033324)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033324)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033343)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033343)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033343)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033482)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033482)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033482)
-            ElseIf AAA.IndexOf(StringTable.GetString(1992033499)) > -1 Then
+            ElseIf myProfitCellText.IndexOf(StringTable.GetString(1992033499)) > -1 Then
                 myProfitDef = StringTable.GetString(1992033499)
             Else
                 Exit Sub
             End If
-            Dim temp_int_a As Integer = 0
-            Dim temp_int_b As Integer = 0
+            Dim temp_int_match_pos As Integer = 0
+            Dim temp_int_end_pos As Integer = 0
             Dim temp_str_num As String
             Try
                 ' Each search starts where the previous one matched, so the page must hold
                 ' myMinBid, then myProfitDef, then myBids plus the separator, in that order. A
                 ' Nothing _responseBody throws here and is caught below as an exit.
-                temp_int_a = _responseBody.IndexOf(myMinBid, 0)
-                If temp_int_a = -1 Then Exit Sub
-                temp_int_a = _responseBody.IndexOf(myProfitDef, temp_int_a)
-                If temp_int_a = -1 Then Exit Sub
-                Dim temp_int_pos As Integer = myBids.Length
-                temp_int_a = _responseBody.IndexOf(myBids & StringTable.GetString(1992033494), temp_int_a)
-                If temp_int_a = -1 Then Exit Sub
+                temp_int_match_pos = _responseBody.IndexOf(myMinBid, 0)
+                If temp_int_match_pos = -1 Then Exit Sub
+                temp_int_match_pos = _responseBody.IndexOf(myProfitDef, temp_int_match_pos)
+                If temp_int_match_pos = -1 Then Exit Sub
+                Dim temp_int_bids_len As Integer = myBids.Length
+                temp_int_match_pos = _responseBody.IndexOf(myBids & StringTable.GetString(1992033494), temp_int_match_pos)
+                If temp_int_match_pos = -1 Then Exit Sub
                 ' The figure starts exactly one character past myBids. For example, with a match
                 ' at 100 and myBids of length 3, the figure starts at 104. A terminator at 108
                 ' gives a length of 108 - 100 - 3 - 1 = 4.
-                temp_int_b = _responseBody.IndexOf(StringTable.GetString(1992033518), (temp_int_a + temp_int_pos) + 1)
-                If temp_int_b = -1 Then Exit Sub
-                temp_str_num = _responseBody.Substring(temp_int_a + temp_int_pos + 1, temp_int_b - temp_int_a - temp_int_pos - 1)
+                temp_int_end_pos = _responseBody.IndexOf(StringTable.GetString(1992033518), (temp_int_match_pos + temp_int_bids_len) + 1)
+                If temp_int_end_pos = -1 Then Exit Sub
+                temp_str_num = _responseBody.Substring(temp_int_match_pos + temp_int_bids_len + 1, temp_int_end_pos - temp_int_match_pos - temp_int_bids_len - 1)
             Catch ex As Exception
                 Exit Sub
             End Try
@@ -226,32 +226,32 @@ Partial Public Class Form1
                 Exit Sub
             End Try
             Dim temp_str_ProfitTitleMemo As String = String.Empty
-            Dim temp_int_qw_pos As Integer = 0
-            Dim temp_int_qwa_pos As Integer = 0
-            Dim temp_int_i As Integer = 0
+            Dim temp_int_sep_pos As Integer = 0
+            Dim temp_int_mid_sep_pos As Integer = 0
+            Dim temp_int_entry_count As Integer = 0
             Try
                 ' Counts the filled numbered columns, up to 30, until the first empty one. A read
                 ' that throws, such as a null cell, ends the count at the entries counted so far.
                 For ii As Integer = 1 To 30
                     Dim chk_if_empty As String = GarvetecDatas.GetReturnTable().Rows(temp_int_Yahooitem).Item(ii.ToString)
                     If chk_if_empty = String.Empty Then Exit For
-                    temp_int_i += 1
+                    temp_int_entry_count += 1
                 Next
             Catch ex As Exception
             End Try
             ' The count comes from the item table but is applied to the profit row. Both rows must
             ' keep their entries in the same numbered columns.
-            For iiii As Integer = 1 To temp_int_i
+            For iiii As Integer = 1 To temp_int_entry_count
                 temp_str_ProfitTitleMemo = GarvetecDatas.GetRefundTable().Rows(temp_int_Profititem).Item(iiii.ToString)
                 ' Each memo must hold at least three separators: title, user id, then min. The
                 ' rest is ignored. A memo with fewer separators makes Substring throw, and nothing
                 ' here catches it.
-                temp_int_qw_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), 0)
-                Dim temp_strTitle As String = temp_str_ProfitTitleMemo.Substring(0, temp_int_qw_pos)
-                temp_int_qwa_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), temp_int_qw_pos + 1)
-                Dim temp_strYahooID As String = temp_str_ProfitTitleMemo.Substring(temp_int_qw_pos + 1, temp_int_qwa_pos - temp_int_qw_pos - 1)
-                temp_int_qw_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), temp_int_qwa_pos + 1)
-                Dim temp_strMin As String = temp_str_ProfitTitleMemo.Substring(temp_int_qwa_pos + 1, temp_int_qw_pos - temp_int_qwa_pos - 1)
+                temp_int_sep_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), 0)
+                Dim temp_strTitle As String = temp_str_ProfitTitleMemo.Substring(0, temp_int_sep_pos)
+                temp_int_mid_sep_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), temp_int_sep_pos + 1)
+                Dim temp_strYahooID As String = temp_str_ProfitTitleMemo.Substring(temp_int_sep_pos + 1, temp_int_mid_sep_pos - temp_int_sep_pos - 1)
+                temp_int_sep_pos = temp_str_ProfitTitleMemo.IndexOf(StringTable.GetString(1992033494), temp_int_mid_sep_pos + 1)
+                Dim temp_strMin As String = temp_str_ProfitTitleMemo.Substring(temp_int_mid_sep_pos + 1, temp_int_sep_pos - temp_int_mid_sep_pos - 1)
                 ' The type code is only the first character of the title.
                 Dim temp_strType As String = temp_strTitle.Substring(0, 1)
                 Dim lvitem As New ListViewItem()
