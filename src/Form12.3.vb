@@ -19,24 +19,24 @@ Partial Public Class Form12
         Dim DateSt As Integer
         Dim DateEd As Integer
         Dim plindex As Integer
-        Dim Idname As String = String.Empty
+        Dim exportName As String = String.Empty
         Dim PLSearchName As String
         Dim Dialog As SaveFileDialog
         ' The file name comes from the main grid's sorted column, so the grid must be sorted by a
         ' column before this runs.
-        Dim NameGui As String = My.Forms.Form1.DataGridView1.SortedColumn.HeaderText
-        Dim SelectID As DataGridViewColumn = My.Forms.Form1.DataGridView1.SortedColumn
-        Dim SortOrderc As SortOrder = My.Forms.Form1.DataGridView1.Columns(SelectID.Index).HeaderCell.SortGlyphDirection  '顯示查詢
+        Dim sortLabel As String = My.Forms.Form1.DataGridView1.SortedColumn.HeaderText
+        Dim sortColumn As DataGridViewColumn = My.Forms.Form1.DataGridView1.SortedColumn
+        Dim SortOrderc As SortOrder = My.Forms.Form1.DataGridView1.Columns(sortColumn.Index).HeaderCell.SortGlyphDirection  '顯示查詢
         Dim FilePath As String
-        Dim ObjectA As Object
-        Dim ObjectB As Object
+        Dim rowDateText As Object
+        Dim matchIndex As Object
         Dim RowDate As Integer
 
         ' The sort direction is added to the file name; unsorted gives no suffix.
         If SortOrderc = SortOrder.Ascending Then
-            NameGui = NameGui & " (遞增)"
+            sortLabel = sortLabel & " (遞增)"
         ElseIf SortOrderc = SortOrder.Descending Then
-            NameGui = NameGui & " (遞減)"
+            sortLabel = sortLabel & " (遞減)"
         End If
 
 
@@ -72,13 +72,13 @@ Partial Public Class Form12
             End If
         Next
 
-        Dim s3 As String = String.Empty
+        Dim savePath As String = String.Empty
 
 
         Dialog = New SaveFileDialog
-        Idname = RadioButton4.Text
-        Dialog.FileName = "統計檔案_" & NameGui & ".csv"
-        Dialog.Filter = Idname & " (*.csv)|"
+        exportName = RadioButton4.Text
+        Dialog.FileName = "統計檔案_" & sortLabel & ".csv"
+        Dialog.Filter = exportName & " (*.csv)|"
         ' An empty CSVP option falls back to a default folder; otherwise the dialog opens in the
         ' last folder used.
         If GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP") = String.Empty Then
@@ -91,9 +91,9 @@ Partial Public Class Form12
         Dialog.OverwritePrompt = True  '檔案已存在警告
         Dialog.CheckPathExists = True  '檢查路徑是否存在
         If Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            s3 = Dialog.FileName
+            savePath = Dialog.FileName
             ' Saves the chosen folder back to the options row so the next export starts there.
-            GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP") = Path.GetDirectoryName(s3)
+            GarvetecDatasDataSet.GetCurrencyTable().Rows(0).Item("CSVP") = Path.GetDirectoryName(savePath)
         Else
             ' Cancelling writes nothing and resets state the same way as a bad date.
             Panel1.Visible = False
@@ -102,43 +102,43 @@ Partial Public Class Form12
         End If
         ' The header order must match the order in which each row's values are appended below;
         ' change both together.
-        Dim s1 As String = String.Empty     '建立欄位名稱
-        s1 += "資料行,"
-        s1 += "AP端匯入時間,"
-        s1 += "IBM端匯出時間,"
-        s1 += "主段檔案名稱,"
-        s1 += "區別代號,"
-        s1 += "年度別,"
-        s1 += "月份別,"
-        s1 += "件數,"
-        s1 += "匯出檔名,"
-        s1 += "清單產檔,"
-        s1 += "清單產檔時間,"
-        s1 += "補充段產檔,"
-        s1 += "補充段產檔時間,"
-        s1 += "遠報檔上傳,"
-        s1 += "遠報檔上傳時間,"
-        s1 += "分公司及課,"
-        s1 += "業務員職別,"
-        s1 += "接單時間,"
-        s1 += "回單時間,"
-        s1 += "系統分類,"
-        s1 += "傳送方式,"
-        s1 += "要保書到件時間,"
-        s1 += "y16時間,"
-        s1 += "規制內核負責人AB角,"
-        s1 += "結論,"
-        s1 += "核到件時間,"
-        s1 += "結論書上都因告知,"
-        s1 += "逾核文字說明,"
+        Dim csvText As String = String.Empty     '建立欄位名稱
+        csvText += "資料行,"
+        csvText += "AP端匯入時間,"
+        csvText += "IBM端匯出時間,"
+        csvText += "主段檔案名稱,"
+        csvText += "區別代號,"
+        csvText += "年度別,"
+        csvText += "月份別,"
+        csvText += "件數,"
+        csvText += "匯出檔名,"
+        csvText += "清單產檔,"
+        csvText += "清單產檔時間,"
+        csvText += "補充段產檔,"
+        csvText += "補充段產檔時間,"
+        csvText += "遠報檔上傳,"
+        csvText += "遠報檔上傳時間,"
+        csvText += "分公司及課,"
+        csvText += "業務員職別,"
+        csvText += "接單時間,"
+        csvText += "回單時間,"
+        csvText += "系統分類,"
+        csvText += "傳送方式,"
+        csvText += "要保書到件時間,"
+        csvText += "y16時間,"
+        csvText += "規制內核負責人AB角,"
+        csvText += "結論,"
+        csvText += "核到件時間,"
+        csvText += "結論書上都因告知,"
+        csvText += "逾核文字說明,"
         For ai As Integer = 1 To 6
             ' Six header labels are read from row 0 of the header table, keyed by prefix plus 1 to
             ' 6. They pair with the six per-row columns appended near the end.
-            s1 += GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item(StringTable.GetString(1992044331) & ai.ToString) + ","
+            csvText += GarvetecDatasDataSet.GetAuctionTable().Rows(0).Item(StringTable.GetString(1992044331) & ai.ToString) + ","
         Next
-        s1 += "核發時間_意核時間,"
+        csvText += "核發時間_意核時間,"
         ' Lines end with CR only, not CRLF.
-        s1 += vbCr
+        csvText += vbCr
         ' "A51" marks the current row as not exported and "A5" as exported. The marker is reset to
         ' "A51" after every row.
         PLSearchName = "A51"
@@ -147,11 +147,11 @@ Partial Public Class Form12
             If plindex > 0 Then
                 ' plindex picks which ColumnsN column supplies the row date. An empty cell gives
                 ' 0, which is always outside the range because the start is at least 19900101.
-                ObjectA = My.Forms.Form1.DataGridView1("Columns" & plindex.ToString & ".Value", I).Value.Replace("/", String.Empty)
-                If ObjectA = String.Empty Then
+                rowDateText = My.Forms.Form1.DataGridView1("Columns" & plindex.ToString & ".Value", I).Value.Replace("/", String.Empty)
+                If rowDateText = String.Empty Then
                     RowDate = 0
                 Else
-                    RowDate = CInt(ObjectA)
+                    RowDate = CInt(rowDateText)
                 End If
             Else
                 ' With no option chosen, the date comes from AP端匯入時間.
@@ -165,8 +165,8 @@ Partial Public Class Form12
                 ' An empty search text accepts every in-range row; otherwise the text must occur
                 ' in the searched column.
                 If Not TextBox1.Text = String.Empty Then
-                    ObjectB = My.Forms.Form1.DataGridView1(StringTable.GetString(1992066130), I).Value.IndexOf(TextBox1.Text)
-                    If ObjectB > -1 Then PLSearchName = "A5"
+                    matchIndex = My.Forms.Form1.DataGridView1(StringTable.GetString(1992066130), I).Value.IndexOf(TextBox1.Text)
+                    If matchIndex > -1 Then PLSearchName = "A5"
                 Else
                     PLSearchName = "A5"
                 End If
@@ -258,96 +258,96 @@ Partial Public Class Form12
             If PLSearchName = "A5" Then
 
                 ' Values are appended in header order, separated by commas.
-                s1 += My.Forms.Form1.DataGridView1("是否正常", I).Value.ToString '資料行
+                csvText += My.Forms.Form1.DataGridView1("是否正常", I).Value.ToString '資料行
 
-                s1 += "," & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & "" 'AP端匯入時間
+                csvText += "," & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & "" 'AP端匯入時間
 
-                s1 += "," & My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.ToString & " " & My.Forms.Form1.DataGridView1(StringTable.GetString(1992068096), I).Value.ToString & "" 'IBM端匯出時間
-                s1 += "," & My.Forms.Form1.DataGridView1("IBM匯出時間", I).Value.ToString & ""
-                s1 += "," & My.Forms.Form1.DataGridView1("Columns5.Value", I).Value.ToString & "" 'CM 區別代號
-                s1 += "," & My.Forms.Form1.DataGridView1("Columns6.Value", I).Value.ToString & "" 'YYYY年度別
-                s1 += "," & My.Forms.Form1.DataGridView1("Columns7.Value", I).Value.ToString & "" 'MM月份別
-                s1 += "," & My.Forms.Form1.DataGridView1("Columns8.Value", I).Value.ToString & "" 'XXXXXX總件數
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065815), I).Value.ToString & ""
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992066006), I).Value.ToString & ""
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992067032), I).Value.ToString & ""
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065943), I).Value.ToString & ""
+                csvText += "," & My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.ToString & " " & My.Forms.Form1.DataGridView1(StringTable.GetString(1992068096), I).Value.ToString & "" 'IBM端匯出時間
+                csvText += "," & My.Forms.Form1.DataGridView1("IBM匯出時間", I).Value.ToString & ""
+                csvText += "," & My.Forms.Form1.DataGridView1("Columns5.Value", I).Value.ToString & "" 'CM 區別代號
+                csvText += "," & My.Forms.Form1.DataGridView1("Columns6.Value", I).Value.ToString & "" 'YYYY年度別
+                csvText += "," & My.Forms.Form1.DataGridView1("Columns7.Value", I).Value.ToString & "" 'MM月份別
+                csvText += "," & My.Forms.Form1.DataGridView1("Columns8.Value", I).Value.ToString & "" 'XXXXXX總件數
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065815), I).Value.ToString & ""
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992066006), I).Value.ToString & ""
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992067032), I).Value.ToString & ""
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065943), I).Value.ToString & ""
                 ' CR and LF inside a cell are turned into spaces so a value cannot split a CSV
                 ' line.
-                s1 += "," & My.Forms.Form1.DataGridView1("主檔讀檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065526), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
-                s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065461), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                csvText += "," & My.Forms.Form1.DataGridView1("主檔讀檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065526), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992065461), I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
 
-                Dim PM As String = My.Forms.Form1.DataGridView1("匯出檔名", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
-                Dim PM_S1 As String = String.Empty
-                Dim PM_S2 As String = String.Empty
+                Dim exportFileName As String = My.Forms.Form1.DataGridView1("匯出檔名", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
+                Dim namePart1 As String = String.Empty
+                Dim namePart2 As String = String.Empty
                 ' The export file name is also split at 32 characters. For example, a 40-character
                 ' name gives the first 32 and the last 8; a name of 32 or fewer leaves the second
                 ' part empty. The full name is written as well.
-                Dim PM_W1 As Integer = PM.Length
-                If PM_W1 > 32 Then
-                    PM_S1 = PM.Substring(0, 32)
-                    PM_S2 = PM.Substring(32, PM_W1 - 32)
+                Dim nameLength As Integer = exportFileName.Length
+                If nameLength > 32 Then
+                    namePart1 = exportFileName.Substring(0, 32)
+                    namePart2 = exportFileName.Substring(32, nameLength - 32)
                 Else
-                    PM_S1 = PM
+                    namePart1 = exportFileName
                 End If
 
 
-                s1 += "," & PM & ""   '匯出檔名
+                csvText += "," & exportFileName & ""   '匯出檔名
 
-                s1 += "," & PM_S1 & ""   '匯出檔名
-                s1 += "," & PM_S2 & ""   '匯出檔名
+                csvText += "," & namePart1 & ""   '匯出檔名
+                csvText += "," & namePart2 & ""   '匯出檔名
 
 
-                s1 += "," & My.Forms.Form1.DataGridView1("清單產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX清單時間
+                csvText += "," & My.Forms.Form1.DataGridView1("清單產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX清單時間
 
-                s1 += "," & My.Forms.Form1.DataGridView1("段檔產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX補時間
+                csvText += "," & My.Forms.Form1.DataGridView1("段檔產檔時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" 'XXXXXX補時間
 
-                s1 += "," & My.Forms.Form1.DataGridView1("上傳檔案時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" '%%%%+%%% 上傳檔案時間
+                csvText += "," & My.Forms.Form1.DataGridView1("上傳檔案時間", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & "" '%%%%+%%% 上傳檔案時間
                 ' Only the exact text "OK" counts as uploaded.
                 If My.Forms.Form1.DataGridView1("遠報檔案上傳", I).Value.ToString = "OK" Then
-                    s1 += ",已上傳"
+                    csvText += ",已上傳"
                 Else
-                    s1 += ",未上傳"
+                    csvText += ",未上傳"
                 End If
-                s1 += ",'" & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & ""
+                csvText += ",'" & My.Forms.Form1.DataGridView1("IBM匯入時間", I).Value.ToString & ""
                 ' The first of the two columns holding "OK" decides the label; if neither does,
                 ' the fallback label is used.
                 If My.Forms.Form1.DataGridView1(StringTable.GetString(1992071210), I).Value.ToString = "OK" Then
-                    s1 += StringTable.GetString(1992037004)
+                    csvText += StringTable.GetString(1992037004)
                 ElseIf My.Forms.Form1.DataGridView1(StringTable.GetString(1992071403), I).Value.ToString = "OK" Then
-                    s1 += StringTable.GetString(1992036640)
+                    csvText += StringTable.GetString(1992036640)
                 Else
-                    s1 += StringTable.GetString(1992036651)
+                    csvText += StringTable.GetString(1992036651)
                 End If
                 If My.Forms.Form1.DataGridView1(StringTable.GetString(1992071316), I).Value.ToString = "OK" Then
-                    s1 += StringTable.GetString(1992036640)
+                    csvText += StringTable.GetString(1992036640)
                 ElseIf My.Forms.Form1.DataGridView1(StringTable.GetString(1992071511), I).Value.ToString = "OK" Then
-                    s1 += StringTable.GetString(1992036638)
+                    csvText += StringTable.GetString(1992036638)
                 Else
-                    s1 += StringTable.GetString(1992036651)
+                    csvText += StringTable.GetString(1992036651)
                 End If
 
-                Dim PMX As String = My.Forms.Form1.DataGridView1("Columns24.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '核到件時間
+                Dim receivedTime As String = My.Forms.Form1.DataGridView1("Columns24.Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) '核到件時間
                 Try
                     ' Only values containing ':', '/' or '-' are reparsed; anything else is
                     ' exported as it stands.
-                    If PMX.IndexOf(":") > -1 Or PMX.IndexOf("/") > -1 Or PMX.IndexOf("-") > -1 Then
-                        If PMX.IndexOf("1911") = -1 Or PMX.IndexOf("999") = -1 Then
-                            Dim dtime As DateTime = DateTime.Parse(PMX)
-                            Dim dtimeM As DateTime = Date.Now
-                            Dim dtimeD As String = dtimeM.ToString("yyyy")
-                            Dim ddd As String = dtime.ToString("yyyy")
-                            If dtimeD = "2011" And ddd = "1911" Then
-                                dtime = dtime.AddYears(1)
+                    If receivedTime.IndexOf(":") > -1 Or receivedTime.IndexOf("/") > -1 Or receivedTime.IndexOf("-") > -1 Then
+                        If receivedTime.IndexOf("1911") = -1 Or receivedTime.IndexOf("999") = -1 Then
+                            Dim parsedTime As DateTime = DateTime.Parse(receivedTime)
+                            Dim currentTime As DateTime = Date.Now
+                            Dim currentYear As String = currentTime.ToString("yyyy")
+                            Dim parsedYear As String = parsedTime.ToString("yyyy")
+                            If currentYear = "2011" And parsedYear = "1911" Then
+                                parsedTime = parsedTime.AddYears(1)
                             End If
-                            PMX = dtime.ToString("yyyy/MM/dd hh:mm:ss")
+                            receivedTime = parsedTime.ToString("yyyy/MM/dd hh:mm:ss")
                         End If
                     End If
                 Catch ex As Exception
                     MessageBox.Show(My.Forms.Form1.DataGridView1("主檔讀檔時間", I).Value + " : " + vbCr + StringTable.GetString(1992037008))
                 End Try
-                s1 += "," & PMX & "" '核到件時間
+                csvText += "," & receivedTime & "" '核到件時間
 
                 ' _cachedText must hold this row's value before ParseResponse runs; the
                 ' replacements below work on whatever it holds after that call.
@@ -358,19 +358,19 @@ Partial Public Class Form12
                 _cachedText = _cachedText.Replace(StringTable.GetString(1992041949), StringTable.GetString(1992036817))
                 ' Converts wide characters to narrow ones using locale 1041.
                 _cachedText = StrConv(_cachedText, VbStrConv.Narrow, 1041)
-                s1 += "," + _cachedText + "" '結論書上都因告知
+                csvText += "," + _cachedText + "" '結論書上都因告知
 
-                s1 += "," & My.Forms.Form1.DataGridView1("Columns30.Value", I).Value.ToString & "" '逾核文字說明 Columns30.Value
+                csvText += "," & My.Forms.Form1.DataGridView1("Columns30.Value", I).Value.ToString & "" '逾核文字說明 Columns30.Value
 
                 ' Writes the six columns whose names are a prefix plus 1 to 6 plus ".Value",
                 ' matching the six header labels.
                 For is1 As Integer = 1 To 6
-                    s1 += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992041800) & is1.ToString & ".Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                    csvText += "," & My.Forms.Form1.DataGridView1(StringTable.GetString(1992041800) & is1.ToString & ".Value", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
                 Next
-                s1 += "," & My.Forms.Form1.DataGridView1("核發文字說明", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
+                csvText += "," & My.Forms.Form1.DataGridView1("核發文字說明", I).Value.ToString.Replace(vbCr, " ").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & ""
 
 
-                s1 += vbCr
+                csvText += vbCr
             End If
             PLSearchName = "A51"
         Next
@@ -379,13 +379,13 @@ Partial Public Class Form12
         ' appended, in the encoding named by the string table.
         Try
 
-            FilePath = s3
-            Dim objW As New StreamWriter(s3, False, Encoding.GetEncoding(StringTable.GetString(1992086137)))
-            objW.Write(s1)
-            objW.Close()
+            FilePath = savePath
+            Dim writer As New StreamWriter(savePath, False, Encoding.GetEncoding(StringTable.GetString(1992086137)))
+            writer.Write(csvText)
+            writer.Close()
             ' The sound plays in the background so it does not hold up the message.
             My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR & "\Finish.wav", AudioPlayMode.Background)
-            MessageBox.Show(Idname & "已經輸出完成", "PM視為")
+            MessageBox.Show(exportName & "已經輸出完成", "PM視為")
 
         Catch ex As Exception
             ' A write failure shows the full exception, and the form still closes below.
