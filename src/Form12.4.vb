@@ -12,29 +12,29 @@ Partial Public Class Form12
     Private Sub ExportGridToFile(ByVal e As System.Object, ByVal [as] As System.EventArgs) Handles Button6.Click 'CSV出力
         Me.Panel1.Visible = True
 
-        Dim YMO1 As Integer
-        Dim YMO As Integer
+        Dim startDate As Integer
+        Dim endDate As Integer
         Dim sfd As SaveFileDialog
-        Dim KONM As String = String.Empty
+        Dim exportName As String = String.Empty
         ' The sorted column's header and direction go into the default file name, e.g. "...顧客リスト"
         ' + header + "(昇順).csv".
-        Dim GMO As String = My.Forms.Form2.DataGridView1.SortedColumn.HeaderText
+        Dim sortLabel As String = My.Forms.Form2.DataGridView1.SortedColumn.HeaderText
         Dim col As DataGridViewColumn = My.Forms.Form2.DataGridView1.SortedColumn
-        Dim SOT As SortOrder = My.Forms.Form2.DataGridView1.Columns(col.Index).HeaderCell.SortGlyphDirection
-        If SOT = SortOrder.Ascending Then
-            GMO &= "(昇順)"
-        ElseIf SOT = SortOrder.Descending Then
-            GMO &= "(降順)"
+        Dim sortDirection As SortOrder = My.Forms.Form2.DataGridView1.Columns(col.Index).HeaderCell.SortGlyphDirection
+        If sortDirection = SortOrder.Ascending Then
+            sortLabel &= "(昇順)"
+        ElseIf sortDirection = SortOrder.Descending Then
+            sortLabel &= "(降順)"
         End If
 
         Try
             ' Removing the slashes turns "2020/01/31" into 20200131, so plain integer comparison
             ' orders the dates correctly. Text that does not parse lands in the Catch and shows
             ' the same error.
-            YMO1 = (Int32.Parse(Me.MaskedTextBox1.Text.Replace("/", String.Empty)))
-            YMO = (Int32.Parse(Me.MaskedTextBox2.Text.Replace("/", String.Empty)))
+            startDate = (Int32.Parse(Me.MaskedTextBox1.Text.Replace("/", String.Empty)))
+            endDate = (Int32.Parse(Me.MaskedTextBox2.Text.Replace("/", String.Empty)))
             ' The end date must not be before the start date, and both must be 19900101 or later.
-            If YMO < YMO1 Or YMO1 < 19900101 Or YMO < 19900101 Then
+            If endDate < startDate Or startDate < 19900101 Or endDate < 19900101 Then
                 Me.Panel1.Visible = False
                 ' Every early exit hides Panel1 and resets _cachedCount before returning.
                 _cachedCount = 0
@@ -48,23 +48,23 @@ Partial Public Class Form12
             Exit Sub
         End Try
 
-        ' DE17 is the 1-based position of the ComboBox1 text in _optionButtons(0..8), and the last
+        ' dateColumnNumber is the 1-based position of the ComboBox1 text in _optionButtons(0..8), and the last
         ' match wins. 0 means no match, so the filter falls back to column A9.
-        Dim DE17 As Integer = 0
+        Dim dateColumnNumber As Integer = 0
         For CZA7 As Integer = 0 To 8
             If Me.ComboBox1.Text = _optionButtons(CZA7) Then
-                DE17 = CZA7 + 1
+                dateColumnNumber = CZA7 + 1
             End If
         Next
 
-        Dim YENO As String = String.Empty
+        Dim savePath As String = String.Empty
 
         sfd = New SaveFileDialog()
 
-        KONM = Me.RadioButton4.Text
+        exportName = Me.RadioButton4.Text
 
-        sfd.FileName = "ミニチュアフェア（ブランド表）顧客リスト" & GMO & ".csv"
-        sfd.Filter = KONM & "(*.csv)|*.csv"
+        sfd.FileName = "ミニチュアフェア（ブランド表）顧客リスト" & sortLabel & ".csv"
+        sfd.Filter = exportName & "(*.csv)|*.csv"
         ' NA104 holds the last chosen folder. When it is empty the dialog starts at H:\.
         If Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104") = String.Empty Then
 
@@ -82,9 +82,9 @@ Partial Public Class Form12
         ' The chosen folder is written back to NA104 so the next export opens there.
         If sfd.ShowDialog() = DialogResult.OK Then
             '新しいファイルのパス
-            YENO = sfd.FileName
+            savePath = sfd.FileName
             'フォルダのパス
-            Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104") = IO.Path.GetDirectoryName(YENO)
+            Me.GarvetecDatasDataSet.GetCurrencyTable().Rows(0)("NA104") = IO.Path.GetDirectoryName(savePath)
         Else
             Me.Panel1.Visible = False
             _cachedCount = 0
@@ -136,24 +136,24 @@ Partial Public Class Form12
         csvl &= "7回目"
         csvl &= Microsoft.VisualBasic.vbCrLf
 
-        ' BG6 acts as the row's include flag. Only the value "通常顧客" means the row is written.
-        Dim BG6 As String = "顧客No.""合計"""
+        ' includeMark acts as the row's include flag. Only the value "通常顧客" means the row is written.
+        Dim includeMark As String = "顧客No.""合計"""
         For GO6 As Integer = 0 To My.Forms.Form2.DataGridView1.Rows.Count - 1
-            Dim cou As Integer
-            If DE17 > 0 Then
+            Dim rowDateNumber As Integer
+            If dateColumnNumber > 0 Then
                 ' An empty date becomes 0. That is below the 19900101 minimum, so the row is
                 ' always excluded.
-                Dim V As Object = My.Forms.Form2.DataGridView1("A" + DE17.ToString() + StringTable.GetString(1992041819), GO6).Value.Replace("/", String.Empty)
-                If V = String.Empty Then
-                    cou = 0
+                Dim rowDateText As Object = My.Forms.Form2.DataGridView1("A" + dateColumnNumber.ToString() + StringTable.GetString(1992041819), GO6).Value.Replace("/", String.Empty)
+                If rowDateText = String.Empty Then
+                    rowDateNumber = 0
                 Else
-                    cou = V
+                    rowDateNumber = rowDateText
                 End If
             Else
-                cou = My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty)
+                rowDateNumber = My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty)
             End If
             ' Both ends of the range are inclusive.
-            If YMO1 <= cou And cou <= YMO Then
+            If startDate <= rowDateNumber And rowDateNumber <= endDate Then
 
                 If IsDBNull(Me.TextBox1.Text) = True Then
                     Me.TextBox1.Text = String.Empty
@@ -161,25 +161,25 @@ Partial Public Class Form12
                 ' An empty search text accepts every row in range. Otherwise column A3 must
                 ' contain the text.
                 If Me.TextBox1.Text <> String.Empty Then
-                    Dim ck1 As Object = My.Forms.Form2.DataGridView1("A3", GO6).Value.indexOf(Me.TextBox1.Text)
-                    If ck1 > -1 Then
-                        BG6 = "通常顧客"
+                    Dim matchIndex As Object = My.Forms.Form2.DataGridView1("A3", GO6).Value.indexOf(Me.TextBox1.Text)
+                    If matchIndex > -1 Then
+                        includeMark = "通常顧客"
                     End If
                 Else
-                    BG6 = "通常顧客"
+                    includeMark = "通常顧客"
                 End If
 
             End If
 
             ' Among the rows that pass, any checked ｶｽﾀﾑ column that is non-empty keeps the row,
             ' and CheckBox10 keeps it outright. With no box checked, no row is written.
-            If BG6 = "通常顧客" Then
-                BG6 = "顧客No.""合計"""
+            If includeMark = "通常顧客" Then
+                includeMark = "顧客No.""合計"""
                 If CheckBox1.Checked = True Then
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ1", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ1", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -187,7 +187,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ2", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ2", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -195,7 +195,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ3", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ3", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -203,7 +203,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ4", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ4", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -211,7 +211,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ5", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ5", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -219,7 +219,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ6", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ6", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -227,7 +227,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ7", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ7", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -235,7 +235,7 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ8", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ8", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
@@ -243,16 +243,16 @@ Partial Public Class Form12
                     If IsDBNull(My.Forms.Form2.DataGridView1("ｶｽﾀﾑ9", GO6).Value) = True Then
                     Else
                         If My.Forms.Form2.DataGridView1("ｶｽﾀﾑ9", GO6).Value.ToString() <> String.Empty Then
-                            BG6 = "通常顧客"
+                            includeMark = "通常顧客"
                         End If
                     End If
                 End If
                 If CheckBox10.Checked = True Then
-                    BG6 = "通常顧客"
+                    includeMark = "通常顧客"
                 End If
             End If
 
-            If BG6 = "通常顧客" Then
+            If includeMark = "通常顧客" Then
 
 
                 csvl &= My.Forms.Form2.DataGridView1(StringTable.GetString(1992068007), GO6).Value.ToString()
@@ -271,22 +271,22 @@ Partial Public Class Form12
 
                 ' CRLF is replaced first. Replacing a lone CR or LF first would turn each CRLF
                 ' into two spaces instead of one "'".
-                Dim SE3 As String = My.Forms.Form2.DataGridView1("A18", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
-                Dim SE4 As String = String.Empty
-                Dim SE5 As String = String.Empty
-                Dim le1 As Integer = SE3.Length
+                Dim fieldText As String = My.Forms.Form2.DataGridView1("A18", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
+                Dim firstPart As String = String.Empty
+                Dim secondPart As String = String.Empty
+                Dim fieldLength As Integer = fieldText.Length
                 ' The text goes out as three columns: the full text, the first 16 characters, and
                 ' the rest. For 20 characters that is all 20, then 1–16, then 17–20. At 16 or
                 ' fewer the last column is empty.
-                If le1 > 16 Then
-                    SE4 = SE3.Substring(0, 16)
-                    SE5 = SE3.Substring(16, le1 - 16)
+                If fieldLength > 16 Then
+                    firstPart = fieldText.Substring(0, 16)
+                    secondPart = fieldText.Substring(16, fieldLength - 16)
                 Else
-                    SE4 = SE3
+                    firstPart = fieldText
                 End If
-                csvl = csvl & "," & SE3 & """"
-                csvl = csvl & "," & SE4 & """"
-                csvl = csvl & "," & SE5 & """"
+                csvl = csvl & "," & fieldText & """"
+                csvl = csvl & "," & firstPart & """"
+                csvl = csvl & "," & secondPart & """"
 
 
                 csvl = csvl & "," & My.Forms.Form2.DataGridView1(StringTable.GetString(1992065526), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
@@ -296,27 +296,27 @@ Partial Public Class Form12
                 ' The text is split into four columns. For 40 characters the output is chars
                 ' 17–40, 1–16, 17–32 and 33–40. At 32 or fewer it is the full text, 1–16, the
                 ' rest, and an empty column.
-                SE3 = My.Forms.Form2.DataGridView1(StringTable.GetString(1992065652), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
-                SE4 = String.Empty
-                SE5 = String.Empty
-                Dim SE6 As String = String.Empty
-                le1 = SE3.Length
-                If le1 > 16 Then
-                    SE4 = SE3.Substring(0, 16)
-                    SE5 = SE3.Substring(16, le1 - 16)
-                    le1 = SE5.Length
-                    If le1 > 16 Then
-                        SE3 = SE5
-                        SE5 = SE3.Substring(0, 16)
-                        SE6 = SE3.Substring(16, le1 - 16)
+                fieldText = My.Forms.Form2.DataGridView1(StringTable.GetString(1992065652), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
+                firstPart = String.Empty
+                secondPart = String.Empty
+                Dim thirdPart As String = String.Empty
+                fieldLength = fieldText.Length
+                If fieldLength > 16 Then
+                    firstPart = fieldText.Substring(0, 16)
+                    secondPart = fieldText.Substring(16, fieldLength - 16)
+                    fieldLength = secondPart.Length
+                    If fieldLength > 16 Then
+                        fieldText = secondPart
+                        secondPart = fieldText.Substring(0, 16)
+                        thirdPart = fieldText.Substring(16, fieldLength - 16)
                     End If
                 Else
-                    SE4 = SE3
+                    firstPart = fieldText
                 End If
-                csvl = csvl & "," & SE3 & """"
-                csvl = csvl & "," & SE4 & """"
-                csvl = csvl & "," & SE5 & """"
-                csvl = csvl & "," & SE6 & """"
+                csvl = csvl & "," & fieldText & """"
+                csvl = csvl & "," & firstPart & """"
+                csvl = csvl & "," & secondPart & """"
+                csvl = csvl & "," & thirdPart & """"
 
 
                 csvl = csvl & "," & My.Forms.Form2.DataGridView1("Z7", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
@@ -348,30 +348,30 @@ Partial Public Class Form12
                     End If
                 End If
 
-                Dim YD1 As String = My.Forms.Form2.DataGridView1("W62", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
+                Dim tradeDateText As String = My.Forms.Form2.DataGridView1("W62", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
                 ' LCID 1041 narrows full-width Japanese digits and separators so that Date.Parse
                 ' can read them.
-                YD1 = StrConv(YD1, VbStrConv.Narrow, 1041) '全て半角に
+                tradeDateText = StrConv(tradeDateText, VbStrConv.Narrow, 1041) '全て半角に
 
                 Try
 
                     ' Only text containing a date separator is reparsed. Anything else is written
                     ' as it is.
-                    If ((YD1.IndexOf(StringTable.GetString(1992041851)) > -1) Or (YD1.IndexOf("/") > -1)) Or YD1.IndexOf(".") > -1 Then
+                    If ((tradeDateText.IndexOf(StringTable.GetString(1992041851)) > -1) Or (tradeDateText.IndexOf("/") > -1)) Or tradeDateText.IndexOf(".") > -1 Then
 
                         ' The parse is skipped only when the text contains both ":" and ",".
-                        If (YD1.IndexOf(":") = -1) Or (YD1.IndexOf(",") = -1) Then
+                        If (tradeDateText.IndexOf(":") = -1) Or (tradeDateText.IndexOf(",") = -1) Then
 
-                            Dim Dt1 As Date = Date.Parse(YD1)
-                            Dim Dnt1 As Date = Date.Now
-                            Dim YY93 As String = Dnt1.ToString("yy")
-                            Dim YY92 As String = Dt1.ToString("yy")
+                            Dim parsedDate As Date = Date.Parse(tradeDateText)
+                            Dim currentDate As Date = Date.Now
+                            Dim currentYear As String = currentDate.ToString("yy")
+                            Dim parsedYear As String = parsedDate.ToString("yy")
                             ' When the current year ends in 00 and the parsed year in 99, one year
                             ' is added. For example, 1999/12/31 parsed in 2000 becomes 2000/12/31.
-                            If YY93 = "00" And YY92 = "99" Then
-                                Dt1 = Dt1.AddYears(1)
+                            If currentYear = "00" And parsedYear = "99" Then
+                                parsedDate = parsedDate.AddYears(1)
                             End If
-                            YD1 = Dt1.ToString("yyyy/MM/dd")
+                            tradeDateText = parsedDate.ToString("yyyy/MM/dd")
 
                         End If
 
@@ -384,7 +384,7 @@ Partial Public Class Form12
                     MessageBox.Show(My.Forms.Form2.DataGridView1("A18", GO6).Value + "の取引日が変換出来ませんでした。" + vbCrLf + "後ほど手作業で日付入力してください。")
                 End Try
 
-                csvl = csvl & "," & YD1 & """"
+                csvl = csvl & "," & tradeDateText & """"
 
                 _cachedText = My.Forms.Form2.DataGridView1("A14", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
 
@@ -414,15 +414,15 @@ Partial Public Class Form12
             End If
 
             ' The flag is reset so that each row starts out excluded.
-            BG6 = "顧客No.""合計"""
+            includeMark = "顧客No.""合計"""
 
         Next
 
         Try
-            Dim load_file As String = YENO
+            Dim load_file As String = savePath
             ' False overwrites an existing file. Characters with no Shift_JIS mapping are replaced
             ' by the encoder's fallback character.
-            Dim Sw As New StreamWriter(YENO, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            Dim Sw As New StreamWriter(savePath, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
 
             Sw.Write(csvl)
 
@@ -431,7 +431,7 @@ Partial Public Class Form12
             ' This call sits inside the Try, so an error while playing the sound shows the failure
             ' message even though the file has already been written.
             My.Computer.Audio.Play(My.Forms.Form1.CurrantDIR + "\SE\seikomi.wav", AudioPlayMode.Background)
-            MessageBox.Show(KONM + "の出力が正常に終了しました。", "完了")
+            MessageBox.Show(exportName + "の出力が正常に終了しました。", "完了")
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "顧客リスト出力失敗")
         End Try
