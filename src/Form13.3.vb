@@ -14,38 +14,38 @@ Partial Public Class Form13
     Private Sub ExportToFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         Panel1.Visible = True
-        Dim dBg As Integer
-        Dim dEd As Integer
+        Dim endDate As Integer
+        Dim startDate As Integer
         Dim SaveFileName As String
         Dim Msg As String = String.Empty
         Dim exp As SaveFileDialog
 
-        Dim colv As String
+        Dim sortLabel As String
         Dim ColvIndex As Integer
 
         ' The suggested file name comes from the main grid's current sort. The header text gets "
         ' : m_f" for ascending or " : f_m" for descending, and no suffix when the column is
         ' unsorted.
-        colv = Form1.DataGridView1.SortedColumn.HeaderText
-        Dim SC As DataGridViewColumn = Form1.DataGridView1.SortedColumn
-        Dim sord As SortOrder = Form1.DataGridView1.Columns(SC.Index).HeaderCell.SortGlyphDirection
+        sortLabel = Form1.DataGridView1.SortedColumn.HeaderText
+        Dim sortColumn As DataGridViewColumn = Form1.DataGridView1.SortedColumn
+        Dim sord As SortOrder = Form1.DataGridView1.Columns(sortColumn.Index).HeaderCell.SortGlyphDirection
 
         If sord = Windows.Forms.SortOrder.Ascending Then
-            colv = colv + " : m_f"
+            sortLabel = sortLabel + " : m_f"
         ElseIf sord = Windows.Forms.SortOrder.Descending Then
-            colv = colv + " : f_m"
+            sortLabel = sortLabel + " : f_m"
         End If
 
         Try
             ' Slashes are removed so a date compares as a number, e.g. "2010/01/01" becomes
-            ' 20100101. MaskedTextBox1 is the lower bound (dEd) and MaskedTextBox2 the upper bound
-            ' (dBg).
-            dEd = Int32.Parse(MaskedTextBox1.Text.Replace("/", String.Empty))
-            dBg = Int32.Parse(MaskedTextBox2.Text.Replace("/", String.Empty))
+            ' 20100101. MaskedTextBox1 is the lower bound (startDate) and MaskedTextBox2 the upper bound
+            ' (endDate).
+            startDate = Int32.Parse(MaskedTextBox1.Text.Replace("/", String.Empty))
+            endDate = Int32.Parse(MaskedTextBox2.Text.Replace("/", String.Empty))
 
             ' The range is rejected when it is reversed or when either end is before 19900101.
             ' Text that does not parse takes the same message through the Catch below.
-            If dBg < dEd Or dEd < 19900101 Or dBg < 19900101 Then
+            If endDate < startDate Or startDate < 19900101 Or endDate < 19900101 Then
                 Panel1.Visible = False
                 _counter = 0
                 MessageBox.Show("開始日付、終了日付を確認してください" & vbCrLf & "開始日、終了日はCyteVoを導入した年を指定してください。例:2010/01/01", "エラー")
@@ -74,7 +74,7 @@ Partial Public Class Form13
         exp = New SaveFileDialog
         Msg = RadioButton4.Text
 
-        exp.FileName = "[買]" & colv & ".htm"
+        exp.FileName = "[買]" & sortLabel & ".htm"
         exp.Filter = Msg + "htmファイル(*.htm)|*.htm|すべてのファイル(*.*)|*.*"
         ' The folder picked last time is stored in EXPL. When EXPL is empty, the dialog starts at
         ' c:\.
@@ -146,24 +146,24 @@ Partial Public Class Form13
 
         Dim group3 As String = "0"
         For rowIndex As Integer = 0 To Form1.DataGridView1.Rows.Count - 1
-            Dim no As Object
-            Dim check_Bid As Integer
+            Dim rowDateText As Object
+            Dim rowDate As Integer
             If ColvIndex > 0 Then
-                no = Form1.DataGridView1(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.Replace("/", String.Empty)
+                rowDateText = Form1.DataGridView1(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.Replace("/", String.Empty)
                 ' An empty value maps to 0. Because the lower bound is at least 19900101, such a
                 ' row always falls outside the range.
-                If no = String.Empty Then
-                    check_Bid = 0
+                If rowDateText = String.Empty Then
+                    rowDate = 0
                 Else
-                    check_Bid = no
+                    rowDate = rowDateText
                 End If
             Else
-                check_Bid = Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty)
+                rowDate = Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty)
             End If
 
             ' A row passes this stage when it is in range and its 種類コード contains the TextBox1
             ' text. An empty TextBox1 means any code is accepted.
-            If dEd <= (check_Bid) And (check_Bid) <= dBg Then
+            If startDate <= (rowDate) And (rowDate) <= endDate Then
 
                 If IsDBNull(TextBox1.Text) Then
                     TextBox1.Text = String.Empty
@@ -274,7 +274,7 @@ Partial Public Class Form13
                 Dim strs As String
                 Dim str1 As String
                 Dim str2 As String
-                Dim neLen As Integer
+                Dim parkingLength As Integer
 
                 ' Parking text is written three times: in full, as its first 32 characters, and as
                 ' the remainder. For example, 40 characters give cells of 32 and 8, and 20
@@ -282,10 +282,10 @@ Partial Public Class Form13
                 strs = Form1.DataGridView1("駐車", rowIndex).Value.ToString.Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
                 str1 = String.Empty
                 str2 = String.Empty
-                neLen = strs.Length
-                If neLen > 32 Then
+                parkingLength = strs.Length
+                If parkingLength > 32 Then
                     str1 = strs.Substring(0, 32)
-                    str2 = strs.Substring(32, neLen - 32)
+                    str2 = strs.Substring(32, parkingLength - 32)
                 Else
                     str1 = strs
                 End If
@@ -326,24 +326,24 @@ Partial Public Class Form13
                     DirtStr = DirtStr + StringTable.GetString(1992036651)
                 End If
 
-                Dim hitudStr As String
-                hitudStr = Form1.DataGridView1(StringTable.GetString(1992093666), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                Dim dateText As String
+                dateText = Form1.DataGridView1(StringTable.GetString(1992093666), rowIndex).Value.ToString().Replace(StringTable.GetString(1992085681), " ").Replace(vbCr, " ").Replace(vbLf, " ")
 
                 Try
                     ' Only text that contains a date separator and lacks 年 or 月 is reparsed and
                     ' rewritten as yy/MM/dd. Text already in 年/月 form is kept as it is.
-                    If hitudStr.IndexOf(StringTable.GetString(1992041851)) > -1 Or hitudStr.IndexOf("/") > -1 Or hitudStr.IndexOf(".") > -1 Then
-                        If hitudStr.IndexOf("年") = -1 Or hitudStr.IndexOf("月") = -1 Then
-                            Dim pho As DateTime = DateTime.Parse(hitudStr)
-                            Dim dtn As Date = Date.Now
-                            Dim dtNow0 As String = dtn.ToString("yy")
-                            Dim dtNow1 As String = pho.ToString("yy")
+                    If dateText.IndexOf(StringTable.GetString(1992041851)) > -1 Or dateText.IndexOf("/") > -1 Or dateText.IndexOf(".") > -1 Then
+                        If dateText.IndexOf("年") = -1 Or dateText.IndexOf("月") = -1 Then
+                            Dim parsedDate As DateTime = DateTime.Parse(dateText)
+                            Dim currentDate As Date = Date.Now
+                            Dim currentYear As String = currentDate.ToString("yy")
+                            Dim parsedYear As String = parsedDate.ToString("yy")
 
-                            If dtNow0 = "10" And dtNow1 = "13" Then
-                                pho = pho.AddYears(1)
+                            If currentYear = "10" And parsedYear = "13" Then
+                                parsedDate = parsedDate.AddYears(1)
                             End If
 
-                            hitudStr = pho.ToString("yy/MM/dd")
+                            dateText = parsedDate.ToString("yy/MM/dd")
 
                         End If
                     End If
@@ -352,7 +352,7 @@ Partial Public Class Form13
                 End Try
 
 
-                DirtStr = DirtStr + "<td>" + hitudStr + "</td>"
+                DirtStr = DirtStr + "<td>" + dateText + "</td>"
 
                 ' Note text is flattened to a single line before ParseResult runs on _cellText.
                 ' The two replacements are done afterwards.
@@ -387,14 +387,14 @@ Partial Public Class Form13
 
         Try
 
-            Dim svP As String = SaveFileName
+            Dim savedPath As String = SaveFileName
 
             ' Append is False, so an existing file is replaced. The dialog has already asked
             ' before overwriting. The whole document is built in memory first and then written in
             ' Shift_JIS.
-            Dim FstrmW As New StreamWriter(SaveFileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
-            FstrmW.Write(DirtStr)
-            FstrmW.Close()
+            Dim writer As New StreamWriter(SaveFileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            writer.Write(DirtStr)
+            writer.Close()
 
             ' CurrantDIR has no separator at its end, so the file name starts with one.
             My.Computer.Audio.Play(Form1.CurrantDIR + "\Beep.wav", AudioPlayMode.Background)
