@@ -19,22 +19,22 @@ Partial Public Class Form1
             Exit Sub
         End If
         UpdateTotalFromRows(TextBox19, EventArgs.Empty)
-        Dim GenreName As String = String.Empty
+        Dim warningText As String = String.Empty
         ' Cancelling the first dialog aborts. Cancelling the second only sets ResultCount to 1 and
         ' carries on.
         If Me.ComboBox1.Text <> StringTable.GetString(1992219768) Then
-            GenreName = StringTable.GetString(1992048616)
-            GenreName += StringTable.GetString(1992048569)
+            warningText = StringTable.GetString(1992048616)
+            warningText += StringTable.GetString(1992048569)
             Dim dr = MessageBox.Show( _
-                       GenreName, _
+                       warningText, _
                         StringTable.GetString(1992040737), _
                         MessageBoxButtons.OKCancel, _
                         MessageBoxIcon.Warning, _
                         MessageBoxDefaultButton.Button2)
             If dr = DialogResult.OK Then
-                GenreName = StringTable.GetString(1992044630)
-                GenreName += StringTable.GetString(1992044561)
-                Dim result = MessageBox.Show(GenreName, _
+                warningText = StringTable.GetString(1992044630)
+                warningText += StringTable.GetString(1992044561)
+                Dim result = MessageBox.Show(warningText, _
                 StringTable.GetString(1992044758), _
                 MessageBoxButtons.OKCancel, _
                 MessageBoxIcon.Warning, _
@@ -53,29 +53,29 @@ Partial Public Class Form1
         Dim index = DirectCast(sender, System.Windows.Forms.ToolStripMenuItem). _
                         DropDownItems.IndexOf(e.ClickedItem)
         Dim MailKey = CallByName(sender, StringTable.GetString(1992072426), CallType.Get)
-        ' If MailKey matches no case, n stays 0 and the first combo box is used.
-        Dim n As Integer = 0
+        ' If MailKey matches no case, menuNumber stays 0 and the first combo box is used.
+        Dim menuNumber As Integer = 0
         Select Case MailKey
 
             Case StringTable.GetString(1992091410)
-                n = 0
+                menuNumber = 0
             Case StringTable.GetString(1992091640)
-                n = 1
+                menuNumber = 1
             Case StringTable.GetString(1992095820)
-                n = 2
+                menuNumber = 2
             Case StringTable.GetString(1992095748)
-                n = 3
+                menuNumber = 3
         End Select
-        If n = 0 Then
+        If menuNumber = 0 Then
             Me.ComboBox01.SelectedIndex = index
             _selectedValue = ComboBox01.SelectedValue
-        ElseIf n = 1 Then
+        ElseIf menuNumber = 1 Then
             Me.ComboBox05.SelectedIndex = index
             _selectedValue = ComboBox05.SelectedValue
-        ElseIf n = 2 Then
+        ElseIf menuNumber = 2 Then
             Me.ComboBox04.SelectedIndex = index
             _selectedValue = ComboBox04.SelectedValue
-        ElseIf n = 3 Then
+        ElseIf menuNumber = 3 Then
             Me.ComboBox03.SelectedIndex = index
             _selectedValue = ComboBox03.SelectedValue
         End If
@@ -87,17 +87,17 @@ Partial Public Class Form1
             Exit Sub
         End If
         Me.MainTabs.SelectedTab = Me.TabPage5
-        Dim k1 = String.Empty
+        Dim pageUrl = String.Empty
         If itaNavi = StringTable.GetString(1992043723) Then
-            Dim AamMoktericd = Me.ItemsGrid(StringTable.GetString(1992066969), CInt(Dgv1RowSelecetIndex)).Value
-            Dim dn As Integer = 0
-            Dim hs As Integer = 0
-            dn = CallByName(AamMoktericd, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044771), 0)
-            hs = CallByName(AamMoktericd, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044792), 0)
+            Dim cellValue = Me.ItemsGrid(StringTable.GetString(1992066969), CInt(Dgv1RowSelecetIndex)).Value
+            Dim markerStart As Integer = 0
+            Dim markerEnd As Integer = 0
+            markerStart = CallByName(cellValue, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044771), 0)
+            markerEnd = CallByName(cellValue, StringTable.GetString(1992040629), CallType.Get, StringTable.GetString(1992044792), 0)
             ' The value is cut out between the two markers, skipping four characters after the
-            ' first. For example, dn = 10 and hs = 30 give the 16 characters starting at 14.
-            AamMoktericd = CallByName(AamMoktericd, StringTable.GetString(1992044784), CallType.Get, dn + 4, hs - dn - 4)
-            k1 = StringTable.GetString(1992044672) + AamMoktericd + StringTable.GetString(1992044714) + Me.TextBox7.Text + StringTable.GetString(1992044894)
+            ' first. For example, markerStart = 10 and markerEnd = 30 give the 16 characters starting at 14.
+            cellValue = CallByName(cellValue, StringTable.GetString(1992044784), CallType.Get, markerStart + 4, markerEnd - markerStart - 4)
+            pageUrl = StringTable.GetString(1992044672) + cellValue + StringTable.GetString(1992044714) + Me.TextBox7.Text + StringTable.GetString(1992044894)
         Else
             Dim sreader As StreamReader
             sreader = New StreamReader(StringTable.GetString(1992044911), Encoding.GetEncoding(StringTable.GetString(1992085648)))
@@ -105,19 +105,19 @@ Partial Public Class Form1
             htmlSource = sreader.ReadToEnd()
 
             Dim i As Integer
-            Dim fnum As Integer
+            Dim templateEnd As Integer
             i = htmlSource.IndexOf(StringTable.GetString(1992044919))
-            fnum = htmlSource.IndexOf(StringTable.GetString(1992044064), i)
-            k1 = htmlSource.Substring(i + 3, fnum - i - 3)
+            templateEnd = htmlSource.IndexOf(StringTable.GetString(1992044064), i)
+            pageUrl = htmlSource.Substring(i + 3, templateEnd - i - 3)
             sreader.Close()
             Dim a1 = Me.TextBox7.Text
-            Dim c1 = YahooUserId
+            Dim userId = YahooUserId
             Dim b1 = Me.Textbox2.Text
             Dim d1 = Me.ItemsGrid.Rows(dgvid).Cells(0).Value
             ' The template's placeholders are replaced with the form's values and the user id.
-            k1 = k1.Replace(StringTable.GetString(1992044802), a1).Replace(StringTable.GetString(1992044825), c1).Replace(StringTable.GetString(1992044816), b1)
+            pageUrl = pageUrl.Replace(StringTable.GetString(1992044802), a1).Replace(StringTable.GetString(1992044825), userId).Replace(StringTable.GetString(1992044816), b1)
         End If
-        Me.PageViewer.Navigate(k1)
+        Me.PageViewer.Navigate(pageUrl)
 
         ' Navigate returns before loading finishes. Messages are pumped until the new page is
         ' complete and idle, so Document is not read from the previous page.
@@ -125,35 +125,35 @@ Partial Public Class Form1
             Application.DoEvents()
         Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
 
-        Dim doccv As String = String.Empty
-        doccv = Me.PageViewer.Document.Body.InnerText
+        Dim pageText As String = String.Empty
+        pageText = Me.PageViewer.Document.Body.InnerText
         ' The user id must appear in the page text. Otherwise nothing is filled in or sent.
-        Dim iii = CallByName(doccv, StringTable.GetString(1992040629), CallType.Get, YahooUserId)
-        If iii = -1 Then
+        Dim matchIndex = CallByName(pageText, StringTable.GetString(1992040629), CallType.Get, YahooUserId)
+        If matchIndex = -1 Then
             MessageBox.Show(StringTable.GetString(1992044847))
             Exit Sub
         End If
-        iii = doccv.IndexOf(StringTable.GetString(1992044952))
-        If iii > -1 Then
+        matchIndex = pageText.IndexOf(StringTable.GetString(1992044952))
+        If matchIndex > -1 Then
             MessageBox.Show(StringTable.GetString(1992044985))
             Exit Sub
         End If
-        Dim Dox = Me.PageViewer.Document.All
-        Dim ge As HtmlElementCollection
+        Dim allElements = Me.PageViewer.Document.All
+        Dim textElements As HtmlElementCollection
         Dim textname As Object
         If itaNavi = StringTable.GetString(1992043723) Then
             textname = StringTable.GetString(1992045162)
         Else
             textname = StringTable.GetString(1992045156)
         End If
-        ge = Dox.GetElementsByName(textname)
+        textElements = allElements.GetElementsByName(textname)
         If GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
             Clipboard.SetText(_selectedValue)
         Else
-            ' If no element has that name, ge(0) throws. The text is then copied so it can be
+            ' If no element has that name, textElements(0) throws. The text is then copied so it can be
             ' pasted by hand.
             Try
-                ge(0).InnerText = _selectedValue
+                textElements(0).InnerText = _selectedValue
             Catch ex As Exception
                 System.Media.SystemSounds.Hand.Play()
                 MessageBox.Show(StringTable.GetString(1992045169))
@@ -162,11 +162,11 @@ Partial Public Class Form1
             End Try
         End If
         If itaNavi = StringTable.GetString(1992043723) Then
-            Dim gel As HtmlElementCollection = Me.PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045208))
-            Dim ge1 As HtmlElement = gel(StringTable.GetString(1992045227))
-            Dim buy2 As HtmlElementCollection = ge1.GetElementsByTagName(StringTable.GetString(1992047392))
-            Dim ge2 As HtmlElement = buy2(0)
-            ge2.SetAttribute(StringTable.GetString(1992047572), StringTable.GetString(1992047373))
+            Dim tagElements As HtmlElementCollection = Me.PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045208))
+            Dim containerElement As HtmlElement = tagElements(StringTable.GetString(1992045227))
+            Dim childElements As HtmlElementCollection = containerElement.GetElementsByTagName(StringTable.GetString(1992047392))
+            Dim targetElement As HtmlElement = childElements(0)
+            targetElement.SetAttribute(StringTable.GetString(1992047572), StringTable.GetString(1992047373))
             If GarvetecDatas.GetVoteTable().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
 
                 System.Media.SystemSounds.Asterisk.Play()
@@ -184,10 +184,10 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
             End If
-            Dim AutoMaker = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
+            Dim secondClickSetting = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
             ' A second click is made only when this setting matches. After each matching click,
             ' the results tab is shown once the page settles.
-            If AutoMaker = StringTable.GetString(1992044318) Then
+            If secondClickSetting = StringTable.GetString(1992044318) Then
                 For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
                     If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045394) Then
                         elm.InvokeMember(StringTable.GetString(1992040885))
@@ -199,20 +199,20 @@ Partial Public Class Form1
                 Next
             End If
         Else
-            ' n selects which of the same-named elements is invoked. The page must list them in
+            ' menuNumber selects which of the same-named elements is invoked. The page must list them in
             ' the same order as the four menus.
-            If n = 0 Then
-                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
-                ge2(0).InvokeMember(StringTable.GetString(1992045433))
-            ElseIf n = 1 Then
-                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
-                ge2(1).InvokeMember(StringTable.GetString(1992045433))
-            ElseIf n = 2 Then
-                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
-                ge2(2).InvokeMember(StringTable.GetString(1992045433))
-            ElseIf n = 3 Then
-                Dim ge2 As HtmlElementCollection = Dox.GetElementsByName(StringTable.GetString(1992045423))
-                ge2(3).InvokeMember(StringTable.GetString(1992045433))
+            If menuNumber = 0 Then
+                Dim namedElements As HtmlElementCollection = allElements.GetElementsByName(StringTable.GetString(1992045423))
+                namedElements(0).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf menuNumber = 1 Then
+                Dim namedElements As HtmlElementCollection = allElements.GetElementsByName(StringTable.GetString(1992045423))
+                namedElements(1).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf menuNumber = 2 Then
+                Dim namedElements As HtmlElementCollection = allElements.GetElementsByName(StringTable.GetString(1992045423))
+                namedElements(2).InvokeMember(StringTable.GetString(1992045433))
+            ElseIf menuNumber = 3 Then
+                Dim namedElements As HtmlElementCollection = allElements.GetElementsByName(StringTable.GetString(1992045423))
+                namedElements(3).InvokeMember(StringTable.GetString(1992045433))
             End If
 
             If GarvetecDatas.GetVoteTable().Rows(0).Item(StringTable.GetString(1992226834)) = StringTable.GetString(1992044318) Then
@@ -231,8 +231,8 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until Me.PageViewer.ReadyState = WebBrowserReadyState.Complete And Me.PageViewer.IsBusy = False
             End If
-            Dim AutoMaker1 = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
-            If AutoMaker1 = StringTable.GetString(1992044318) Then
+            Dim secondClickSetting = GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222616))
+            If secondClickSetting = StringTable.GetString(1992044318) Then
                 For Each elm As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
                     If elm.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045377) Then
                         elm.InvokeMember(StringTable.GetString(1992040885))
