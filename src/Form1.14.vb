@@ -13,64 +13,64 @@ Partial Public Class Form1
         Else
             _selectedValue = String.Empty
 
-            Dim sotxt As String = String.Empty
+            Dim secondClickSetting As String = String.Empty
             Try
-                ' Any failure reading this setting is swallowed, and sotxt keeps its initial empty
+                ' Any failure reading this setting is swallowed, and secondClickSetting keeps its initial empty
                 ' value.
-                sotxt = CStr(GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222690)))
+                secondClickSetting = CStr(GarvetecDatas.GetVoteTable.Rows(0).Item(StringTable.GetString(1992222690)))
             Catch ex As Exception
                 'OK
             End Try
-            Dim asy = ItemsGrid(StringTable.GetString(1992066969), dgvid).Value
-            If asy = String.Empty Then
+            Dim linkText = ItemsGrid(StringTable.GetString(1992066969), dgvid).Value
+            If linkText = String.Empty Then
                 System.Media.SystemSounds.Hand.Play()
                 MessageBox.Show(StringTable.GetString(1992045318))
             Else
 
-                Dim fse As Integer = 0
-                Dim fsed As Integer = 0
-                fse = asy.IndexOf(StringTable.GetString(1992044771), 0)
-                fsed = asy.IndexOf(StringTable.GetString(1992044792), 0)
+                Dim markerStart As Integer = 0
+                Dim markerEnd As Integer = 0
+                markerStart = linkText.IndexOf(StringTable.GetString(1992044771), 0)
+                markerEnd = linkText.IndexOf(StringTable.GetString(1992044792), 0)
                 ' Keeps the text between the two markers, skipping the 4 characters at the first
-                ' one. With fse = 10 and fsed = 30 it takes 16 characters from index 14. Both
+                ' one. With markerStart = 10 and markerEnd = 30 it takes 16 characters from index 14. Both
                 ' markers must be present, the second after the first, or Substring throws.
-                asy = asy.Substring(fse + 4, fsed - fse - 4)
-                asy = StringTable.GetString(1992044672) + asy + StringTable.GetString(1992044714) + TextBox7.Text + StringTable.GetString(1992044894)
+                linkText = linkText.Substring(markerStart + 4, markerEnd - markerStart - 4)
+                linkText = StringTable.GetString(1992044672) + linkText + StringTable.GetString(1992044714) + TextBox7.Text + StringTable.GetString(1992044894)
 
-                Dim hikakuUSERkakuninMsg As String = String.Empty
+                Dim warningText As String = String.Empty
                 If Store = 0 Then
-                    hikakuUSERkakuninMsg = StringTable.GetString(1992045537)
-                    hikakuUSERkakuninMsg += StringTable.GetString(1992048569)
+                    warningText = StringTable.GetString(1992045537)
+                    warningText += StringTable.GetString(1992048569)
                 Else
                     If itaNavi = StringTable.GetString(1992043723) Then
-                        hikakuUSERkakuninMsg = StringTable.GetString(1992045478)
-                        hikakuUSERkakuninMsg += StringTable.GetString(1992048569)
+                        warningText = StringTable.GetString(1992045478)
+                        warningText += StringTable.GetString(1992048569)
                     Else
-                        hikakuUSERkakuninMsg = StringTable.GetString(1992045685)
-                        hikakuUSERkakuninMsg += StringTable.GetString(1992048569)
+                        warningText = StringTable.GetString(1992045685)
+                        warningText += StringTable.GetString(1992048569)
 
                     End If
                 End If
                 ' Button2 as default means Enter picks Cancel, so going on needs an explicit OK.
-                Dim tuakuninMSGname = MessageBox.Show(hikakuUSERkakuninMsg, StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-                If tuakuninMSGname = DialogResult.OK Then
+                Dim confirmAnswer = MessageBox.Show(warningText, StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                If confirmAnswer = DialogResult.OK Then
                 Else
                     Exit Sub
                 End If
-                Dim Ippantu As Integer = 0
+                Dim secondPromptCancelled As Integer = 0
                 ' Two more prompts appear only in this mode. Cancelling the first aborts;
                 ' cancelling the second still goes on.
                 If ComboBox1.Text <> StringTable.GetString(1992219768) Then
-                    hikakuUSERkakuninMsg = StringTable.GetString(1992048616)
-                    hikakuUSERkakuninMsg += StringTable.GetString(1992048569)
-                    Dim tuakuninMSGname3 = MessageBox.Show(hikakuUSERkakuninMsg, StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-                    If tuakuninMSGname3 = DialogResult.OK Then
-                        hikakuUSERkakuninMsg = StringTable.GetString(1992044630)
-                        hikakuUSERkakuninMsg += StringTable.GetString(1992044561)
-                        Dim tuakuninMSGname4 = MessageBox.Show(hikakuUSERkakuninMsg, StringTable.GetString(1992044758), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-                        If tuakuninMSGname4 = DialogResult.OK Then
+                    warningText = StringTable.GetString(1992048616)
+                    warningText += StringTable.GetString(1992048569)
+                    Dim firstModeAnswer = MessageBox.Show(warningText, StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                    If firstModeAnswer = DialogResult.OK Then
+                        warningText = StringTable.GetString(1992044630)
+                        warningText += StringTable.GetString(1992044561)
+                        Dim secondModeAnswer = MessageBox.Show(warningText, StringTable.GetString(1992044758), MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+                        If secondModeAnswer = DialogResult.OK Then
                         Else
-                            Ippantu = 1
+                            secondPromptCancelled = 1
                         End If
                     Else
                         Exit Sub
@@ -97,7 +97,7 @@ Partial Public Class Form1
                 Else
 
                     MainTabs.SelectedTab = TabPage5
-                    PageViewer.Navigate(asy)
+                    PageViewer.Navigate(linkText)
 
                     ' Navigate returns before the page loads, so without this wait Document would
                     ' still hold the previous page. Both conditions must hold before the loop
@@ -105,10 +105,10 @@ Partial Public Class Form1
                     Do
                         Application.DoEvents()
                     Loop Until PageViewer.ReadyState = System.Windows.Forms.WebBrowserReadyState.Complete And PageViewer.IsBusy = False
-                    Dim dCol As HtmlElementCollection
-                    dCol = PageViewer.Document.All
+                    Dim allElements As HtmlElementCollection
+                    allElements = PageViewer.Document.All
 
-                    Dim navy As HtmlElementCollection = dCol.GetElementsByName(StringTable.GetString(1992045162))
+                    Dim textElements As HtmlElementCollection = allElements.GetElementsByName(StringTable.GetString(1992045162))
 
                     ' Even with the page open, this setting copies the value instead of filling
                     ' the field.
@@ -118,7 +118,7 @@ Partial Public Class Form1
                         ' If no element has that name, the user is told, the value is copied, and
                         ' nothing else on the page is touched.
                         Try
-                            navy(0).InnerText = _selectedValue
+                            textElements(0).InnerText = _selectedValue
                         Catch ex As Exception
                             System.Media.SystemSounds.Hand.Play()
                             MessageBox.Show(StringTable.GetString(1992045169))
@@ -130,10 +130,10 @@ Partial Public Class Form1
 
 
 
-                    Dim col As HtmlElementCollection
-                    col = PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045208))
-                    Dim ck As HtmlElement
-                    ck = col(StringTable.GetString(1992045227))
+                    Dim tagElements As HtmlElementCollection
+                    tagElements = PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045208))
+                    Dim containerElement As HtmlElement
+                    containerElement = tagElements(StringTable.GetString(1992045227))
 
 
                     ' With Store 0 no element is changed. Otherwise itaNavi picks the first or the
@@ -143,7 +143,7 @@ Partial Public Class Form1
 
                         If itaNavi = StringTable.GetString(1992043723) Then
                             Dim btn As HtmlElementCollection
-                            btn = ck.GetElementsByTagName(StringTable.GetString(1992047392))
+                            btn = containerElement.GetElementsByTagName(StringTable.GetString(1992047392))
 
 
                             Dim element = btn(0)
@@ -151,7 +151,7 @@ Partial Public Class Form1
                         Else
 
                             Dim btn As HtmlElementCollection
-                            btn = ck.GetElementsByTagName(StringTable.GetString(1992047392))
+                            btn = containerElement.GetElementsByTagName(StringTable.GetString(1992047392))
 
                             Dim element = btn(1)
                             element.SetAttribute(StringTable.GetString(1992047572), StringTable.GetString(1992047373))
@@ -183,7 +183,7 @@ Partial Public Class Form1
                             Do : Application.DoEvents() : Loop Until PageViewer.ReadyState = System.Windows.Forms.WebBrowserReadyState.Complete And PageViewer.IsBusy = False
                         End If
 
-                        If sotxt = StringTable.GetString(1992044318) Then
+                        If secondClickSetting = StringTable.GetString(1992044318) Then
                             For Each el As HtmlElement In PageViewer.Document.GetElementsByTagName(StringTable.GetString(1992045241))
 
                                 If el.GetAttribute(StringTable.GetString(1992045237)) = StringTable.GetString(1992045394) Then
