@@ -6,16 +6,16 @@ Partial Public Class Form1
     ''' and the row count.
     ''' </summary>
     Private Sub SummarizeRows(sender As Object, e As EventArgs) Handles ClickButton01.Click
-        Dim HT, TR, SO As Int64
-        Dim K As Int32
-        Dim KI, NR As Int64
-        Dim SE As Int32
+        Dim PAIDSUM, SHIPPINGSUM, TAXSUM As Int64
+        Dim LASTROW As Int32
+        Dim PRICESUM, NR As Int64
+        Dim BILLEDSUM As Int32
         Dim AT As Int64
-        Dim EX, I As Int32
-        Dim AV, TT As Int64
-        Dim DRV() As DataRow
+        Dim MONTHROWS, I As Int32
+        Dim AV, FEESUM As Int64
+        Dim MATCHES() As DataRow
         Dim B As Object
-        Dim NUM As Int32
+        Dim ROWINDEX As Int32
         Dim DR As GarvetecDatasDataSet.取引完了Row
         Dim KEY, TITLE As Object
         Dim VAL As Int64
@@ -44,33 +44,33 @@ Partial Public Class Form1
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
                 For N = 0 To ItemsGrid.RowCount - 1
                     B = ItemsGrid(0, N).Value
-                    DRV = GarvetecDatas.GetMessageTable.Select(StringTable.GetString(1992041660) & B.ToString & "")
-                    ' Select must return at least one row for each ItemsGrid value, or DRV(0)
+                    MATCHES = GarvetecDatas.GetMessageTable.Select(StringTable.GetString(1992041660) & B.ToString & "")
+                    ' Select must return at least one row for each ItemsGrid value, or MATCHES(0)
                     ' throws IndexOutOfRangeException.
-                    NUM = GarvetecDatas.GetMessageTable.Rows.IndexOf(DRV(0))
+                    ROWINDEX = GarvetecDatas.GetMessageTable.Rows.IndexOf(MATCHES(0))
                     ' Passing False leaves the loaded row unaccepted. An existing row is updated
                     ' only while the table has a matching primary key.
-                    GarvetecDatas.GetAddressTable.LoadDataRow(GarvetecDatas.GetMessageTable.Rows(NUM).ItemArray, False)
+                    GarvetecDatas.GetAddressTable.LoadDataRow(GarvetecDatas.GetMessageTable.Rows(ROWINDEX).ItemArray, False)
                 Next
             End If
             ' Grouping needs ascending order. The inner loop stops at the first value not below
             ' the boundary, so unsorted rows would split one month into several subtotals.
             DataGridView1.Sort(DataGridView1.Columns(StringTable.GetString(1992090612)), System.ComponentModel.ListSortDirection.Ascending)
-            K = DataGridView1.Rows.Count
-            K -= 1
-            EX = 0
-            KI = 0
+            LASTROW = DataGridView1.Rows.Count
+            LASTROW -= 1
+            MONTHROWS = 0
+            PRICESUM = 0
             NR = 0
             AT = 0
-            HT = 0
-            SO = 0
-            TT = 0
+            PAIDSUM = 0
+            TAXSUM = 0
+            FEESUM = 0
             AV = 0
-            TR = 0
+            SHIPPINGSUM = 0
             I = 0
-            SE = 0
+            BILLEDSUM = 0
             Do While True
-                If I > K Then Exit Do
+                If I > LASTROW Then Exit Do
                 KEY = DataGridView1(StringTable.GetString(1992090612), I).Value
                 TITLE = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4) + StringTable.GetString(1992035439) + CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2) + StringTable.GetString(1992041851)
                 KEY = Long.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4) + CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2) + StringTable.GetString(1992035430)))
@@ -79,47 +79,47 @@ Partial Public Class Form1
                     ' FormatException partway through, after the buttons are already disabled.
                     VAL = Long.Parse(CStr(DataGridView1(StringTable.GetString(1992090612), I).Value))
                     If VAL < KEY Then
-                        EX += 1
-                        KI += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992092178), I).Value))
-                        SO += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093416), I).Value))
-                        TT += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992090255), I).Value))
-                        TR += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093359), I).Value))
-                        HT += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093227), I).Value))
-                        SE += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992089657), I).Value))
+                        MONTHROWS += 1
+                        PRICESUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992092178), I).Value))
+                        TAXSUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093416), I).Value))
+                        FEESUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992090255), I).Value))
+                        SHIPPINGSUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093359), I).Value))
+                        PAIDSUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992093227), I).Value))
+                        BILLEDSUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992089657), I).Value))
                     Else
                         Exit Do
                     End If
                     I += 1
-                    If I > K Then Exit Do
+                    If I > LASTROW Then Exit Do
                 Loop
                 ' The key stays cleared afterwards, so every subtotal row can store 0 in the same
                 ' field. Later LoadDataRow calls then find no row to update and always append.
                 GarvetecDatas.GetAddressTable.PrimaryKey = Nothing
                 DR = GarvetecDatas.GetAddressTable.NewRow()
                 DR.Item(StringTable.GetString(1992206404)) = 0
-                DR.Item(StringTable.GetString(1992226685)) = TITLE + StringTable.GetString(1992035441) + EX.ToString + StringTable.GetString(1992035330)
-                DR.Item(StringTable.GetString(1992178882)) = KI.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992226685)) = TITLE + StringTable.GetString(1992035441) + MONTHROWS.ToString + StringTable.GetString(1992035330)
+                DR.Item(StringTable.GetString(1992178882)) = PRICESUM.ToString(StringTable.GetString(1992042032))
                 DR.Item(StringTable.GetString(1992179411)) = KEY
-                DR.Item(StringTable.GetString(1992178974)) = TR.ToString(StringTable.GetString(1992042032))
-                DR.Item(StringTable.GetString(1992179058)) = HT.ToString(StringTable.GetString(1992042032))
-                DR.Item(StringTable.GetString(1992178947)) = SO.ToString(StringTable.GetString(1992042032))
-                DR.Item(StringTable.GetString(1992179227)) = TT.ToString(StringTable.GetString(1992042032))
-                DR.Item(StringTable.GetString(1992179168)) = SE.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992178974)) = SHIPPINGSUM.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992179058)) = PAIDSUM.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992178947)) = TAXSUM.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992179227)) = FEESUM.ToString(StringTable.GetString(1992042032))
+                DR.Item(StringTable.GetString(1992179168)) = BILLEDSUM.ToString(StringTable.GetString(1992042032))
                 GarvetecDatas.GetAddressTable.Rows.Add(DR)
                 ' This relies on the new subtotal row appearing in the sorted grid at index I,
-                ' just after its month. It is coloured, skipped by I += 1, and counted by K += 1.
+                ' just after its month. It is coloured, skipped by I += 1, and counted by LASTROW += 1.
                 DataGridView1.Rows(I).DefaultCellStyle.BackColor = Color.Chartreuse
                 I += 1
-                EX = 0
-                K += 1
-                KI = 0
+                MONTHROWS = 0
+                LASTROW += 1
+                PRICESUM = 0
                 NR = 0
                 AT = 0
-                SO = 0
-                TT = 0
+                TAXSUM = 0
+                FEESUM = 0
                 AV = 0
-                TR = 0
-                HT = 0
+                SHIPPINGSUM = 0
+                PAIDSUM = 0
             Loop
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
                 For L = 0 To ItemsGrid.Rows.Count - 1
@@ -142,22 +142,22 @@ Partial Public Class Form1
     ''' and that sum with CountryTAX added.
     ''' </summary>
     Private Sub SummarizeRowsWithTax(sender As Object, e As EventArgs) Handles ClickButton03.Click
-        Dim RR As Decimal
-        Dim K, I As Int32
-        Dim XX As Int64
-        Dim DRV() As DataRow
+        Dim FEESUM As Decimal
+        Dim LASTROW, I As Int32
+        Dim TAXEDFEE As Int64
+        Dim MATCHES() As DataRow
         Dim B As Object
-        Dim NUM As Int32
-        Dim EX As Int32
+        Dim ROWINDEX As Int32
+        Dim MONTHROWS As Int32
         Dim DR As GarvetecDatasDataSet.取引完了Row
         Dim YR As Int32
-        Dim NN, KEY As Object
+        Dim YEARTEXT, KEY As Object
         Dim TITLE As String
-        Dim MN As Int32
-        Dim YY As Object
+        Dim NEXTMONTH As Int32
+        Dim MONTHTEXT As Object
         Dim VAL As Int64
         Dim C As Object
-        Dim XXX As Int32
+        Dim NEXTYEAR As Int32
         If DataGridView1.RowCount = 0 Then Exit Sub
         If GetClickButton02.Enabled = False Then
             GetClickButton02.Enabled = True
@@ -177,63 +177,63 @@ Partial Public Class Form1
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
                 For N = 0 To ItemsGrid.RowCount - 1
                     B = ItemsGrid(0, N).Value
-                    DRV = GarvetecDatas.GetMessageTable.Select(StringTable.GetString(1992041660) & B.ToString & "")
-                    NUM = GarvetecDatas.GetMessageTable.Rows.IndexOf(DRV(0))
-                    GarvetecDatas.GetAddressTable.LoadDataRow(GarvetecDatas.GetMessageTable.Rows(NUM).ItemArray, False)
+                    MATCHES = GarvetecDatas.GetMessageTable.Select(StringTable.GetString(1992041660) & B.ToString & "")
+                    ROWINDEX = GarvetecDatas.GetMessageTable.Rows.IndexOf(MATCHES(0))
+                    GarvetecDatas.GetAddressTable.LoadDataRow(GarvetecDatas.GetMessageTable.Rows(ROWINDEX).ItemArray, False)
                 Next
             End If
             DataGridView1.Sort(DataGridView1.Columns(StringTable.GetString(1992090612)), System.ComponentModel.ListSortDirection.Ascending)
-            K = DataGridView1.Rows.Count
-            K -= 1
-            XX = 0
+            LASTROW = DataGridView1.Rows.Count
+            LASTROW -= 1
+            TAXEDFEE = 0
             I = 0
             Do While True
-                EX = 0
-                If I > K Then Exit Do
+                MONTHROWS = 0
+                If I > LASTROW Then Exit Do
                 KEY = DataGridView1(StringTable.GetString(1992090612), I).Value
-                MN = Integer.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2))) + 1
+                NEXTMONTH = Integer.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2))) + 1
                 YR = Integer.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4)))
                 ' The month advances by one and December wraps to 1. Only in that case does the
                 ' year used for the boundary move to the next year.
-                If MN = 13 Then MN = 1
-                TITLE = YR.ToString & StringTable.GetString(1992035439) & MN.ToString & StringTable.GetString(1992035353)
-                NN = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4)
-                YY = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2)
-                If MN = 1 Then
-                    XXX = YR + 1
-                    NN = XXX.ToString
-                    YY = StringTable.GetString(1992035350)
+                If NEXTMONTH = 13 Then NEXTMONTH = 1
+                TITLE = YR.ToString & StringTable.GetString(1992035439) & NEXTMONTH.ToString & StringTable.GetString(1992035353)
+                YEARTEXT = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4)
+                MONTHTEXT = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2)
+                If NEXTMONTH = 1 Then
+                    NEXTYEAR = YR + 1
+                    YEARTEXT = NEXTYEAR.ToString
+                    MONTHTEXT = StringTable.GetString(1992035350)
                 End If
-                KEY = Long.Parse(CStr(NN + YY + StringTable.GetString(1992035373)))
+                KEY = Long.Parse(CStr(YEARTEXT + MONTHTEXT + StringTable.GetString(1992035373)))
                 KEY += 1000000
                 Do While True
                     VAL = Long.Parse(CStr(DataGridView1(StringTable.GetString(1992090612), I).Value))
                     If VAL < KEY Then
-                        EX += 1
-                        ' Only the column also summed as KI in SummarizeRows is used here, with
+                        MONTHROWS += 1
+                        ' Only the column also summed as PRICESUM in SummarizeRows is used here, with
                         ' each value scaled by YahooTAX.
-                        RR += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992092178), I).Value)) * YahooTAX
+                        FEESUM += Long.Parse(CStr(DataGridView1(StringTable.GetString(1992092178), I).Value)) * YahooTAX
                     Else
                         Exit Do
                     End If
                     I += 1
-                    If I > K Then Exit Do
+                    If I > LASTROW Then Exit Do
                 Loop
-                ' CLng rounds half to even. For example, RR = 1000 with CountryTAX = 0.08 gives
-                ' 1080, and RR = 1234 gives 1332.72, stored as 1333.
-                XX = CLng(RR * (CountryTAX + 1))
+                ' CLng rounds half to even. For example, FEESUM = 1000 with CountryTAX = 0.08 gives
+                ' 1080, and FEESUM = 1234 gives 1332.72, stored as 1333.
+                TAXEDFEE = CLng(FEESUM * (CountryTAX + 1))
                 GarvetecDatas.GetAddressTable.PrimaryKey = Nothing
                 DR = GarvetecDatas.GetAddressTable.NewRow()
                 DR.Item(StringTable.GetString(1992206404)) = 0
-                DR.Item(StringTable.GetString(1992226685)) = TITLE.ToString & StringTable.GetString(1992035384) & RR.ToString(StringTable.GetString(1992042032)) & StringTable.GetString(1992035527) & XX.ToString(StringTable.GetString(1992042032)) & StringTable.GetString(1992035536)
-                DR.Item(StringTable.GetString(1992178597)) = StringTable.GetString(1992035565) & EX.ToString & StringTable.GetString(1992035330)
+                DR.Item(StringTable.GetString(1992226685)) = TITLE.ToString & StringTable.GetString(1992035384) & FEESUM.ToString(StringTable.GetString(1992042032)) & StringTable.GetString(1992035527) & TAXEDFEE.ToString(StringTable.GetString(1992042032)) & StringTable.GetString(1992035536)
+                DR.Item(StringTable.GetString(1992178597)) = StringTable.GetString(1992035565) & MONTHROWS.ToString & StringTable.GetString(1992035330)
                 DR.Item(StringTable.GetString(1992179411)) = KEY
                 GarvetecDatas.GetAddressTable.Rows.Add(DR)
                 DataGridView1.Rows(I).DefaultCellStyle.BackColor = Color.Chartreuse
                 I += 1
-                K += 1
-                XX = 0
-                RR = 0
+                LASTROW += 1
+                TAXEDFEE = 0
+                FEESUM = 0
             Loop
             If OptionCheckBox.CheckState.ToString = StringTable.GetString(1992043723) Then
                 For L = 0 To ItemsGrid.Rows.Count - 1
@@ -251,24 +251,24 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenDetailDialog(sender As Object, e As EventArgs) Handles ClickButton05.Click
-        Dim OKB As New Form13
-        OKB.ShowDialog(Me)
+        Dim DETAILFORM As New Form13
+        DETAILFORM.ShowDialog(Me)
         ' ShowDialog only hides the form when it closes, so it has to be disposed explicitly.
-        OKB.Dispose()
+        DETAILFORM.Dispose()
     End Sub
 
     ''' <summary>
     ''' Scans rows from the top and asks after each match whether to keep searching.
     ''' </summary>
     Private Sub FindNextMatch(sender As Object, e As EventArgs) Handles ExportButton.Click
-        Dim NUM As Integer
-        Dim DRV As Integer
+        Dim FOUND As Integer
+        Dim STARTROW As Integer
         Dim KEY As String = QueryBox.Text.ToString
-        DRV = 0
-        Dim SJ As Integer = 0
+        STARTROW = 0
+        Dim STARTCOL As Integer = 0
         Dim POS As Integer
-        For I = DRV To DataGridView1.Rows.Count - 1
-            For J = SJ To DataGridView1.Columns.Count - 1
+        For I = STARTROW To DataGridView1.Rows.Count - 1
+            For J = STARTCOL To DataGridView1.Columns.Count - 1
                 If J = 3 Then Continue For
                 ' When ActiveOption equals the table flag, J is forced to 4 and only that column
                 ' is searched. Otherwise every column except 3 is searched.
@@ -280,20 +280,20 @@ Partial Public Class Form1
                 ' so every row counts as a match.
                 POS = WORD.IndexOf(KEY)
                 If POS > -1 Then
-                    NUM = 1
+                    FOUND = 1
                     Exit For
                 End If
                 If ActiveOption.Checked = CBool(StringTable.GetString(1992044318)) Then Exit For
             Next J
-            If NUM = 1 Then
+            If FOUND = 1 Then
                 DataGridView1.CurrentCell = DataGridView1.Rows(I).Cells(0)
                 DataGridView1.FirstDisplayedScrollingRowIndex = I
-                Dim A As DialogResult = MessageBox.Show(StringTable.GetString(1992034656), StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                Dim ANSWER As DialogResult = MessageBox.Show(StringTable.GetString(1992034656), StringTable.GetString(1992040737), MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 ' The For bounds are fixed when the loop starts, so OK resumes the scan at the
                 ' next row. Cancel leaves the match selected and skips the closing message.
-                If A = DialogResult.OK Then
-                    DRV = I - 1
-                    NUM = 0
+                If ANSWER = DialogResult.OK Then
+                    STARTROW = I - 1
+                    FOUND = 0
                 Else
                     Exit Sub
                 End If
@@ -304,33 +304,33 @@ Partial Public Class Form1
 
     Private Sub HighlightAndHideRows(sender As Object, e As EventArgs) Handles CloseButton2.Click
         If DataGridView1.RowCount = 0 Then Exit Sub
-        Dim DRV As Integer
+        Dim POS As Integer
         Dim KEY As String = QueryBox.Text.ToString
-        Dim NUM As Integer
+        Dim FOUND As Integer
         ' The current cell must be cleared first, because a bound DataGridView throws
         ' InvalidOperationException when asked to hide the row holding it.
         DataGridView1.CurrentCell = Nothing
         Dim YY As Integer = 0
-        Dim SJ As Integer = 0
+        Dim STARTCOL As Integer = 0
         For I = DataGridView1.Rows.Count - 1 To 0 Step -1
-            For J = SJ To DataGridView1.Columns.Count - 1
+            For J = STARTCOL To DataGridView1.Columns.Count - 1
                 If J = 3 Then Continue For
                 If ActiveOption.Checked = CBool(StringTable.GetString(1992044318)) Then J = 4
                 Dim WORD As String = DataGridView1.Item(J, I).Value.ToString
-                DRV = WORD.IndexOf(KEY)
-                If DRV > -1 Then
-                    NUM = 1
+                POS = WORD.IndexOf(KEY)
+                If POS > -1 Then
+                    FOUND = 1
                 End If
                 If ActiveOption.Checked = CBool(StringTable.GetString(1992044318)) Then Exit For
             Next J
-            If NUM = 1 Then
-                NUM = 0
+            If FOUND = 1 Then
+                FOUND = 0
                 ' No row hidden here is made visible again by this method, so repeated searches
                 ' only narrow the visible set.
                 DataGridView1.Rows(I).DefaultCellStyle.BackColor = Color.LightYellow
             Else
                 DataGridView1.Rows(I).Visible = False
-                NUM = 0
+                FOUND = 0
             End If
         Next I
         ' The path is plain concatenation, so any separator must come from CurrantDIR or from the
@@ -343,33 +343,33 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub FilterByDateRange(sender As Object, e As EventArgs) Handles ClearButton.Click
         If DataGridView1.RowCount = 0 Then Exit Sub
-        Dim DRV As Integer
-        Dim KEY2, KEY3 As Int64
+        Dim ROWDATE As Integer
+        Dim LOWERBOUND, UPPERBOUND As Int64
         Dim X As Integer
         Dim KEY As String = TextBox07.Text
         ' This is cleared for the same reason as in HighlightAndHideRows: the row holding the
         ' current cell cannot be hidden.
         DataGridView1.CurrentCell = Nothing
         X = 0
-        DRV = 0
-        KEY2 = Long.Parse(ZipMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
-        KEY3 = Long.Parse(PhoneMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
-        If KEY2 > KEY3 Then
+        ROWDATE = 0
+        LOWERBOUND = Long.Parse(ZipMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
+        UPPERBOUND = Long.Parse(PhoneMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
+        If LOWERBOUND > UPPERBOUND Then
             MessageBox.Show(StringTable.GetString(1992035576))
             Exit Sub
         End If
         ' Both bounds are compared as plain integers and must each be at least 19900000.
-        If KEY2 < 19900000 Or KEY3 < 19900000 Then
+        If LOWERBOUND < 19900000 Or UPPERBOUND < 19900000 Then
             MessageBox.Show(StringTable.GetString(1992035475))
             Exit Sub
         End If
         For I = DataGridView1.Rows.Count - 1 To 0 Step -1
             ' The row value must parse as a whole number that fits Int32. Otherwise this throws
             ' FormatException or OverflowException.
-            DRV = CInt(Long.Parse(CStr(CallByName(DataGridView1.Item(StringTable.GetString(1992070874), I).Value, StringTable.GetString(1992047730), CallType.Get, StringTable.GetString(1992043989), String.Empty))))
+            ROWDATE = CInt(Long.Parse(CStr(CallByName(DataGridView1.Item(StringTable.GetString(1992070874), I).Value, StringTable.GetString(1992047730), CallType.Get, StringTable.GetString(1992043989), String.Empty))))
             ' Both comparisons are strict, so rows equal to either bound are hidden. With equal
             ' bounds no row stays visible.
-            If KEY2 < DRV And KEY3 > DRV Then
+            If LOWERBOUND < ROWDATE And UPPERBOUND > ROWDATE Then
                 DataGridView1.Rows(I).DefaultCellStyle.BackColor = Color.LightYellow
             Else
                 DataGridView1.Rows(I).Visible = False
