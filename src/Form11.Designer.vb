@@ -1502,4 +1502,6 @@ Partial Class Form11
     Friend WithEvents GarvetecDatasTableAdapterSlot01 As GarvetecDatasTableAdapter
     Friend WithEvents GarvetecDatasTableAdapter4Slot01 As GarvetecDatasTableAdapter4
     Friend WithEvents RecordTableAdapter2Slot01 As RecordTableAdapter2
+
+    Private WithEvents ListViewSlot01 As System.Windows.Forms.ListView
 End Class
