@@ -489,9 +489,9 @@ Public Class Form4
                                             Else
                                                 errorFlag = 1
                                             End If
-                                            myWC.Dispose()
                                         Catch ex As Exception
                                             errorFlag = 1
+                                        Finally
                                             myWC.Dispose()
                                         End Try
                                     End If
