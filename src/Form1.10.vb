@@ -65,10 +65,8 @@ Partial Public Class Form1
 
                 For ij = 0 To ItemsGrid.Rows.Count - 1
                     ' Linked entries are those whose insured value is "<", any two characters,
-                    ' ">", then the source value. The match is only on the start, so a source of
-                    ' "AB" also matches "<01>ABC". The value is put into the pattern as it is, so
-                    ' regex characters in it act as syntax.
-                    If Regex.IsMatch(ItemsGrid.Rows(ij).Cells("Застрахованный").Value.ToString, "^<..>" & ver) = True Then
+                    ' ">", then exactly the source value, taken as plain text.
+                    If Regex.IsMatch(ItemsGrid.Rows(ij).Cells("Застрахованный").Value.ToString, "^<..>" & Regex.Escape(Convert.ToString(ver)) & "$") = True Then
                         Dim drv2 As DataRowView = ItemsGrid.Rows.Item(ij).DataBoundItem
                         Dim dr2 As DataRow = drv2.Row
                         Dim indexRow2 As Integer = dr2.Table.Rows.IndexOf(dr2)
@@ -98,7 +96,11 @@ Partial Public Class Form1
                 Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
                 Me.Lookup.UpdateTable(Me.GarvetecDatas.GetMessageTable())
                 HighlightRows()
-                My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                ' The player takes wave files only and refuses this MP3; the save is done either way.
+                Try
+                    My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Catch ex As Exception
+                End Try
             Catch ex As Exception
                 MsgBox("Ошибка, переименование невозможно")
             End Try
@@ -237,7 +239,10 @@ Partial Public Class Form1
 
                 Me.GetDataSource08.EndEdit()
                 Me.GetRecordSet08.UpdateTable(Me.GarvetecDatas.GetInvoiceTable())
-                My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Catch ex As Exception
+                End Try
 
             End If
             ' This runs on Cancel too, but clears only when the grid is empty.
@@ -315,7 +320,10 @@ Partial Public Class Form1
                 Me.GetDataSource05.EndEdit()
                 Me.GetRecordSet05.UpdateTable(Me.GarvetecDatas.GetLogTable())
 
-                My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Catch ex As Exception
+                End Try
 
             End If
 
@@ -418,7 +426,10 @@ Partial Public Class Form1
 
                 Me.GetDataSource05.EndEdit()
                 Me.GetRecordSet05.UpdateTable(Me.GarvetecDatas.GetLogTable())
-                My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(CurrantDIR + "/MyData/ee.mp3", AudioPlayMode.Background)
+                Catch ex As Exception
+                End Try
 
                 ' Unlike in DeleteSelectedRecords, this runs only after a confirmed move.
                 ClearInputs()
