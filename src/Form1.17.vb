@@ -193,10 +193,10 @@ Partial Public Class Form1
                 KEY = DataGridView1(StringTable.GetString(1992090612), I).Value
                 NEXTMONTH = Integer.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2))) + 1
                 YR = Integer.Parse(CStr(CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4)))
-                ' The month advances by one and December wraps to 1. Only in that case does the
-                ' year used for the boundary move to the next year.
+                ' The month advances by one and December wraps to 1. Only in that case do the
+                ' title's year and the year used for the boundary move to the next year.
                 If NEXTMONTH = 13 Then NEXTMONTH = 1
-                TITLE = YR.ToString & StringTable.GetString(1992035439) & NEXTMONTH.ToString & StringTable.GetString(1992035353)
+                TITLE = If(NEXTMONTH = 1, YR + 1, YR).ToString & StringTable.GetString(1992035439) & NEXTMONTH.ToString & StringTable.GetString(1992035353)
                 YEARTEXT = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 0, 4)
                 MONTHTEXT = CallByName(KEY, StringTable.GetString(1992044784), CallType.Get, 4, 2)
                 If NEXTMONTH = 1 Then
@@ -268,6 +268,8 @@ Partial Public Class Form1
         Dim STARTCOL As Integer = 0
         Dim POS As Integer
         For I = STARTROW To DataGridView1.Rows.Count - 1
+            ' A row hidden by the highlight search can't be selected, so it is not searched.
+            If Not DataGridView1.Rows(I).Visible Then Continue For
             For J = STARTCOL To DataGridView1.Columns.Count - 1
                 If J = 3 Then Continue For
                 ' When ActiveOption equals the table flag, J is forced to 4 and only that column
