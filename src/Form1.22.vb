@@ -89,8 +89,12 @@ Partial Public Class Form1
         '確認画面の表示開始=====ここから=====
         'フォームを表示する
         If Me.Browser.Document Is Nothing Then
-            ' A document must exist before OpenNew and write can be called on it.
+            ' A document must exist before OpenNew and write can be called on it. Navigate
+            ' returns at once, so messages are pumped until the blank document is there.
             Me.Browser.Navigate("about:blank")
+            Do
+                Application.DoEvents()
+            Loop While Me.Browser.Document Is Nothing
         End If
 
         Me.Browser.Document.OpenNew(True)
@@ -219,17 +223,18 @@ Partial Public Class Form1
         Dim ComboBoxSelectedIndex As Integer = CType(e, System.Windows.Forms.ToolStripMenuItem).DropDownItems.IndexOf(as1.ClickedItem)
 
         Dim senderRadio As Object
-        senderRadio = e.checked
+        senderRadio = e.Name
         Dim radio As Integer = 0
 
-        ' A value matching none of these leaves radio at 0, which selects ComboBox01.
-        If senderRadio = "medinassr" Then
+        ' Each of the four menus lists the entries of its own combo box (PopulateMenus). A name
+        ' matching none of these leaves radio at 0, which selects ComboBox01.
+        If senderRadio = ActionItem.Name Then
             radio = 0
-        ElseIf senderRadio = "mediumassr" Then
+        ElseIf senderRadio = DeleteItem.Name Then
             radio = 1
-        ElseIf senderRadio = "largeassr" Then
+        ElseIf senderRadio = RenameItem.Name Then
             radio = 2
-        ElseIf senderRadio = "extraassr" Then
+        ElseIf senderRadio = CopyItem.Name Then
             radio = 3
         End If
 

@@ -40,9 +40,12 @@ Partial Public Class Form5
 
 
                 ' Navigating first gives the browser a document before OpenNew and the write below
-                ' use it.
+                ' use it. Navigate returns at once, so messages are pumped until it is there.
                 If WebBrowser2.Document = Nothing Then
                     WebBrowser2.Navigate(StringTable.GetString(1992041916))
+                    Do
+                        Application.DoEvents()
+                    Loop While WebBrowser2.Document = Nothing
                 End If
 
                 WebBrowser2.Document.OpenNew(True) 'wbcleaning,nes kitaip neversdavo record daugiau
