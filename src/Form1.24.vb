@@ -11,10 +11,9 @@ Partial Public Class Form1
         Dim indexl As Object
         Dim i As Integer = 0
 
-        ' Quotes are doubled so an apostrophe in the ID cannot break the filter. LIKE with %
-        ' removes the first row whose ProductID starts with the text. An empty box matches every
-        ' row.
-        foundRows = GarvetecDatas.GetReturnTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+        ' Quotes are doubled so an apostrophe in the ID cannot break the filter. Only the row
+        ' whose ProductID is the whole text is removed.
+        foundRows = GarvetecDatas.GetReturnTable.Select("ProductID = '" & ProductID.Replace("'", "''") & "'")
         Try
             ' foundRows(0) throws when nothing matches. The catch then plays the error sound and
             ' sets i, which stops the success sound.
@@ -28,7 +27,7 @@ Partial Public Class Form1
         Try
             ' An item missing from this list, or the next, is skipped silently and does not affect
             ' i.
-            foundRows = GarvetecDatas.GetRefundTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+            foundRows = GarvetecDatas.GetRefundTable.Select("ProductID = '" & ProductID.Replace("'", "''") & "'")
 
             indexl = GarvetecDatas.GetRefundTable.Rows.IndexOf(foundRows(0))
             GarvetecDatas.GetRefundTable.Rows(indexl).Delete()
@@ -36,7 +35,7 @@ Partial Public Class Form1
 
         End Try
         Try
-            foundRows = GarvetecDatas.GetInvoiceTable.Select("ProductID LIKE '" & ProductID.Replace("'", "''") & "%'")
+            foundRows = GarvetecDatas.GetInvoiceTable.Select("ProductID = '" & ProductID.Replace("'", "''") & "'")
 
             indexl = GarvetecDatas.GetInvoiceTable.Rows.IndexOf(foundRows(0))
             GarvetecDatas.GetInvoiceTable.Rows(indexl).Delete()
