@@ -8,7 +8,8 @@ Partial Public Class Form1
 
         ' Clicks are ignored while Progress is 1.
         If Progress = 1 Then Exit Sub
-        If ItemsGrid.RowCount = 0 Then Exit Sub
+        ' A click on a column header has no row (RowIndex -1).
+        If ItemsGrid.RowCount = 0 Or e.RowIndex < 0 Then Exit Sub
         If NavimationSize = 1 Then
             PopulateListView()
         End If
