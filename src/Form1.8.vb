@@ -19,8 +19,9 @@ Partial Public Class Form1
         Dim i As Integer = 0
 
         ' This loop ends only when the marker text appears, when the search-box prompt appears
-        ' (leaving the form unfilled), or on the second pass that sees "sbtn" after the search
-        ' was submitted. DoEvents keeps the UI and browser processing messages while it polls.
+        ' (leaving the form unfilled), or on the pass that sees "sbtn" with no stored search or
+        ' after the stored search was submitted. DoEvents keeps the UI and browser processing
+        ' messages while it polls.
         Do
 
             '　ちゃんと画面描画処理を行う
@@ -71,7 +72,8 @@ Partial Public Class Form1
 
             If myhtml.IndexOf("sbtn") > 0 Then
 
-                ' When the stored search text is empty, the "sbtn" check never ends the loop.
+                ' When the stored search text is empty, there is nothing to submit, so the page
+                ' holding "sbtn" ends the wait.
                 If GarvetecDatas.GetVoteTable().Rows(0).Item("検索") <> String.Empty Then
 
                     ' Submits the stored search only once. The next page that still contains
@@ -83,6 +85,8 @@ Partial Public Class Form1
                     Else
                         Exit Do
                     End If
+                Else
+                    Exit Do
                 End If
 
 
