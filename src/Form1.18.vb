@@ -59,9 +59,11 @@ Partial Public Class Form1
             Application.DoEvents()
         Loop Until ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not ResultViewer.IsBusy
 
-        ' There is no timeout: this spins until the marker appears after position 0. Exceptions
-        ' are swallowed while _pageSource is not yet readable.
-        Do While True
+        ' This spins until the marker appears after position 0, for at most 30 seconds; the user
+        ' ID check below then stops a page without it. Exceptions are swallowed while
+        ' _pageSource is not yet readable.
+        Dim waitLimit As Date = Now.AddSeconds(30)
+        Do While Now < waitLimit
             Application.DoEvents()
             Try
                 pagecnt = _pageSource.IndexOf(StringTable.GetString(1992035655))
@@ -159,7 +161,8 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not ResultViewer.IsBusy
 
-                Do While True
+                waitLimit = Now.AddSeconds(30)
+                Do While Now < waitLimit
                     Application.DoEvents()
                     Try
                         pagecnt = _pageSource.IndexOf(StringTable.GetString(1992035655))

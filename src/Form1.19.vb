@@ -30,9 +30,10 @@ Partial Public Class Form1
             Do
                 Application.DoEvents()
             Loop Until ResultViewer.ReadyState = WebBrowserReadyState.Complete And Not ResultViewer.IsBusy
-            ' Polls until _pageSource holds the marker. Any exception, such as while _pageSource
-            ' is still Nothing, is swallowed and the poll repeats.
-            Do While True
+            ' Polls until _pageSource holds the marker, for at most 30 seconds. Any exception,
+            ' such as while _pageSource is still Nothing, is swallowed and the poll repeats.
+            Dim waitLimit As Date = Now.AddSeconds(30)
+            Do While Now < waitLimit
                 System.Windows.Forms.Application.DoEvents()
                 Try
                     If _pageSource.IndexOf("") > 0 Then Exit Do
@@ -159,7 +160,8 @@ Partial Public Class Form1
                     Application.DoEvents()
                 Loop Until PageViewer.ReadyState = WebBrowserReadyState.Complete And Not PageViewer.IsBusy
 
-                Do While True
+                Dim waitLimit As Date = Now.AddSeconds(30)
+                Do While Now < waitLimit
                     System.Windows.Forms.Application.DoEvents()
                     Try
                         If _pageSource.IndexOf("") > 0 Then Exit Do

@@ -211,16 +211,17 @@ Public Class Form4
         targetUrl = url
         ScriptBrowser.Navigate(targetUrl)
 
-        ' Waits with no timeout. The loop ends only once the page is complete, not busy, and its
-        ' body holds the marker past index 0. DoEvents lets the form handle other messages,
-        ' including new drops, during the wait.
+        ' The loop ends once the page is complete, not busy, and its body holds the marker past
+        ' index 0, or holds none 30 seconds on; the user-ID check below then stops. DoEvents lets
+        ' the form handle other messages, including new drops, during the wait.
+        Dim waitLimit As Date = Now.AddSeconds(30)
         Do
             Application.DoEvents()
             If ScriptBrowser.ReadyState = WebBrowserReadyState.Complete And Not ScriptBrowser.IsBusy Then
                 Application.DoEvents()
                 bodyHtml = ScriptBrowser.Document.Body.InnerHtml
                 htmlPos = bodyHtml.IndexOf(ErrorMessages.GetString(1992050026))
-                If htmlPos > 0 Then
+                If htmlPos > 0 Or Now > waitLimit Then
                     Exit Do
                 End If
             End If

@@ -82,14 +82,16 @@ Partial Public Class Form5
         WebBrowser1.Navigate(_searchText)
 
         ' This pumps messages until the page is complete and its HTML holds the marker past index
-        ' 0. There is no timeout, so a page without the marker keeps the loop running.
+        ' 0. A complete page still without the marker after 30 seconds ends the wait too, and
+        ' the own-ID check below then stops the scan.
+        Dim waitLimit As Date = Now.AddSeconds(30)
         Do
             Application.DoEvents()
             If WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not WebBrowser1.IsBusy Then
                 Application.DoEvents()
                 pageHtml = WebBrowser1.Document.Body.InnerHtml
                 markerPos = pageHtml.IndexOf(StringTable.GetString(1992050026))
-                If markerPos > 0 Then Exit Do
+                If markerPos > 0 Or Now > waitLimit Then Exit Do
             End If
         Loop
 
@@ -295,13 +297,14 @@ Partial Public Class Form5
                         _searchText = StringTable.GetString(1992054812) + entryLink
                         WebBrowser1.Navigate(_searchText)
 
+                        waitLimit = Now.AddSeconds(30)
                         Do
                             Application.DoEvents()
                             If WebBrowser1.ReadyState = WebBrowserReadyState.Complete And Not WebBrowser1.IsBusy Then
                                 Application.DoEvents()
                                 pageHtml = WebBrowser1.Document.Body.InnerHtml
                                 markerPos = pageHtml.IndexOf(StringTable.GetString(1992054985))
-                                If markerPos > 0 Then Exit Do
+                                If markerPos > 0 Or Now > waitLimit Then Exit Do
                             End If
                         Loop
 

@@ -145,15 +145,17 @@ Public Class Form6
             WhBrowser_Txt = TorihikiNaviTxt
             Me.PageBrowser.Navigate(WhBrowser_Txt)
 
-            ' Pumps messages until the loaded body contains the marker text; the loop has no other
-            ' exit. DoEvents lets DocumentCompleted run and refresh YahooNaviSyoriTxt meanwhile.
+            ' Pumps messages until the loaded body contains the marker text, or until a complete
+            ' page has gone 30 seconds without it; the checks below then stop the run. DoEvents
+            ' lets DocumentCompleted run and refresh YahooNaviSyoriTxt meanwhile.
+            Dim waitLimit As Date = Now.AddSeconds(30)
             Do
                 Application.DoEvents()
                 If Me.PageBrowser.ReadyState = WebBrowserReadyState.Complete And Not Me.PageBrowser.IsBusy Then
                     Application.DoEvents()
                     ConnectTxt = Me.PageBrowser.Document.Body.InnerHtml
                     KahukaiSyoriFlg = ConnectTxt.IndexOf(ErrorMessages.GetString(1992050026))
-                    If KahukaiSyoriFlg > 0 Then
+                    If KahukaiSyoriFlg > 0 Or Now > waitLimit Then
                         Exit Do
                     End If
                 End If
@@ -166,6 +168,8 @@ Public Class Form6
                 System.Media.SystemSounds.Hand.Play()
                 MessageBox.Show(ErrorMessages.GetString(1992044847))
                 HyoujiFlg = 0
+                Me.LoadProgress.Visible = False
+                Me.ListView1.Enabled = True
                 Exit Sub
             End If
 
@@ -174,6 +178,8 @@ Public Class Form6
                 System.Media.SystemSounds.Hand.Play()
                 MessageBox.Show(ErrorMessages.GetString(1992055551))
                 HyoujiFlg = 0
+                Me.LoadProgress.Visible = False
+                Me.ListView1.Enabled = True
                 Exit Sub
             End If
 
@@ -182,6 +188,8 @@ Public Class Form6
             If YahooNaviSyoriTxt.IndexOf(TorihikiNaviBottomTxt) = -1 Then
                 MessageBox.Show(ErrorMessages.GetString(1992055620))
                 HyoujiFlg = 0
+                Me.LoadProgress.Visible = False
+                Me.ListView1.Enabled = True
                 Exit Sub
             End If
 
