@@ -127,10 +127,10 @@ Public Class Form17
                 Dim length As Integer
                 length = str2.Length
                 cn = str2.IndexOf("maxBid", 0)
-                ' Removes the first "maxBid" up to the CR of the next CRLF. _sp starts at ax + 1,
-                ' so the LF is kept, but it is dropped on write: "ab maxBid 1" CRLF "cd" becomes
-                ' "ab cd".
-                ax = str2.IndexOf(vbCrLf, cn)
+                ' Removes the first "maxBid" up to the next CR, which ends the line both in a CRLF
+                ' file and in one this form wrote with bare CRs. _sp starts at ax + 1, so an LF is
+                ' kept, but it is dropped on write: "ab maxBid 1" CRLF "cd" becomes "ab cd".
+                ax = str2.IndexOf(vbCr, cn)
                 _kp = str2.Substring(0, cn)
                 _sp = str2.Substring(ax + 1, length - ax - 1)
                 str2 = _kp & _sp
@@ -262,7 +262,7 @@ Public Class Form17
                 length = str2.Length
 
                 cn = str2.IndexOf("maxBid", 0)
-                ax = str2.IndexOf(vbCrLf, cn)
+                ax = str2.IndexOf(vbCr, cn)
                 _kp = str2.Substring(0, cn)  'kanzen.txtの先頭からデータの個所の手前までコピー
                 _sp = str2.Substring(ax + 1, length - ax - 1) 'データの個所から後ろをコピー
 
@@ -384,7 +384,7 @@ Public Class Form17
                 length = str.Length
 
                 cn = str.IndexOf("maxBid", 0)
-                ax = str.IndexOf(vbCrLf, cn)
+                ax = str.IndexOf(vbCr, cn)
 
                 _kp = str.Substring(0, cn)
                 _sp = str.Substring(ax + 1, length - ax - 1)
