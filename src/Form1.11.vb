@@ -35,26 +35,31 @@ Partial Public Class Form1
                         ' The cell value goes into the filter unquoted, so a value of 57 gives the
                         ' expression "รหัสการทำเคลม = 57".
                         Drows = Me.GarvetecDatas.GetReportTable().Select("รหัสการทำเคลม = " & bbc.ToString & "")
-                        ' With no match, Drows(0) throws, the inner Catch absorbs it, and the
-                        ' later linked tables for this row are skipped. The tbCode row below is
-                        ' still moved.
-                        Rindex = Me.GarvetecDatas.GetReportTable().Rows.IndexOf(Drows(0))
-                        ' Passing False leaves the copied row unaccepted, so the B16Bin update
-                        ' below writes it as a new record.
-                        Me.GarvetecDatas.GetReturnTable().LoadDataRow(Me.GarvetecDatas.GetReportTable().Rows(Rindex).ItemArray, False)
-                        ' Delete only marks the row; the B16 update later removes it from the
-                        ' database.
-                        Me.GarvetecDatas.GetReportTable().Rows(Rindex).Delete()
+                        ' A table with no match for this row is passed over, and the later linked
+                        ' tables are still archived. The tbCode row below is moved either way.
+                        If Drows.Length > 0 Then
+                            Rindex = Me.GarvetecDatas.GetReportTable().Rows.IndexOf(Drows(0))
+                            ' Passing False leaves the copied row unaccepted, so the B16Bin update
+                            ' below writes it as a new record.
+                            Me.GarvetecDatas.GetReturnTable().LoadDataRow(Me.GarvetecDatas.GetReportTable().Rows(Rindex).ItemArray, False)
+                            ' Delete only marks the row; the B16 update later removes it from the
+                            ' database.
+                            Me.GarvetecDatas.GetReportTable().Rows(Rindex).Delete()
+                        End If
 
                         Drows = Me.GarvetecDatas.GetSessionTable().Select("รหัสการทำเคลม = " & bbc.ToString & "")
-                        Rindex = Me.GarvetecDatas.GetSessionTable().Rows.IndexOf(Drows(0))
-                        Me.GarvetecDatas.GetRefundTable().LoadDataRow(Me.GarvetecDatas.GetSessionTable().Rows(Rindex).ItemArray, False)
-                        Me.GarvetecDatas.GetSessionTable().Rows(Rindex).Delete()
+                        If Drows.Length > 0 Then
+                            Rindex = Me.GarvetecDatas.GetSessionTable().Rows.IndexOf(Drows(0))
+                            Me.GarvetecDatas.GetRefundTable().LoadDataRow(Me.GarvetecDatas.GetSessionTable().Rows(Rindex).ItemArray, False)
+                            Me.GarvetecDatas.GetSessionTable().Rows(Rindex).Delete()
+                        End If
 
                         Drows = Me.GarvetecDatas.GetLogTable().Select("รหัสการทำเคลม = " & bbc.ToString & "")
-                        Rindex = Me.GarvetecDatas.GetLogTable().Rows.IndexOf(Drows(0))
-                        Me.GarvetecDatas.GetInvoiceTable().LoadDataRow(Me.GarvetecDatas.GetLogTable().Rows(Rindex).ItemArray, False)
-                        Me.GarvetecDatas.GetLogTable().Rows(Rindex).Delete()
+                        If Drows.Length > 0 Then
+                            Rindex = Me.GarvetecDatas.GetLogTable().Rows.IndexOf(Drows(0))
+                            Me.GarvetecDatas.GetInvoiceTable().LoadDataRow(Me.GarvetecDatas.GetLogTable().Rows(Rindex).ItemArray, False)
+                            Me.GarvetecDatas.GetLogTable().Rows(Rindex).Delete()
+                        End If
                     Catch ex As Exception
                     End Try
 
