@@ -113,9 +113,9 @@ Partial Public Class Form1
         process.FileName = Category + "\Create.jpg"
         process.Domain = Nothing
         process.WorkingDirectory = (Category)
-        ' Without the shell, the file is started directly rather than through a file association;
-        ' a start failure is caught below.
-        process.UseShellExecute = False
+        ' The file is an image, so it opens through the shell's file association; a start failure
+        ' is caught below.
+        process.UseShellExecute = True
 
         Try
             Dim proc As Process = System.Diagnostics.Process.Start(process)
