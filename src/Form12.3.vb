@@ -155,7 +155,7 @@ Partial Public Class Form12
                 End If
             Else
                 ' With no option chosen, the date comes from AP端匯入時間.
-                RowDate = CInt(My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.Replace("/", String.Empty))
+                RowDate = Val(My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.Replace("/", String.Empty))
             End If
 
             If DateSt <= RowDate And RowDate <= DateEd Then
@@ -341,7 +341,7 @@ Partial Public Class Form12
                             If currentYear = "2011" And parsedYear = "1911" Then
                                 parsedTime = parsedTime.AddYears(1)
                             End If
-                            receivedTime = parsedTime.ToString("yyyy/MM/dd hh:mm:ss")
+                            receivedTime = parsedTime.ToString("yyyy/MM/dd HH:mm:ss")
                         End If
                     End If
                 Catch ex As Exception

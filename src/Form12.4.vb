@@ -150,7 +150,7 @@ Partial Public Class Form12
                     rowDateNumber = rowDateText
                 End If
             Else
-                rowDateNumber = My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty)
+                rowDateNumber = Val(My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty))
             End If
             ' Both ends of the range are inclusive.
             If startDate <= rowDateNumber And rowDateNumber <= endDate Then

@@ -194,8 +194,9 @@ Partial Public Class Form13
                     ctnmbr2 = ctnmbr
                 End If
             Else
-                ' The fixed column is used as is, with no empty-value check.
-                ctnmbr2 = CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992070874), i).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
+                ' In the fixed column too, an empty value, or one that isn't a number, becomes
+                ' 0 and the row is not exported.
+                ctnmbr2 = Val(CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992070874), i).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
             End If
 
             ' Rows outside the inclusive range keep the skip state, so none of the checkbox tests

@@ -158,7 +158,7 @@ Partial Public Class Form13
                     rowDate = rowDateText
                 End If
             Else
-                rowDate = Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty)
+                rowDate = Val(Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty))
             End If
 
             ' A row passes this stage when it is in range and its 種類コード contains the TextBox1

@@ -165,7 +165,7 @@ Partial Public Class Form13
                     Kaijyotesuryo = CInt(myValue)
                 End If
             Else
-                Kaijyotesuryo = CInt(My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992070874), j).Value.Replace("-", String.Empty))
+                Kaijyotesuryo = Val(My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992070874), j).Value.Replace("-", String.Empty))
             End If
             ' Both range ends are inclusive. An empty search text selects every row in range.
             ' Otherwise the row needs a case-sensitive substring match in the searched column.
