@@ -3,8 +3,9 @@ Partial Public Class Form9
 
     ''' <summary>
     ''' Holds the position in Rows of the last selected entry, used by update and delete. During a
-    ''' selection it briefly holds the parsed ID instead. It is an Object, so every use goes through
-    ''' CInt.
+    ''' selection it briefly holds the parsed ID instead. It is Nothing until a selection and again
+    ''' once the inputs are cleared, and update and delete then do nothing. It is an Object, so
+    ''' every use goes through CInt.
     ''' </summary>
     Dim _hostState As Object
 
@@ -182,8 +183,8 @@ Partial Public Class Form9
     ''' _hostState must be a row position set by the selection handler for that same table.
     ''' </summary>
     Private Sub UpdateRecord(sender As System.Object, e As System.EventArgs) Handles GetClearButton.Click
-        Dim chk As Boolean = (GetStatusCombo().Text = String.Empty And GetRegionCombo().Text = String.Empty And GetSortCombo().Text = String.Empty And GetCategoryCombo().Text = String.Empty)
-        If chk Then                             'IF ALL FIELDS ARE EMPTY
+        Dim chk As Boolean = (GetStatusCombo().Text = String.Empty And GetRegionCombo().Text = String.Empty And GetSortCombo().Text = String.Empty And GetCategoryCombo().Text = String.Empty) Or _hostState Is Nothing
+        If chk Then                             'IF ALL FIELDS ARE EMPTY OR NO ROW IS SELECTED
         Else
             ' All texts are read up front. Each branch uses only the combo paired with its table,
             ' plus the shared search text.
@@ -231,7 +232,7 @@ Partial Public Class Form9
     ''' pending edits, sends the table's changes through the adapter, then refills the table.
     ''' </summary>
     Private Sub DeleteRecord(sender As System.Object, e As System.EventArgs) Handles SearchButton.Click
-        Dim chk As Boolean = (GetStatusCombo().Text = String.Empty And GetRegionCombo().Text = String.Empty And GetSortCombo().Text = String.Empty And GetCategoryCombo().Text = String.Empty)
+        Dim chk As Boolean = (GetStatusCombo().Text = String.Empty And GetRegionCombo().Text = String.Empty And GetSortCombo().Text = String.Empty And GetCategoryCombo().Text = String.Empty) Or _hostState Is Nothing
         If chk Then
         Else
             Try

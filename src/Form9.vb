@@ -175,6 +175,8 @@ Partial Public Class Form9
         GetSearchTextBox.Text = String.Empty
         GetLanguageCombo.Text = String.Empty
         GetNotesTextBox.Text = String.Empty
+        ' A position is only good for the table it was selected in, until that table changes.
+        _hostState = Nothing
 
     End Sub
 
