@@ -205,9 +205,9 @@ Partial Public Class Form3
         BindingSource1.EndEdit()
         RecordSource.Update(_garvetecDatasDataSet.GetQuestionTable())
 
-        ' An empty phone box forces the email box empty before the remaining bindings are
-        ' committed.
-        If PhoneBox.Text = String.Empty Then EmailBox.Text = String.Empty
+        ' An empty phone box forces the email box empty, and its binding writes that to the row
+        ' before the remaining bindings are committed.
+        If PhoneBox.Text = String.Empty Then EmailBox.Text = String.Empty : EmailBox.DataBindings("Text").WriteValue()
 
         _otherSettingsBindingSource.EndEdit()
         _otherSettingsTableAdapter.Update(_garvetecDatasDataSet.GetTransferTable())

@@ -76,8 +76,7 @@ Public Class SettingsAndEditFormsTests
         End Using
     End Sub
 
-    ' An empty phone box empties the email box before the save. (Under Mono, EndEdit does not
-    ' pull a box's text into its row, so only the box is checked.)
+    ' An empty phone box empties the email box and its stored value before the save.
     <Fact>
     Public Sub ClosingForm3WithNoPhoneEmptiesTheEmail()
         Using New TestDatabase()
@@ -86,6 +85,9 @@ Public Class SettingsAndEditFormsTests
                 FormEvents.Raise(f, "OnClosing", New CancelEventArgs())
                 Assert.Equal("", f.EmailBox.Text)
             End Using
+            Dim saved As New GarvetecDatasDataSet()
+            Call New OtherSettingsTableAdapter().Fill(saved.GetTransferTable())
+            Assert.Equal("", saved.GetTransferTable().Rows(0)(StringTable.GetString(1992226089)).ToString())
         End Using
     End Sub
 
