@@ -354,13 +354,14 @@ Partial Public Class Form1
         DataGridView1.CurrentCell = Nothing
         X = 0
         ROWDATE = 0
-        LOWERBOUND = Long.Parse(ZipMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
-        UPPERBOUND = Long.Parse(PhoneMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
+        LOWERBOUND = Val(ZipMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
+        UPPERBOUND = Val(PhoneMask.Text.Replace(StringTable.GetString(1992043989), String.Empty))
         If LOWERBOUND > UPPERBOUND Then
             MessageBox.Show(StringTable.GetString(1992035576))
             Exit Sub
         End If
-        ' Both bounds are compared as plain integers and must each be at least 19900000.
+        ' Both bounds are compared as plain integers and must each be at least 19900000. An empty
+        ' or partly filled bound reads as a smaller number, so it gets this message too.
         If LOWERBOUND < 19900000 Or UPPERBOUND < 19900000 Then
             MessageBox.Show(StringTable.GetString(1992035475))
             Exit Sub

@@ -55,9 +55,9 @@ Partial Public Class Form1
 
         c_KSyubetu = c_KSyubetu.Replace(ErrorMessages.GetString(1992044173), ErrorMessages.GetString(1992085681))
 
-        ' Stays 0 unless the icon-2 branch runs, so the scan below then reads row 0 of
-        ' GetReturnTable.
-        Dim IcnRowNo As Integer = 0
+        ' The shop's row of GetReturnTable, which the scan below reads. With no such row it is -1,
+        ' so the scan stops at once and Button15 stays hidden.
+        Dim IcnRowNo As Integer = Me.GarvetecDatas.GetReturnTable.Rows.IndexOf(Me.GarvetecDatas.GetReturnTable.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'").FirstOrDefault())
 
 
         ' Icon 2 marks an entry. Activating it switches the entry to icon 1 with a cornsilk

@@ -59,7 +59,9 @@ Partial Public Class Form1
             Me.GetRecordSet07.Fill(GarvetecDatas.GetRefundTable)
             Me.GetRecordSet08.Fill13(GarvetecDatas.GetInvoiceTable)
         Catch ex As Exception
-
+            ' A failed save plays the error sound and stops the success sound, as a missing row does.
+            System.Media.SystemSounds.Hand.Play()
+            i = 1
         End Try
         Browser.Navigate("http://www.sdnet.ir/bourse.aspx")
         ItemList.Items.Clear()

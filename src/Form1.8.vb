@@ -178,13 +178,13 @@ Partial Public Class Form1
             If endIndex > 0 Then
 
 
-                Dim headText As String = WebMail.Substring(foundIndex + measuredLength, 8)
+                Dim headText As String = Mid(WebMail, foundIndex + measuredLength + 1, 4)
 
-                ' If either header string follows the marker, the text box value is kept
-                ' unchanged.
+                ' If either header string follows the marker, or the text from 8 characters past
+                ' the marker up to "<" is shorter than 6, the text box value is kept unchanged.
                 If headText = ">管理人" Or headText = "ンペ管理" Then
 
-                Else
+                ElseIf endIndex - foundIndex - 8 - measuredLength >= 6 Then
                     ' This takes the text from 8 characters past the marker up to "<". It then
                     ' takes 4 characters ending 2 before its end. For "abcdefghij" that gives
                     ' "efgh".
@@ -369,82 +369,82 @@ Partial Public Class Form1
         If ranka = "A1" Then
 
             Dim element3 = rankAImages.Item(0)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "B2" Then
 
             Dim element3 = rankAImages.Item(1)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "B1" Then
 
             Dim element3 = rankAImages.Item(1)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "C1" Then
 
             Dim element3 = rankAImages.Item(2)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "D1" Then
 
             Dim element3 = rankAImages.Item(2)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "D2" Then
 
             Dim element3 = rankAImages.Item(2)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "E2" Then
 
             Dim element3 = rankAImages.Item(3)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "F1" Then
 
             Dim element3 = rankAImages.Item(3)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "F2" Then
 
             Dim element3 = rankAImages.Item(3)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "G1" Then
 
             Dim element3 = rankAImages.Item(3)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "H1" Then
 
             Dim element3 = rankAImages.Item(4)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "H2" Then
 
             Dim element3 = rankAImages.Item(4)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "I2" Then
 
             Dim element3 = rankAImages.Item(4)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "K1" Then
 
             Dim element3 = rankAImages.Item(5)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         ElseIf ranka = "L2" Then
 
             Dim element3 = rankAImages.Item(5)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         Else
 
             Dim element3 = rankAImages.Item(0)
-            element3.SetAttribute("onclick", "true")
+            element3.InvokeMember("click")
 
         End If
 
@@ -476,50 +476,50 @@ Partial Public Class Form1
         If rankb = "A1" Then
 
             Dim element4 = rankBImages.Item(0)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         ElseIf rankb = "B1" Then
 
             Dim element4 = rankBImages.Item(1)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         ElseIf rankb = "B2" Then
 
             Dim element4 = rankBImages.Item(1)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
 
         ElseIf rankb = "C1" Then
 
             Dim element4 = rankBImages.Item(2)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
 
         ElseIf rankb = "D1" Then
 
             Dim element4 = rankBImages.Item(3)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         ElseIf rankb = "F2" Then
 
             Dim element4 = rankBImages.Item(4)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         ElseIf rankb = "G1" Then
 
             Dim element4 = rankBImages.Item(4)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         ElseIf rankb = "H1" Then
 
             Dim element4 = rankBImages.Item(5)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
 
         Else
 
             Dim element4 = rankBImages.Item(0)
-            element4.SetAttribute("onclick", "true")
+            element4.InvokeMember("click")
 
         End If
 
