@@ -191,14 +191,14 @@ Partial Public Class Form12
             ' begin date, so that row is silently excluded. With no choice, the default date
             ' column is used, by the same rule.
             If i_elec_name > 0 Then
-                oRowData = CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992035024) & i_elec_name.ToString & StringTable.GetString(1992041819), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
+                oRowData = CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992035024) & i_elec_name.ToString & StringTable.GetString(1992041819), irow).Value.ToString, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
                 If oRowData = String.Empty Then
                     iRowData = 0
                 Else
                     iRowData = Val(oRowData)
                 End If
             Else
-                iRowData = Val(CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992068165), irow).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
+                iRowData = Val(CallByName(Form1.ItemsGrid.Item(StringTable.GetString(1992068165), irow).Value.ToString, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
             End If
 
 

@@ -147,7 +147,7 @@ Partial Public Class Form12
             If plindex > 0 Then
                 ' plindex picks which ColumnsN column supplies the row date. An empty cell gives
                 ' 0, which is always outside the range because the start is at least 19900101.
-                rowDateText = My.Forms.Form1.DataGridView1("Columns" & plindex.ToString & ".Value", I).Value.Replace("/", String.Empty)
+                rowDateText = My.Forms.Form1.DataGridView1("Columns" & plindex.ToString & ".Value", I).Value.ToString.Replace("/", String.Empty)
                 If rowDateText = String.Empty Then
                     RowDate = 0
                 Else
@@ -155,7 +155,7 @@ Partial Public Class Form12
                 End If
             Else
                 ' With no option chosen, the date comes from AP端匯入時間.
-                RowDate = Val(My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.Replace("/", String.Empty))
+                RowDate = Val(My.Forms.Form1.DataGridView1("AP端匯入時間", I).Value.ToString.Replace("/", String.Empty))
             End If
 
             If DateSt <= RowDate And RowDate <= DateEd Then

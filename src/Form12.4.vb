@@ -143,14 +143,14 @@ Partial Public Class Form12
             If dateColumnNumber > 0 Then
                 ' An empty date becomes 0. That is below the 19900101 minimum, so the row is
                 ' always excluded.
-                Dim rowDateText As Object = My.Forms.Form2.DataGridView1("A" + dateColumnNumber.ToString() + StringTable.GetString(1992041819), GO6).Value.Replace("/", String.Empty)
+                Dim rowDateText As Object = My.Forms.Form2.DataGridView1("A" + dateColumnNumber.ToString() + StringTable.GetString(1992041819), GO6).Value.ToString.Replace("/", String.Empty)
                 If rowDateText = String.Empty Then
                     rowDateNumber = 0
                 Else
                     rowDateNumber = rowDateText
                 End If
             Else
-                rowDateNumber = Val(My.Forms.Form2.DataGridView1("A9", GO6).Value.Replace("/", String.Empty))
+                rowDateNumber = Val(My.Forms.Form2.DataGridView1("A9", GO6).Value.ToString.Replace("/", String.Empty))
             End If
             ' Both ends of the range are inclusive.
             If startDate <= rowDateNumber And rowDateNumber <= endDate Then
@@ -256,17 +256,17 @@ Partial Public Class Form12
 
 
                 csvl &= My.Forms.Form2.DataGridView1(StringTable.GetString(1992068007), GO6).Value.ToString()
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("会員番号", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("A9", GO6).Value.ToString() & "'" & My.Forms.Form2.DataGridView1("A2", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("A8", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W26", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W16", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W12", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W10", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W20", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("A1", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("A4", GO6).Value.ToString() & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("A5", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("会員番号", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("A9", GO6).Value.ToString() & "'" & My.Forms.Form2.DataGridView1("A2", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("A8", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W26", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W16", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W12", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W10", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W20", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("A1", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("A4", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("A5", GO6).Value.ToString() & """"
 
 
                 ' CRLF is replaced first. Replacing a lone CR or LF first would turn each CRLF
@@ -284,13 +284,13 @@ Partial Public Class Form12
                 Else
                     firstPart = fieldText
                 End If
-                csvl = csvl & "," & fieldText & """"
-                csvl = csvl & "," & firstPart & """"
-                csvl = csvl & "," & secondPart & """"
+                csvl = csvl & ",""" & fieldText & """"
+                csvl = csvl & ",""" & firstPart & """"
+                csvl = csvl & ",""" & secondPart & """"
 
 
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1(StringTable.GetString(1992065526), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1(StringTable.GetString(1992065461), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1(StringTable.GetString(1992065526), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1(StringTable.GetString(1992065461), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
 
 
                 ' The text is split into four columns. For 40 characters the output is chars
@@ -313,15 +313,15 @@ Partial Public Class Form12
                 Else
                     firstPart = fieldText
                 End If
-                csvl = csvl & "," & fieldText & """"
-                csvl = csvl & "," & firstPart & """"
-                csvl = csvl & "," & secondPart & """"
-                csvl = csvl & "," & thirdPart & """"
+                csvl = csvl & ",""" & fieldText & """"
+                csvl = csvl & ",""" & firstPart & """"
+                csvl = csvl & ",""" & secondPart & """"
+                csvl = csvl & ",""" & thirdPart & """"
 
 
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("Z7", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("住所1", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("住所2", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("Z7", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("住所1", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("住所2", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
                 ' Boolean cells are compared through their ToString text, "True".
                 If My.Forms.Form2.DataGridView1("W8", GO6).Value.ToString() = "True" Then
                     csvl &= ",DM不要"
@@ -384,7 +384,7 @@ Partial Public Class Form12
                     MessageBox.Show(My.Forms.Form2.DataGridView1("A18", GO6).Value + "の取引日が変換出来ませんでした。" + vbCrLf + "後ほど手作業で日付入力してください。")
                 End Try
 
-                csvl = csvl & "," & tradeDateText & """"
+                csvl = csvl & ",""" & tradeDateText & """"
 
                 _cachedText = My.Forms.Form2.DataGridView1("A14", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c)
 
@@ -401,15 +401,15 @@ Partial Public Class Form12
                 _cachedText = _cachedText.Replace(StringTable.GetString(1992047448), StringTable.GetString(1992219784))
                 _cachedText = _cachedText.Replace(StringTable.GetString(1992037361), StringTable.GetString(1992219783))
                 _cachedText = _cachedText.Replace(StringTable.GetString(1992037262), StringTable.GetString(1992037275))
-                csvl += "," + _cachedText + """"
+                csvl += ",""" + _cachedText + """"
 
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W47", GO6).Value.ToString() & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W47", GO6).Value.ToString() & """"
 
                 For CZA2 As Integer = 1 To 6
-                    csvl = csvl & "," & My.Forms.Form2.DataGridView1("W41" + CZA2.ToString() + StringTable.GetString(1992041819), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                    csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W41" + CZA2.ToString() + StringTable.GetString(1992041819), GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
                 Next
 
-                csvl = csvl & "," & My.Forms.Form2.DataGridView1("W73", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
+                csvl = csvl & ",""" & My.Forms.Form2.DataGridView1("W73", GO6).Value.ToString().Replace(vbCrLf, "'").Replace(ControlChars.Cr, " "c).Replace(ControlChars.Lf, " "c) & """"
                 csvl &= Microsoft.VisualBasic.vbCrLf
             End If
 

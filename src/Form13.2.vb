@@ -187,7 +187,7 @@ Partial Public Class Form13
             If (ltdno > 0) Then
                 ' An empty value becomes 0, and 0 is always below fdate because fdate is at least
                 ' 19900101. Rows with no value in the chosen column are therefore never exported.
-                ctnmbr = CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992035024) & ltdno.ToString & StringTable.GetString(1992090612), i).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
+                ctnmbr = CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992035024) & ltdno.ToString & StringTable.GetString(1992090612), i).Value.ToString, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty)
                 If (ctnmbr = String.Empty) Then
                     ctnmbr2 = 0
                 Else
@@ -196,7 +196,7 @@ Partial Public Class Form13
             Else
                 ' In the fixed column too, an empty value, or one that isn't a number, becomes
                 ' 0 and the row is not exported.
-                ctnmbr2 = Val(CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992070874), i).Value, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
+                ctnmbr2 = Val(CallByName(My.Forms.Form1.DataGridView1.Item(StringTable.GetString(1992070874), i).Value.ToString, StringTable.GetString(1992047730), CallType.Method, StringTable.GetString(1992043989), String.Empty))
             End If
 
             ' Rows outside the inclusive range keep the skip state, so none of the checkbox tests

@@ -149,7 +149,7 @@ Partial Public Class Form13
             Dim rowDateText As Object
             Dim rowDate As Integer
             If ColvIndex > 0 Then
-                rowDateText = Form1.DataGridView1(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.Replace("/", String.Empty)
+                rowDateText = Form1.DataGridView1(StringTable.GetString(1992035024) + ColvIndex.ToString + StringTable.GetString(1992090612), rowIndex).Value.ToString.Replace("/", String.Empty)
                 ' An empty value maps to 0. Because the lower bound is at least 19900101, such a
                 ' row always falls outside the range.
                 If rowDateText = String.Empty Then
@@ -158,7 +158,7 @@ Partial Public Class Form13
                     rowDate = rowDateText
                 End If
             Else
-                rowDate = Val(Form1.DataGridView1("買主番号", rowIndex).Value.Replace("/", String.Empty))
+                rowDate = Val(Form1.DataGridView1("買主番号", rowIndex).Value.ToString.Replace("/", String.Empty))
             End If
 
             ' A row passes this stage when it is in range and its 種類コード contains the TextBox1

@@ -158,14 +158,14 @@ Partial Public Class Form13
             ' RowIndex picks which numbered column supplies the row's date. An empty value becomes
             ' 0, which lies below any accepted range, so such rows are never exported.
             If RowIndex > 0 Then
-                Dim myValue As Object = My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992035024) + RowIndex.ToString + StringTable.GetString(1992090612), j).Value.Replace("-", String.Empty)
+                Dim myValue As Object = My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992035024) + RowIndex.ToString + StringTable.GetString(1992090612), j).Value.ToString.Replace("-", String.Empty)
                 If myValue = String.Empty Then
                     Kaijyotesuryo = 0
                 Else
                     Kaijyotesuryo = CInt(myValue)
                 End If
             Else
-                Kaijyotesuryo = Val(My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992070874), j).Value.Replace("-", String.Empty))
+                Kaijyotesuryo = Val(My.Forms.Form1.Datagridview1.Item(StringTable.GetString(1992070874), j).Value.ToString.Replace("-", String.Empty))
             End If
             ' Both range ends are inclusive. An empty search text selects every row in range.
             ' Otherwise the row needs a case-sensitive substring match in the searched column.
