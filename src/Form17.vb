@@ -59,9 +59,9 @@ Public Class Form17
             ' Reads 12 records; each pass takes one title and one value from each of the seven
             ' cursors.
             For i = 0 To 11
-                ' The +2 here and the +7 below mean the title text starts 9 characters after the
-                ' start of the marker and runs to the next </td>.
-                cn = html.IndexOf("<td width=""75%"">", cn) + 2
+                ' The +9 here and the +7 below mean the title text starts 16 characters after the
+                ' start of the marker, right after its ">", and runs to the next </td>.
+                cn = html.IndexOf("<td width=""75%"">", cn) + 9
                 ax = html.IndexOf("</td>", cn + 7)
                 s &= html.Substring(cn + 7, ax - cn - 7).Replace("<br>", String.Empty)
                 ' Continuing from this </td> makes the next pass read the next title cell.
@@ -207,9 +207,9 @@ Public Class Form17
             For i = 0 To 12
                 cn = html.IndexOf("<td width=""75%"">", cn)
                 ax = html.IndexOf("</td>", cn + 4)
-                ' The title starts 4 characters after the start of the marker. The fixed phrases
-                ' listed here are removed from it.
-                s &= html.Substring(cn + 4, ax - cn - 4).Replace("「サーフィス」", String.Empty).Replace("「バンドロック」", String.Empty).Replace("「バンドロック」", String.Empty).Replace("HOUSING,液晶モニター画面交換ステレーションパーツサーフィスパーツバンドロックパーツ", String.Empty).Replace("HOUSE,液晶モニター画面交換アームステレーションパーツサーフィスバンドロックパーツ", String.Empty).Replace("ベビー・キッズ・マタニティ用品,新生児用新品１０点", String.Empty)
+                ' The title starts 16 characters after the start of the marker, right after its ">".
+                ' The fixed phrases listed here are removed from it.
+                s &= html.Substring(cn + 16, ax - cn - 16).Replace("「サーフィス」", String.Empty).Replace("「バンドロック」", String.Empty).Replace("「バンドロック」", String.Empty).Replace("HOUSING,液晶モニター画面交換ステレーションパーツサーフィスパーツバンドロックパーツ", String.Empty).Replace("HOUSE,液晶モニター画面交換アームステレーションパーツサーフィスバンドロックパーツ", String.Empty).Replace("ベビー・キッズ・マタニティ用品,新生児用新品１０点", String.Empty)
                 cn = ax
                 adress = html.IndexOf("""ppBIDPrice""", adress)
                 cd = html.IndexOf("円", adress + 4)
@@ -327,9 +327,9 @@ Public Class Form17
         Dim i1 As Integer
         Try
             For i = 0 To 11
-                ' The +2 here and the +4 below mean the title starts 6 characters after the start
-                ' of "[block][Fsize=12]".
-                cn = html.IndexOf("[block][Fsize=12]", cn) + 2
+                ' The +13 here and the +4 below mean the title starts 17 characters after the start
+                ' of "[block][Fsize=12]", right after the marker.
+                cn = html.IndexOf("[block][Fsize=12]", cn) + 13
                 ax = html.IndexOf("</td>", cn + 4)
                 s = s & html.Substring(cn + 4, ax - cn - 4).Replace("<br>", String.Empty) & ","
                 cn = ax

@@ -79,7 +79,7 @@ Public Class Form4
     ''' </summary>
     Private Sub MainPanel_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MainPanel.DragDrop
 
-        If Shori <> ErrorMessages.GetString(1992041539) Then
+        If Shori <> ErrorMessages.GetString(1992041539) Or task = 1 Then
             Exit Sub
         End If
 
@@ -99,7 +99,7 @@ Public Class Form4
     ''' </summary>
     Private Sub FormBinder_Refresh(ByVal sender As Object, ByVal e As StatusEventArgs)
 
-        If seihin <> ErrorMessages.GetString(1992041539) Then
+        If seihin <> ErrorMessages.GetString(1992041539) Or task = 1 Then
             Exit Sub
         End If
 
@@ -213,7 +213,7 @@ Public Class Form4
 
         ' The loop ends once the page is complete, not busy, and its body holds the marker past
         ' index 0, or holds none 30 seconds on; the user-ID check below then stops. DoEvents lets
-        ' the form handle other messages, including new drops, during the wait.
+        ' the form handle other messages during the wait; a drop then is ignored, as task is 1.
         Dim waitLimit As Date = Now.AddSeconds(30)
         Do
             Application.DoEvents()

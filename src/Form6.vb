@@ -313,9 +313,8 @@ Public Class Form6
 
             ' Counts down from the page's message count to the stored count, parsing one message
             ' per pass from the last end position. Example: 5 on the page and 3 stored shows 2
-            ' messages. If the stored count is higher, the pass where the count reaches -1 ends
-            ' the loop.
-            Do While KakuninCnt <> NaviRow_Count
+            ' messages. If the stored count is as high or higher, no message is parsed.
+            Do While KakuninCnt > NaviRow_Count
 
                 If KakuninCnt = -1 Then
                     Exit Do
