@@ -64,14 +64,9 @@ Partial Public Class Form1
         ' background and writes "修正" to its status column before anything is displayed.
         If Me.ItemList.SelectedItems(0).ImageIndex = 2 Then
 
-            Dim ICNSubjectRow As DataRow()
-
-            Try
-                ICNSubjectRow = Me.GarvetecDatas.GetReturnTable.Select("agency_code" & "=" & "'" & G_scode.ToString.Replace("'", "''") & "'")
-                IcnRowNo = Me.GarvetecDatas.GetReturnTable.Rows.IndexOf(ICNSubjectRow(0))
-            Catch ex As Exception
+            If IcnRowNo = -1 Then
                 Exit Sub
-            End Try
+            End If
 
             Dim NewMitumori As New ListViewItem
             Me.ItemList.Items(GetUhb).ImageIndex = 1 '黄色に
